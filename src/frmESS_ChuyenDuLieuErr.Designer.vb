@@ -1,0 +1,114 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmESS_ChuyenDuLieuErr
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmESS_ChuyenDuLieuErr))
+        Me.ImgMain = New DevExpress.Utils.ImageCollection(Me.components)
+        Me.cmdClose = New DevExpress.XtraEditors.SimpleButton
+        Me.grcDuLieuErrr = New DevExpress.XtraGrid.GridControl
+        Me.grvDuLieuErrr = New DevExpress.XtraGrid.Views.Grid.GridView
+        CType(Me.ImgMain, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grcDuLieuErrr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grvDuLieuErrr, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ImgMain
+        '
+        Me.ImgMain.ImageStream = CType(resources.GetObject("ImgMain.ImageStream"), DevExpress.Utils.ImageCollectionStreamer)
+        Me.ImgMain.Images.SetKeyName(0, "Add.png")
+        Me.ImgMain.Images.SetKeyName(1, "Back.png")
+        Me.ImgMain.Images.SetKeyName(2, "Bar Chart.png")
+        Me.ImgMain.Images.SetKeyName(3, "Comment.png")
+        Me.ImgMain.Images.SetKeyName(4, "Delete.png")
+        Me.ImgMain.Images.SetKeyName(5, "Email.png")
+        Me.ImgMain.Images.SetKeyName(6, "excel.ico")
+        Me.ImgMain.Images.SetKeyName(7, "Exit.png")
+        Me.ImgMain.Images.SetKeyName(8, "Info.png")
+        Me.ImgMain.Images.SetKeyName(9, "Line Chart.png")
+        Me.ImgMain.Images.SetKeyName(10, "Load.png")
+        Me.ImgMain.Images.SetKeyName(11, "Loading.png")
+        Me.ImgMain.Images.SetKeyName(12, "Modify.png")
+        Me.ImgMain.Images.SetKeyName(13, "Next.png")
+        Me.ImgMain.Images.SetKeyName(14, "Picture.png")
+        Me.ImgMain.Images.SetKeyName(15, "Pie Chart.png")
+        Me.ImgMain.Images.SetKeyName(16, "Print.png")
+        Me.ImgMain.Images.SetKeyName(17, "Profile.png")
+        Me.ImgMain.Images.SetKeyName(18, "Save.png")
+        Me.ImgMain.Images.SetKeyName(19, "Search.png")
+        Me.ImgMain.Images.SetKeyName(20, "Warning.png")
+        Me.ImgMain.Images.SetKeyName(21, "word.ico")
+        Me.ImgMain.Images.SetKeyName(22, "1665.ico")
+        Me.ImgMain.Images.SetKeyName(23, "1669.ico")
+        '
+        'cmdClose
+        '
+        Me.cmdClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdClose.Appearance.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdClose.Appearance.Options.UseFont = True
+        Me.cmdClose.ImageIndex = 7
+        Me.cmdClose.ImageList = Me.ImgMain
+        Me.cmdClose.Location = New System.Drawing.Point(664, 537)
+        Me.cmdClose.Name = "cmdClose"
+        Me.cmdClose.Size = New System.Drawing.Size(127, 26)
+        Me.cmdClose.TabIndex = 212
+        Me.cmdClose.Text = "Thoát"
+        '
+        'grcDuLieuErrr
+        '
+        Me.grcDuLieuErrr.Location = New System.Drawing.Point(2, 0)
+        Me.grcDuLieuErrr.MainView = Me.grvDuLieuErrr
+        Me.grcDuLieuErrr.Name = "grcDuLieuErrr"
+        Me.grcDuLieuErrr.Size = New System.Drawing.Size(787, 563)
+        Me.grcDuLieuErrr.TabIndex = 213
+        Me.grcDuLieuErrr.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvDuLieuErrr})
+        '
+        'grvDuLieuErrr
+        '
+        Me.grvDuLieuErrr.GridControl = Me.grcDuLieuErrr
+        Me.grvDuLieuErrr.Name = "grvDuLieuErrr"
+        Me.grvDuLieuErrr.OptionsView.ShowGroupPanel = False
+        Me.grvDuLieuErrr.OptionsView.ShowViewCaption = True
+        '
+        'frmESS_ChuyenDuLieuErr
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.AutoSize = True
+        Me.ClientSize = New System.Drawing.Size(792, 566)
+        Me.Controls.Add(Me.grcDuLieuErrr)
+        Me.Controls.Add(Me.cmdClose)
+        Me.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmESS_ChuyenDuLieuErr"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "DANH SACH DU LIEU NHAP KHAU BI LOI"
+        CType(Me.ImgMain, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grcDuLieuErrr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grvDuLieuErrr, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ImgMain As DevExpress.Utils.ImageCollection
+    Friend WithEvents cmdClose As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grcDuLieuErrr As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grvDuLieuErrr As DevExpress.XtraGrid.Views.Grid.GridView
+End Class

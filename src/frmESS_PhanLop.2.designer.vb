@@ -1,0 +1,81 @@
+Partial Class frmESS_PhanLop
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents optAll2 As System.Windows.Forms.CheckBox
+    Friend WithEvents optAll1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents cmbID_cn As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmbKhoa_hoc As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbID_khoa As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbID_he As System.Windows.Forms.ComboBox
+    Friend WithEvents grdDanh_sach As System.Windows.Forms.DataGrid
+    Friend WithEvents chkKQ_truoc As System.Windows.Forms.CheckBox
+    Friend WithEvents LinkLop As System.Windows.Forms.LinkLabel
+    Friend WithEvents lsvField_HoSo As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btnDel_Field1 As System.Windows.Forms.Button
+    Friend WithEvents btnAdd_Field1 As System.Windows.Forms.Button
+    Friend WithEvents ListView2 As System.Windows.Forms.ListView
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lsvDS_Lop As System.Windows.Forms.ListView
+    Friend WithEvents btnDel_Field2 As System.Windows.Forms.Button
+    Friend WithEvents btnAdd_Field2 As System.Windows.Forms.Button
+    Friend WithEvents lblNum_sv2 As System.Windows.Forms.Label
+    Friend WithEvents lblSo_sv2 As System.Windows.Forms.Label
+    Friend WithEvents grdDanh_sach_Theolop As System.Windows.Forms.DataGrid
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents lblNum_sv1 As System.Windows.Forms.Label
+    Friend WithEvents lblSo_sv1 As System.Windows.Forms.Label
+    Friend WithEvents cmbField1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbValue1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblValues1 As System.Windows.Forms.Label
+    Friend WithEvents lblFields As System.Windows.Forms.Label
+    Friend WithEvents cmbOperator1 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblOperators As System.Windows.Forms.Label
+#Region " Windows Form Designer generated code "
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents cmbCN As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents cmbKhoaHoc As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbKhoa As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbHe As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents cmbF1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbValue As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents cmbOpera As System.Windows.Forms.ComboBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents ErrPro As System.Windows.Forms.ErrorProvider
+    Friend WithEvents grdDsLopChon As System.Windows.Forms.DataGridView
+    Friend WithEvents grdHoSo As System.Windows.Forms.DataGridView
+    Friend WithEvents grdViewDanhSachChon As System.Windows.Forms.DataGridView
+    Friend WithEvents grdViewDanhSach As System.Windows.Forms.DataGridView
+    Friend WithEvents lblSo_sv As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents lblSo_sv_chon As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents grdHoSoSx As System.Windows.Forms.DataGridView
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Chon As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Ten_lop As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn4 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents FieldName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents chkOld As System.Windows.Forms.CheckBox
+#End Region
+
+End Class

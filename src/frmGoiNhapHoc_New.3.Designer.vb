@@ -1,0 +1,4 @@
+Partial Class frmGoiNhapHoc_New
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
