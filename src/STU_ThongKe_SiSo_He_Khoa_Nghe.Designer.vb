@@ -247,7 +247,7 @@ Partial Class STU_ThongKe_SiSo_He_Khoa_Nghe
         '
         Me.XrTableCell18.Name = "XrTableCell18"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell18.Summary = XrSummary1
         Me.XrTableCell18.Text = "1"
         Me.XrTableCell18.Weight = 0.47641644048853826R
@@ -368,14 +368,14 @@ Partial Class STU_ThongKe_SiSo_He_Khoa_Nghe
         'Tong_HSSV_TS
         '
         Me.Tong_HSSV_TS.Name = "Tong_HSSV_TS"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_HSSV_TS.Summary = XrSummary2
         Me.Tong_HSSV_TS.Weight = 0.6621918394413651R
         '
         'Tong_HSSV_Nu
         '
         Me.Tong_HSSV_Nu.Name = "Tong_HSSV_Nu"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_HSSV_Nu.Summary = XrSummary3
         Me.Tong_HSSV_Nu.Weight = 0.6805116785735723R
         '
@@ -384,7 +384,7 @@ Partial Class STU_ThongKe_SiSo_He_Khoa_Nghe
         Me.Tong_HSSV_DT.Borders = CType((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.Tong_HSSV_DT.Name = "Tong_HSSV_DT"
         Me.Tong_HSSV_DT.StylePriority.UseBorders = False
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_HSSV_DT.Summary = XrSummary4
         Me.Tong_HSSV_DT.Weight = 0.63530644978238983R
         '

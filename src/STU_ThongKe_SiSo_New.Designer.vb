@@ -328,7 +328,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.STT.StylePriority.UseFont = False
         Me.STT.StylePriority.UseTextAlignment = False
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STT.Summary = XrSummary1
         Me.STT.Text = "1"
         Me.STT.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -593,7 +593,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.XrTableCell5.StylePriority.UseFont = False
         Me.XrTableCell5.StylePriority.UseTextAlignment = False
         XrSummary2.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell5.Summary = XrSummary2
         Me.XrTableCell5.Text = "1"
         Me.XrTableCell5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -615,7 +615,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.TSi_so.Name = "TSi_so"
         Me.TSi_so.StylePriority.UseFont = False
         Me.TSi_so.StylePriority.UseTextAlignment = False
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TSi_so.Summary = XrSummary3
         Me.TSi_so.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.TSi_so.Weight = 0.2586767138852235R
@@ -626,7 +626,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.TNam.Name = "TNam"
         Me.TNam.StylePriority.UseFont = False
         Me.TNam.StylePriority.UseTextAlignment = False
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TNam.Summary = XrSummary4
         Me.TNam.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.TNam.Weight = 0.18303154217959833R
@@ -638,7 +638,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.TNu.Name = "TNu"
         Me.TNu.StylePriority.UseFont = False
         Me.TNu.StylePriority.UseTextAlignment = False
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TNu.Summary = XrSummary5
         Me.TNu.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.TNu.Weight = 0.21254985648930658R
@@ -649,7 +649,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.Tong_dang.Name = "Tong_dang"
         Me.Tong_dang.StylePriority.UseFont = False
         Me.Tong_dang.StylePriority.UseTextAlignment = False
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_dang.Summary = XrSummary6
         Me.Tong_dang.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.Tong_dang.Weight = 0.20183873116867884R
@@ -660,7 +660,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.Tong_doan.Name = "Tong_doan"
         Me.Tong_doan.StylePriority.UseFont = False
         Me.Tong_doan.StylePriority.UseTextAlignment = False
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_doan.Summary = XrSummary7
         Me.Tong_doan.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.Tong_doan.Weight = 0.20183873116867884R
@@ -671,7 +671,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.TCham.Name = "TCham"
         Me.TCham.StylePriority.UseFont = False
         Me.TCham.StylePriority.UseTextAlignment = False
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TCham.Summary = XrSummary8
         Me.TCham.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.TCham.Weight = 0.20857118062151558R
@@ -682,7 +682,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.TKho_me.Name = "TKho_me"
         Me.TKho_me.StylePriority.UseFont = False
         Me.TKho_me.StylePriority.UseTextAlignment = False
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TKho_me.Summary = XrSummary9
         Me.TKho_me.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.TKho_me.Weight = 0.19142728525405053R
@@ -693,7 +693,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.THoa.Name = "THoa"
         Me.THoa.StylePriority.UseFont = False
         Me.THoa.StylePriority.UseTextAlignment = False
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.THoa.Summary = XrSummary10
         Me.THoa.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.THoa.Weight = 0.24943458293273246R
@@ -704,7 +704,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.TKhac.Name = "TKhac"
         Me.TKhac.StylePriority.UseFont = False
         Me.TKhac.StylePriority.UseTextAlignment = False
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TKhac.Summary = XrSummary11
         Me.TKhac.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.TKhac.Weight = 0.2522510795193569R
@@ -715,7 +715,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.Tong_phat.Name = "Tong_phat"
         Me.Tong_phat.StylePriority.UseFont = False
         Me.Tong_phat.StylePriority.UseTextAlignment = False
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_phat.Summary = XrSummary12
         Me.Tong_phat.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.Tong_phat.Weight = 0.18559043465781977R
@@ -726,7 +726,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.Tong_thien_chua.Name = "Tong_thien_chua"
         Me.Tong_thien_chua.StylePriority.UseFont = False
         Me.Tong_thien_chua.StylePriority.UseTextAlignment = False
-        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_thien_chua.Summary = XrSummary13
         Me.Tong_thien_chua.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.Tong_thien_chua.Weight = 0.19753615589206602R
@@ -737,7 +737,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.Tong_tinh_lanh.Name = "Tong_tinh_lanh"
         Me.Tong_tinh_lanh.StylePriority.UseFont = False
         Me.Tong_tinh_lanh.StylePriority.UseTextAlignment = False
-        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_tinh_lanh.Summary = XrSummary14
         Me.Tong_tinh_lanh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.Tong_tinh_lanh.Weight = 0.23181982040615512R
@@ -748,7 +748,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.Tong_cao_dai.Name = "Tong_cao_dai"
         Me.Tong_cao_dai.StylePriority.UseFont = False
         Me.Tong_cao_dai.StylePriority.UseTextAlignment = False
-        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_cao_dai.Summary = XrSummary15
         Me.Tong_cao_dai.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.Tong_cao_dai.Weight = 0.19753572197489572R
@@ -759,7 +759,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.Tong_hoa_hao.Name = "Tong_hoa_hao"
         Me.Tong_hoa_hao.StylePriority.UseFont = False
         Me.Tong_hoa_hao.StylePriority.UseTextAlignment = False
-        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_hoa_hao.Summary = XrSummary16
         Me.Tong_hoa_hao.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.Tong_hoa_hao.Weight = 0.22540758548862322R
@@ -770,7 +770,7 @@ Partial Class STU_ThongKe_SiSo_New
         Me.Tong_khac.Name = "Tong_khac"
         Me.Tong_khac.StylePriority.UseFont = False
         Me.Tong_khac.StylePriority.UseTextAlignment = False
-        XrSummary17.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary17.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_khac.Summary = XrSummary17
         Me.Tong_khac.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         Me.Tong_khac.Weight = 0.19200283919998332R

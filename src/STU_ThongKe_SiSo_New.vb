@@ -27,6 +27,33 @@ Public Class STU_ThongKe_SiSo_New
     Private _groupFieldTop As String
     Private _groupFieldBelow As String
     ''' <summary>
+    ''' One detail row per row of dv. The rows are grouped by groupFieldTop, then groupFieldBelow,
+    ''' whose values print after topCaption and belowCaption; an empty field name hides its group
+    ''' header. Tieu_de1 is the period line under the title and subnote the filter line.
+    ''' </summary>
+    Public Sub New(ByVal dv As DataView, ByVal Tieu_de1 As String, ByVal groupFieldTop As String, ByVal groupFieldBelow As String, ByVal topCaption As String, ByVal belowCaption As String, ByVal subnote As String)
+        InitializeComponent()
+        _groupFieldTop = groupFieldTop
+        _groupFieldBelow = groupFieldBelow
+        Me.DataSource = dv
+        grpHeaderTop.Visible = (groupFieldTop <> "")
+        grpHeaderBelow.Visible = (groupFieldBelow <> "")
+        If groupFieldTop <> "" Then grpHeaderTop.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField(groupFieldTop))
+        If groupFieldBelow <> "" Then grpHeaderBelow.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField(groupFieldBelow))
+        Me.TopCaption.Text = topCaption
+        Me.BelowCaption.Text = belowCaption
+        Me.Tieu_de1.Text = Tieu_de1
+        Tieu_de_ct.Text = subnote
+        Tieu_de_ten_bo.Text = gTieu_de_ten_bo.ToUpper
+        Tieu_de_ten_truong.Text = gTieu_de_ten_truong.ToUpper
+        Tieu_de_chuc_danh2.Text = gTieu_de_chuc_danh2.ToUpper
+        Tieu_de_chuc_danh4.Text = gTieu_de_chuc_danh4
+        nguoi_ky2.Text = gTieu_de_nguoi_ki2
+        tableCell2.Text = gTieu_de_noi_ki & ", ngày ..... tháng ..... năm ........"
+        If gobjNguoiDung IsNot Nothing Then USERNAME.Text = gobjNguoiDung.FullName
+        Binding()
+    End Sub
+    ''' <summary>
     ''' Passing False cuts both top-caption cells down to a bottom border only. True changes
     ''' nothing, so it cannot bring back borders already removed.
     ''' </summary>
@@ -39,11 +66,11 @@ Public Class STU_ThongKe_SiSo_New
     ''' <summary>
     ''' Call this after DataSource is set, because each binding captures the DataSource as it is at
     ''' call time. The footer cells use the same columns as the detail cells, and their summaries
-    ''' run per page, so the totals cover one page.
+    ''' run over the whole report.
     ''' </summary>
     Public Sub Binding()
-        grpBelow.DataBindings.Add("Text", DataSource, _groupFieldBelow)
-        grpTop.DataBindings.Add("Text", DataSource, _groupFieldTop)
+        If _groupFieldBelow <> "" Then grpBelow.DataBindings.Add("Text", DataSource, _groupFieldBelow)
+        If _groupFieldTop <> "" Then grpTop.DataBindings.Add("Text", DataSource, _groupFieldTop)
         Ten_lop.DataBindings.Add("Text", DataSource, "Ten_lop")
         Si_so.DataBindings.Add("Text", DataSource, "Si_so")
         Nam.DataBindings.Add("Text", DataSource, "Nam")
@@ -84,11 +111,11 @@ Public Class STU_ThongKe_SiSo_New
     
     Private Sub GroupHeader1_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles grpHeaderBelow.BeforePrint
         Dim gr As New DevExpress.XtraReports.UI.GroupField(_groupFieldBelow)
-        grpHeaderBelow.GroupFields.Add(gr)
+        If grpHeaderBelow.GroupFields.Count = 0 Then grpHeaderBelow.GroupFields.Add(gr)
     End Sub
 
     Private Sub grpHeaderTop_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles grpHeaderTop.BeforePrint
-        grpHeaderTop.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField(_groupFieldTop))
+        If grpHeaderTop.GroupFields.Count = 0 Then grpHeaderTop.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField(_groupFieldTop))
     End Sub
 
     ''' <summary>

@@ -29,7 +29,7 @@ Public Class TreeViewLop
             If strTags.Length = 1 Then
                 mID_he = CInt(strTags(0))
             End If
-            mID_lop_list = ""
+            mKhoa_hoc = 0 : mID_chuyen_nganh = 0 : mID_dt_list = "" : mID_lop_list = ""
             ' The class list is comma-separated with the trailing comma trimmed afterwards, e.g.
             ' matching ID_lop 12 and 15 give "12,15".
             For i As Integer = 0 To dtLop.Rows.Count - 1
@@ -39,7 +39,7 @@ Public Class TreeViewLop
                     mNien_khoa = dtLop.Rows(i)("Nien_khoa").ToString
                     mID_lop_list &= dtLop.Rows(i)("ID_lop").ToString & ","
                     ' Skips an ID_dt that is already in the list followed by a comma.
-                    If InStr(mID_dt_list, dtLop.Rows(i)("ID_dt").ToString & ",") <= 0 Then
+                    If InStr("," & mID_dt_list, "," & dtLop.Rows(i)("ID_dt").ToString & ",") <= 0 Then
                         mID_dt_list &= dtLop.Rows(i)("ID_dt").ToString & ","
                     End If
                 End If
@@ -55,13 +55,13 @@ Public Class TreeViewLop
                 mKhoa_hoc = CInt(strTags(1))
             End If
             mID_chuyen_nganh = 0
-            mID_dt_list = "0"
+            mID_dt_list = ""
             mID_lop_list = ""
             For i As Integer = 0 To dtLop.Rows.Count - 1
                 If CDbl(dtLop.Rows(i)("ID_he").ToString) = mID_he And dtLop.Rows(i)("Khoa_hoc") = mKhoa_hoc Then
                     mNien_khoa = dtLop.Rows(i)("Nien_khoa").ToString
                     mID_lop_list &= dtLop.Rows(i)("ID_lop").ToString & ","
-                    If InStr(mID_dt_list, dtLop.Rows(i)("ID_dt").ToString & ",") <= 0 Then
+                    If InStr("," & mID_dt_list, "," & dtLop.Rows(i)("ID_dt").ToString & ",") <= 0 Then
                         mID_dt_list &= dtLop.Rows(i)("ID_dt").ToString & ","
                     End If
                 End If
@@ -79,16 +79,13 @@ Public Class TreeViewLop
                 If CDbl(dtLop.Rows(i)("ID_he").ToString) = mID_he And CDbl(dtLop.Rows(i)("Khoa_hoc").ToString) = mKhoa_hoc And CDbl(dtLop.Rows(i)("ID_chuyen_nganh").ToString) = mID_chuyen_nganh Then
                     mNien_khoa = dtLop.Rows(i)("Nien_khoa").ToString
                     mID_lop_list &= dtLop.Rows(i)("ID_lop").ToString & ","
-                    If InStr(mID_dt_list, dtLop.Rows(i)("ID_dt").ToString & ",") <= 0 Then
+                    If InStr("," & mID_dt_list, "," & dtLop.Rows(i)("ID_dt").ToString & ",") <= 0 Then
                         mID_dt_list &= dtLop.Rows(i)("ID_dt").ToString & ","
                     End If
                 End If
             Next
             If mID_lop_list <> "" Then
                 mID_lop_list = Mid(mID_lop_list, 1, Len(mID_lop_list) - 1)
-            End If
-            If mID_dt_list <> "" Then
-                mID_dt_list = Mid(mID_dt_list, 1, Len(mID_dt_list) - 1)
             End If
         Else
             ' For a class node both ID lists come straight from the tag, and the other fields are
@@ -104,6 +101,7 @@ Public Class TreeViewLop
                 End If
             Next
         End If
+        If strTags.Length <= 3 AndAlso mID_dt_list <> "" Then mID_dt_list = Mid(mID_dt_list, 1, Len(mID_dt_list) - 1)
         ' Raised only after every field is updated, so handlers can read the properties straight
         ' away.
         RaiseEvent TreeNodeSelected_()
@@ -229,6 +227,7 @@ Public Class TreeViewLop
     Public ReadOnly Property Tieu_de() As String
         Get
             Dim strTieu_de As String = ""
+            If trvLop.SelectedNode Is Nothing Then Return strTieu_de
             ' FullPath uses the TreeView's default "\" separator and needs a selected node.
             Dim strTags As String() = Split(trvLop.SelectedNode.FullPath, "\")
             ' For a class node this gives, e.g., "Trình độ: A, Khoá: 3, Nghề: B, Lớp: C". Other
@@ -276,7 +275,7 @@ Public Class TreeViewLop
                 Next
             Next
         Catch ex As Exception
-            Thongbao(ex.ToString, CType(CInt(""), MsgBoxStyle), CStr(2000), ContentAlignment.MiddleCenter)
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 End Class

@@ -163,6 +163,7 @@ Partial Public Class frmDangKyTuyenSinh
             optNam.Checked = True
             dtpNgay_dang_ky.Value = Date.Now.Date
             txtNguoi_tiep_nhan.Text = gobjUser.FullName
+            Loader = True
             cmbID_tinh_SelectedIndexChanged_2(Nothing, Nothing)
         End If
         grcGiayTo.DataSource = LoadGiayTo()
@@ -360,7 +361,7 @@ Partial Public Class frmDangKyTuyenSinh
         HS.Ghi_chu = txtGhiChu.Text
         HS.Da_nhap_truong = False
         HS.Dang_ky_hoc = False
-        HS.Nganh_tuyen_sinh_NV2 = cmbID_nganh.SelectedValue
+        HS.Nganh_tuyen_sinh_NV2 = cmbId_nganh_NV2.SelectedValue
 
 
         If txtDiem_quy_doi_TN.Text <> "" Then

@@ -11,7 +11,7 @@ Partial Public Class frmDangKyTuyenSinh
         ' The year list is filled first so that cmbNam.Text can later match one of its items.
         Add_Nam(cmbNam)
 
-        Dim _tuyensinh_bll As New TELVILIO.BLL.BLL.TUYENSINH_BLL
+        Dim _tuyensinh_bll As New ESS.BLL.BLL.TUYENSINH_BLL
         Dim dt_hoso As DataTable = _tuyensinh_bll.Load_HoSo_SinhVien(mID_sv)
         If dt_hoso.Rows.Count = 0 Then Exit Sub
 

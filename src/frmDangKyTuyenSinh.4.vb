@@ -37,12 +37,12 @@ Partial Public Class frmDangKyTuyenSinh
             txtDia_chi_ns.Text = .Rows(0)("Dia_chi_ns").ToString
             If .Rows(0)("ID_tinh_tt").ToString.Trim <> "" Then
                 cmbID_tinh.SelectedValue = .Rows(0)("ID_tinh_tt")
-                FillCombo(cmbID_huyen, "SELECT ID_huyen,Ten_huyen FROM STU_HUYEN where ID_tinh='" + cmbID_tinh.SelectedValue + "'")
+                FillCombo(cmbID_huyen, "SELECT ID_huyen,Ten_huyen FROM STU_HUYEN where ID_tinh='" & cmbID_tinh.SelectedValue & "'")
             End If
             If .Rows(0)("ID_huyen_tt").ToString.Trim <> "" Then
                 cmbID_huyen.SelectedValue = .Rows(0)("ID_huyen_tt")
-                FillCombo(txtPhuong, "SELECT ID_Xa,Xa_phuong FROM STU_XAPHUONG where ID_huyen='" + cmbID_huyen.SelectedValue + "'")
-                FillCombo(cmbXa, "SELECT ID_Xa,Xa_phuong FROM STU_XAPHUONG where ID_huyen='" + cmbID_huyen.SelectedValue + "'")
+                FillCombo(txtPhuong, "SELECT ID_Xa,Xa_phuong FROM STU_XAPHUONG where ID_huyen='" & cmbID_huyen.SelectedValue & "'")
+                FillCombo(cmbXa, "SELECT ID_Xa,Xa_phuong FROM STU_XAPHUONG where ID_huyen='" & cmbID_huyen.SelectedValue & "'")
             End If
             If .Rows(0)("Xa_phuong_tt").ToString.Trim <> "" Then
                 txtPhuong.Text = .Rows(0)("Xa_phuong_tt").ToString
@@ -51,12 +51,12 @@ Partial Public Class frmDangKyTuyenSinh
 
             If .Rows(0)("ID_tinh_ns").ToString.Trim <> "" Then
                 cmbID_Noi_sinh.SelectedValue = .Rows(0)("ID_tinh_ns")
-                FillCombo(cmbID_huyen_ns, "SELECT ID_huyen,Ten_huyen FROM STU_HUYEN where ID_tinh='" + cmbID_Noi_sinh.SelectedValue + "'")
+                FillCombo(cmbID_huyen_ns, "SELECT ID_huyen,Ten_huyen FROM STU_HUYEN where ID_tinh='" & cmbID_Noi_sinh.SelectedValue & "'")
             End If
             If .Rows(0)("ID_huyen_ns").ToString.Trim <> "" Then
                 cmbID_huyen_ns.SelectedValue = .Rows(0)("ID_huyen_ns")
-                FillCombo(txtPhuong, "SELECT ID_Xa,Xa_phuong FROM STU_XAPHUONG where ID_huyen='" + cmbID_huyen_ns.SelectedValue + "'")
-                FillCombo(cmbXa_ns, "SELECT ID_Xa,Xa_phuong FROM STU_XAPHUONG where ID_huyen='" + cmbID_huyen_ns.SelectedValue + "'")
+                FillCombo(txtPhuong, "SELECT ID_Xa,Xa_phuong FROM STU_XAPHUONG where ID_huyen='" & cmbID_huyen_ns.SelectedValue & "'")
+                FillCombo(cmbXa_ns, "SELECT ID_Xa,Xa_phuong FROM STU_XAPHUONG where ID_huyen='" & cmbID_huyen_ns.SelectedValue & "'")
             End If
             If .Rows(0)("Xa_phuong_ns").ToString.Trim <> "" Then
                 txtPhuong.Text = .Rows(0)("Xa_phuong_ns").ToString
@@ -116,6 +116,7 @@ Partial Public Class frmDangKyTuyenSinh
             If IsNumeric(.Rows(0)("Doi_tuong_TS")) Then txtDoi_tuong_TS.SelectedValue = .Rows(0)("Doi_tuong_TS")
             txtTong_diem_TN.Text = .Rows(0)("Tong_diem_TN").ToString
             txtDiem_quy_doi_TN.Text = .Rows(0)("Diem_quy_doi_TN").ToString
+            cmbNamTN.Text = .Rows(0)("Nam_tot_nghiep").ToString
             If .Rows(0)("Giay_chung_nhan") = False Then ckBan_Sao.Checked = False
             If .Rows(0)("Ton_giao").ToString <> "" Then txtTonGiao.Text = .Rows(0)("Ton_giao").ToString
             Try 'Dang_ki_hoc_toi
@@ -189,8 +190,7 @@ Partial Public Class frmDangKyTuyenSinh
                     TS_BLL.Update_HoSo_Duyet(hoso, mID_sv)
                     If mMa_ho_so.Trim = txtMa_ho_so.Text.Trim Then
                     Else
-                        ESS.Machine.UDB.ExecuteScalar("Insert Into STU_MAHOSO(Ma_ho_so) " &
-                                    "Values ('" + txtMa_ho_so.Text.TrimEnd.Replace("'", "''") + "')")
+                        Insert_Mahs(txtMa_ho_so.Text.TrimEnd)
                     End If
                 End If
                 mdlMsg.Thongbao("Lưu hồ sơ thành công", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -237,7 +237,7 @@ L1:
                 ResetTextBox()
                 sinh_ma()
                 cmbID_khoa.SelectedIndex = -1
-                cmbID_nganh.SelectedItem = -1
+                cmbID_nganh.SelectedIndex = -1
             End If
         End If
 

@@ -129,7 +129,7 @@ Public Class frmDangKyTuyenSinh_List
     dt = business.Load_HoSo_TuyenSinh(cboNam_nhap_hoc.Text, cmbID_he.SelectedValue)
     ''''''''''''''''Lọc trên các control ''''''''''''''''''''''
     If txtNguoi_tiep_nhan.Text.Trim() <> "" Then
-      _filter = _filter & " and UserName_tiep_nhan Like '%" & txtNguoi_tiep_nhan.Text.Trim() & "%'"
+      _filter = _filter & " and Nguoi_gioi_thieu Like '%" & txtNguoi_tiep_nhan.Text.Trim() & "%'"
     End If
 
     ''''''''''''''''Nguồn dữ liệu '''''''''''''''''''''
@@ -183,10 +183,10 @@ Public Class frmDangKyTuyenSinh_List
     ' This is the grid's own view, so the filter and sort set below also change what the grid
     ' shows.
     Dim dv As DataView = CType(grvDanhSach.DataSource, DataView)
-    If txtNguoi_tiep_nhan.Text.Trim() <> "" Then
-      dv.RowFilter = "Nguoi_gioi_thieu='" & txtNguoi_tiep_nhan.Text.Trim() & "'"
-    End If
     Dim _filter As String = "1=1"
+    If txtNguoi_tiep_nhan.Text.Trim() <> "" Then
+      _filter = _filter & " AND Nguoi_gioi_thieu='" & txtNguoi_tiep_nhan.Text.Trim() & "'"
+    End If
 
     If cmbChuyenNganh.Text <> "" Then
       _filter = _filter + "AND Chuyen_nganh='" & cmbChuyenNganh.Text & "'"
@@ -242,8 +242,7 @@ Public Class frmDangKyTuyenSinh_List
 
   Private Sub grvDanhSach_CustomDrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles grvDanhSach.CustomDrawRowIndicator
     If e.Info.IsRowIndicator Then
-      ' Row handles start at 0, so the first data row shows 0.
-      e.Info.DisplayText = e.RowHandle.ToString()
+      e.Info.DisplayText = (e.RowHandle + 1).ToString()
     End If
   End Sub
 

@@ -222,7 +222,7 @@ Public Class frmDangKyTuyenSinh_XetDuyet
                 PrintXtraReport_v2(rpt)
             Else
                 Dim dv As DataView = TS_BLL.Load_HoSo_XetDuyet_NV1(Convert.ToInt32(cmbNam.Text), cboID_he.SelectedValue, ckTrung_NV2.Checked).DefaultView
-                If cmbNgheTS.Text <> "" Then dv.RowFilter = "Chuyen_nganh = '" & cmbNgheTS.Text & "'"
+                If cmbNgheTS.SelectedValue > -1 Then dv.RowFilter = "Chuyen_nganh = '" & cmbNgheTS.Text & "'"
                 dv.Sort = "Ten_nganh, ID_SV"
                 Dim srcDetail As DataTable = dv.ToTable
                 Dim srcNhom As DataTable = dv.ToTable(True, "Chuyen_nganh")
@@ -239,7 +239,7 @@ Public Class frmDangKyTuyenSinh_XetDuyet
                 rptDiem.Name = "rptThongKeSVTuyenSinh"
                 PrintXtraReport_v2(rptDiem)
                 tung = ""
-                If cmbNgheTS.Text <> "" Then
+                If cmbNgheTS.SelectedValue > -1 Then
                     tung = "NGHỀ " & cmbNgheTS.Text.ToUpper
                 End If
                 tieude = "DANH SÁCH TRÚNG TUYỂN TUYỂN HỆ " & cboID_he.Text.ToString.ToUpper & " NĂM " & cmbNam.Text
@@ -326,13 +326,13 @@ Public Class frmDangKyTuyenSinh_XetDuyet
 
     Private Sub grvDanhSach_CustomDrawRowIndicator(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles grvDanhSach.CustomDrawRowIndicator
         If e.Info.IsRowIndicator Then
-            e.Info.DisplayText = e.RowHandle.ToString()
+            e.Info.DisplayText = (e.RowHandle + 1).ToString()
         End If
     End Sub
 
     Private Sub GridView1_CustomDrawRowIndicator(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
         If e.Info.IsRowIndicator Then
-            e.Info.DisplayText = e.RowHandle.ToString()
+            e.Info.DisplayText = (e.RowHandle + 1).ToString()
         End If
     End Sub
 
@@ -434,8 +434,8 @@ Public Class frmDangKyTuyenSinh_XetDuyet
         Try
             Dim dv As DataView = grvDanhSach.DataSource
             Dim cn As String = ""
-            If cmbNgheTS.Text <> "" Then cn = "NGHỀ " & cmbNgheTS.Text.ToUpper
-            Dim tieude As String = "DANH SÁCH TRÚNG TUYỂN TUYỂN HỆ " & cboID_he.Text.ToString.ToUpper & " NĂM " & cmbNam.Text
+            If cmbNgheTS.SelectedValue > -1 Then cn = "NGHỀ " & cmbNgheTS.Text.ToUpper
+            Dim tieude As String = "DANH SÁCH ĐĂNG KÝ XÉT TUYỂN HỆ " & cboID_he.Text.ToString.ToUpper & " NĂM " & cmbNam.Text
             Dim rptLenLop As New rptDanhSachTrungTuyen_CaoDang(dv, tieude, cn)
             PrintXtraReport(rptLenLop)
         Catch ex As Exception

@@ -24,6 +24,7 @@ Public Class frmESS_InGiayBaoTrungTuyen
         Add_Nam(cboNam_nhap_hoc)
         LoadCombox()
         LoadData()
+        loader = True
     End Sub
     Private Sub LoadCombox()
         FillCombo(cboTen_he, UDB.SelectTable("Select ID_he , Ten_he FROM STU_He ORDER BY Sap_xep"))
@@ -77,7 +78,7 @@ Public Class frmESS_InGiayBaoTrungTuyen
     End Sub
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
-        Dim frm As New frmESS_ThemSinhVienDangKyTuyenSinh
+        Dim frm As New frmDangKyTuyenSinh
         frm.ShowDialog()
         ' Reloads after the dialog closes so a new registration shows in the list.
         LoadData()
@@ -238,8 +239,8 @@ Public Class frmESS_InGiayBaoTrungTuyen
                 Exit Sub
             End If
 
-            ' A level value of 9 prints with rptGoiNhapHoc_HY_Main_TC. Every other level prints
-            ' with rptGoiNhapHoc_HY_Main.
+            ' A level value of 9 prints with rptGoiNhapHoc_HY_TrungCap. Every other level prints
+            ' with rptGoiNhapHoc_HY.
             If cboTen_he.SelectedValue = 9 Then
                 If grvDanhSachSinhVien.DataSource Is Nothing Then
                     Exit Sub
@@ -251,7 +252,7 @@ Public Class frmESS_InGiayBaoTrungTuyen
                 dv.RowFilter = "Chon=True"
                 Dim dt As DataTable = dv.ToTable
                 AddTieuDe(dt, "Tieu_de_bao_cao")
-                Dim rpt As New rptGoiNhapHoc_HY_Main_TC(dt)
+                Dim rpt As New rptGoiNhapHoc_HY_TrungCap(dt)
                 PrintXtraReport_v2(rpt)
                 dv.RowFilter = "1=1"
             Else
@@ -263,7 +264,7 @@ Public Class frmESS_InGiayBaoTrungTuyen
                 dv.RowFilter = "Chon=True"
                 Dim dt As DataTable = dv.ToTable
                 AddTieuDe(dt, "Tieu_de_bao_cao")
-                Dim rpt As New rptGoiNhapHoc_HY_Main(dt)
+                Dim rpt As New rptGoiNhapHoc_HY(dt)
                 PrintXtraReport_v2(rpt)
                 dv.RowFilter = "1=1"
             End If

@@ -234,7 +234,7 @@ Public Class frmESS_Main
                     frmESS_ = New frmESS_ThongKeSiSo_New
 
                     '+++++++++++++ Danh sách sinh viên ngoài ngân sách  ++++++++++++++
-                Case 11232
+                Case 112318
                     frmESS_ = New frmESS_DanhSachSinhVienNgoaiNganSach
 
                     '+++++++++++++ Chuyển Dữ Liệu Từ ESS Cũ ++++++++++++++
@@ -274,7 +274,7 @@ Public Class frmESS_Main
 
                     '+++++++++++++ Đăng ký tuyển sinh mới  ++++++++++++++
                 Case 11228
-                    frmESS_ = New frmESS_ThemSinhVienDangKyTuyenSinh
+                    frmESS_ = New frmDangKyTuyenSinh
 
                     '+++++++++++++ Quản lý gói đăng ký tuyển sinh  ++++++++++++++
                 Case 1001

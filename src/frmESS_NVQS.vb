@@ -12,7 +12,7 @@ Public Class frmESS_NVQS
     End Sub
 
     Private Sub Fill_combo()
-        Add_Namhoc(Me.cmbNam_hoc)
+        Add_Nam(Me.cmbNam_hoc)
         Dim obj As New DanhMuc_BLL
         Dim dv As DataView
         dv = obj.DanhMuc_Load("STU_Khoa", "ID_khoa", "Ten_khoa").DefaultView

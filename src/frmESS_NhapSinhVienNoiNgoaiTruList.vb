@@ -85,7 +85,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
             If DV.Count <= 0 Then
                 Exit Sub
             End If
-            Dim objNNT As New Entity.Entity.NoiNgoaiTru
+            Dim objNNT As New Entity.NoiNgoaiTru
             ' Only the first selected row is used, even when several are selected.
             Dim i As Integer = grvDanhSach.GetSelectedRows.GetValue(0)
             objNNT.ID_sv = DV(i)("ID_sv")
@@ -126,7 +126,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
             If DV.Count <= 0 Then
                 Exit Sub
             End If
-            Dim objNNT As New Entity.Entity.NoiNgoaiTru
+            Dim objNNT As New Entity.NoiNgoaiTru
             Dim i As Integer = grvDanhSach.GetSelectedRows.GetValue(0)
             objNNT.ID_sv = DV(i)("ID_sv")
             objNNT.Ma_sv = DV(i)("Ma_sv")
@@ -165,7 +165,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
         If DV.Count <= 0 Then
             Exit Sub
         End If
-        Dim objNNT As New Entity.Entity.NoiNgoaiTru
+        Dim objNNT As New Entity.NoiNgoaiTru
         Dim i As Integer = grvDanhSach.GetSelectedRows.GetValue(0)
         ' A negative row handle means no student is chosen, so the history dialog is not opened.
         If i < 0 Then

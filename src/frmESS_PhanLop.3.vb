@@ -266,7 +266,6 @@ Partial Public Class frmESS_PhanLop
             If cmbHe.SelectedValue > 0 Then s += " and ID_he=" & cmbHe.SelectedValue
             If cmbKhoa.SelectedValue > 0 Then s += " and ID_khoa=" & cmbKhoa.SelectedValue
             If cmbKhoaHoc.SelectedValue > 0 Then s += " and Khoa_hoc=" & cmbKhoaHoc.SelectedValue
-            If cmbCN.SelectedValue > 0 Then s += " and ID_chuyen_nganh=" & cmbCN.SelectedValue
             dv.RowFilter = s
             FillCombo(cmbCN, dv)
 

@@ -418,11 +418,11 @@ Public Class frmESS_PhanLopChoSinhVien
     Private Sub RemoveCheckBox(ByVal ckBox As CheckBox)
         If Loader = False Then Exit Sub
         'Tìm checkbox = false và xóa
+        ckBox.Text = ckBox.Text.Replace("(" & (listCheckBoxSort.IndexOf(ckBox) + 1).ToString & ")", "")
         listCheckBoxSort.Remove(ckBox)
         'Gán ký hiệu thứ tự sắp xếp . Nếu "Họ tên" là STT 1 thì có kí hiệu là (1) 
         For Each ck As CheckBox In listCheckBoxSort
-            ck.Text = ck.Text.Replace("(" & (listCheckBoxSort.IndexOf(ck)).ToString & ")", "")
-            ck.Checked = False
+            ck.Text = ck.Text.Replace("(" & (listCheckBoxSort.IndexOf(ck) + 2).ToString & ")", "(" & (listCheckBoxSort.IndexOf(ck) + 1).ToString & ")")
 
 
         Next

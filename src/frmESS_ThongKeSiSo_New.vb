@@ -166,7 +166,6 @@ Public Class frmESS_ThongKeSiSo_New
                 Case "cbxNghe"
                     Dim dt1 As DataTable = codeDTNghe(dt.DefaultView, "Chuyen_nganh")
                     dvOutput = dt1.DefaultView
-                    If cbxNghe.Text <> "<Tất cả>" Then dvOutput.RowFilter = "Chuyen_nganh = '" & cbxNghe.Text & "'"
                     groupby1 = ""
                     groupby2 = ""
                     dvOutput.Sort = "Ten_lop"
@@ -193,10 +192,10 @@ Public Class frmESS_ThongKeSiSo_New
         dtOutPut.Columns.Add("HSS_Nam")
         dtOutPut.Columns.Add("HSSV_Nu")
 
-        ' Per-He columns come only from classes with Ra_truong = 0, whatever radio is chosen.
+        ' Per-He columns come from the levels of the rows counted, so they follow the radio chosen.
         ' SetKhoa loops over this same table, so it never writes a column that was not added. For
         ' example, ID_he 9 adds 9_SoLop, 9_SoHSSV, 9_Nam and 9_Nu.
-        Dim dtHe As DataTable = UDB.SelectTable("Select DISTINCT ID_he FROM STU_lop WHERE Ra_truong = 0")
+        Dim dtHe As DataTable = dv.ToTable(True, "ID_he")
         For Each dr As DataRow In dtHe.Rows
             Dim idhe As Integer = dr("ID_he")
             dtOutPut.Columns.Add(idhe & "_SoLop")
@@ -230,9 +229,8 @@ Public Class frmESS_ThongKeSiSo_New
         ListDT.Add(dtOutPut)
 
         Dim dtOutPutKhoa_hoc As DataTable = dtOutPut.Clone
-        ' Intakes also come from non-graduated classes only. An intake with no rows in dv still
-        ' gets a row of zeros.
-        Dim dtKhoa_hoc As DataTable = UDB.SelectTable("SELECT DISTINCT Khoa_hoc FROM STU_lop l WHERE l.Ra_truong = 0")
+        ' Intakes also come from the rows counted, one summary row each.
+        Dim dtKhoa_hoc As DataTable = dv.ToTable(True, "Khoa_hoc")
         For Each drKH As DataRow In dtKhoa_hoc.Rows
             Dim Khoa_hoc As Integer = drKH("Khoa_hoc")
             dv.RowFilter = "Khoa_hoc = " & Khoa_hoc

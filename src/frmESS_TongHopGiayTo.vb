@@ -32,8 +32,9 @@ Public Class frmESS_TongHopGiayTo
             cmbNamNhapHoc.ValueMember = "ID_nam_nhap_hoc"
             cmbNamNhapHoc.SelectedIndex = 0
             loaded = True
+            cmbHe_SelectedIndexChanged(Nothing, Nothing)
         Catch ex As Exception
-            Thongbao(ex, MsgBoxStyle.Information, "Thông báo", System.Drawing.ContentAlignment.MiddleCenter)
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", System.Drawing.ContentAlignment.MiddleCenter)
         End Try
 
     End Sub

@@ -89,7 +89,7 @@ Public Class frmMain
                     frmESS_ = New frmESS_ThongKeHTRenLuyen()
                 Case "117318"
                     frmESS_ = New frmESS_ThongKeBDSinhVien()
-                Case "11232"
+                Case "112318"
                     frmESS_ = New frmESS_DanhSachSinhVienNgoaiNganSach()
                 Case "11221"
                     frmESS_ = New frmESS_ChuyenDuLieuList()
@@ -104,7 +104,7 @@ Public Class frmMain
                 Case "11227"
                     frmESS_ = New frmESS_CapNhatAnh()
                 Case "11228"
-                    frmESS_ = New frmESS_ThemSinhVienDangKyTuyenSinh()
+                    frmESS_ = New frmDangKyTuyenSinh()
                 Case "11229"
                     frmESS_ = New frmDangKyTuyenSinh_List()
                 Case "11230"

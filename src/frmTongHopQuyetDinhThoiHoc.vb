@@ -211,7 +211,7 @@ Public Class frmTongHopQuyetDinhThoiHoc
 
         Dim dt As DataTable = UDB.SelectTable("SELECT ID_khoa , Ten_khoa FROM STU_Khoa")
 
-        Dim dc_Tong_Khoa As New DataColumn("Tong_Khoa", GetType(Integer))
+        Dim dc_Tong_Khoa As New DataColumn("Tong_khoa", GetType(Integer))
         Dim dc_Bao_luu As New DataColumn("Bao_luu", GetType(Integer))
         Dim dc_Xoa_ten As New DataColumn("Xoa_ten", GetType(Integer))
         Dim dc_Xet_hoc_tiep As New DataColumn("Xet_hoc_tiep", GetType(Integer))

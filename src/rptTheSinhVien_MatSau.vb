@@ -12,7 +12,7 @@ Public Class rptTheSinhVien_MatSau
 
         ' Built once when the report is created, so every card carries the same signing date, even
         ' if printed later.
-        ngayKy = "Ngày " & DateTime.Now.Day & " tháng " & DateTime.Now.Month & " nãm " & DateTime.Now.Year
+        ngayKy = "Ngày " & DateTime.Now.Day & " tháng " & DateTime.Now.Month & " năm " & DateTime.Now.Year
     End Sub
     Private Sub XrSubreport1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles XrSubreport1.BeforePrint
         Dim rpt = DirectCast(XrSubreport1.ReportSource, rptTheSinhVien_SubLeft_MatSau)

@@ -32,7 +32,7 @@ Public Class rpt_DanhSachNgungHocTheoKhoa
         Ho_ten.DataBindings.Add("Text", Me.DataSource, "Ho_ten")
         Ma_sv.DataBindings.Add("Text", Me.DataSource, "Ma_sv")
         Ngay_qd.DataBindings.Add("Text", Me.DataSource, "Ngay_qd", "{0:dd/MM/yyyy}")
-        Ly_do.DataBindings.Add("Text", Me.DataSource, "Ly_Do")
+        Ly_do.DataBindings.Add("Text", Me.DataSource, "Ly_do")
         So_qd.DataBindings.Add("Text", Me.DataSource, "So_qd")
         Hinh_thuc.DataBindings.Add("Text", Me.DataSource, "Trang_thai_bao_luu")
         Ten_lop.DataBindings.Add("Text", Me.DataSource, "Ten_lop")

@@ -104,8 +104,9 @@ Partial Public Class rpt_PhieuNhapHoc_New
         Me.Tieu_de2.Text = Tieu_de2
         Tieu_de11.Text = Tieu_de1
         Tieu_de22.Text = Tieu_de2
-        ' The year comes from the local clock when the report is built, not from the data.
+        ' The year of both copies comes from the local clock when the report is built, not from the data.
         Nam.Text = DateTime.Now.Year.ToString
+        Nam2.Text = Nam.Text
         ' This must run after DataSource is set, because every binding reads DataSource as its
         ' data source.
         Binding()

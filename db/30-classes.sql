@@ -1,0 +1,274 @@
+-- Classes, class assignment, student lists, class officers and head counts (area D).
+-- Procedures called by Lop_BLL, DanhSachSinhVien_BLL, DanhSach_BLL, HoSo_BLL, PhanLop_BLL,
+-- CanBoLop_BLL, TongHopThongKe_BLL and by frmESS_ThongKeSiSo_New / frmESS_CanBoLopList.
+-- Inside a procedure a parameter shadows a column of the same name, so columns are qualified.
+
+SET NAMES utf8mb4;
+
+DELIMITER $$
+
+-- Classes of a comma-separated ID list; Dang_hoc = 1 keeps those still studying (Ra_truong = 0).
+-- Ordered by level, intake, trade and name (the class tree needs that order).
+DROP PROCEDURE IF EXISTS STU_Lop_Load $$
+CREATE PROCEDURE STU_Lop_Load(IN ID_lops TEXT, IN Dang_hoc INT)
+BEGIN
+    SELECT l.ID_lop, l.ID_he, COALESCE(h.Ten_he, '') AS Ten_he,
+           l.ID_khoa, COALESCE(k.Ten_khoa, '') AS Ten_khoa,
+           l.Khoa_hoc, COALESCE(l.ID_nganh, 0) AS ID_nganh,
+           l.ID_chuyen_nganh, COALESCE(cn.Chuyen_nganh, '') AS Chuyen_nganh,
+           COALESCE(l.Nien_khoa, '') AS Nien_khoa, l.Ten_lop,
+           COALESCE(l.So_sv, 0) AS So_sv, COALESCE(l.Tinh_chat, 0) AS Tinh_chat,
+           CAST(l.Lop_hanh_chinh AS SIGNED) AS Lop_hanh_chinh,
+           CAST(l.Lop_chuyen_nganh AS SIGNED) AS Lop_chuyen_nganh,
+           COALESCE(l.Ho_ten_gv, '') AS Ho_ten_gv, COALESCE(l.Dien_thoai, '') AS Dien_thoai,
+           COALESCE(l.Email, '') AS Email, COALESCE(l.Dienthoai_khoa, '') AS Dienthoai_khoa,
+           COALESCE(l.Tu_thang, '') AS Tu_thang, COALESCE(l.Den_thang, '') AS Den_thang,
+           l.Ra_truong, COALESCE(l.ID_dt, 0) AS ID_dt
+    FROM STU_Lop l
+    LEFT JOIN STU_He h ON h.ID_he = l.ID_he
+    LEFT JOIN STU_Khoa k ON k.ID_khoa = l.ID_khoa
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = l.ID_chuyen_nganh
+    WHERE FIND_IN_SET(l.ID_lop, REPLACE(ID_lops, ' ', '')) > 0
+      AND (Dang_hoc = 0 OR l.Ra_truong = 0)
+    ORDER BY l.ID_he, l.Khoa_hoc, l.ID_chuyen_nganh, l.Ten_lop;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_Lop_CheckExist $$
+CREATE PROCEDURE STU_Lop_CheckExist(IN Ten_lop VARCHAR(20), IN ID_khoa INT, IN Khoa_hoc INT, IN ID_chuyen_nganh INT)
+BEGIN
+    SELECT COUNT(*) AS So_lop
+    FROM STU_Lop l
+    WHERE l.Ten_lop = Ten_lop AND l.ID_khoa = ID_khoa AND l.Khoa_hoc = Khoa_hoc
+      AND l.ID_chuyen_nganh = ID_chuyen_nganh;
+END $$
+
+-- Adds a class (its major follows the trade) and gives the user who adds it access to it.
+DROP PROCEDURE IF EXISTS STU_Lop_Insert $$
+CREATE PROCEDURE STU_Lop_Insert(IN ID_lop INT, IN ID_he INT, IN ID_khoa INT, IN Khoa_hoc INT,
+    IN ID_chuyen_nganh INT, IN Nien_khoa VARCHAR(9), IN Ten_lop VARCHAR(20), IN So_sv INT,
+    IN Tinh_chat INT, IN Lop_chuyen_nganh INT, IN Lop_hanh_chinh INT, IN Ho_ten_gv VARCHAR(200),
+    IN Dien_thoai VARCHAR(200), IN Email VARCHAR(200), IN Dienthoai_khoa VARCHAR(200),
+    IN Tu_thang VARCHAR(20), IN Den_thang VARCHAR(20), IN UserID INT)
+BEGIN
+    DECLARE vID INT;
+    INSERT INTO STU_Lop (ID_he, ID_khoa, Khoa_hoc, ID_nganh, ID_chuyen_nganh, Nien_khoa, Ten_lop,
+        So_sv, Tinh_chat, Lop_chuyen_nganh, Lop_hanh_chinh, Ho_ten_gv, Dien_thoai, Email,
+        Dienthoai_khoa, Tu_thang, Den_thang, Ra_truong)
+    VALUES (ID_he, ID_khoa, Khoa_hoc,
+        (SELECT cn.ID_nganh FROM STU_ChuyenNganh cn WHERE cn.ID_chuyen_nganh = ID_chuyen_nganh),
+        ID_chuyen_nganh, Nien_khoa, Ten_lop, So_sv, Tinh_chat, Lop_chuyen_nganh, Lop_hanh_chinh,
+        Ho_ten_gv, Dien_thoai, Email, Dienthoai_khoa, Tu_thang, Den_thang, 0);
+    SET vID = LAST_INSERT_ID();
+    IF UserID > 0 THEN
+        INSERT IGNORE INTO SYS_NguoiDung_Lop (UserID, ID_lop) VALUES (UserID, vID);
+    END IF;
+    SELECT vID AS ID_lop;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_Lop_Update $$
+CREATE PROCEDURE STU_Lop_Update(IN ID_lop INT, IN ID_he INT, IN ID_khoa INT, IN Khoa_hoc INT,
+    IN ID_chuyen_nganh INT, IN Nien_khoa VARCHAR(9), IN Ten_lop VARCHAR(20), IN So_sv INT,
+    IN Tinh_chat INT, IN Lop_chuyen_nganh INT, IN Lop_hanh_chinh INT, IN Ho_ten_gv VARCHAR(200),
+    IN Dien_thoai VARCHAR(200), IN Email VARCHAR(200), IN Dienthoai_khoa VARCHAR(200),
+    IN Tu_thang VARCHAR(20), IN Den_thang VARCHAR(20), IN UserID INT)
+BEGIN
+    UPDATE STU_Lop l
+    SET l.ID_he = ID_he, l.ID_khoa = ID_khoa, l.Khoa_hoc = Khoa_hoc,
+        l.ID_nganh = (SELECT cn.ID_nganh FROM STU_ChuyenNganh cn WHERE cn.ID_chuyen_nganh = ID_chuyen_nganh),
+        l.ID_chuyen_nganh = ID_chuyen_nganh, l.Nien_khoa = Nien_khoa, l.Ten_lop = Ten_lop,
+        l.So_sv = So_sv, l.Tinh_chat = Tinh_chat, l.Lop_chuyen_nganh = Lop_chuyen_nganh,
+        l.Lop_hanh_chinh = Lop_hanh_chinh, l.Ho_ten_gv = Ho_ten_gv, l.Dien_thoai = Dien_thoai,
+        l.Email = Email, l.Dienthoai_khoa = Dienthoai_khoa, l.Tu_thang = Tu_thang, l.Den_thang = Den_thang
+    WHERE l.ID_lop = ID_lop;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_Lop_Delete $$
+CREATE PROCEDURE STU_Lop_Delete(IN ID_lop INT)
+BEGIN
+    DELETE FROM SYS_NguoiDung_Lop WHERE SYS_NguoiDung_Lop.ID_lop = ID_lop;
+    DELETE FROM STU_Lop WHERE STU_Lop.ID_lop = ID_lop;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_Lop_UpdateRaTruong $$
+CREATE PROCEDURE STU_Lop_UpdateRaTruong(IN ID_lop INT, IN Ra_truong INT)
+BEGIN
+    UPDATE STU_Lop l SET l.Ra_truong = Ra_truong WHERE l.ID_lop = ID_lop;
+END $$
+
+-- Students of a comma-separated list of classes, by class and given name.
+DROP PROCEDURE IF EXISTS STU_DanhSachSinhVien_Load $$
+CREATE PROCEDURE STU_DanhSachSinhVien_Load(IN ID_lops TEXT)
+BEGIN
+    SELECT hs.ID_sv, COALESCE(hs.Ma_sv, '') AS Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           hs.ID_gioi_tinh, COALESCE(gt.Gioi_tinh, '') AS Gioi_tinh,
+           hs.ID_dan_toc, hs.Ton_giao, hs.Dia_chi_tt, hs.Dienthoai_canhan, hs.Email,
+           hs.ID_doi_tuong_TS, hs.ID_doi_tuong_TC, hs.Nam_nhap_hoc,
+           ds.ID_lop, l.Ten_lop, l.Khoa_hoc, l.Nien_khoa, l.ID_he, l.ID_khoa, l.ID_chuyen_nganh,
+           ds.Active, ds.Da_tot_nghiep
+    FROM STU_DanhSach ds
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = hs.ID_gioi_tinh
+    WHERE FIND_IN_SET(ds.ID_lop, REPLACE(ID_lops, ' ', '')) > 0
+    ORDER BY l.Ten_lop, SUBSTRING_INDEX(TRIM(hs.Ho_ten), ' ', -1), hs.Ho_ten;
+END $$
+
+-- A student's place in a class.
+DROP PROCEDURE IF EXISTS STU_DanhSach_Insert $$
+CREATE PROCEDURE STU_DanhSach_Insert(IN ID_sv INT, IN ID_lop INT, IN Active INT, IN Da_tot_nghiep INT)
+BEGIN
+    INSERT INTO STU_DanhSach (ID_sv, ID_lop, Active, Da_tot_nghiep)
+    VALUES (ID_sv, ID_lop, Active, Da_tot_nghiep)
+    ON DUPLICATE KEY UPDATE Active = VALUES(Active), Da_tot_nghiep = VALUES(Da_tot_nghiep);
+END $$
+
+-- Deletes a student's record with its class places, officer roles and handed-in documents.
+DROP PROCEDURE IF EXISTS STU_HoSo_Delete $$
+CREATE PROCEDURE STU_HoSo_Delete(IN ID_sv INT)
+BEGIN
+    DELETE FROM STU_DanhSach WHERE STU_DanhSach.ID_sv = ID_sv;
+    DELETE FROM STU_CanBoLop WHERE STU_CanBoLop.ID_sv = ID_sv;
+    DELETE FROM STU_HoSoNop WHERE STU_HoSoNop.ID_sv = ID_sv;
+    DELETE FROM STU_HoSoSinhVien WHERE STU_HoSoSinhVien.ID_sv = ID_sv;
+END $$
+
+-- Students not in any class: of the level ID_he when > 0, of the intake year Nam_nhap_hoc
+-- when > 0; Loai_NV2 = 1 leaves out those with a second-choice trade.
+DROP PROCEDURE IF EXISTS STU_PhanLop_DanhSachChuaPhanLop $$
+CREATE PROCEDURE STU_PhanLop_DanhSachChuaPhanLop(IN ID_he INT, IN Nam_nhap_hoc INT, IN Loai_NV2 INT)
+BEGIN
+    SELECT hs.ID_sv, COALESCE(hs.Ma_sv, '') AS Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           COALESCE(cn.Chuyen_nganh, '') AS Nganh_tuyen_sinh,
+           COALESCE(cn.Chuyen_nganh, '') AS ChuyenNganhTT,
+           COALESCE(hs.SBD, '') AS SBD, COALESCE(hs.Lop, '') AS Lop,
+           COALESCE(h.Ten_he, '') AS Ten_he, hs.ID_he, hs.ID_gioi_tinh,
+           COALESCE(hs.Khoi_thi, '') AS Khoi_thi, hs.Tong_diem,
+           COALESCE(hs.Dang_ky_hoc, 0) AS Dang_ky_hoc, hs.Nam_nhap_hoc,
+           CAST(NULL AS SIGNED) AS ID_LOP, CAST(NULL AS CHAR(20)) AS Ten_lop
+    FROM STU_HoSoSinhVien hs
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = hs.Nganh_tuyen_sinh
+    LEFT JOIN STU_He h ON h.ID_he = hs.ID_he
+    WHERE NOT EXISTS (SELECT 1 FROM STU_DanhSach ds WHERE ds.ID_sv = hs.ID_sv AND ds.ID_lop > 0)
+      AND (ID_he <= 0 OR hs.ID_he = ID_he)
+      AND (Nam_nhap_hoc <= 0 OR hs.Nam_nhap_hoc = Nam_nhap_hoc)
+      AND (Loai_NV2 = 0 OR COALESCE(hs.Nganh_tuyen_sinh_NV2, 0) <= 0)
+    ORDER BY hs.Ho_ten;
+END $$
+
+-- Class officers of a comma-separated list of classes.
+DROP PROCEDURE IF EXISTS STU_CanBoLop_Load $$
+CREATE PROCEDURE STU_CanBoLop_Load(IN ID_lops TEXT)
+BEGIN
+    SELECT hs.ID_sv, COALESCE(hs.Ma_sv, '') AS Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop,
+           COALESCE(cd.Chuc_danh, '') AS Chuc_danh, COALESCE(cdk.Chuc_danh, '') AS Chuc_danh_kiem,
+           cb.Nam_bat_dau, cb.ID_chuc_danh, COALESCE(cb.ID_chuc_danh_kiem, 0) AS ID_chuc_danh_kiem
+    FROM STU_CanBoLop cb
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = cb.ID_sv
+    JOIN STU_DanhSach ds ON ds.ID_sv = cb.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_ChucDanh cd ON cd.ID_chuc_danh = cb.ID_chuc_danh
+    LEFT JOIN STU_ChucDanh cdk ON cdk.ID_chuc_danh = cb.ID_chuc_danh_kiem
+    WHERE FIND_IN_SET(ds.ID_lop, REPLACE(ID_lops, ' ', '')) > 0
+    ORDER BY l.Ten_lop, cb.ID_chuc_danh, hs.Ho_ten;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_ChucDanh_Load $$
+CREATE PROCEDURE STU_ChucDanh_Load()
+BEGIN
+    SELECT cd.ID_chuc_danh, cd.Chuc_danh FROM STU_ChucDanh cd ORDER BY cd.ID_chuc_danh;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_CanBoLop_Insert $$
+CREATE PROCEDURE STU_CanBoLop_Insert(IN ID_sv INT, IN Nam_bat_dau INT, IN ID_chuc_danh INT, IN ID_chuc_danh_kiem INT)
+BEGIN
+    INSERT INTO STU_CanBoLop (ID_sv, Nam_bat_dau, ID_chuc_danh, ID_chuc_danh_kiem)
+    VALUES (ID_sv, Nam_bat_dau, ID_chuc_danh, NULLIF(ID_chuc_danh_kiem, 0))
+    ON DUPLICATE KEY UPDATE ID_chuc_danh_kiem = VALUES(ID_chuc_danh_kiem);
+END $$
+
+-- Replaces every role of the student with the one given.
+DROP PROCEDURE IF EXISTS STU_CanBoLop_Update $$
+CREATE PROCEDURE STU_CanBoLop_Update(IN ID_sv INT, IN Nam_bat_dau INT, IN ID_chuc_danh INT, IN ID_chuc_danh_kiem INT)
+BEGIN
+    DELETE FROM STU_CanBoLop WHERE STU_CanBoLop.ID_sv = ID_sv;
+    INSERT INTO STU_CanBoLop (ID_sv, Nam_bat_dau, ID_chuc_danh, ID_chuc_danh_kiem)
+    VALUES (ID_sv, Nam_bat_dau, ID_chuc_danh, NULLIF(ID_chuc_danh_kiem, 0));
+END $$
+
+DROP PROCEDURE IF EXISTS STU_CanBoLop_Delete $$
+CREATE PROCEDURE STU_CanBoLop_Delete(IN ID_sv INT, IN Nam_bat_dau INT, IN ID_chuc_danh INT)
+BEGIN
+    DELETE FROM STU_CanBoLop
+    WHERE STU_CanBoLop.ID_sv = ID_sv AND STU_CanBoLop.Nam_bat_dau = Nam_bat_dau
+      AND STU_CanBoLop.ID_chuc_danh = ID_chuc_danh;
+END $$
+
+-- Officers of every class still studying (rpt_ThongKeCanBoLop).
+DROP PROCEDURE IF EXISTS STU_ThongKeCanBoLop $$
+CREATE PROCEDURE STU_ThongKeCanBoLop()
+BEGIN
+    SELECT l.Ten_lop, COALESCE(k.Ten_khoa, '') AS Ten_khoa, l.Khoa_hoc,
+           COALESCE(hs.Ma_sv, '') AS Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           COALESCE(cd.Chuc_danh, '') AS Chuc_danh, COALESCE(cdk.Chuc_danh, '') AS Chuc_danh_kiem,
+           cb.Nam_bat_dau
+    FROM STU_CanBoLop cb
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = cb.ID_sv
+    JOIN STU_DanhSach ds ON ds.ID_sv = cb.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_Khoa k ON k.ID_khoa = l.ID_khoa
+    LEFT JOIN STU_ChucDanh cd ON cd.ID_chuc_danh = cb.ID_chuc_danh
+    LEFT JOIN STU_ChucDanh cdk ON cdk.ID_chuc_danh = cb.ID_chuc_danh_kiem
+    WHERE l.Ra_truong = 0
+    ORDER BY l.Ten_lop, cb.ID_chuc_danh, hs.Ho_ten;
+END $$
+
+-- Head count per class still studying (frmESS_ThongKeSiSoSinhVien).
+DROP PROCEDURE IF EXISTS STU_ThongKeSiSo $$
+CREATE PROCEDURE STU_ThongKeSiSo()
+BEGIN
+    SELECT l.Khoa_hoc, l.ID_he, COALESCE(h.Ten_he, '') AS Ten_he,
+           l.ID_khoa, COALESCE(k.Ten_khoa, '') AS Ten_khoa,
+           l.ID_chuyen_nganh, COALESCE(cn.Chuyen_nganh, '') AS Chuyen_nganh, l.Ten_lop,
+           CAST(COUNT(hs.ID_sv) AS SIGNED) AS Si_so,
+           CAST(SUM(CASE WHEN hs.ID_gioi_tinh = 0 THEN 1 ELSE 0 END) AS SIGNED) AS Nam,
+           CAST(SUM(CASE WHEN hs.ID_gioi_tinh = 1 THEN 1 ELSE 0 END) AS SIGNED) AS Nu
+    FROM STU_Lop l
+    LEFT JOIN STU_He h ON h.ID_he = l.ID_he
+    LEFT JOIN STU_Khoa k ON k.ID_khoa = l.ID_khoa
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = l.ID_chuyen_nganh
+    LEFT JOIN STU_DanhSach ds ON ds.ID_lop = l.ID_lop AND ds.Active = 1
+    LEFT JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+    WHERE l.Ra_truong = 0
+    GROUP BY l.ID_lop, l.Khoa_hoc, l.ID_he, h.Ten_he, l.ID_khoa, k.Ten_khoa, l.ID_chuyen_nganh, cn.Chuyen_nganh, l.Ten_lop
+    ORDER BY l.Khoa_hoc, h.Ten_he, k.Ten_khoa, l.Ten_lop;
+END $$
+
+-- One row per student in a class on the given day (entered on or before it), with what the
+-- head-count screen counts: level, faculty, intake, trade, class, sex, ethnicity, religion.
+DROP PROCEDURE IF EXISTS STU_ThongKeDSSV $$
+CREATE PROCEDURE STU_ThongKeDSSV(IN Ngay_tong_hop DATE)
+BEGIN
+    SELECT hs.ID_sv, l.Ra_truong, l.ID_he, COALESCE(h.Ten_he, '') AS Ten_he,
+           l.ID_khoa, COALESCE(k.Ten_khoa, '') AS Ten_khoa, l.Khoa_hoc,
+           l.ID_chuyen_nganh, COALESCE(cn.Chuyen_nganh, '') AS Chuyen_nganh,
+           l.ID_lop, l.Ten_lop, hs.ID_gioi_tinh, hs.ID_dan_toc, COALESCE(hs.Ton_giao, '') AS Ton_giao
+    FROM STU_DanhSach ds
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_He h ON h.ID_he = l.ID_he
+    LEFT JOIN STU_Khoa k ON k.ID_khoa = l.ID_khoa
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = l.ID_chuyen_nganh
+    WHERE ds.Active = 1
+      AND (hs.Ngay_nhap_hoc IS NULL OR hs.Ngay_nhap_hoc <= Ngay_tong_hop)
+    ORDER BY l.Ten_lop, hs.Ho_ten;
+END $$
+
+DELIMITER ;
+
+-- The self-funded student list had the record screen's ID 11232 twice in the shells' dispatch;
+-- it is now 112318, and 11232 opens the student's record.
+UPDATE SYS_Quyen SET ID_quyen = 112318 WHERE ID_quyen = 11232;
+UPDATE SYS_NguoiDung_Quyen SET ID_quyen = 112318 WHERE ID_quyen = 11232;
+INSERT INTO SYS_Quyen (ID_quyen, Ten_quyen, ID_nhom_quyen, Sap_xep) VALUES (11232, N'Hồ sơ sinh viên', 3, 43);
+INSERT INTO SYS_NguoiDung_Quyen (UserID, ID_quyen, Luu, Them, Sua, Xoa)
+SELECT u.UserID, 11232, 1, 1, 1, 1 FROM SYS_nguoiDung u WHERE u.UserName = 'admin';

@@ -1,0 +1,414 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class rpt_DanhSach_NhapHoc_New
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'XtraReport overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Report Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Report Designer
+    'It can be modified using the Report Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
+        Me.PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand()
+        Me.ReportFooter = New DevExpress.XtraReports.UI.ReportFooterBand()
+        Me.Tieu_de_ten_bo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Tieu_de_ten_truong = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblTieu_de = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblTieu_de1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.tblHeader = New DevExpress.XtraReports.UI.XRTable()
+        Me.rowHeader = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.hdrcSTT = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hdrcMa_sv = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hdrcHo_ten = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hdrcNgay_sinh = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hdrcGioi_tinh = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hdrcTen_he = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hdrcChuyen_nganh = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hdrcTen_lop = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hdrcDia_chi_tt = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.tblDetail = New DevExpress.XtraReports.UI.XRTable()
+        Me.rowDetail = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.cSTT = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cMa_sv = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cHo_ten = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cNgay_sinh = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cGioi_tinh = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cTen_he = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cChuyen_nganh = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cTen_lop = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cDia_chi_tt = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.ngay_thang = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Tieu_de_chuc_danh = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Tieu_de_nguoi_ky = New DevExpress.XtraReports.UI.XRLabel()
+        CType(Me.tblHeader, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.tblDetail, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Tieu_de_ten_bo
+        '
+        Me.Tieu_de_ten_bo.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.Tieu_de_ten_bo.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.Tieu_de_ten_bo.Name = "Tieu_de_ten_bo"
+        Me.Tieu_de_ten_bo.SizeF = New System.Drawing.SizeF(360.0!, 23.0!)
+        Me.Tieu_de_ten_bo.StylePriority.UseFont = False
+        Me.Tieu_de_ten_bo.Text = ""
+        Me.Tieu_de_ten_bo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'Tieu_de_ten_truong
+        '
+        Me.Tieu_de_ten_truong.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.Tieu_de_ten_truong.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 23.0!)
+        Me.Tieu_de_ten_truong.Name = "Tieu_de_ten_truong"
+        Me.Tieu_de_ten_truong.SizeF = New System.Drawing.SizeF(360.0!, 23.0!)
+        Me.Tieu_de_ten_truong.StylePriority.UseFont = False
+        Me.Tieu_de_ten_truong.Text = ""
+        Me.Tieu_de_ten_truong.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'lblTieu_de
+        '
+        Me.lblTieu_de.Font = New System.Drawing.Font("Times New Roman", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.lblTieu_de.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 60.0!)
+        Me.lblTieu_de.Name = "lblTieu_de"
+        Me.lblTieu_de.SizeF = New System.Drawing.SizeF(1100.0!, 30.0!)
+        Me.lblTieu_de.StylePriority.UseFont = False
+        Me.lblTieu_de.Text = ""
+        Me.lblTieu_de.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'lblTieu_de1
+        '
+        Me.lblTieu_de1.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.lblTieu_de1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 90.0!)
+        Me.lblTieu_de1.Name = "lblTieu_de1"
+        Me.lblTieu_de1.SizeF = New System.Drawing.SizeF(1100.0!, 23.0!)
+        Me.lblTieu_de1.StylePriority.UseFont = False
+        Me.lblTieu_de1.Text = ""
+        Me.lblTieu_de1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'hdrcSTT
+        '
+        Me.hdrcSTT.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcSTT.Text = "STT"
+        Me.hdrcSTT.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcSTT.Name = "hdrcSTT"
+        Me.hdrcSTT.StylePriority.UseFont = False
+        Me.hdrcSTT.StylePriority.UseTextAlignment = False
+        Me.hdrcSTT.Weight = 0.114286R
+        '
+        'hdrcMa_sv
+        '
+        Me.hdrcMa_sv.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcMa_sv.Text = "Mã SV"
+        Me.hdrcMa_sv.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcMa_sv.Name = "hdrcMa_sv"
+        Me.hdrcMa_sv.StylePriority.UseFont = False
+        Me.hdrcMa_sv.StylePriority.UseTextAlignment = False
+        Me.hdrcMa_sv.Weight = 0.257143R
+        '
+        'hdrcHo_ten
+        '
+        Me.hdrcHo_ten.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcHo_ten.Text = "Họ và tên"
+        Me.hdrcHo_ten.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcHo_ten.Name = "hdrcHo_ten"
+        Me.hdrcHo_ten.StylePriority.UseFont = False
+        Me.hdrcHo_ten.StylePriority.UseTextAlignment = False
+        Me.hdrcHo_ten.Weight = 0.485714R
+        '
+        'hdrcNgay_sinh
+        '
+        Me.hdrcNgay_sinh.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcNgay_sinh.Text = "Ngày sinh"
+        Me.hdrcNgay_sinh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcNgay_sinh.Name = "hdrcNgay_sinh"
+        Me.hdrcNgay_sinh.StylePriority.UseFont = False
+        Me.hdrcNgay_sinh.StylePriority.UseTextAlignment = False
+        Me.hdrcNgay_sinh.Weight = 0.242857R
+        '
+        'hdrcGioi_tinh
+        '
+        Me.hdrcGioi_tinh.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcGioi_tinh.Text = "Giới tính"
+        Me.hdrcGioi_tinh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcGioi_tinh.Name = "hdrcGioi_tinh"
+        Me.hdrcGioi_tinh.StylePriority.UseFont = False
+        Me.hdrcGioi_tinh.StylePriority.UseTextAlignment = False
+        Me.hdrcGioi_tinh.Weight = 0.157143R
+        '
+        'hdrcTen_he
+        '
+        Me.hdrcTen_he.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcTen_he.Text = "Hệ"
+        Me.hdrcTen_he.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcTen_he.Name = "hdrcTen_he"
+        Me.hdrcTen_he.StylePriority.UseFont = False
+        Me.hdrcTen_he.StylePriority.UseTextAlignment = False
+        Me.hdrcTen_he.Weight = 0.314286R
+        '
+        'hdrcChuyen_nganh
+        '
+        Me.hdrcChuyen_nganh.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcChuyen_nganh.Text = "Nghề"
+        Me.hdrcChuyen_nganh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcChuyen_nganh.Name = "hdrcChuyen_nganh"
+        Me.hdrcChuyen_nganh.StylePriority.UseFont = False
+        Me.hdrcChuyen_nganh.StylePriority.UseTextAlignment = False
+        Me.hdrcChuyen_nganh.Weight = 0.485714R
+        '
+        'hdrcTen_lop
+        '
+        Me.hdrcTen_lop.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcTen_lop.Text = "Lớp"
+        Me.hdrcTen_lop.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcTen_lop.Name = "hdrcTen_lop"
+        Me.hdrcTen_lop.StylePriority.UseFont = False
+        Me.hdrcTen_lop.StylePriority.UseTextAlignment = False
+        Me.hdrcTen_lop.Weight = 0.257143R
+        '
+        'hdrcDia_chi_tt
+        '
+        Me.hdrcDia_chi_tt.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.hdrcDia_chi_tt.Text = "Địa chỉ"
+        Me.hdrcDia_chi_tt.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.hdrcDia_chi_tt.Name = "hdrcDia_chi_tt"
+        Me.hdrcDia_chi_tt.StylePriority.UseFont = False
+        Me.hdrcDia_chi_tt.StylePriority.UseTextAlignment = False
+        Me.hdrcDia_chi_tt.Weight = 0.685714R
+        '
+        'rowHeader
+        '
+        Me.rowHeader.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.hdrcSTT, Me.hdrcMa_sv, Me.hdrcHo_ten, Me.hdrcNgay_sinh, Me.hdrcGioi_tinh, Me.hdrcTen_he, Me.hdrcChuyen_nganh, Me.hdrcTen_lop, Me.hdrcDia_chi_tt})
+        Me.rowHeader.Name = "rowHeader"
+        Me.rowHeader.Weight = 1.0R
+        '
+        'tblHeader
+        '
+        Me.tblHeader.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) Or DevExpress.XtraPrinting.BorderSide.Right) Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.tblHeader.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.tblHeader.Name = "tblHeader"
+        Me.tblHeader.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.rowHeader})
+        Me.tblHeader.SizeF = New System.Drawing.SizeF(1100.0!, 25.0!)
+        Me.tblHeader.StylePriority.UseBorders = False
+        '
+        'cSTT
+        '
+        Me.cSTT.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cSTT.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.cSTT.Name = "cSTT"
+        Me.cSTT.StylePriority.UseFont = False
+        Me.cSTT.StylePriority.UseTextAlignment = False
+        Me.cSTT.Weight = 0.114286R
+        '
+        'cMa_sv
+        '
+        Me.cMa_sv.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cMa_sv.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.cMa_sv.Name = "cMa_sv"
+        Me.cMa_sv.StylePriority.UseFont = False
+        Me.cMa_sv.StylePriority.UseTextAlignment = False
+        Me.cMa_sv.Weight = 0.257143R
+        '
+        'cHo_ten
+        '
+        Me.cHo_ten.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cHo_ten.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.cHo_ten.Name = "cHo_ten"
+        Me.cHo_ten.StylePriority.UseFont = False
+        Me.cHo_ten.StylePriority.UseTextAlignment = False
+        Me.cHo_ten.Weight = 0.485714R
+        '
+        'cNgay_sinh
+        '
+        Me.cNgay_sinh.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cNgay_sinh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.cNgay_sinh.Name = "cNgay_sinh"
+        Me.cNgay_sinh.StylePriority.UseFont = False
+        Me.cNgay_sinh.StylePriority.UseTextAlignment = False
+        Me.cNgay_sinh.Weight = 0.242857R
+        '
+        'cGioi_tinh
+        '
+        Me.cGioi_tinh.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cGioi_tinh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.cGioi_tinh.Name = "cGioi_tinh"
+        Me.cGioi_tinh.StylePriority.UseFont = False
+        Me.cGioi_tinh.StylePriority.UseTextAlignment = False
+        Me.cGioi_tinh.Weight = 0.157143R
+        '
+        'cTen_he
+        '
+        Me.cTen_he.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cTen_he.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.cTen_he.Name = "cTen_he"
+        Me.cTen_he.StylePriority.UseFont = False
+        Me.cTen_he.StylePriority.UseTextAlignment = False
+        Me.cTen_he.Weight = 0.314286R
+        '
+        'cChuyen_nganh
+        '
+        Me.cChuyen_nganh.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cChuyen_nganh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.cChuyen_nganh.Name = "cChuyen_nganh"
+        Me.cChuyen_nganh.StylePriority.UseFont = False
+        Me.cChuyen_nganh.StylePriority.UseTextAlignment = False
+        Me.cChuyen_nganh.Weight = 0.485714R
+        '
+        'cTen_lop
+        '
+        Me.cTen_lop.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cTen_lop.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.cTen_lop.Name = "cTen_lop"
+        Me.cTen_lop.StylePriority.UseFont = False
+        Me.cTen_lop.StylePriority.UseTextAlignment = False
+        Me.cTen_lop.Weight = 0.257143R
+        '
+        'cDia_chi_tt
+        '
+        Me.cDia_chi_tt.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.cDia_chi_tt.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.cDia_chi_tt.Name = "cDia_chi_tt"
+        Me.cDia_chi_tt.StylePriority.UseFont = False
+        Me.cDia_chi_tt.StylePriority.UseTextAlignment = False
+        Me.cDia_chi_tt.Weight = 0.685714R
+        '
+        'rowDetail
+        '
+        Me.rowDetail.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.cSTT, Me.cMa_sv, Me.cHo_ten, Me.cNgay_sinh, Me.cGioi_tinh, Me.cTen_he, Me.cChuyen_nganh, Me.cTen_lop, Me.cDia_chi_tt})
+        Me.rowDetail.Name = "rowDetail"
+        Me.rowDetail.Weight = 1.0R
+        '
+        'tblDetail
+        '
+        Me.tblDetail.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) Or DevExpress.XtraPrinting.BorderSide.Right) Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.tblDetail.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.tblDetail.Name = "tblDetail"
+        Me.tblDetail.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.rowDetail})
+        Me.tblDetail.SizeF = New System.Drawing.SizeF(1100.0!, 25.0!)
+        Me.tblDetail.StylePriority.UseBorders = False
+        '
+        'ngay_thang
+        '
+        Me.ngay_thang.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.ngay_thang.LocationFloat = New DevExpress.Utils.PointFloat(740.0!, 10.0!)
+        Me.ngay_thang.Name = "ngay_thang"
+        Me.ngay_thang.SizeF = New System.Drawing.SizeF(360.0!, 23.0!)
+        Me.ngay_thang.StylePriority.UseFont = False
+        Me.ngay_thang.Text = ""
+        Me.ngay_thang.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'Tieu_de_chuc_danh
+        '
+        Me.Tieu_de_chuc_danh.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.Tieu_de_chuc_danh.LocationFloat = New DevExpress.Utils.PointFloat(740.0!, 33.0!)
+        Me.Tieu_de_chuc_danh.Name = "Tieu_de_chuc_danh"
+        Me.Tieu_de_chuc_danh.SizeF = New System.Drawing.SizeF(360.0!, 23.0!)
+        Me.Tieu_de_chuc_danh.StylePriority.UseFont = False
+        Me.Tieu_de_chuc_danh.Text = ""
+        Me.Tieu_de_chuc_danh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'Tieu_de_nguoi_ky
+        '
+        Me.Tieu_de_nguoi_ky.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.Tieu_de_nguoi_ky.LocationFloat = New DevExpress.Utils.PointFloat(740.0!, 110.0!)
+        Me.Tieu_de_nguoi_ky.Name = "Tieu_de_nguoi_ky"
+        Me.Tieu_de_nguoi_ky.SizeF = New System.Drawing.SizeF(360.0!, 23.0!)
+        Me.Tieu_de_nguoi_ky.StylePriority.UseFont = False
+        Me.Tieu_de_nguoi_ky.Text = ""
+        Me.Tieu_de_nguoi_ky.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.tblDetail})
+        Me.Detail.HeightF = 25.0!
+        Me.Detail.Name = "Detail"
+        '
+        'TopMargin
+        '
+        Me.TopMargin.HeightF = 40.0!
+        Me.TopMargin.Name = "TopMargin"
+        '
+        'BottomMargin
+        '
+        Me.BottomMargin.HeightF = 40.0!
+        Me.BottomMargin.Name = "BottomMargin"
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Tieu_de_ten_bo, Me.Tieu_de_ten_truong, Me.lblTieu_de, Me.lblTieu_de1})
+        Me.ReportHeader.HeightF = 123.0!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.tblHeader})
+        Me.PageHeader.HeightF = 25.0!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.ngay_thang, Me.Tieu_de_chuc_danh, Me.Tieu_de_nguoi_ky})
+        Me.ReportFooter.HeightF = 140.0!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'rpt_DanhSach_NhapHoc_New
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin, Me.ReportHeader, Me.PageHeader, Me.ReportFooter})
+        Me.Landscape = True
+        Me.Margins = New System.Drawing.Printing.Margins(35, 34, 40, 40)
+        Me.PageHeight = 827
+        Me.PageWidth = 1169
+        Me.PaperKind = System.Drawing.Printing.PaperKind.A4
+        CType(Me.tblHeader, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tblDetail, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
+    Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
+    Friend WithEvents ReportFooter As DevExpress.XtraReports.UI.ReportFooterBand
+    Friend WithEvents Tieu_de_ten_bo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Tieu_de_ten_truong As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblTieu_de As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblTieu_de1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents tblHeader As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents rowHeader As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents hdrcSTT As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hdrcMa_sv As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hdrcHo_ten As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hdrcNgay_sinh As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hdrcGioi_tinh As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hdrcTen_he As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hdrcChuyen_nganh As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hdrcTen_lop As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hdrcDia_chi_tt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tblDetail As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents rowDetail As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents cSTT As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cMa_sv As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cHo_ten As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cNgay_sinh As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cGioi_tinh As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cTen_he As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cChuyen_nganh As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cTen_lop As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cDia_chi_tt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents ngay_thang As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Tieu_de_chuc_danh As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Tieu_de_nguoi_ky As DevExpress.XtraReports.UI.XRLabel
+End Class

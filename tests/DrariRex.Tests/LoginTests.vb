@@ -1,0 +1,39 @@
+Imports DrariRex
+
+Public Class LoginTests
+    Private Function TryLogin(ByVal user As String, ByVal password As String) As frmESS_Login
+        Dim frm As New frmESS_Login
+        frm.Show()
+        Ctl(frm, "txtUserName").Text = user
+        Ctl(frm, "txtPassword").Text = password
+        frm.cmdLogin.PerformClick()
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub RightPasswordLogsInWithRightsAndClasses()
+        Gui.Run(Sub()
+                    Dim frm As frmESS_Login = TryLogin("admin", "admin")
+                    Assert.Equal(1, frm.Tag)
+                    Assert.Equal("admin", gobjUser.UserName)
+                    Assert.True(gobjUser.Quyen.Count > 80)
+                    Assert.True(gobjUser.LopAaccess.Count > 0)
+                    Assert.Same(gobjUser, gobjNguoiDung)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordOrEmptyFieldIsReportedAndCanRetry()
+        Gui.Run(Sub()
+                    Dim frm As frmESS_Login = TryLogin("admin", "wrong")
+                    Assert.Null(frm.Tag)
+                    Assert.Contains(Messages, Function(m) m.Contains("không đúng"))
+                    Ctl(frm, "txtPassword").Text = ""
+                    frm.cmdLogin.PerformClick()
+                    Assert.Contains(Messages, Function(m) m.Contains("mật khẩu"))
+                    Ctl(frm, "txtPassword").Text = "admin"
+                    frm.cmdLogin.PerformClick()
+                    Assert.Equal(1, frm.Tag)
+                End Sub)
+    End Sub
+End Class
