@@ -5,6 +5,22 @@
 
 SET NAMES utf8mb4;
 
+-- Credit classes (lớp tín chỉ) of a term and their students (frmESS_DanhSachSinhVienLopTinChi).
+CREATE TABLE IF NOT EXISTS STU_LopTinChi (
+    ID_lop_tc   INT AUTO_INCREMENT PRIMARY KEY,
+    Ten_lop_tc  VARCHAR(50)  NOT NULL DEFAULT '',
+    Ten_mon_hoc VARCHAR(200) NOT NULL DEFAULT '',
+    Hoc_ky      INT          NOT NULL,
+    Nam_hoc     VARCHAR(9)   NOT NULL,
+    KEY IX_STU_LopTinChi_Ky (Nam_hoc, Hoc_ky)
+);
+
+CREATE TABLE IF NOT EXISTS STU_LopTinChi_SinhVien (
+    ID_lop_tc INT NOT NULL,
+    ID_sv     INT NOT NULL,
+    PRIMARY KEY (ID_lop_tc, ID_sv)
+);
+
 DELIMITER $$
 
 -- Classes of a comma-separated ID list; Dang_hoc = 1 keeps those still studying (Ra_truong = 0).
@@ -104,7 +120,7 @@ BEGIN
            hs.ID_dan_toc, hs.Ton_giao, hs.Dia_chi_tt, hs.Dienthoai_canhan, hs.Email,
            hs.ID_doi_tuong_TS, hs.ID_doi_tuong_TC, hs.Nam_nhap_hoc,
            ds.ID_lop, l.Ten_lop, l.Khoa_hoc, l.Nien_khoa, l.ID_he, l.ID_khoa, l.ID_chuyen_nganh,
-           ds.Active, ds.Da_tot_nghiep
+           ds.Active, ds.Da_tot_nghiep, ds.Ngoai_ngan_sach
     FROM STU_DanhSach ds
     JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
     JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
@@ -261,6 +277,152 @@ BEGIN
     WHERE ds.Active = 1
       AND (hs.Ngay_nhap_hoc IS NULL OR hs.Ngay_nhap_hoc <= Ngay_tong_hop)
     ORDER BY l.Ten_lop, hs.Ho_ten;
+END $$
+
+-- Self-funded flag of a student's place in a class.
+DROP PROCEDURE IF EXISTS STU_DanhSach_UpdateNgoaiNganSach $$
+CREATE PROCEDURE STU_DanhSach_UpdateNgoaiNganSach(IN ID_sv INT, IN ID_lop INT, IN Ngoai_ngan_sach INT)
+BEGIN
+    UPDATE STU_DanhSach ds SET ds.Ngoai_ngan_sach = Ngoai_ngan_sach
+    WHERE ds.ID_sv = ID_sv AND ds.ID_lop = ID_lop;
+END $$
+
+-- Students with their class, for the searches: all of them, or those whose code or name
+-- contains Tu_khoa.
+DROP PROCEDURE IF EXISTS STU_TimKiemSinhVien $$
+CREATE PROCEDURE STU_TimKiemSinhVien(IN Tu_khoa VARCHAR(100))
+BEGIN
+    SELECT hs.ID_sv, COALESCE(hs.Ma_sv, '') AS Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           hs.ID_gioi_tinh, COALESCE(gt.Gioi_tinh, '') AS Gioi_tinh,
+           COALESCE(l.Ten_lop, '') AS Ten_lop, l.Khoa_hoc, COALESCE(h.Ten_he, '') AS Ten_he,
+           COALESCE(cn.Chuyen_nganh, '') AS Chuyen_nganh, COALESCE(hs.SBD, '') AS SBD,
+           hs.Tong_diem, COALESCE(hs.Dia_chi_tt, '') AS Dia_chi_tt, hs.Nam_nhap_hoc,
+           COALESCE(hs.Dienthoai_canhan, '') AS Dienthoai_canhan
+    FROM STU_HoSoSinhVien hs
+    LEFT JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv
+    LEFT JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_He h ON h.ID_he = COALESCE(l.ID_he, hs.ID_he)
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = COALESCE(l.ID_chuyen_nganh, hs.Nganh_tuyen_sinh)
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = hs.ID_gioi_tinh
+    WHERE Tu_khoa = '' OR hs.Ma_sv LIKE CONCAT('%', Tu_khoa, '%') OR hs.Ho_ten LIKE CONCAT('%', Tu_khoa, '%')
+       OR hs.Ma_ho_so LIKE CONCAT('%', Tu_khoa, '%')
+    ORDER BY l.Ten_lop, hs.Ho_ten;
+END $$
+
+-- Card data of a comma-separated list of students (rptTheSinhVien, rptTheSinhVien_MatSau).
+DROP PROCEDURE IF EXISTS STU_TheSinhVien_Load $$
+CREATE PROCEDURE STU_TheSinhVien_Load(IN ID_svs TEXT)
+BEGIN
+    SELECT hs.ID_sv, COALESCE(hs.Ma_sv, '') AS Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           COALESCE(hs.Dia_chi_tt, '') AS Dia_chi_tt, l.Ten_lop, COALESCE(l.Nien_khoa, '') AS Nien_khoa,
+           l.Khoa_hoc, COALESCE(h.Ten_he, '') AS Ten_he, l.ID_he,
+           COALESCE(cn.Chuyen_nganh, '') AS Chuyen_nganh, hs.Anh
+    FROM STU_DanhSach ds
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv
+    JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_He h ON h.ID_he = l.ID_he
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = l.ID_chuyen_nganh
+    WHERE FIND_IN_SET(ds.ID_sv, REPLACE(ID_svs, ' ', '')) > 0
+    ORDER BY l.Ten_lop, hs.Ho_ten;
+END $$
+
+-- One student's CV (rptSTUDENT_SoLuocLyLich).
+DROP PROCEDURE IF EXISTS STU_SoLuocLyLich_Load $$
+CREATE PROCEDURE STU_SoLuocLyLich_Load(IN ID_sv INT)
+BEGIN
+    SELECT hs.ID_sv, COALESCE(hs.Ma_sv, '') AS Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           COALESCE(gt.Gioi_tinh, '') AS Gioi_tinh, COALESCE(dt.Dan_toc, '') AS Dan_toc,
+           COALESCE(NULLIF(hs.Dia_chi_ns, ''), CONCAT_WS(', ', hu.Ten_huyen, ti.Ten_tinh)) AS Noi_sinh,
+           CONCAT_WS(', ', hu.Ten_huyen, ti.Ten_tinh) AS Que_quan,
+           hs.Dia_chi_tt, hs.Dia_chi_bao_tin, hs.Dienthoai_canhan,
+           COALESCE(td.Ten_trinh_do, '') AS Ten_trinh_do, COALESCE(dtg.Ten_dt, '') AS Ten_dt,
+           hs.Ngay_vao_doan, hs.Ngay_vao_dang, hs.Ho_ten_cha, hs.Nghe_nghiep_cha, hs.Ho_ten_me, hs.Nghe_nghiep_me,
+           l.Ten_lop, l.Khoa_hoc, l.Tu_thang, l.Den_thang
+    FROM STU_HoSoSinhVien hs
+    LEFT JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv
+    LEFT JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = hs.ID_gioi_tinh
+    LEFT JOIN STU_DanToc dt ON dt.ID_dan_toc = hs.ID_dan_toc
+    LEFT JOIN STU_Tinh ti ON ti.ID_tinh = hs.ID_tinh_ns
+    LEFT JOIN STU_HUYEN hu ON hu.ID_huyen = hs.ID_huyen_ns
+    LEFT JOIN STU_TrinhDoDaoTao td ON td.ID_trinh_do = hs.Doi_tuong_TS
+    LEFT JOIN STU_DoiTuong dtg ON dtg.ID_dt = hs.ID_doi_tuong_TS
+    WHERE hs.ID_sv = ID_sv
+    LIMIT 1;
+END $$
+
+-- Student records per intake year, level and trade: records, admitted, entered, men, women.
+DROP PROCEDURE IF EXISTS STU_ThongKeHoSo $$
+CREATE PROCEDURE STU_ThongKeHoSo()
+BEGIN
+    SELECT hs.Nam_nhap_hoc, COALESCE(h.Ten_he, '') AS Ten_he, COALESCE(cn.Chuyen_nganh, '') AS Chuyen_nganh,
+           CAST(COUNT(*) AS SIGNED) AS So_ho_so,
+           CAST(SUM(hs.Trung_tuyen) AS SIGNED) AS Trung_tuyen,
+           CAST(SUM(hs.Da_nhap_truong) AS SIGNED) AS Da_nhap_truong,
+           CAST(SUM(CASE WHEN EXISTS (SELECT 1 FROM STU_DanhSach ds WHERE ds.ID_sv = hs.ID_sv AND ds.ID_lop > 0) THEN 1 ELSE 0 END) AS SIGNED) AS Da_phan_lop,
+           CAST(SUM(CASE WHEN hs.ID_gioi_tinh = 0 THEN 1 ELSE 0 END) AS SIGNED) AS Nam,
+           CAST(SUM(CASE WHEN hs.ID_gioi_tinh = 1 THEN 1 ELSE 0 END) AS SIGNED) AS Nu
+    FROM STU_HoSoSinhVien hs
+    LEFT JOIN STU_He h ON h.ID_he = hs.ID_he
+    LEFT JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = hs.Nganh_tuyen_sinh
+    GROUP BY hs.Nam_nhap_hoc, h.Ten_he, cn.Chuyen_nganh
+    ORDER BY hs.Nam_nhap_hoc DESC, h.Ten_he, cn.Chuyen_nganh;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_LopTinChi_Load $$
+CREATE PROCEDURE STU_LopTinChi_Load(IN Hoc_ky INT, IN Nam_hoc VARCHAR(9))
+BEGIN
+    SELECT tc.ID_lop_tc, tc.Ten_lop_tc, tc.Ten_mon_hoc, tc.Hoc_ky, tc.Nam_hoc,
+           CAST((SELECT COUNT(*) FROM STU_LopTinChi_SinhVien x WHERE x.ID_lop_tc = tc.ID_lop_tc) AS SIGNED) AS So_sv
+    FROM STU_LopTinChi tc
+    WHERE tc.Hoc_ky = Hoc_ky AND tc.Nam_hoc = Nam_hoc
+    ORDER BY tc.Ten_lop_tc;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_LopTinChi_Insert $$
+CREATE PROCEDURE STU_LopTinChi_Insert(IN Ten_lop_tc VARCHAR(50), IN Ten_mon_hoc VARCHAR(200), IN Hoc_ky INT, IN Nam_hoc VARCHAR(9))
+BEGIN
+    INSERT INTO STU_LopTinChi (Ten_lop_tc, Ten_mon_hoc, Hoc_ky, Nam_hoc) VALUES (Ten_lop_tc, Ten_mon_hoc, Hoc_ky, Nam_hoc);
+    SELECT LAST_INSERT_ID() AS ID_lop_tc;
+END $$
+
+DROP PROCEDURE IF EXISTS STU_LopTinChi_Delete $$
+CREATE PROCEDURE STU_LopTinChi_Delete(IN ID_lop_tc INT)
+BEGIN
+    DELETE FROM STU_LopTinChi_SinhVien WHERE STU_LopTinChi_SinhVien.ID_lop_tc = ID_lop_tc;
+    DELETE FROM STU_LopTinChi WHERE STU_LopTinChi.ID_lop_tc = ID_lop_tc;
+END $$
+
+-- Students of a credit class with their administrative class.
+DROP PROCEDURE IF EXISTS STU_LopTinChi_SinhVien_Load $$
+CREATE PROCEDURE STU_LopTinChi_SinhVien_Load(IN ID_lop_tc INT)
+BEGIN
+    SELECT hs.ID_sv, COALESCE(hs.Ma_sv, '') AS Ma_sv, hs.Ho_ten, hs.Ngay_sinh,
+           COALESCE(gt.Gioi_tinh, '') AS Gioi_tinh,
+           COALESCE((SELECT l.Ten_lop FROM STU_DanhSach ds JOIN STU_Lop l ON l.ID_lop = ds.ID_lop
+                     WHERE ds.ID_sv = hs.ID_sv ORDER BY ds.ID_lop DESC LIMIT 1), '') AS Ten_lop
+    FROM STU_LopTinChi_SinhVien x
+    JOIN STU_HoSoSinhVien hs ON hs.ID_sv = x.ID_sv
+    LEFT JOIN STU_GioiTinh gt ON gt.ID_gioi_tinh = hs.ID_gioi_tinh
+    WHERE x.ID_lop_tc = ID_lop_tc
+    ORDER BY SUBSTRING_INDEX(TRIM(hs.Ho_ten), ' ', -1), hs.Ho_ten;
+END $$
+
+-- Adds the student of that code to the credit class; returns how many were added (0: no such code).
+DROP PROCEDURE IF EXISTS STU_LopTinChi_SinhVien_Insert $$
+CREATE PROCEDURE STU_LopTinChi_SinhVien_Insert(IN ID_lop_tc INT, IN Ma_sv VARCHAR(20))
+BEGIN
+    INSERT IGNORE INTO STU_LopTinChi_SinhVien (ID_lop_tc, ID_sv)
+    SELECT ID_lop_tc, hs.ID_sv FROM STU_HoSoSinhVien hs WHERE hs.Ma_sv = Ma_sv;
+    SELECT CAST(COUNT(*) AS SIGNED) AS So_sv FROM STU_HoSoSinhVien hs
+    WHERE hs.Ma_sv = Ma_sv AND hs.Ma_sv <> '';
+END $$
+
+DROP PROCEDURE IF EXISTS STU_LopTinChi_SinhVien_Delete $$
+CREATE PROCEDURE STU_LopTinChi_SinhVien_Delete(IN ID_lop_tc INT, IN ID_sv INT)
+BEGIN
+    DELETE FROM STU_LopTinChi_SinhVien
+    WHERE STU_LopTinChi_SinhVien.ID_lop_tc = ID_lop_tc AND STU_LopTinChi_SinhVien.ID_sv = ID_sv;
 END $$
 
 DELIMITER ;

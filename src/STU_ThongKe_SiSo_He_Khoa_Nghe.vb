@@ -78,6 +78,12 @@ Public Class STU_ThongKe_SiSo_He_Khoa_Nghe
 
 
         Try
+            ' The sub-report prints the second view, one row per intake.
+            Dim rpt As STU_ThongKeSiSo_SubReport = CType(XrSubreport1.ReportSource, STU_ThongKeSiSo_SubReport)
+            If rpt.DataSource Is Nothing Then
+                rpt.DataSource = _dataTablePlus
+                rpt.Binding()
+            End If
         Catch ex As Exception
 
         End Try

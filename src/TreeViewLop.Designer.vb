@@ -89,15 +89,6 @@ Partial Class TreeViewLop
         '
         Me.ImageList.ImageStream = CType(resources.GetObject("ImageList.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList.Images.SetKeyName(0, "He.ico")
-        Me.ImageList.Images.SetKeyName(1, "He_open.ico")
-        Me.ImageList.Images.SetKeyName(2, "Khoa.ico")
-        Me.ImageList.Images.SetKeyName(3, "Khoa_open.ico")
-        Me.ImageList.Images.SetKeyName(4, "Khoa_hoc.ico")
-        Me.ImageList.Images.SetKeyName(5, "Khoa_hoc_open.ico")
-        Me.ImageList.Images.SetKeyName(6, "Chuyen_nganh.ico")
-        Me.ImageList.Images.SetKeyName(7, "Chuyen_nganh_open.ico")
-        Me.ImageList.Images.SetKeyName(8, "Lop.ico")
         '
         'ToolTip1
         '

@@ -25,7 +25,7 @@ Partial Public Class frmDangKyTuyenSinh
             txtCMND.Text = .Rows(0)("CMND").ToString
             txtNoiCap.Text = .Rows(0)("Noi_Cap").ToString
             cmbNoiCap.Text = .Rows(0)("Noi_Cap").ToString
-            cbId_he.SelectedValue = .Rows(0)("Id_he").ToString
+            cbId_he.SelectedValue = .Rows(0)("Id_he")
             If .Rows(0)("Ngay_cap").ToString.Trim <> "" Then dtmNgay_cap.Value = .Rows(0)("Ngay_cap")
             If .Rows(0)("Ngay_vao_doan").ToString.Trim <> "" Then dtmNgay_doan.Value = .Rows(0)("Ngay_vao_doan")
             If .Rows(0)("Ngay_vao_dang").ToString.Trim <> "" Then dtmNgay_dang.Value = .Rows(0)("Ngay_vao_dang")

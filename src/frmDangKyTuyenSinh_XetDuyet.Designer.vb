@@ -474,12 +474,6 @@ Partial Class frmDangKyTuyenSinh_XetDuyet
         '
         Me.ImageList.ImageStream = CType(resources.GetObject("ImageList.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList.Images.SetKeyName(0, "HosoSV.png")
-        Me.ImageList.Images.SetKeyName(1, "Add.png")
-        Me.ImageList.Images.SetKeyName(2, "QuaTrinhDiem.png")
-        Me.ImageList.Images.SetKeyName(3, "KeHoachVaTKB.png")
-        Me.ImageList.Images.SetKeyName(4, "HocBong.png")
-        Me.ImageList.Images.SetKeyName(5, "ChuongTrinhDaoTao.png")
         '
         'ErrorProvider1
         '

@@ -20,7 +20,7 @@ Public Class frmESS_ChuyenDuLieuView
 #End Region
 
 #Region "Utilities"
-    Private Sub grdDanhSachSinhVien_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grdDanhSachSinhVien_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grvDuLieuErrr.DataSourceChanged
         ' With no source bound, the label keeps its previous count.
         If grvDuLieuErrr.DataSource Is Nothing Then
             Exit Sub

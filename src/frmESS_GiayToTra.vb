@@ -47,7 +47,7 @@ Public Class frmESS_GiayToTra
 
         ' Only the first selected student counts, even though the grid allows multi-select.
         Dim index As Integer = Me.grvDanhSach.GetSelectedRows.GetValue(0)
-        Dim ID_sv As Integer = dtDanhSachSinhVien(index).Row.Item("ID_sv")
+        Dim ID_sv As Integer = Me.grvDanhSach.GetDataRow(index).Item("ID_sv")
         dtDanhSach = grvGiayToNop.DataSource
         If dtDanhSach Is Nothing OrElse dtDanhSach.Count <= 0 Then
             Exit Sub
@@ -89,18 +89,17 @@ Public Class frmESS_GiayToTra
         Dim dtLoi As DataTable
         Try
             If Me.grvGiayToNop.DataSource Is Nothing Or Me.grvDanhSach.DataSource Is Nothing Then Exit Sub
-            dtGiayToNop = Me.grvGiayToNop.DataSource.Table
+            dtGiayToNop = Me.grvGiayToNop.DataSource.ToTable
 
             If dtGiayToNop.Rows.Count = 0 Then Exit Sub
 
             dtLoi = Me.grvDanhSach.DataSource.Table
 
-            Dim _ho_ten As String = dtLoi.Rows(Me.grvDanhSach.GetSelectedRows.GetValue(0)).Item("Ho_ten").ToString
-            Dim _ngay_sinh As String = Format(dtLoi.Rows(Me.grvDanhSach.GetSelectedRows.GetValue(0)).Item("Ngay_sinh"), "dd/MM/yyyy")
-            Dim ten_lop As String = dtLoi.Rows(Me.grvDanhSach.GetSelectedRows.GetValue(0)).Item("Ten_lop").ToString
+            Dim _ho_ten As String = Me.grvDanhSach.GetDataRow(Me.grvDanhSach.GetSelectedRows.GetValue(0)).Item("Ho_ten").ToString
+            Dim _ngay_sinh As String = Format(Me.grvDanhSach.GetDataRow(Me.grvDanhSach.GetSelectedRows.GetValue(0)).Item("Ngay_sinh"), "dd/MM/yyyy")
+            Dim ten_lop As String = Me.grvDanhSach.GetDataRow(Me.grvDanhSach.GetSelectedRows.GetValue(0)).Item("Ten_lop").ToString
 
-            ' The columns are added to the table the grid is bound to. They exist only for the
-            ' report.
+            ' The columns are added to a copy of the grid's rows. They exist only for the report.
             dtGiayToNop.Columns.Add("Ho_ten")
             dtGiayToNop.Columns.Add("Ngay_sinh")
             dtGiayToNop.Columns.Add("Ten_lop")
@@ -174,7 +173,7 @@ Public Class frmESS_GiayToTra
             ' rows.
             If (dtDanhSachSinhVien.Count > 0) Then
                 index = Me.grvDanhSach.GetSelectedRows.GetValue(0)
-                ID_sv = dtDanhSachSinhVien(index).Row.Item("ID_sv")
+                ID_sv = Me.grvDanhSach.GetDataRow(index).Item("ID_sv")
 
                 Dim mdlBLL As New HoSoNop_BLL(gobjUser.dsID_lop)
                 Dim dtGiayToNop As DataView

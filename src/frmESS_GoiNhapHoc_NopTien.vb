@@ -23,11 +23,11 @@ Public Class frmESS_GoiNhapHoc_NopTien
     Private Sub frmESS_GoiNhapHoc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dtpNgay_nhap_hoc.Checked = True
         dtpNgay_nhap_hoc.Value = cls.GetDateServer
+        Add_Nam(cmbNam_nhap_hoc)
         LoadData()
         dtpNgay_nhap_hoc.Checked = True
         SetQuyenTruyCap(cmdSave, Nothing, Nothing, cmdDelete)
 
-        Add_Nam(cmbNam_nhap_hoc)
 
         loader = True
     End Sub
@@ -180,6 +180,8 @@ Public Class frmESS_GoiNhapHoc_NopTien
         mID_bien_lai = obj.GetID_bien_lai(ID_sv)
         Dim obj_Biên_Lai As New ESS.BLL.BLL.BienLaiThu_BLL(mID_bien_lai)
         Dim db As DataTable = obj_Biên_Lai.Load_BienLaiThu(mID_bien_lai)
+        obj_BienLai.Delete_BienLaiThuChiTiet_IDBienLai(mID_bien_lai)
+        obj_BienLai.Delete_BienLaiThu(mID_bien_lai)
         Dim Nam_hoc As String = ""
         If dtpNgay_nhap_hoc.Checked Then
             Nam_hoc = Year(dtpNgay_nhap_hoc.Value) & "-" & Year(dtpNgay_nhap_hoc.Value) + 1

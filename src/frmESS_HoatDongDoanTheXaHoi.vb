@@ -181,6 +181,10 @@ Public Class frmESS_HoatDongDoanTheXaHoi
             ' Trường hợp thêm mới
             '-------------------------
             If mEdit = False Then
+                If mHoatDongXH.ID_sv = 0 Then
+                    Thongbao("Bạn chưa chọn sinh viên", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                    Return False
+                End If
                 ' Trùng sinh viên trong quá trình hoạt động xã hội
                 If clsHoatDongXH.CheckExist_svHoatDongXaHoi(mHoatDongXH) = True Then
                     Thongbao("Đã có quá trình hoạt động của sinh viên này rồi", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)

@@ -10,8 +10,8 @@ Imports System.Resources
 Public Class frmESS_HoatDongDoanTheXaHoiList
     Dim mID_lops As String = "0"
     ''' <summary>
-    ''' One instance is shared by add, edit and delete; each handler sets only the fields it needs
-    ''' before passing it on.
+    ''' Add starts it anew; edit and delete reuse it and set only the fields they need before
+    ''' passing it on.
     ''' </summary>
     Dim mHoatDongXH As New HoatDongXaHoi
     ''' <summary>
@@ -53,6 +53,7 @@ Public Class frmESS_HoatDongDoanTheXaHoiList
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         Try
+            mHoatDongXH = New HoatDongXaHoi
             mHoatDongXH.Hoc_ky = cmbHoc_ky.SelectedValue
             mHoatDongXH.Nam_hoc = cmbNam_hoc.Text
             Dim dlg As New frmESS_HoatDongDoanTheXaHoi(mHoatDongXH)
@@ -162,10 +163,10 @@ Public Class frmESS_HoatDongDoanTheXaHoiList
             dao_tao = grdDanhSachSinhVien.DataSource
             If dao_tao.Count > 0 Then
                 cmdEdit.Enabled = True
-                cmdEdit.Enabled = True
+                cmdDelete.Enabled = True
             Else
                 cmdEdit.Enabled = False
-                cmdEdit.Enabled = False
+                cmdDelete.Enabled = False
             End If
         Catch ex As Exception
             Throw ex
@@ -177,7 +178,7 @@ Public Class frmESS_HoatDongDoanTheXaHoiList
         Try
             ' Edit stays off until a search returns rows.
             cmdEdit.Enabled = False
-            cmdEdit.Enabled = False
+            cmdDelete.Enabled = False
 
 
         Catch ex As Exception

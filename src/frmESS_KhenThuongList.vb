@@ -130,7 +130,7 @@ Public Class frmESS_KhenThuongList
         End Try
     End Sub
 
-    Private Sub cmdPrintQD_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdPrintQD_Click(sender As System.Object, e As System.EventArgs) Handles cmdPrint1.Click
         Try
             Dim dtSV As DataTable = grvDanhSachSV.DataSource.Table
             Dim dtKT As DataTable = grcDanhSach.DataSource.Table
@@ -140,10 +140,10 @@ Public Class frmESS_KhenThuongList
             dtSV.Columns.Add("Ngay_QD", GetType(System.DateTime))
             dtSV.Columns.Add("Ten_cap")
             dtSV.Columns.Add("Hinh_thuc")
-            dtSV.Rows(0)("So_QD") = dtKT.Rows(grvDanhSach.GetSelectedRows.GetValue(0))("So_QD").ToString
-            dtSV.Rows(0)("Ngay_QD") = dtKT.Rows(grvDanhSach.GetSelectedRows.GetValue(0))("Ngay_QD")
-            dtSV.Rows(0)("Ten_cap") = dtKT.Rows(grvDanhSach.GetSelectedRows.GetValue(0))("Ten_cap").ToString
-            dtSV.Rows(0)("Hinh_thuc") = dtKT.Rows(grvDanhSach.GetSelectedRows.GetValue(0))("Hinh_thuc").ToString
+            dtSV.Rows(0)("So_QD") = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows.GetValue(0))("So_QD").ToString
+            dtSV.Rows(0)("Ngay_QD") = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows.GetValue(0))("Ngay_QD")
+            dtSV.Rows(0)("Ten_cap") = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows.GetValue(0))("Ten_cap").ToString
+            dtSV.Rows(0)("Hinh_thuc") = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows.GetValue(0))("Hinh_thuc").ToString
             Dim frm As New frmESS_ReportView
             frm.ShowDialog("RpQDKhenThuong", dtSV, "", "", "", "")
             dtSV.Columns.Remove("So_QD")
@@ -157,8 +157,14 @@ Public Class frmESS_KhenThuongList
         End Try
     End Sub
 
-    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click, cmdPrint1.Click
-
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
+        Try
+            If grvDanhSach.DataSource Is Nothing Then Exit Sub
+            Dim frm As New frmESS_ReportView
+            frm.ShowDialog("RpDanhSachQDKT", grvDanhSach.DataSource.Table, "", trvLop.Tieu_de, "", "")
+        Catch ex As Exception
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+        End Try
     End Sub
 
     Private Sub cmdExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExport.Click

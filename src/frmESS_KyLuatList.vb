@@ -129,7 +129,7 @@ Public Class frmESS_KyLuatList
             Thongbao(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
-    Private Sub grdViewLop_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grdViewLop_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grvDanhSach.SelectionChanged
         Dim dtLop As DataView = DanhSach_SV_KyLuat()
         grcDanhSachSV.DataSource = dtLop
     End Sub
@@ -217,8 +217,8 @@ Public Class frmESS_KyLuatList
                 Thongbao("Không có dữ liệu để xóa án kỷ luật !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
                 Exit Sub
             End If
-            ' A decision whose penalty is already lifted is refused before the lift form opens.
-            If CType(grvDanhSach.GetFocusedDataRow()("Xoa_ky_luat"), Boolean) = True Then
+            ' A student whose penalty is already lifted is refused before the lift form opens.
+            If CType(grvDanhSachSV.GetFocusedDataRow()("Xoa_ky_luat"), Boolean) = True Then
                 Thongbao("Đã xóa án kỷ luật rồi !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
                 Exit Sub
             Else

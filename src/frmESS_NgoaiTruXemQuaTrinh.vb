@@ -26,7 +26,7 @@ Public Class frmESS_NgoaiTruXemQuaTrinh
         Dim dv As DataView = dt.DefaultView
         ' With an empty list, the button does nothing and shows no message.
         If dv.Count <= 0 Then Exit Sub
-        Dim index = grvDanhSach.GetVisibleRowHandle(grvDanhSach.FocusedRowHandle)
+        Dim index = grvDanhSach.GetDataSourceRowIndex(grvDanhSach.FocusedRowHandle)
         If index < 0 Then
             Thongbao("Bạn chưa chọn sinh viên!", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
             Exit Sub
@@ -49,6 +49,7 @@ Public Class frmESS_NgoaiTruXemQuaTrinh
         objNoiNgoaiTru.Ten_chu_ho = dv(index).Item("Ten_chu_ho")
         objNoiNgoaiTru.Ghi_chu = dv(index).Item("Ghi_chu")
         objNoiNgoaiTru.Trang_thai = dv(index).Item("Trang_thai")
+        objNoiNgoaiTru.ID_phuong = dv(index).Item("ID_phuong")
         Dim objCTSua As New frmESS_NgoaiTruSua
         objCTSua.ShowDialog(dv(index).Item("ID_sv"), lblTen.Text, objNoiNgoaiTru)
         loadDanhSachCacLanngoaiTru()
@@ -58,7 +59,7 @@ Public Class frmESS_NgoaiTruXemQuaTrinh
         Dim dt As DataTable = grdDanhSach.DataSource
         Dim dv As DataView = dt.DefaultView
         If dv.Count <= 0 Then Exit Sub
-        Dim index = grvDanhSach.GetVisibleRowHandle(grvDanhSach.FocusedRowHandle)
+        Dim index = grvDanhSach.GetDataSourceRowIndex(grvDanhSach.FocusedRowHandle)
         If index < 0 Then
             Thongbao("Bạn chưa chọn sinh viên!", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
             Exit Sub
@@ -86,14 +87,8 @@ Public Class frmESS_NgoaiTruXemQuaTrinh
         MyBase.ShowDialog()
     End Sub
     Sub loadDanhSachCacLanngoaiTru()
+        ' An open period has no end date and is shown with a blank one, which the edit forms keep.
         Dim dt As DataTable = clsNoiNgoaiTru.LoadQuaTrinhNoiTru_By_ID_sv_ZALNEREL(mID_sv)
-        For i As Integer = 0 To dt.Rows.Count - 1
-            If IsDBNull(dt.Rows(i).Item("Den_ngay")) = True Then
-                ' An open period has no end date; it is shown as the current date and time. The
-                ' edit form then receives this value rather than a blank end date.
-                dt.Rows(i).Item("Den_ngay") = Now
-            End If
-        Next
         grdDanhSach.DataSource = dt
     End Sub
 End Class

@@ -50,8 +50,8 @@ Public Class frmESS_NhapGiayToNhan
         End If
     End Sub
     ''' <summary>
-    ''' Records every checked missing document for the first selected student. Only that student
-    ''' receives them, even when several students are selected.
+    ''' Records every checked missing document for the focused student, the one whose documents
+    ''' are listed.
     ''' </summary>
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Try
@@ -67,8 +67,7 @@ Public Class frmESS_NhapGiayToNhan
             Dim dvGiayToThieu As New DataView
             dvGiayToThieu = grvGiayToThieu.DataSource
             Dim oBLL As New ESS.BLL.BLL.HoSoNop_BLL
-            ' GetSelectedRows(0) is the row handle of the first selected student.
-            Dim intID_sv As Integer = CInt(grvDanhSach.GetDataRow(CInt(grvDanhSach.GetSelectedRows.GetValue(0)))("ID_sv"))
+            Dim intID_sv As Integer = CInt(grvDanhSach.GetFocusedRowCellValue("ID_sv"))
             Dim IsThanhCong As Boolean = False
             For i As Integer = 0 To dvGiayToThieu.Count - 1
                 If dvGiayToThieu(i)("Chon") Then
@@ -345,7 +344,7 @@ Public Class frmESS_NhapGiayToNhan
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Removes every checked submitted document for the first selected student.
+    ''' Removes every checked submitted document for the focused student.
     ''' </summary>
     Private Sub cmdDelte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         Try
@@ -361,7 +360,7 @@ Public Class frmESS_NhapGiayToNhan
             dvGiayToNop = grvGiayToNop.DataSource
             Dim oBLL As New ESS.BLL.BLL.HoSoNop_BLL
             Dim intID_sv As Integer = 0
-            intID_sv = CInt(grvDanhSach.GetDataRow(CInt(grvDanhSach.GetSelectedRows.GetValue(0)))("ID_sv"))
+            intID_sv = CInt(grvDanhSach.GetFocusedRowCellValue("ID_sv"))
             Dim IsThanhCong As Boolean = False
             For i As Integer = 0 To dvGiayToNop.Count - 1
                 If dvGiayToNop(i)("Chon") Then
@@ -457,7 +456,6 @@ Public Class frmESS_NhapGiayToNhan
                 Return dv
             End If
 
-            ' The focused row is used here, while save and cancel use the first selected row.
             Dim intID As Integer = CType(grvDanhSach.GetFocusedRowCellValue("ID_sv").ToString(), Integer)
             Dim oBLL As New ESS.BLL.BLL.HoSoNop_BLL(gobjUser.dsID_lop)
             Dim dvHoSoNop As DataView = oBLL.Load_HoSoNop(intID).DefaultView

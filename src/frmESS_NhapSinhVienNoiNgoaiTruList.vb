@@ -87,7 +87,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
             End If
             Dim objNNT As New Entity.NoiNgoaiTru
             ' Only the first selected row is used, even when several are selected.
-            Dim i As Integer = grvDanhSach.GetSelectedRows.GetValue(0)
+            Dim i As Integer = grvDanhSach.GetDataSourceRowIndex(grvDanhSach.GetSelectedRows.GetValue(0))
             objNNT.ID_sv = DV(i)("ID_sv")
             objNNT.Ma_sv = DV(i)("Ma_sv")
             objNNT.Ho_ten = DV(i)("Ho_ten")
@@ -127,7 +127,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
                 Exit Sub
             End If
             Dim objNNT As New Entity.NoiNgoaiTru
-            Dim i As Integer = grvDanhSach.GetSelectedRows.GetValue(0)
+            Dim i As Integer = grvDanhSach.GetDataSourceRowIndex(grvDanhSach.GetSelectedRows.GetValue(0))
             objNNT.ID_sv = DV(i)("ID_sv")
             objNNT.Ma_sv = DV(i)("Ma_sv")
             objNNT.Ho_ten = DV(i)("Ho_ten")
@@ -166,7 +166,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
             Exit Sub
         End If
         Dim objNNT As New Entity.NoiNgoaiTru
-        Dim i As Integer = grvDanhSach.GetSelectedRows.GetValue(0)
+        Dim i As Integer = grvDanhSach.GetDataSourceRowIndex(grvDanhSach.GetSelectedRows.GetValue(0))
         ' A negative row handle means no student is chosen, so the history dialog is not opened.
         If i < 0 Then
             Thongbao("Bạn chưa chọn sinh viên!", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)

@@ -119,6 +119,7 @@ Public Class frmESS_NhatKyIn
             colTenLop.Visible = True
             Dim xls As New ExportToExcel
             xls.ExportFromDevGridViewToExcel(AdvBandedGridView1, Nothing, 1, 1, "Arial", 10)
+            colChon.Visible = True
         Catch ex As Exception
             Thongbao(ex.Message, vbInformation, "Thông báo", ContentAlignment.MiddleCenter)
         End Try

@@ -13,6 +13,7 @@ Public Class frmESS_NoiTru
     Dim clsNoiNgoaiTru As New NoiNgoaiTru_BLL
     Dim dvPhongKTX As DataView = clsNoiNgoaiTru.Load_PhongKyTucXa().DefaultView
     Dim Loaded As Boolean = False
+    Dim mTu_ngay_cu As Date = Nothing
 
     Public Sub New()
         InitializeComponent()
@@ -30,6 +31,9 @@ Public Class frmESS_NoiTru
         mID_sv = ID_sv
         mHo_ten = Ho_ten
         mNoiNgoaiTru = objNoiNgoaiTru
+        ' Opened to edit a dorm period: Save changes that period instead of starting a new one.
+        mTu_ngay_cu = objNoiNgoaiTru.Tu_ngay
+        dtmTu_ngay.Value = objNoiNgoaiTru.Tu_ngay
         Me.ShowDialog()
     End Sub
     '----------------------------------------------------------------------------------------------------
@@ -72,6 +76,11 @@ Public Class frmESS_NoiTru
             mNoiNgoaiTru.Tu_ngay = dtmTu_ngay.Value
             ' These updates run before Insert_NoiTru, so the closing updates for this student
             ' cannot reach the new row. The old record ends on the new start date.
+            If mTu_ngay_cu <> Nothing Then
+                clsNoiNgoaiTru.Update_NoiTru(mNoiNgoaiTru, mID_sv, mTu_ngay_cu)
+                Me.Close()
+                Exit Sub
+            End If
             If clsNoiNgoaiTru.CheckExist_svNoiNgoaiTru(mID_sv) Then
                 clsNoiNgoaiTru.Update_NoiNgoaiTru_DenNgay(mID_sv, dtmTu_ngay.Value)
                 clsNoiNgoaiTru.Update_NoiNgoaiTru_TrangThaiAll(mID_sv, 1)
@@ -136,7 +145,7 @@ Public Class frmESS_NoiTru
             If dtmTu_ngay.Checked Then
                 ' If this returns True for the chosen date, the save is blocked. The message asks
                 ' for a later start date.
-                If clsNoiNgoaiTru.CheckExist_svNoiNgoaiTru(mID_sv, dtmTu_ngay.Value) Then
+                If mTu_ngay_cu = Nothing AndAlso clsNoiNgoaiTru.CheckExist_svNoiNgoaiTru(mID_sv, dtmTu_ngay.Value) Then
                     Thongbao("Bạn phải chọn từ ngày sau muộn hơn !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                     Exit Function
                 End If

@@ -16,10 +16,10 @@ Partial Public Class frmGoiNhapHoc_New
         ' so the date counts as set.
         dtpNgay_nhap_hoc.Value = cls.GetDateServer()
         LoadCombox()
-        ' LoadData returns at once while the year box text is empty.
+        Add_Nam(cmbNam_nhap_hoc)
+        ' Lists the candidates of the year the year box starts on.
         LoadData()
         txtNguoi_tiep_nhan.Text = gobjUser.FullName
-        Add_Nam(cmbNam_nhap_hoc)
         ' Set only after every loading step above has run.
         Me.loader = True
     End Sub
@@ -68,6 +68,8 @@ Partial Public Class frmGoiNhapHoc_New
             If dv.Count > 0 Then grvDanhSachSinhVien.RefreshRow(0)
             ' Counts the rows visible through dv, e.g. 350 admitted students gives "...: 350".
             grvDanhSachSinhVien.ViewCaption = "DANH SÁCH SINH VIÊN NHẬP HỌC: " & (dv.Count).ToString()
+            ' A display mode other than "all" is applied again to the reloaded list.
+            If cboHien_thi_theo.SelectedIndex > 0 Then cboHien_thi_theo_SelectedIndexChanged(Nothing, Nothing)
         Catch ex As Exception
             ' Any failure while loading is shown as a message and not rethrown.
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)

@@ -56,7 +56,7 @@ Partial Public Class frmGoiNhapHoc_New
         ' condition is added.
         MaNganh = cboNganh.SelectedValue
         If cboNganh.Text.Trim <> "" Then
-            sLoc = " AND Ma_nganh = N'" & Replace(MaNganh, "'", "''") & "'"
+            sLoc = " AND a.ID_chuyen_nganh = N'" & Replace(MaNganh, "'", "''") & "'"
             sSQL += sLoc
         End If
         FillCombo(cboLop_hoc, sSQL)
@@ -118,6 +118,9 @@ Partial Public Class frmGoiNhapHoc_New
             Else
                 cbSV_ngoai_tinh.Checked = True
             End If
+            ' The level and trade boxes start on the candidate's own, which the save writes back.
+            cboTen_he.SelectedValue = grvDanhSachSinhVien.GetFocusedDataRow.Item("ID_he")
+            cboNganh.SelectedValue = grvDanhSachSinhVien.GetFocusedDataRow.Item("ID_chuyen_nganh")
 
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", System.Drawing.ContentAlignment.MiddleCenter)
@@ -311,7 +314,7 @@ Partial Public Class frmGoiNhapHoc_New
     Private Sub cboHien_thi_theo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboHien_thi_theo.SelectedIndexChanged
         Try
             Dim vData As DataTable
-            vData = obj.Load_DanhSach_NhapHoc(CInt(cmbNam_nhap_hoc.Text))
+            vData = New GoiNhapHoc_New_BLL().Load_DanhSach_NhapHoc(CInt(cmbNam_nhap_hoc.Text))
             vData.Columns.Add("Chon", GetType(Boolean))
             For i As Integer = 0 To vData.Rows.Count - 1
                 vData.Rows(i)("Chon") = False
@@ -323,14 +326,14 @@ Partial Public Class frmGoiNhapHoc_New
             mView.RowFilter = "1=1"
             ' When the year has no candidates, the grid keeps whatever list it showed before.
             If mView.Count > 0 Then
-                ' 0 shows all, 1 those assigned a class, 2 those admitted without a class, and 3
+                ' 0 shows all, 1 those admitted, 2 those admitted without a class, and 3
                 ' those not yet admitted.
                 Select Case cboHien_thi_theo.SelectedIndex
                     Case 0
                         grcDanhSachSinhVien.DataSource = mView
                         grvDanhSachSinhVien.ViewCaption = "DANH SÁCH SINH VIÊN NHẬP HỌC: " & mView.Count.ToString
                     Case 1
-                        mView.RowFilter = "Da_phan_lop = True"
+                        mView.RowFilter = "Da_nhap_truong = True"
                         grcDanhSachSinhVien.DataSource = mView
                         grvDanhSachSinhVien.ViewCaption = "DANH SÁCH SINH VIÊN NHẬP HỌC: " & mView.Count.ToString
                     Case 2

@@ -10,9 +10,8 @@ Partial Public Class frmGoiNhapHoc_New
 
     Private Sub cmdPrint1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint1.Click
         Try
-            Dim dv As DataView = Me.grvDanhSachSinhVien.DataSource
-            ' This filter is set on the grid's own data source, so after printing the grid shows
-            ' only the ticked rows.
+            ' A view of its own over the grid's rows, so the filter below does not change the grid.
+            Dim dv As DataView = New DataView(CType(Me.grvDanhSachSinhVien.DataSource, DataView).Table)
             dv.RowFilter = "Chon = True"
             If dv.Count > 1 Then
                 Thongbao("Chỉ được chọn từng sinh viên để in", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -25,9 +24,8 @@ Partial Public Class frmGoiNhapHoc_New
 
             GetReportHeader()
             Dim oBLL As New ESS.BLL.BLL.GoiNhapHoc_New_BLL
-            ' The count check above limits how many rows are ticked; the ID printed here is read
-            ' from the focused row.
-            Dim ID_sv As Integer = Me.grvDanhSachSinhVien.GetRowCellValue(Me.grvDanhSachSinhVien.FocusedRowHandle, "ID_sv")
+            ' The one ticked row is printed.
+            Dim ID_sv As Integer = dv(0)("ID_sv")
             dt = oBLL.InPhieu_NhapTruong(ID_sv)
             ' If InPhieu_NhapTruong returns no rows, Rows(0) throws and the Catch below shows the
             ' message.

@@ -127,6 +127,10 @@ Public Class frmTongHopQuyetDinhThoiHoc
         grvDanhSach.ViewCaption = "Danh sách sinh viên đình chỉ học tập(Tổng số: " & dv.Count & ")"
     End Sub
 
+    Private Sub btnThoat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnThoat.Click
+        Me.Close()
+    End Sub
+
     Private Sub cbxNamHoc_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cbxNamHoc.KeyPress
         Try
             ' Pressing space clears the selection, which removes this filter.

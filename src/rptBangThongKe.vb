@@ -27,7 +27,7 @@ Public Class rptBangThongKe
         Dim fntBold As New Font("Times New Roman", 10.0!, FontStyle.Bold)
 
         Dim header As New ReportHeaderBand
-        header.HeightF = 130
+        header.HeightF = 140
         header.Controls.Add(Lbl(gTieu_de_ten_bo.ToUpper, 0, 0, 360, 20, fnt, TextAlignment.MiddleCenter))
         header.Controls.Add(Lbl(gTieu_de_ten_truong.ToUpper, 0, 20, 360, 20, fntBold, TextAlignment.MiddleCenter))
         header.Controls.Add(Lbl(title, 0, 55, usable, 25, New Font("Times New Roman", 14.0!, FontStyle.Bold), TextAlignment.MiddleCenter))
@@ -35,7 +35,7 @@ Public Class rptBangThongKe
         Dim x As Single = 0
         For Each p() As String In fields
             Dim w As Single = CSng(p(2)) * scale
-            Dim l As XRLabel = Lbl(p(1), x, 105, w, 25, fntBold, TextAlignment.MiddleCenter)
+            Dim l As XRLabel = Lbl(p(1), x, 105, w, 35, fntBold, TextAlignment.MiddleCenter)
             l.Borders = BorderSide.All
             header.Controls.Add(l)
             x += w
@@ -95,7 +95,7 @@ Public Class rptBangThongKe
             If p.Length > 3 Then
                 l.DataBindings.Add("Text", DataSource, p(0))
                 l.Summary = New XRSummary With {.Func = SummaryFunc.Sum, .Running = running}
-            ElseIf Not captionDone Then
+            ElseIf Not captionDone AndAlso p(0) <> "STT" Then
                 l.Text = caption
                 l.TextAlignment = TextAlignment.MiddleCenter
                 captionDone = True

@@ -1,62 +1,48 @@
 Imports DevExpress.XtraReports.UI
 
 ''' <summary>
-''' Student CV and whole-course results booklet (sơ lược lý lịch). The student's fields come from one
-''' row (column names of STU_LoadSoLuocLyLich); the detail band lists the subjects of the DataSource
-''' (STT, Ten_mon_hoc, Diem1, Diem2, Diem_tong_ket).
+''' Student CV and whole-course results booklet (sơ lược lý lịch): one booklet per row of dtSV
+''' (columns of STU_SoLuocLyLich_Load). The marks cells of the design hold sample values and are
+''' left blank: this database keeps no course marks.
 ''' </summary>
 Public Class rptSTUDENT_SoLuocLyLich
     Private components As System.ComponentModel.IContainer
 
-    Public Sub New(ByVal drSV As DataRow, ByVal dtDiem As DataTable)
+    Public Sub New(ByVal dtSV As DataTable)
         InitializeComponent()
-        Ho_va_ten.Text = Cot(drSV, "Ho_ten")
-        Ten_thuong_goi.Text = ""
-        Gioi_tinh.Text = Cot(drSV, "Gioi_tinh")
-        Ngay_sinh.Text = Ngay(drSV, "Ngay_sinh")
-        Dan_toc.Text = Cot(drSV, "Dan_toc")
-        Noi_sinh.Text = Cot(drSV, "Noi_sinh")
-        Que_quan.Text = Cot(drSV, "Que_quan")
-        Dia_chi_tt.Text = Cot(drSV, "Dia_chi_tt")
-        Dia_chi_lien_lac.Text = Cot(drSV, "Dia_chi_bao_tin")
-        Dien_thoai.Text = Cot(drSV, "Dienthoai_canhan")
-        Trinh_do.Text = Cot(drSV, "Ten_trinh_do")
-        Doi_tuong_chinh_sach.Text = Cot(drSV, "Ten_dt")
-        Ngay_vao_doan.Text = Ngay(drSV, "Ngay_vao_doan")
-        Ngay_vao_dang1.Text = Ngay(drSV, "Ngay_vao_dang")
-        Ngay_vao_dang2.Text = ""
-        Ho_va_ten_bo.Text = Cot(drSV, "Ho_ten_cha")
-        Nghe_nghiep_bo.Text = Cot(drSV, "Nghe_nghiep_cha")
-        Ho_va_ten_me.Text = Cot(drSV, "Ho_ten_me")
-        Nghe_nghiep_me.Text = Cot(drSV, "Nghe_nghiep_me")
-        Ho_va_ten_vo_chong.Text = ""
-        Nghe_nghiep_vo_chong.Text = ""
-        So_DK.Text = Cot(drSV, "Ma_sv")
-        XrTableCell22.Text = Cot(drSV, "Ten_lop")
-        XrTableCell3.Text = Cot(drSV, "Khoa_hoc")
-        XrTableCell29.Text = ""
-        XrTableCell31.Text = Cot(drSV, "Tu_thang")
-        XrTableCell32.Text = Cot(drSV, "Den_thang") & ")"
-        XrTableCell14.Text = ""
-        XrTableCell15.Text = ""
-        XrTableCell17.Text = ""
-        DataSource = dtDiem
-        STT.DataBindings.Add("Text", DataSource, "STT")
-        Ten_mon_hoc.DataBindings.Add("Text", DataSource, "Ten_mon_hoc")
-        Diem1.DataBindings.Add("Text", DataSource, "Diem1")
-        Diem2.DataBindings.Add("Text", DataSource, "Diem2")
-        Diem_tong_ket.DataBindings.Add("Text", DataSource, "Diem_tong_ket")
+        DataSource = dtSV
+        For Each c As XRControl In New XRControl() {Ten_thuong_goi, Ho_va_ten_vo_chong, Nghe_nghiep_vo_chong, Ngay_vao_dang2, _
+                                                    STT, Ten_mon_hoc, Diem1, Diem2, Diem_tong_ket, XrTableCell14, XrTableCell15, XrTableCell17, XrTableCell29}
+            c.Text = ""
+        Next
+        Gan(Ho_va_ten, "Ho_ten")
+        Gan(Gioi_tinh, "Gioi_tinh")
+        Gan(Ngay_sinh, "Ngay_sinh", "{0:dd/MM/yyyy}")
+        Gan(Dan_toc, "Dan_toc")
+        Gan(Noi_sinh, "Noi_sinh")
+        Gan(Que_quan, "Que_quan")
+        Gan(Dia_chi_tt, "Dia_chi_tt")
+        Gan(Dia_chi_lien_lac, "Dia_chi_bao_tin")
+        Gan(Dien_thoai, "Dienthoai_canhan")
+        Gan(Trinh_do, "Ten_trinh_do")
+        Gan(Doi_tuong_chinh_sach, "Ten_dt")
+        Gan(Ngay_vao_doan, "Ngay_vao_doan", "{0:dd/MM/yyyy}")
+        Gan(Ngay_vao_dang1, "Ngay_vao_dang", "{0:dd/MM/yyyy}")
+        Gan(Ho_va_ten_bo, "Ho_ten_cha")
+        Gan(Nghe_nghiep_bo, "Nghe_nghiep_cha")
+        Gan(Ho_va_ten_me, "Ho_ten_me")
+        Gan(Nghe_nghiep_me, "Nghe_nghiep_me")
+        Gan(So_DK, "Ma_sv")
+        Gan(XrTableCell22, "Ten_lop")
+        Gan(XrTableCell3, "Khoa_hoc")
+        Gan(XrTableCell31, "Tu_thang")
+        Gan(XrTableCell32, "Den_thang", "{0})")
     End Sub
 
-    Private Shared Function Cot(ByVal dr As DataRow, ByVal col As String) As String
-        If dr Is Nothing OrElse Not dr.Table.Columns.Contains(col) OrElse IsDBNull(dr(col)) Then Return ""
-        Return dr(col).ToString
-    End Function
-
-    Private Shared Function Ngay(ByVal dr As DataRow, ByVal col As String) As String
-        If Cot(dr, col) = "" Then Return ""
-        Return CDate(dr(col)).ToString("dd/MM/yyyy")
-    End Function
+    Private Sub Gan(ByVal c As XRControl, ByVal col As String, Optional ByVal format As String = "")
+        c.Text = ""
+        c.DataBindings.Add("Text", DataSource, col, format)
+    End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

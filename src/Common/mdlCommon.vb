@@ -150,13 +150,14 @@ Public Module mdlCommon
 #End Region
 
 #Region "Grid"
-    ' The grid's own view of its rows: a filter set on it shows in the grid.
+    ' The rows of the grid as its column filters show them.
     Public Function GetFilteredDataView(ByVal grid As DevExpress.XtraGrid.GridControl) As DataView
-        Dim src As Object = grid.DataSource
-        If TypeOf src Is DataView Then Return CType(src, DataView)
-        If TypeOf src Is DataTable Then Return CType(src, DataTable).DefaultView
-        If TypeOf src Is DataSet Then Return CType(src, DataSet).Tables(grid.DataMember).DefaultView
-        Return Nothing
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim dv As DataView = view.DataSource
+        If dv Is Nothing Then Return Nothing
+        Dim f As String = view.ActiveFilterString
+        Dim rf As String = If(dv.RowFilter = "", f, If(f = "", dv.RowFilter, "(" & dv.RowFilter & ") AND (" & f & ")"))
+        Return New DataView(dv.Table, rf, dv.Sort, dv.RowStateFilter)
     End Function
 
     Public Sub SetUpDataGridView(ByVal dgv As DataGridView)

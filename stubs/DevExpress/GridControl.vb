@@ -14,7 +14,7 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         ''' <summary>The row handle of no row.</summary>
-        Public Const InvalidRowHandle As Integer = Integer.MinValue
+        Friend Const InvalidRowHandle As Integer = Integer.MinValue
 
         Friend ReadOnly Grid As New DataGridView
         Friend ReadOnly CaptionLabel As New Label

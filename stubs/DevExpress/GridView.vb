@@ -320,10 +320,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If TypeOf c Is DataGridViewCheckBoxColumn OrElse TypeOf c Is DataGridViewImageColumn OrElse c.DataPropertyName = "" Then Return w
             Dim cellFont = If(Grid.DefaultCellStyle.Font, Grid.Font)
             Dim fmt = c.DefaultCellStyle.Format
+            Dim texts As New List(Of String)
             For i = 0 To RowCount - 1
                 Dim v = GetRowCellValue(i, c.DataPropertyName)
-                Dim text = If(fmt <> "" AndAlso TypeOf v Is IFormattable, CType(v, IFormattable).ToString(fmt, Nothing), Convert.ToString(v))
-                w = Math.Max(w, TextRenderer.MeasureText(text, cellFont).Width + 10)
+                texts.Add(If(fmt <> "" AndAlso TypeOf v Is IFormattable, CType(v, IFormattable).ToString(fmt, Nothing), Convert.ToString(v)))
+            Next
+            ' Only the longest texts can be the widest; measuring every row is slow on big lists.
+            For Each t In texts.Distinct().OrderByDescending(Function(x) x.Length).Take(20)
+                w = Math.Max(w, TextRenderer.MeasureText(t, cellFont).Width + 10)
             Next
             Return w
         End Function
@@ -439,7 +443,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         col.UnboundType = UnboundColumnType.Boolean OrElse (prop IsNot Nothing AndAlso prop.PropertyType Is GetType(Boolean))
                     Dim c As DataGridViewColumn
                     If isCheck Then
-                        c = New DataGridViewCheckBoxColumn
+                        Dim box As New DataGridViewCheckBoxColumn
+                        ' A number field is ticked by 1 and cleared by 0.
+                        If prop IsNot Nothing AndAlso prop.PropertyType IsNot GetType(Boolean) AndAlso prop.PropertyType.IsPrimitive Then
+                            box.TrueValue = Convert.ChangeType(1, prop.PropertyType)
+                            box.FalseValue = Convert.ChangeType(0, prop.PropertyType)
+                        End If
+                        c = box
                     ElseIf prop IsNot Nothing AndAlso (prop.PropertyType Is GetType(Byte()) OrElse GetType(Image).IsAssignableFrom(prop.PropertyType)) Then
                         c = New DataGridViewImageColumn With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
                     Else

@@ -84,16 +84,7 @@ Namespace DevExpress.XtraPrinting.Localization
     ''' another language, then install the instance as Active.
     ''' </summary>
     Public Class PreviewLocalizer
-        Private Shared _active As PreviewLocalizer = New PreviewLocalizer()
-
-        Public Shared Property Active As PreviewLocalizer
-            Get
-                Return _active
-            End Get
-            Set(ByVal value As PreviewLocalizer)
-                _active = If(value, New PreviewLocalizer())
-            End Set
-        End Property
+        Public Shared Property Active As PreviewLocalizer = New PreviewLocalizer()
 
         ''' <summary>SB_PageOfPages takes {0} = page number and {1} = page count; SB_Zoom takes {0} = percent; Msg_Printed takes {0} = page count and {1} = folder.</summary>
         Public Overridable Function GetLocalizedString(ByVal id As PreviewStringId) As String

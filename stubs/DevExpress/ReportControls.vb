@@ -181,7 +181,7 @@ Namespace DevExpress.XtraReports.UI
         Private _controls As XRControlCollection
 
         Public Property Name As String = ""
-        Public Overridable Property Text As String = ""
+        Public Property Text As String = ""
         Public Property Visible As Boolean = True
         Public Property LocationFloat As DevExpress.Utils.PointFloat
         Public Property SizeF As SizeF = New SizeF(100, 23)
@@ -189,7 +189,17 @@ Namespace DevExpress.XtraReports.UI
         Public Property StylePriority As New StylePriority
         Public ReadOnly Property DataBindings As New XRBindingCollection
 
+        Private _parent As XRControl
+
+        ''' <summary>The control, band or report that holds this one.</summary>
         Public Property Parent As XRControl
+            Get
+                Return _parent
+            End Get
+            Friend Set(ByVal value As XRControl)
+                _parent = value
+            End Set
+        End Property
 
         Public ReadOnly Property Controls As XRControlCollection
             Get

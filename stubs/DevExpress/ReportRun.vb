@@ -286,11 +286,13 @@ Namespace DevExpress.XtraReports.UI
                 For Each c As XRLabel In _summaries
                     ResetSummary(c)
                 Next
+                ' The headers show the first row, the footers the last.
+                Dim rows As List(Of Object) = GetRows(_report.DataSource, _report.DataMember)
+                If rows IsNot Nothing AndAlso rows.Count > 0 Then CurrentRow = rows(0)
                 If Not _nested Then NewPage(True)
                 PrintBand(reportHeader)
                 If Not _nested Then Place(RenderBand(_pageHeader), True)
 
-                Dim rows As List(Of Object) = GetRows(_report.DataSource, _report.DataMember)
                 If rows Is Nothing Then
                     ' No data source: the detail band prints once.
                     For Each h As GroupHeaderBand In headers
@@ -419,7 +421,12 @@ Namespace DevExpress.XtraReports.UI
                     Dim total As Decimal = 0
                     For Each v As Object In values
                         Dim d As Decimal
-                        If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso Decimal.TryParse(Convert.ToString(v), d) Then total += d
+                        If TypeOf v Is Decimal OrElse TypeOf v Is Double OrElse TypeOf v Is Single OrElse TypeOf v Is Integer OrElse
+                           TypeOf v Is Long OrElse TypeOf v Is Short OrElse TypeOf v Is Byte Then
+                            total += Convert.ToDecimal(v)
+                        ElseIf TypeOf v Is String AndAlso Decimal.TryParse(CStr(v), d) Then
+                            total += d
+                        End If
                     Next
                     result = total
                 Case SummaryFunc.Custom

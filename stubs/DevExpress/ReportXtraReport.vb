@@ -39,7 +39,12 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property FormattingRuleSheet As New FormattingRuleCollection
 
         ''' <summary>The pages made by the last CreateDocument (Nothing before the first).</summary>
-        Public Property Pages As List(Of ReportPage)
+        Public ReadOnly Property Pages As List(Of ReportPage)
+            Get
+                Return _pages
+            End Get
+        End Property
+        Private _pages As List(Of ReportPage)
 
         Friend CurrentRun As ReportRun
 
@@ -58,7 +63,7 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>Runs the report over its data and lays the bands out onto Pages.</summary>
         Public Sub CreateDocument()
-            Pages = New ReportRun(Me, False).Run()
+            _pages = New ReportRun(Me, False).Run()
         End Sub
 
         Public Sub ShowPreview()

@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports System.Threading
 
+' The program's forms share one display: tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test's body on a UI thread of its own, answering the message boxes that the program
 ''' shows (Thongbao) and recording their texts.

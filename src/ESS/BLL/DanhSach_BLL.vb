@@ -15,5 +15,11 @@ Namespace Global.ESS.BLL.BLL
                 New SqlParameter("@ID_sv", obj.ID_sv), New SqlParameter("@ID_lop", obj.ID_lop), _
                 New SqlParameter("@Active", IIf(obj.Active, 1, 0)), New SqlParameter("@Da_tot_nghiep", IIf(obj.Da_tot_nghiep, 1, 0)))
         End Sub
+
+        ''' <summary>Marks the student's place in the class as self-funded (or not).</summary>
+        Public Sub Update_NgoaiNganSach(ByVal ID_sv As Integer, ByVal ID_lop As Integer, ByVal Ngoai_ngan_sach As Boolean)
+            UDB.SelectTableSP("STU_DanhSach_UpdateNgoaiNganSach", New SqlParameter("@ID_sv", ID_sv), _
+                New SqlParameter("@ID_lop", ID_lop), New SqlParameter("@Ngoai_ngan_sach", IIf(Ngoai_ngan_sach, 1, 0)))
+        End Sub
     End Class
 End Namespace

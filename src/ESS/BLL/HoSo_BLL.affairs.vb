@@ -13,13 +13,6 @@ Namespace Global.ESS.BLL.BLL
             UDB.ExecuteP("UPDATE STU_HoSoSinhVien SET ID_doi_tuong_TC = @p0 WHERE ID_sv = @p1", If(ID_dt_hb > 0, CObj(ID_dt_hb), DBNull.Value), ID_sv)
         End Sub
 
-        ''' <summary>Students whose code or name contains the text, with their current class (frmESS_SearchSinhVien).</summary>
-        Public Function TimKiem_SinhVien(ByVal Tu_khoa As String) As DataTable
-            Return UDB.SelectTableP("SELECT hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, IFNULL(MAX(l.Ten_lop), '') AS Ten_lop" &
-                " FROM STU_HoSoSinhVien hs INNER JOIN STU_DanhSach ds ON ds.ID_sv = hs.ID_sv LEFT JOIN STU_Lop l ON l.ID_lop = ds.ID_lop" &
-                " WHERE hs.Ma_sv LIKE CONCAT('%', @p0, '%') OR hs.Ho_ten LIKE CONCAT('%', @p0, '%')" &
-                " GROUP BY hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh ORDER BY hs.Ho_ten LIMIT 500", If(Tu_khoa, "").Trim)
-        End Function
 
         ''' <summary>What the letters to the family and the loan certificate print about the students
         ''' of a comma-separated ID list (rpt_ThuKyLuat, rpt_ThuXoaTenSV, rptGiayVayVon).</summary>

@@ -15,7 +15,7 @@ Namespace Global.ESS.BLL.BLL
                 " IFNULL(hs.ID_gioi_tinh, 0) AS ID_gioi_tinh, IFNULL(x.Xa_phuong, IFNULL(hs.Xa_phuong_tt, '')) AS Xa_phuong_tt," &
                 " IFNULL(h.Ten_huyen, '') AS Ten_huyen, IFNULL(t.Ten_tinh, '') AS Ten_tinh, IFNULL(hs.Dia_chi_tt, '') AS Dia_chi_tt" &
                 " FROM STU_DanhSach ds INNER JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv INNER JOIN STU_Lop l ON l.ID_lop = ds.ID_lop" &
-                " LEFT JOIN STU_XAPHUONG x ON CAST(x.ID_xa AS CHAR) = hs.Xa_phuong_tt LEFT JOIN STU_HUYEN h ON h.ID_huyen = hs.ID_huyen_tt" &
+                " LEFT JOIN STU_XAPHUONG x ON x.ID_xa = hs.Xa_phuong_tt LEFT JOIN STU_HUYEN h ON h.ID_huyen = hs.ID_huyen_tt" &
                 " LEFT JOIN STU_Tinh t ON t.ID_tinh = hs.ID_tinh_tt" &
                 " WHERE l.Khoa_hoc = @p0 AND l.ID_khoa = @p1 AND l.ID_he = @p2 ORDER BY l.Ten_lop, hs.Ho_ten", Nam_nhap_hoc, ID_khoa, ID_he)
         End Function

@@ -6,7 +6,8 @@ Namespace Global.ESS.BLL.BLL
     ''' Admission applicants. An applicant is a row of STU_HoSoSinhVien from the day it is entered;
     ''' approval sets Trung_tuyen. Nganh_tuyen_sinh(_NV2) hold the chosen trades (STU_ChuyenNganh IDs);
     ''' the lists return them as the major code STU_Nganh.Ma_nganh, the value the approval screen's
-    ''' major combo carries, with the trade names in Chuyen_nganh and Ten_nganh2.
+    ''' major combo carries, with the trade names in Chuyen_nganh and Ten_nganh2. The wards
+    ''' (Xa_phuong_tt/_ns, text columns) hold the ward's ID.
     ''' </summary>
     Public Class TUYENSINH_BLL
 
@@ -32,8 +33,8 @@ Namespace Global.ESS.BLL.BLL
 
         Private Const SELECT_HOSO As String =
             "SELECT ID_sv, UserName_tiep_nhan, UserName_tiep_nhan AS Nguoi_tiep_nhan, Ma_ho_so, Ho_ten, CMND, Noi_cap, ID_he, Ngay_cap," &
-            " Ngay_vao_doan, Ngay_vao_dang, Ngay_sinh, ID_dan_toc, Dia_chi_tt, Dia_chi_ns, ID_tinh_tt, ID_huyen_tt, Xa_phuong_tt," &
-            " ID_tinh_ns, ID_huyen_ns, Xa_phuong_ns, IFNULL(ID_gioi_tinh, 0) + 0 AS ID_gioi_tinh, IFNULL(Co_so, 0) + 0 AS Co_so," &
+            " Ngay_vao_doan, Ngay_vao_dang, Ngay_sinh, ID_dan_toc, Dia_chi_tt, Dia_chi_ns, ID_tinh_tt, ID_huyen_tt, CAST(NULLIF(Xa_phuong_tt, '') AS INT) AS Xa_phuong_tt," &
+            " ID_tinh_ns, ID_huyen_ns, CAST(NULLIF(Xa_phuong_ns, '') AS INT) AS Xa_phuong_ns, IFNULL(ID_gioi_tinh, 0) + 0 AS ID_gioi_tinh, IFNULL(Co_so, 0) + 0 AS Co_so," &
             " ID_chuyen_nganh, Nganh_tuyen_sinh, Nganh_tuyen_sinh_NV2, ID_doi_tuong_TS, ID_khu_vuc_TS, Ten_truong_THPT, Dia_chi_THPT," &
             " Diem1, Diem2, Diem3, Diem4, Dienthoai_canhan, Email, Nam_nhap_hoc, Nguoi_gioi_thieu, Nguon_du_lieu, Dia_chi_bao_tin," &
             " Ngay_dang_ky, Ghi_chu, Ho_ten_cha, Ho_ten_me, Nghe_nghiep_cha, Nghe_nghiep_me, Doi_tuong_TS, Tong_diem_TN, Diem_quy_doi_TN," &
@@ -50,11 +51,26 @@ Namespace Global.ESS.BLL.BLL
         End Function
 
         Public Function Load_HoSo_SinhVien_Duyet(ByVal ID_sv As Integer) As DataTable
-            Return UDB.SelectTableP(SELECT_HOSO, ID_sv)
+            Return LoadHoSo(ID_sv)
         End Function
 
         Public Function Load_HoSo_SinhVien(ByVal ID_sv As Integer) As DataTable
-            Return UDB.SelectTableP(SELECT_HOSO, ID_sv)
+            Return LoadHoSo(ID_sv)
+        End Function
+
+        ' The record with its wards as Integer, the type of the ward lists' values, and its
+        ' registration date as the short date text that the entry form puts in its date box.
+        Private Shared Function LoadHoSo(ByVal ID_sv As Integer) As DataTable
+            Dim dt As DataTable = UDB.SelectTableP(SELECT_HOSO, ID_sv)
+            Dim res As DataTable = dt.Clone
+            res.Columns("Xa_phuong_tt").DataType = GetType(Integer)
+            res.Columns("Xa_phuong_ns").DataType = GetType(Integer)
+            res.Columns("Ngay_dang_ky").DataType = GetType(String)
+            For Each r As DataRow In dt.Rows
+                res.ImportRow(r)
+                If Not IsDBNull(r("Ngay_dang_ky")) Then res.Rows(res.Rows.Count - 1)("Ngay_dang_ky") = CDate(r("Ngay_dang_ky")).ToShortDateString
+            Next
+            Return res
         End Function
 
         ''' <summary>Every applicant of the intake year and level.</summary>

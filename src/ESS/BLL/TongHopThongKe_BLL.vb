@@ -10,5 +10,13 @@ Namespace Global.ESS.BLL.BLL
         Public Function ThongKeSySo() As DataTable
             Return UDB.SelectTableSP("STU_ThongKeSiSo")
         End Function
+
+        ''' <summary>
+        ''' Student records per intake year, level and trade: Nam_nhap_hoc, Ten_he, Chuyen_nganh,
+        ''' So_ho_so, Trung_tuyen, Da_nhap_truong, Da_phan_lop, Nam, Nu.
+        ''' </summary>
+        Public Function ThongKeHoSo() As DataTable
+            Return UDB.SelectTableSP("STU_ThongKeHoSo")
+        End Function
     End Class
 End Namespace

@@ -1,0 +1,478 @@
+Imports System.Reflection
+Imports DrariRex
+Imports ESS.Machine
+Imports DevExpress.XtraReports.UI
+Imports DevExpress.XtraGrid.Views.Grid
+
+''' <summary>Student affairs: rewards, discipline, dorms, beneficiaries, military service,
+''' activities, study stops, loans (issue 9).</summary>
+Public Class affairsTests
+    Private Shared Sub Login(ByVal functionID As String)
+        Dim frm As New frmESS_Login
+        frm.Show()
+        Ctl(frm, "txtUserName").Text = "admin"
+        Ctl(frm, "txtPassword").Text = "admin"
+        frm.cmdLogin.PerformClick()
+        gFunctionID = functionID
+    End Sub
+
+    Private Shared Sub Click(ByVal f As Form, ByVal name As String)
+        CType(Ctl(f, name), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Combo(ByVal f As Form, ByVal name As String) As ComboBox
+        Return CType(Ctl(f, name), ComboBox)
+    End Function
+
+    Private Shared Function Scalar(ByVal sql As String, ByVal ParamArray p() As Object) As Object
+        Return UDB.ExecuteScalarP(sql, p)
+    End Function
+
+    ' A Friend member of a screen (its grid views are not controls).
+    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
+        Return o.GetType.GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
+    End Function
+
+    ' Selects the class in the screen's class tree, as a click on its node does.
+    Private Shared Sub ChonLop(ByVal f As Form, ByVal ID_lop As Integer)
+        Dim tv As TreeView = f.Controls.Find("trvLop", True).OfType(Of TreeView).First
+        Dim all As New List(Of TreeNode)
+        Dim walk As Action(Of TreeNodeCollection) = Sub(ns)
+                                                        For Each n As TreeNode In ns
+                                                            all.Add(n)
+                                                            walk(n.Nodes)
+                                                        Next
+                                                    End Sub
+        walk(tv.Nodes)
+        tv.SelectedNode = all.First(Function(n) n.Tag IsNot Nothing AndAlso n.Tag.ToString.Split("#"c).Length = 5 AndAlso n.Tag.ToString.Split("#"c)(3) = ID_lop.ToString)
+        Application.DoEvents()
+    End Sub
+
+    ' Focuses and selects the grid row whose column has the value.
+    Private Shared Sub ChonDong(ByVal view As GridView, ByVal column As String, ByVal value As Object)
+        Dim grid As DataGridView = view.GridControl.Controls.OfType(Of DataGridView).First
+        For Each r As DataGridViewRow In grid.Rows
+            If CType(r.DataBoundItem, DataRowView)(column).ToString = value.ToString Then
+                grid.ClearSelection()
+                grid.CurrentCell = r.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+                r.Selected = True
+                Application.DoEvents()
+                Return
+            End If
+        Next
+        Throw New Exception(value.ToString & " is not in the grid")
+    End Sub
+
+    ' Answers each dialog of type T once, with the given steps, while the screen waits on it.
+    Private Shared Dialogs As New Dictionary(Of Type, Action(Of Form))
+    Private Shared Reports As New List(Of XtraReport)
+    Private Shared Sub Answer(Of T As Form)(ByVal steps As Action(Of T))
+        Dialogs(GetType(T)) = Sub(f) steps(CType(f, T))
+    End Sub
+    Private Shared Sub Watch()
+        Reports.Clear()
+        Dialogs.Clear()
+        Dim seen As New HashSet(Of Form)
+        Gui.OnTick = Sub(f)
+                         If Not f.Visible OrElse seen.Contains(f) Then Return
+                         If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx Then
+                             seen.Add(f)
+                             Reports.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
+                             f.Close()
+                         ElseIf Dialogs.ContainsKey(f.GetType) Then
+                             seen.Add(f)
+                             Dim act As Action(Of Form) = Dialogs(f.GetType)
+                             Dialogs.Remove(f.GetType)
+                             ' Run after this tick, so the timer keeps answering the dialog's own message boxes.
+                             f.BeginInvoke(Sub() act(f))
+                         End If
+                     End Sub
+    End Sub
+
+    ' Lets the screen run until the condition holds (a preview shown by Show, a closed dialog).
+    Private Shared Sub WaitFor(ByVal cond As Func(Of Boolean))
+        Dim t As Date = Now.AddSeconds(10)
+        While Not cond() AndAlso Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    Private Shared Function ReportText(ByVal rpt As XtraReport) As String
+        If rpt.Pages Is Nothing Then rpt.CreateDocument()
+        Return String.Join(" ", rpt.Pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text))
+    End Function
+
+    ' Picks a student in frmESS_SearchSinhVien by code.
+    Private Shared Sub TimSinhVien(ByVal f As frmESS_SearchSinhVien, ByVal Ma_sv As String)
+        Ctl(f, "txtTu_khoa").Text = Ma_sv
+        Click(f, "cmdSearch")
+        Dim g As DataGridView = CType(Ctl(f, "grdDanhSach"), DataGridView)
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("colMa_sv").Value.ToString = Ma_sv).Cells("colMa_sv")
+        Click(f, "cmdChon")
+    End Sub
+
+    <Fact>
+    Public Sub RewardDecisionIsAddedEditedPrintedAndDeleted()
+        Gui.Run(Sub()
+                    Login("11238")
+                    UDB.ExecuteP("DELETE FROM STU_KhenThuong WHERE So_QD LIKE 'TKT%'")
+                    Watch()
+                    Dim lst As New frmESS_KhenThuongList
+                    lst.Show()
+                    ChonLop(lst, 1)
+                    Answer(Of frmESS_KhenThuong)(Sub(f)
+                                                     Click(f, "cmdSave")
+                                                     Ctl(f, "txtSo_QD").Text = "TKT1"
+                                                     Dim dv As DataView = CType(Ctl(f, "grdDanhSachSV"), DataGridView).DataSource
+                                                     dv(0)("Chon") = True
+                                                     Click(f, "cmdSave")
+                                                 End Sub)
+                    Click(lst, "cmdAdd")
+                    Assert.Contains(Messages, Function(m) m.Contains("số quyết định"))
+                    Dim id As Integer = CInt(Scalar("SELECT ID_khen_thuong FROM STU_KhenThuong WHERE So_QD = 'TKT1'"))
+                    Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM STU_KhenThuongSinhVien WHERE ID_khen_thuong = @p0", id)))
+                    Dim grv As GridView = Member(lst, "grvDanhSach")
+                    ChonDong(grv, "So_QD", "TKT1")
+                    Assert.Equal(1, CType(Member(lst, "grvDanhSachSV"), GridView).RowCount)
+
+                    Answer(Of frmESS_KhenThuong)(Sub(f)
+                                                     Assert.Equal("TKT1", Ctl(f, "txtSo_QD").Text)
+                                                     Ctl(f, "txtSo_QD").Text = "TKT2"
+                                                     Click(f, "cmdSave")
+                                                 End Sub)
+                    Click(lst, "cmdEdit")
+                    Assert.Equal("TKT2", Scalar("SELECT So_QD FROM STU_KhenThuong WHERE ID_khen_thuong = @p0", id))
+
+                    ChonDong(grv, "So_QD", "TKT2")
+                    Click(lst, "cmdPrint1")
+                    Click(lst, "cmdPrint")
+                    Assert.Equal(2, Reports.Count)
+                    Assert.Contains("TKT2", ReportText(Reports(0)))
+
+                    ChonDong(grv, "So_QD", "TKT2")
+                    Click(lst, "cmdDelete")
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM STU_KhenThuong WHERE ID_khen_thuong = @p0", id)))
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM STU_KhenThuongSinhVien WHERE ID_khen_thuong = @p0", id)))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DisciplineDecisionIsAddedLiftedForAStudentAndDeleted()
+        Gui.Run(Sub()
+                    Login("11239")
+                    UDB.ExecuteP("DELETE ks FROM STU_KyLuatSinhVien ks INNER JOIN STU_KyLuat k ON k.ID_ky_luat = ks.ID_ky_luat WHERE k.So_QD LIKE 'TKL%'")
+                    UDB.ExecuteP("DELETE FROM STU_KyLuat WHERE So_QD LIKE 'TKL%'")
+                    Watch()
+                    Dim lst As New frmESS_KyLuatList
+                    lst.Show()
+                    ChonLop(lst, 1)
+                    Answer(Of frmESS_KyLuat)(Sub(f)
+                                                 Answer(Of frmESS_SearchSinhVien)(Sub(s) TimSinhVien(s, "26CD003"))
+                                                 Click(f, "cmdThem_sv")
+                                                 Click(f, "cmdSave")
+                                                 Ctl(f, "txtSo_QD").Text = "TKL1"
+                                                 Click(f, "cmdSave")
+                                             End Sub)
+                    Click(lst, "cmdAdd")
+                    Assert.Contains(Messages, Function(m) m.Contains("số quyết định"))
+                    Dim id As Integer = CInt(Scalar("SELECT ID_ky_luat FROM STU_KyLuat WHERE So_QD = 'TKL1'"))
+                    Assert.Equal(3, CInt(Scalar("SELECT ID_sv FROM STU_KyLuatSinhVien WHERE ID_ky_luat = @p0", id)))
+
+                    ' Lifting asks for the tick and the date first.
+                    Dim grv As GridView = Member(lst, "grvDanhSach")
+                    ChonDong(grv, "So_QD", "TKL1")
+                    ChonDong(CType(Member(lst, "grvDanhSachSV"), GridView), "ID_sv", 3)
+                    Answer(Of frmESS_KyLuatXoaAn)(Sub(f)
+                                                      Click(f, "cmdSave")
+                                                      CType(Ctl(f, "chkXoa"), CheckBox).Checked = True
+                                                      CType(Ctl(f, "dtmNgay_xoa"), DateTimePicker).Value = New Date(2026, 5, 4)
+                                                      Ctl(f, "txtLy_do").Text = "Tiến bộ"
+                                                      Click(f, "cmdSave")
+                                                  End Sub)
+                    Click(lst, "cmdDelete_QL")
+                    Assert.Contains(Messages, Function(m) m.Contains("dấu đỏ"))
+                    Assert.Equal(1, CInt(Scalar("SELECT Xoa_ky_luat FROM STU_KyLuatSinhVien WHERE ID_ky_luat = @p0 AND ID_sv = 3", id)))
+                    Assert.Equal(New Date(2026, 5, 4), CDate(Scalar("SELECT Ngay_xoa FROM STU_KyLuatSinhVien WHERE ID_ky_luat = @p0", id)))
+
+                    ' Once lifted, the same student is refused; the summary counts the decision.
+                    ChonDong(grv, "So_QD", "TKL1")
+                    ChonDong(CType(Member(lst, "grvDanhSachSV"), GridView), "ID_sv", 3)
+                    Click(lst, "cmdDelete_QL")
+                    Assert.Contains(Messages, Function(m) m.Contains("Đã xóa án kỷ luật rồi"))
+                    Dim nam As String = Combo(lst, "cmbNam_hoc").Text
+                    Dim th As New frmESS_TongHopKyLuat(nam)
+                    th.Show()
+                    Application.DoEvents()
+                    Assert.True(CType(CType(Ctl(th, "grdDanhSach"), DataGridView).DataSource, DataTable).Rows.Count > 0)
+                    th.Close()
+
+                    ChonDong(grv, "So_QD", "TKL1")
+                    Click(lst, "cmdDelete")
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM STU_KyLuat WHERE ID_ky_luat = @p0", id)))
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM STU_KyLuatSinhVien WHERE ID_ky_luat = @p0", id)))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DormThenOffCampusStayIsRegisteredWithItsHistoryAndList()
+        Gui.Run(Sub()
+                    Login("112310")
+                    UDB.ExecuteP("DELETE FROM STU_NoiNgoaiTru WHERE ID_sv = 3")
+                    Watch()
+                    Dim lst As New frmESS_NhapSinhVienNoiNgoaiTruList
+                    lst.Show()
+                    ChonLop(lst, 1)
+                    Dim grv As GridView = Member(lst, "grvDanhSach")
+                    ChonDong(grv, "ID_sv", 3)
+                    Answer(Of frmESS_NoiTru)(Sub(f)
+                                                 Click(f, "cmdSave")
+                                                 CType(Ctl(f, "dtmTu_ngay"), DateTimePicker).Value = New Date(2026, 1, 10)
+                                                 Combo(f, "cmbToa_nha").SelectedIndex = 0
+                                                 Combo(f, "cmbTang").SelectedIndex = 0
+                                                 Combo(f, "cmbSo_phong").SelectedIndex = 0
+                                                 Click(f, "cmdSave")
+                                             End Sub)
+                    Click(lst, "cmdIn")
+                    Assert.Contains(Messages, Function(m) m.Contains("từ ngày"))
+                    Assert.Equal(1, CInt(Scalar("SELECT Trang_thai FROM STU_NoiNgoaiTru WHERE ID_sv = 3")))
+
+                    ChonDong(grv, "ID_sv", 3)
+                    Answer(Of frmESS_NgoaiTru)(Sub(f)
+                                                   CType(Ctl(f, "dtmTu_ngay"), DateTimePicker).Value = New Date(2026, 3, 1)
+                                                   Ctl(f, "txtDia_chi").Text = "12 Lê Lợi"
+                                                   Ctl(f, "TxtTen_chu_ho").Text = "Bà Tư"
+                                                   Click(f, "cmdSave")
+                                               End Sub)
+                    Click(lst, "cmdOut")
+                    Assert.Equal(New Date(2026, 3, 1), CDate(Scalar("SELECT Den_ngay FROM STU_NoiNgoaiTru WHERE ID_sv = 3 AND Tu_ngay = '2026-01-10'")))
+                    Assert.Equal(0L, CLng(Scalar("SELECT SUM(Trang_thai) FROM STU_NoiNgoaiTru WHERE ID_sv = 3")))
+                    Dim dv As DataView = grv.DataSource
+                    dv.RowFilter = "ID_sv = 3"
+                    Assert.Equal("12 Lê Lợi", dv(0)("Noi_o"))
+                    dv.RowFilter = ""
+
+                    ' The history lists both periods; the off-campus one is edited there.
+                    ChonDong(grv, "ID_sv", 3)
+                    Answer(Of frmESS_NgoaiTruXemQuaTrinh)(Sub(f)
+                                                              Dim q As GridView = Member(f, "grvDanhSach")
+                                                              Assert.Equal(2, q.RowCount)
+                                                              ChonDong(q, "Dia_chi", "12 Lê Lợi")
+                                                              Answer(Of frmESS_NgoaiTruSua)(Sub(s)
+                                                                                                Ctl(s, "txtDien_thoai").Text = "0909"
+                                                                                                Click(s, "cmdSave")
+                                                                                            End Sub)
+                                                              Click(f, "cmdEdit")
+                                                              f.Close()
+                                                          End Sub)
+                    Click(lst, "cmdView")
+                    Assert.Equal("0909", Scalar("SELECT Dien_thoai FROM STU_NoiNgoaiTru WHERE ID_sv = 3 AND Tu_ngay = '2026-03-01'"))
+                    Assert.True(IsDBNull(Scalar("SELECT Den_ngay FROM STU_NoiNgoaiTru WHERE ID_sv = 3 AND Tu_ngay = '2026-03-01'")))
+
+                    CType(Ctl(lst, "ckbNgoaiTru"), CheckBox).Checked = True
+                    Click(lst, "cmdPrint")
+                    WaitFor(Function() Reports.Count > 0)
+                    Assert.Contains("12 Lê Lợi", ReportText(Reports.Last))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PolicyAndAllowanceGroupsAreSetPrintedAndCleared()
+        Gui.Run(Sub()
+                    Login("11236")
+                    UDB.ExecuteP("UPDATE STU_HoSoSinhVien SET ID_doi_tuong_TS = NULL, ID_doi_tuong_TC = NULL WHERE ID_sv IN (1, 2, 3)")
+                    Watch()
+                    Dim cs As New frmESS_DoiTuongChinhSach
+                    cs.Show()
+                    ChonLop(cs, 1)
+                    Combo(cs, "cmbID_doi_tuong").SelectedValue = 2
+                    Dim dv As DataView = CType(Member(cs, "grvDanhSach"), GridView).DataSource
+                    dv.RowFilter = "ID_sv = 1"
+                    dv(0)("Chon") = True
+                    dv.RowFilter = ""
+                    Click(cs, "cmdSave")
+                    Assert.Equal(2, CInt(Scalar("SELECT ID_doi_tuong_TS FROM STU_HoSoSinhVien WHERE ID_sv = 1")))
+                    CType(Ctl(cs, "optXac_dinhDT"), RadioButton).Checked = True
+                    Click(cs, "cmdPrint")
+                    Assert.Contains("Nguyễn Minh Anh", ReportText(Reports.Last))
+                    ' Only the students still without a group are listed in the other view.
+                    CType(Ctl(cs, "optChua_xac_dinhDT"), RadioButton).Checked = True
+                    dv = CType(Member(cs, "grvDanhSach"), GridView).DataSource
+                    Assert.Equal(0, dv.Table.Select("ID_sv = 1").Length)
+                    CType(Ctl(cs, "optXac_dinhDT"), RadioButton).Checked = True
+                    dv = CType(Member(cs, "grvDanhSach"), GridView).DataSource
+                    dv.RowFilter = "ID_sv = 1"
+                    dv(0)("Chon") = True
+                    dv.RowFilter = ""
+                    Click(cs, "cmdDelete")
+                    Assert.True(IsDBNull(Scalar("SELECT ID_doi_tuong_TS FROM STU_HoSoSinhVien WHERE ID_sv = 1")))
+                    cs.Close()
+
+                    gFunctionID = "11237"
+                    Dim tc As New frmESS_DoiTuongTroCap
+                    tc.Show()
+                    ChonLop(tc, 1)
+                    ' Saving with no group chosen is refused.
+                    Combo(tc, "cmbDoi_tuong_hb").SelectedIndex = -1
+                    Click(tc, "cmdSave")
+                    Assert.Contains(Messages, Function(m) m.Contains("dấu đỏ"))
+                    Combo(tc, "cmbDoi_tuong_hb").SelectedValue = 3
+                    dv = CType(Member(tc, "grvDanhSach"), GridView).DataSource
+                    dv.RowFilter = "ID_sv = 2"
+                    dv(0)("Chon") = True
+                    dv.RowFilter = ""
+                    Click(tc, "cmdSave")
+                    Assert.Equal(3, CInt(Scalar("SELECT ID_doi_tuong_TC FROM STU_HoSoSinhVien WHERE ID_sv = 2")))
+                    Click(tc, "cmdPrint")
+                    Assert.Contains("Trợ cấp xã hội - khuyết tật", ReportText(Reports.Last))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MilitaryServiceListMarksWhoHandedInTheDocument()
+        Gui.Run(Sub()
+                    Login("0")
+                    Watch()
+                    Dim f As New frmESS_NVQS
+                    f.Show()
+                    Combo(f, "cmbNam_hoc").SelectedValue = 2026
+                    Combo(f, "cmbKhoa").SelectedValue = 1
+                    Combo(f, "cmbHe").SelectedValue = 29
+                    Combo(f, "cmbLoaiGiay").SelectedValue = 1
+                    Click(f, "btnTongHop")
+                    WaitFor(Function() Reports.Count > 0)
+                    Dim text As String = ReportText(Reports.Last)
+                    Assert.Contains("Nguyễn Minh Anh", text)
+                    Assert.Contains("Đã nộp", text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SocialActivityIsAddedFoundEditedAndDeleted()
+        Gui.Run(Sub()
+                    Login("112312")
+                    UDB.ExecuteP("DELETE FROM STU_HoatDongXaHoi WHERE ID_sv = 4")
+                    Watch()
+                    Dim lst As New frmESS_HoatDongDoanTheXaHoiList
+                    lst.Show()
+                    Combo(lst, "cmbID_he").SelectedValue = 30
+                    Combo(lst, "cmbID_khoa").SelectedValue = 2
+                    Combo(lst, "cmbKhoa_hoc").SelectedValue = 2026
+                    Combo(lst, "cmbID_Lop").SelectedValue = 2
+                    Answer(Of frmESS_HoatDongDoanTheXaHoi)(Sub(f)
+                                                               ' No student chosen yet: refused.
+                                                               CType(Ctl(f, "dtmNgay_thang"), DateTimePicker).Value = New Date(2026, 4, 2)
+                                                               Ctl(f, "txtKet_qua").Text = "Tốt"
+                                                               Click(f, "cmdSave")
+                                                               Answer(Of frmESS_SearchSinhVien)(Sub(s) TimSinhVien(s, "26TC001"))
+                                                               Click(f, "cmdTim_sv")
+                                                               Ctl(f, "txtDiem_thuong").Text = "3"
+                                                               Ctl(f, "txtNoi_dung").Text = "Mùa hè xanh"
+                                                               Click(f, "cmdSave")
+                                                           End Sub)
+                    Click(lst, "cmdAdd")
+                    Assert.Contains(Messages, Function(m) m.Contains("chưa chọn sinh viên"))
+                    Assert.Equal(3, CInt(Scalar("SELECT Diem_thuong FROM STU_HoatDongXaHoi WHERE ID_sv = 4")))
+                    Click(lst, "cmdSearch")
+                    Dim g As DataGridView = CType(Ctl(lst, "grdDanhSachSinhVien"), DataGridView)
+                    Assert.Equal(1, g.Rows.Count)
+                    Assert.Equal("Mùa hè xanh", g.Rows(0).Cells("Noi_dung").Value)
+                    Answer(Of frmESS_HoatDongDoanTheXaHoi)(Sub(f)
+                                                               Ctl(f, "txtKet_qua").Text = "Xuất sắc"
+                                                               Click(f, "cmdSave")
+                                                           End Sub)
+                    Click(lst, "cmdEdit")
+                    Assert.Equal("Xuất sắc", Scalar("SELECT Ket_qua FROM STU_HoatDongXaHoi WHERE ID_sv = 4"))
+                    Click(lst, "cmdPrint")
+                    Assert.Contains("Xuất sắc", ReportText(Reports.Last))
+                    Click(lst, "cmdDelete")
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM STU_HoatDongXaHoi WHERE ID_sv = 4")))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StopStudyDecisionIsEnteredSummedUpAndLetterPrinted()
+        Gui.Run(Sub()
+                    Login("112391")
+                    UDB.ExecuteP("DELETE FROM MARK_QuyetDinhThoiHoc WHERE So_qd LIKE 'TQD%'")
+                    Watch()
+                    Dim lst As New frmESS_QuyetDinhThoiHocList
+                    lst.Show()
+                    Click(lst, "cmdAdd")
+                    Click(lst, "cmdSave")
+                    Assert.Contains(Messages, Function(m) m.Contains("chưa chọn sinh viên"))
+                    Answer(Of frmESS_SearchSinhVien)(Sub(s) TimSinhVien(s, "26TC002"))
+                    Click(lst, "cmdTim_sv")
+                    Ctl(lst, "txtSo_qd").Text = "TQD1"
+                    CType(Ctl(lst, "dtmNgay_qd"), DateTimePicker).Value = New Date(2026, 5, 20)
+                    Combo(lst, "cmbLoai_qd").SelectedValue = 2
+                    Ctl(lst, "txtLy_do").Text = "Nghỉ học quá hạn"
+                    Click(lst, "cmdSave")
+                    Assert.Equal(2, CInt(Scalar("SELECT Loai_qd FROM MARK_QuyetDinhThoiHoc WHERE So_qd = 'TQD1' AND ID_sv = 5")))
+                    Dim g As DataGridView = CType(Ctl(lst, "grdDanhSach"), DataGridView)
+                    Dim row As DataGridViewRow = g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("So_qd").Value.ToString = "TQD1")
+                    g.ClearSelection()
+                    row.Selected = True
+                    Click(lst, "cmdPrint")
+                    Assert.Contains("Sơn Thị Sa Rây", ReportText(Reports.Last))
+                    lst.Close()
+
+                    ' The summary screen finds it by time and counts it as "Xóa tên" for its faculty.
+                    Dim th As New frmTongHopQuyetDinhThoiHoc
+                    th.Show()
+                    Combo(th, "cbxHinhThuc").SelectedIndex = 3
+                    CType(Ctl(th, "dtpTuNgay"), DateTimePicker).Value = New Date(2026, 5, 1)
+                    CType(Ctl(th, "dtpDenNgay"), DateTimePicker).Value = New Date(2026, 5, 31)
+                    Click(th, "btnTongHop")
+                    Dim dv As DataView = CType(Member(th, "grvDanhSach"), GridView).DataSource
+                    Assert.Contains(dv.Cast(Of DataRowView), Function(r) r("So_qd").ToString = "TQD1" AndAlso r("Trang_thai_bao_luu").ToString = "Xóa tên")
+                    Click(th, "btnInDS")
+                    Assert.Contains("TQD1", ReportText(Reports.Last))
+                    Combo(th, "cbxHinhThuc").SelectedIndex = 4
+                    CType(Ctl(th, "dtpTuNgay"), DateTimePicker).Value = New Date(2026, 5, 1)
+                    CType(Ctl(th, "dtpDenNgay"), DateTimePicker).Value = New Date(2026, 5, 31)
+                    Click(th, "btnThongKeDL")
+                    Assert.Equal(1, CType(Reports.Last.DataSource, DataView).Cast(Of DataRowView).Where(Function(r) CInt(r("ID_khoa")) = 2).Sum(Function(r) CInt(r("Xoa_ten"))))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoanCertificateIsNumberedAndPrintedForTheTickedStudents()
+        Gui.Run(Sub()
+                    Login("112317")
+                    UDB.ExecuteP("DELETE FROM STU_VayVonNganHang WHERE ID_sv = 2")
+                    Watch()
+                    Dim f As New frmESS_DanhSachVayVonNganHang
+                    f.Show()
+                    ChonLop(f, 1)
+                    Click(f, "cmdPrint")
+                    Assert.Contains(Messages, Function(m) m.Contains("chưa chọn sinh viên"))
+                    Dim dv As DataView = CType(Ctl(f, "grdDanhSach"), DataGridView).DataSource
+                    dv.Cast(Of DataRowView).First(Function(r) CInt(r("ID_sv")) = 2)("Chon") = True
+                    Click(f, "cmdPrint")
+                    Dim so As Integer = CInt(Scalar("SELECT So FROM STU_VayVonNganHang WHERE ID_sv = 2"))
+                    Assert.Contains("Số " & so & "/" & Today.Year, ReportText(Reports.Last))
+                    Assert.Contains("Trần Thị Bích Ngọc", ReportText(Reports.Last))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmulationTitleOfAStudentIsSavedAndListed()
+        Gui.Run(Sub()
+                    Login("11254")
+                    UDB.ExecuteP("DELETE FROM STU_DanhHieuThiDua WHERE Danh_hieu LIKE 'TDH%'")
+                    Watch()
+                    Dim f As New frmESS_DanhHieuThiDuaCaNhan
+                    f.Show()
+                    Click(f, "cmdSave")
+                    Assert.Contains(Messages, Function(m) m.Contains("chưa chọn sinh viên"))
+                    Answer(Of frmESS_SearchSinhVien)(Sub(s) TimSinhVien(s, "26CD002"))
+                    Click(f, "cmdTim_sv")
+                    Ctl(f, "txtDanh_hieu").Text = "TDH Sinh viên 5 tốt"
+                    Click(f, "cmdSave")
+                    Dim g As DataGridView = CType(Ctl(f, "grdDanhSach"), DataGridView)
+                    Assert.Contains(g.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("Danh_hieu").Value.ToString = "TDH Sinh viên 5 tốt" AndAlso r.Cells("Ma_sv").Value.ToString = "26CD002")
+                End Sub)
+    End Sub
+End Class
