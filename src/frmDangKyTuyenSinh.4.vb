@@ -193,6 +193,7 @@ Partial Public Class frmDangKyTuyenSinh
                         Insert_Mahs(txtMa_ho_so.Text.TrimEnd)
                     End If
                 End If
+                Luu_GiayTo(mID_sv)
                 mdlMsg.Thongbao("Lưu hồ sơ thành công", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             End If
         Else
@@ -211,28 +212,7 @@ L1:
                     ResetTextBox()
                 End If
 
-                Dim objHoSoNop As New HoSoNop
-                Dim dtview As DataView = New DataView
-                dtview = grvGiayTo.DataSource
-                If dtview.Count > 0 Then
-                    Dim irow As Integer
-                    For irow = 0 To dtview.Count - 1
-                        If CBool(dtview(irow)("Chon1")) Then
-                            objHoSoNop.ID_sv = result
-                            objHoSoNop.ID_giay_to = CInt(dtview(irow)("ID_giay_to"))
-                            objHoSoNop.Ban_chinh = CBool(dtview(irow)("Ban_chinh"))
-                            objHoSoNop.Ban_sao = CBool(dtview(irow)("Ban_sao").ToString)
-                            objHoSoNop.Ghi_chu_nop = dtview(irow)("Ghi_chu_nop").ToString
-                            If Not BLLHoSoNop.CheckExist_svHoSoNop(result, CInt(dtview(irow)("ID_giay_to"))) Then
-                                BLLHoSoNop.Insert_HoSoNop(objHoSoNop)
-                            Else
-                                BLLHoSoNop.Update_HoSoNop(objHoSoNop)
-                            End If
-                        Else
-                            BLLHoSoNop.Delete_HoSoNop(result, CInt(dtview(irow)("ID_giay_to")))
-                        End If
-                    Next
-                End If
+                Luu_GiayTo(result)
 
                 ResetTextBox()
                 sinh_ma()
@@ -241,6 +221,33 @@ L1:
             End If
         End If
 
+    End Sub
+
+    ''' <summary>Saves the ticked documents of the student and removes the unticked ones.</summary>
+    Private Sub Luu_GiayTo(ByVal result As Integer)
+        Dim BLLHoSoNop As New ESS.BLL.BLL.GoiNhapHoc_New_BLL
+        Dim objHoSoNop As New HoSoNop
+        Dim dtview As DataView = New DataView
+        dtview = grvGiayTo.DataSource
+        If dtview.Count > 0 Then
+            Dim irow As Integer
+            For irow = 0 To dtview.Count - 1
+                If CBool(dtview(irow)("Chon1")) Then
+                    objHoSoNop.ID_sv = result
+                    objHoSoNop.ID_giay_to = CInt(dtview(irow)("ID_giay_to"))
+                    objHoSoNop.Ban_chinh = CBool(dtview(irow)("Ban_chinh"))
+                    objHoSoNop.Ban_sao = CBool(dtview(irow)("Ban_sao").ToString)
+                    objHoSoNop.Ghi_chu_nop = dtview(irow)("Ghi_chu_nop").ToString
+                    If Not BLLHoSoNop.CheckExist_svHoSoNop(result, CInt(dtview(irow)("ID_giay_to"))) Then
+                        BLLHoSoNop.Insert_HoSoNop(objHoSoNop)
+                    Else
+                        BLLHoSoNop.Update_HoSoNop(objHoSoNop)
+                    End If
+                Else
+                    BLLHoSoNop.Delete_HoSoNop(result, CInt(dtview(irow)("ID_giay_to")))
+                End If
+            Next
+        End If
     End Sub
 
     Private Sub cmdExit_Click_1(sender As Object, e As EventArgs) Handles cmdExit.Click

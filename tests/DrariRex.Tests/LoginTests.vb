@@ -36,4 +36,25 @@ Public Class LoginTests
                     Assert.Equal(1, frm.Tag)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub PasswordChangeNeedsTheOldOneAndAMatchingNewOne()
+        Gui.Run(Sub()
+                    TryLogin("admin", "admin")
+                    Dim frm As New frmESS_ChangePassword
+                    frm.Show()
+                    Try
+                        Ctl(frm, "txtOld").Text = "admin"
+                        Ctl(frm, "txtNew").Text = "moi"
+                        Ctl(frm, "txtConfirm").Text = "khac"
+                        frm.cmdSave.PerformClick()
+                        Assert.False(ESS.BLL.BLL.Users_BLL.CheckPassword("admin", "moi"))
+                        Ctl(frm, "txtConfirm").Text = "moi"
+                        frm.cmdSave.PerformClick()
+                        Assert.True(ESS.BLL.BLL.Users_BLL.CheckPassword("admin", "moi"))
+                    Finally
+                        ESS.Machine.UDB.ExecuteP("UPDATE SYS_nguoiDung SET Mat_khau = @p0 WHERE UserName = 'admin'", ESS.BLL.BLL.Users_BLL.HashPassword("admin"))
+                    End Try
+                End Sub)
+    End Sub
 End Class

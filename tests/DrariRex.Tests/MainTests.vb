@@ -1,4 +1,5 @@
 Imports DrariRex
+Imports ESS.Machine
 
 Public Class MainTests
     ' Opens the main window and answers its login with the seeded account.
@@ -52,6 +53,61 @@ Public Class MainTests
                     Assert.IsType(Of frmESS_LopList)(frm)
                     Assert.Equal("QUẢN LÝ LỚP", frm.Text)
                     Assert.Equal(11223, frm.Tag)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SkinChooserListsTheSkinsAndTicksTheActiveOne()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
+                    Dim menu As DevExpress.XtraBars.BarSubItem = main.GetType.GetProperty("mnuPainStyle", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main)
+                    Assert.Equal(DevExpress.Skins.SkinManager.Default.Skins.Count, menu.ItemLinks.Count)
+                    Dim item As DevExpress.XtraBars.BarCheckItem = menu.ItemLinks(1).Item
+                    DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(item.Caption)
+                    main.GetType.GetMethod("mnuPainStyle_Popup", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main, {Nothing, EventArgs.Empty})
+                    Assert.True(item.Checked)
+                    Assert.False(CType(menu.ItemLinks(0).Item, DevExpress.XtraBars.BarCheckItem).Checked)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenedScreenGetsRowNumbersAndClosingLogsTheLogout()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
+                    Dim frm As Form = OpenScreen(main, "Đổi password")
+                    Assert.IsType(Of frmESS_ChangePassword)(frm)
+                    frm = OpenScreen(main, "Quản lý lớp")
+                    Assert.Same(main._gridView1, CType(Ctl(frm, "grcDanhSach"), DevExpress.XtraGrid.GridControl).MainView)
+                    Assert.Equal(40, main._gridView1.IndicatorWidth)
+                    Dim before As Integer = UDB.ExecuteScalarP("SELECT COUNT(*) FROM SYS_NhatKy WHERE Noi_dung LIKE '%đăng xuất%'")
+                    main.Close()
+                    Assert.Equal(before + 1, CInt(UDB.ExecuteScalarP("SELECT COUNT(*) FROM SYS_NhatKy WHERE Noi_dung LIKE '%đăng xuất%'")))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VersionGateStopsOnlyForANewerRequiredVersion()
+        Try
+            Assert.Equal("0", UCheckVersion())
+            UDB.ExecuteP("INSERT INTO SYS_PhienBan(Phien_ban, Bat_buoc) VALUES('9.0.0', 1)")
+            Assert.Equal("1", UCheckVersion())
+        Finally
+            UDB.ExecuteP("DELETE FROM SYS_PhienBan WHERE Phien_ban = '9.0.0'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReportHeaderIsSavedPerUserAndLoaded()
+        Gui.Run(Sub()
+                    OpenMain().Close()
+                    Dim frm As New frmESS_TieuDeBaoCao(gobjUser)
+                    frm.Show()
+                    Ctl(frm, "txtTen_truong").Text = "TRƯỜNG THỬ"
+                    frm.cmdSave.PerformClick()
+                    gTieu_de_ten_truong = ""
+                    GetReportHeader()
+                    Assert.Equal("TRƯỜNG THỬ", gTieu_de_ten_truong)
+                    UDB.ExecuteP("DELETE FROM SYS_TieuDeBaoCao WHERE UserID = @p0", gobjUser.UserID)
                 End Sub)
     End Sub
 End Class

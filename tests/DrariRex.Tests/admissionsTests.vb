@@ -133,6 +133,7 @@ Public Class admissionsTests
                     Dim r As DataRow = UDB.SelectTableP("SELECT * FROM STU_HoSoSinhVien WHERE Ho_ten = @p0", name).Rows(0)
                     Dim id As Integer = CInt(r("ID_sv"))
                     Assert.Equal(code, r("Ma_ho_so"))
+                    Assert.Equal(0L, CLng(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", id)))
                     Assert.Equal(2, CInt(r("Nganh_tuyen_sinh")))
                     Assert.Equal("2", r("Xa_phuong_tt").ToString)
                     Assert.False(IsDBNull(r("Anh")))
@@ -147,13 +148,16 @@ Public Class admissionsTests
                     Assert.Equal(name, edit.txtHo_ten.Text)
                     Assert.Equal(1, CInt(edit.cmbID_huyen.SelectedValue))
                     Assert.Equal(2, CInt(edit.cmbXa.SelectedValue))
-                    Assert.True(CBool(CType(edit.grvGiayTo.DataSource, DataView).Cast(Of DataRowView).Single(Function(x) CInt(x("ID_giay_to")) = doc)("Chon1")))
+                    Dim editDoc As DataRowView = CType(edit.grvGiayTo.DataSource, DataView).Cast(Of DataRowView).Single(Function(x) CInt(x("ID_giay_to")) = doc)
+                    Assert.True(CBool(editDoc("Chon1")))
+                    editDoc("Chon1") = False
                     edit.txtGhiChu.Text = "Đã sửa"
                     edit.cmdSave.PerformClick()
                     edit.Close()
                     r = UDB.SelectTableP("SELECT Ghi_chu, Ma_ho_so FROM STU_HoSoSinhVien WHERE ID_sv = @p0", id).Rows(0)
                     Assert.Equal("Đã sửa", r("Ghi_chu"))
                     Assert.Equal(code, r("Ma_ho_so"))
+                    Assert.Equal(0L, CLng(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", id)))
                 End Sub)
     End Sub
 

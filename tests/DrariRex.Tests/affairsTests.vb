@@ -75,6 +75,7 @@ Public Class affairsTests
         Dialogs.Clear()
         Dim seen As New HashSet(Of Form)
         Gui.OnTick = Sub(f)
+                         If Environment.GetEnvironmentVariable("AFF_DEBUG") <> "" Then IO.File.AppendAllText("/tmp/aff_debug.log", Now.ToString("HH:mm:ss.fff") & " tick " & f.GetType.Name & " " & f.Text & " visible=" & f.Visible & vbLf)
                          If Not f.Visible OrElse seen.Contains(f) Then Return
                          If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx Then
                              seen.Add(f)

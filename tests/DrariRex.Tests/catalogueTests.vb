@@ -205,6 +205,14 @@ Public Class catalogueTests
                 End Sub)
     End Sub
 
+    ' The screen that a menu entry of the main window opens (the last MDI child).
+    Private Shared Function Open(ByVal main As frmESS_Main, ByVal caption As String) As Form
+        MainTests.OpenScreen(main, caption)
+        Dim frm As Form = main.MdiChildren.Last
+        frm.Close()
+        Return frm
+    End Function
+
     <Fact>
     Public Sub EveryCatalogueOpensFromItsMenuEntryAndListsItsTable()
         Gui.Run(Sub()
@@ -222,13 +230,12 @@ Public Class catalogueTests
                         {"Quản lý phường xã trung tâm", "STU_XAPHUONG"}, {"Quản lý giấy tờ gửi giấy báo nhập học", "STU_GiayToGiayBao"},
                         {"Quản lý khoản nộp, dịch vụ", "STU_KhoanNop_NhapHoc"}}
                     For Each kv In screens
-                        Dim frm As ESS.Catalogue.frmESS_DMBase = Assert.IsAssignableFrom(Of ESS.Catalogue.frmESS_DMBase)(MainTests.OpenScreen(main, kv.Key))
+                        Dim frm As ESS.Catalogue.frmESS_DMBase = Assert.IsAssignableFrom(Of ESS.Catalogue.frmESS_DMBase)(Open(main, kv.Key))
                         Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM " & kv.Value)), CType(frm.grcDanhSach.DataSource, DataView).Count)
-                        frm.Close()
                     Next
-                    Assert.IsType(Of frm_DMChuyenNganh_new)(MainTests.OpenScreen(main, "Quản lý chuyên ngành"))
-                    Assert.IsType(Of frmESS_ThamSoHeThong)(MainTests.OpenScreen(main, "Tham số hệ thống"))
-                    Assert.IsType(Of ESS.Catalogue.frmESS_DMPhongKTX)(MainTests.OpenScreen(main, "Quản lý phòng ký túc xá"))
+                    Assert.IsType(Of frm_DMChuyenNganh_new)(Open(main, "Quản lý chuyên ngành"))
+                    Assert.IsType(Of frmESS_ThamSoHeThong)(Open(main, "Tham số hệ thống"))
+                    Assert.IsType(Of ESS.Catalogue.frmESS_DMPhongKTX)(Open(main, "Quản lý phòng ký túc xá"))
                 End Sub)
     End Sub
 End Class
