@@ -150,6 +150,7 @@ Public Class frmESS_HoatDongDoanTheXaHoi
         Try
             txtMa_sv.Text = mHoatDongXH.Ma_sv
             dtmNgay_thang.Value = mHoatDongXH.Ngay_thang
+            dtmNgay_thang.Checked = True
             lblHo_ten.Text = mHoatDongXH.Ho_ten
             lblLop_hoc.Text = mHoatDongXH.Ten_lop
             txtKet_qua.Text = mHoatDongXH.Ket_qua

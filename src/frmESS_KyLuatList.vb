@@ -131,7 +131,7 @@ Public Class frmESS_KyLuatList
     End Sub
     Private Sub grdViewLop_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grvDanhSach.SelectionChanged
         Dim dtLop As DataView = DanhSach_SV_KyLuat()
-        grcDanhSachSV.DataSource = dtLop
+        grcDanhSachSV.DataSource = If(dtLop.Count > 0, dtLop, Nothing)
     End Sub
     Private Function Load_ky_luat() As DataTable
         Try

@@ -80,11 +80,13 @@ Public Class frmESS_NgoaiTruSua
     End Function
     Private Sub setValua()
         dtmTu_ngay.Value = mNoiNgoaiTru.Tu_ngay
+        dtmTu_ngay.Checked = True
         ' An empty end date means the lodging is open-ended, so the picker stays unticked.
         If mNoiNgoaiTru.Den_ngay.ToString = "" Then
             dtmDen_ngay.Checked = False
         Else
             dtmDen_ngay.Value = CDate(mNoiNgoaiTru.Den_ngay)
+            dtmDen_ngay.Checked = True
         End If
 
 

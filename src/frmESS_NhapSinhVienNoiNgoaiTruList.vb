@@ -179,9 +179,10 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
 
     Private Sub cmdPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         Dim objBus As New BLL.NoiNgoaiTru_BLL
+        If grvDanhSach.DataSource Is Nothing Then Exit Sub
         Dim DT As DataTable = grvDanhSach.DataSource.Table
         Dim Id_k As Integer
-        Id_k = DT.Rows(0)(6)
+        If DT.Rows.Count > 0 Then Id_k = DT.Rows(0)(6)
 
         Dim vRpt As frmESS_ReportViewDev
         Dim _dt As DataTable

@@ -34,6 +34,7 @@ Public Class frmESS_NoiTru
         ' Opened to edit a dorm period: Save changes that period instead of starting a new one.
         mTu_ngay_cu = objNoiNgoaiTru.Tu_ngay
         dtmTu_ngay.Value = objNoiNgoaiTru.Tu_ngay
+        dtmTu_ngay.Checked = True
         Me.ShowDialog()
     End Sub
     '----------------------------------------------------------------------------------------------------

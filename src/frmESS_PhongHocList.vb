@@ -43,7 +43,7 @@ Public Class frmESS_PhongHocList
                 ' The campus node keeps only the campus ID. Lower nodes join IDs with "#", for
                 ' example "3#12" for a building and "3#12#2" for a floor. Adding and filtering
                 ' both read 1 to 3 parts from this tag.
-                trvPhong.Nodes(indexCoSo).Tag = drv("ID_co_so")
+                trvPhong.Nodes(indexCoSo).Tag = drv("ID_co_so").ToString
                 trvPhong.Nodes(indexCoSo).ImageIndex = 0
                 indexNha = -1
                 ' Resetting IDNha forces a new building node under the new campus, even when the

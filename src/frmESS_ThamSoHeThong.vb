@@ -38,7 +38,7 @@ Public Class frmESS_ThamSoHeThong
     Public Sub New()
         Me.Name = "frmESS_ThamSoHeThong"
         Me.Text = "THAM SỐ HỆ THỐNG"
-        Me.ClientSize = New Size(900, 560)
+        Me.ClientSize = New Size(930, 580)
         Me.Controls.Add(tabMain)
         For Each f As Form In New Form() {frmPhienBan, frmTieuDe}
             Dim page As New TabPage(f.Text)

@@ -93,7 +93,7 @@ Public Class frm_DMChuyenNganh_new
         Else
             'Chèn lên bảng Ngành trước
             Dim strSQL As String = "INSERT INTO STU_Nganh(Ma_nganh,Ten_nganh,Ten_nganh_En) VALUES( N'" & txtMa_nganh.Text.Replace("'", "''") & "',N'" & txtTen_nganh.Text.Replace("'", "''") & "',N'" & txtTen_nganh_en.Text.Replace("'", "''") & "')"
-            ESS.Machine.UDB.Execute(strSQL)
+            If ESS.Machine.UDB.SelectTableSP("Lay_ID_Nganh", New SqlParameter("Ma_Nganh", txtMa_nganh.Text)).Rows.Count = 0 Then ESS.Machine.UDB.Execute(strSQL)
             Dim dtbSearch_Nganh As DataTable = ESS.Machine.UDB.SelectTableSP("Lay_ID_Nganh", New SqlParameter("Ma_Nganh", txtMa_nganh.Text))
             Dim iD_Nganh As Integer = CInt(dtbSearch_Nganh.Rows(0).Item("ID_Nganh").ToString)
             'Chèn vào bảng chuyên ngành

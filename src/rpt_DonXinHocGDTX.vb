@@ -1,4 +1,6 @@
 Public Class rpt_DonXinHocGDTX
+    Dim i As Integer = 0
+
     ''' <summary>One application form (GDTX) per applicant row, each on its own page.</summary>
     Public Sub New(ByVal dt As DataTable)
         InitializeComponent()
@@ -21,5 +23,11 @@ Public Class rpt_DonXinHocGDTX
         Ten_truong_THPT.DataBindings.Add("Text", Me.DataSource, "Ten_truong_THPT")
         Chuyen_nganh.DataBindings.Add("Text", Me.DataSource, "Chuyen_nganh")
         Nguoi_lam_don.DataBindings.Add("Text", Me.DataSource, "Ho_ten")
+    End Sub
+
+    ' Each form ends with a page break, except the last one.
+    Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
+        i = i + 1
+        Me.Ngat_trang.Visible = i < CType(Me.DataSource, DataTable).Rows.Count
     End Sub
 End Class

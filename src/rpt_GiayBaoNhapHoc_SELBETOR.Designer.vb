@@ -36,7 +36,6 @@ Partial Class rpt_GiayBaoNhapHoc_SELBETOR
         Me.lbl7 = New DevExpress.XtraReports.UI.XRLabel()
         Me.lbl8 = New DevExpress.XtraReports.UI.XRLabel()
         Me.Tieu_de_noi_ky = New DevExpress.XtraReports.UI.XRLabel()
-        Me.Ngat_trang = New DevExpress.XtraReports.UI.XRPageBreak()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
         'TopMargin
@@ -51,7 +50,7 @@ Partial Class rpt_GiayBaoNhapHoc_SELBETOR
         '
         'Detail
         '
-        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Tieu_de_ten_bo, Me.Tieu_de_ten_truong, Me.lblTen_giay, Me.lbl1, Me.lbl2, Me.lbl3, Me.lbl4, Me.He_dao_tao, Me.lbl5, Me.Thoi_gian, Me.lbl6, Me.lbl7, Me.lbl8, Me.Tieu_de_noi_ky, Me.Ngat_trang})
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Tieu_de_ten_bo, Me.Tieu_de_ten_truong, Me.lblTen_giay, Me.lbl1, Me.lbl2, Me.lbl3, Me.lbl4, Me.He_dao_tao, Me.lbl5, Me.Thoi_gian, Me.lbl6, Me.lbl7, Me.lbl8, Me.Tieu_de_noi_ky})
         Me.Detail.HeightF = 364.0!
         Me.Detail.Name = "Detail"
         '
@@ -228,11 +227,6 @@ Partial Class rpt_GiayBaoNhapHoc_SELBETOR
         Me.Tieu_de_noi_ky.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         Me.Tieu_de_noi_ky.Name = "Tieu_de_noi_ky"
         '
-        'Ngat_trang
-        '
-        Me.Ngat_trang.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 354.0!)
-        Me.Ngat_trang.Name = "Ngat_trang"
-        '
         'rpt_GiayBaoNhapHoc_SELBETOR
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.TopMargin, Me.Detail, Me.BottomMargin})
@@ -261,5 +255,4 @@ Partial Class rpt_GiayBaoNhapHoc_SELBETOR
     Friend WithEvents lbl7 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lbl8 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Tieu_de_noi_ky As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents Ngat_trang As DevExpress.XtraReports.UI.XRPageBreak
 End Class

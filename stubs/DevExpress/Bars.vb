@@ -322,11 +322,7 @@ Namespace DevExpress.XtraBars
                 If _menu Is Nothing Then
                     _menu = New ContextMenuStrip
                     AddHandler _menu.Opening, Sub(s, e)
-                                                  Dim links As New BarItemLinkCollection
-                                                  For Each info As LinkPersistInfo In LinksPersistInfo
-                                                      links.Add(info.Item)
-                                                  Next
-                                                  BarRendering.FillDropDown(_menu.Items, links, Nothing)
+                                                  Fill()
                                                   e.Cancel = _menu.Items.Count = 0
                                               End Sub
                 End If
@@ -334,8 +330,12 @@ Namespace DevExpress.XtraBars
             End Get
         End Property
 
-        Public Sub ShowPopup(p As Point)
-            Menu.Show(p)
+        Friend Sub Fill()
+            Dim links As New BarItemLinkCollection
+            For Each info As LinkPersistInfo In LinksPersistInfo
+                links.Add(info.Item)
+            Next
+            BarRendering.FillDropDown(Menu.Items, links, Nothing)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -54,14 +54,14 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
-        ''' <summary>An ImageCollection; it holds no images here, so it only is kept.</summary>
+        ''' <summary>An ImageCollection; it holds no images here and is only kept.</summary>
         Public Shadows Property ImageList As Object
         Public Shadows Property ImageIndex As Integer = -1
         Public Property ImageLocation As ImageLocation
         Public Property ToolTip As String
     End Class
 
-    ''' <summary>A button that also opens its popup menu below itself when clicked.</summary>
+    ''' <summary>A button that also opens its popup menu next to itself when clicked.</summary>
     Partial Public Class DropDownButton
         Inherits SimpleButton
 
@@ -70,7 +70,13 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
-            If DropDownControl IsNot Nothing Then DropDownControl.ShowPopup(PointToScreen(New Point(0, Height)))
+            If DropDownControl Is Nothing Then Exit Sub
+            ' Opens below the button, or above it when there is no room below.
+            Dim menu As ContextMenuStrip = DropDownControl.Menu
+            DropDownControl.Fill()
+            Dim h As Integer = menu.PreferredSize.Height
+            Dim y As Integer = If(PointToScreen(New Point(0, Height)).Y + h > Screen.FromControl(Me).WorkingArea.Bottom, -h, Height)
+            menu.Show(Me, New Point(0, y))
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)

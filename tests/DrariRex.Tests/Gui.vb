@@ -12,6 +12,10 @@ Public Module Gui
     Public Messages As New List(Of String)
     ' Called for every open form on each tick, so a test can answer a dialog (e.g. the login).
     Public OnTick As Action(Of Form)
+    ' The answer given to every message box: Yes confirms the program's questions.
+    Public Answer As DialogResult = DialogResult.Yes
+    ' When each modal window was first seen: one that no test answers is closed after a while.
+    Private ReadOnly Seen As New Dictionary(Of Form, Date)
 
     Public Sub Run(ByVal body As Action)
         Dim err As Exception = Nothing
@@ -35,6 +39,8 @@ Public Module Gui
         t.Start()
         If Not t.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the screen did not finish")
         OnTick = Nothing
+        Answer = DialogResult.Yes
+        Seen.Clear()
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
 
@@ -42,10 +48,18 @@ Public Module Gui
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If f.GetType.Name.Contains("MessageBox") Then
                 Messages.Add(String.Join(" ", f.GetType.GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))))
-                f.DialogResult = DialogResult.OK
+                f.DialogResult = Answer
                 f.Close()
-            ElseIf OnTick IsNot Nothing Then
-                OnTick(f)
+            Else
+                If OnTick IsNot Nothing Then OnTick(f)
+                If f.Modal AndAlso Not f.IsDisposed AndAlso f.Visible Then
+                    If Not Seen.ContainsKey(f) Then Seen(f) = Now
+                    If Now - Seen(f) > TimeSpan.FromSeconds(5) Then
+                        Messages.Add("closed: " & f.Text)
+                        f.DialogResult = DialogResult.Cancel
+                        f.Close()
+                    End If
+                End If
             End If
         Next
     End Sub

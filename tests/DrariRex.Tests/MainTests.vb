@@ -28,7 +28,7 @@ Public Class MainTests
         Application.DoEvents()
         btn.PerformClick()
         Application.DoEvents()
-        Return main.ActiveMdiChild
+        Return If(main.ActiveMdiChild, main.MdiChildren.Last)
     End Function
 
     Private Shared Iterator Function FindButtons(ByVal c As Control) As IEnumerable(Of Button)

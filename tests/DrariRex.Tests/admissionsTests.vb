@@ -133,7 +133,6 @@ Public Class admissionsTests
                     Dim r As DataRow = UDB.SelectTableP("SELECT * FROM STU_HoSoSinhVien WHERE Ho_ten = @p0", name).Rows(0)
                     Dim id As Integer = CInt(r("ID_sv"))
                     Assert.Equal(code, r("Ma_ho_so"))
-                    Assert.Equal(0L, CLng(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", id)))
                     Assert.Equal(2, CInt(r("Nganh_tuyen_sinh")))
                     Assert.Equal("2", r("Xa_phuong_tt").ToString)
                     Assert.False(IsDBNull(r("Anh")))

@@ -19,6 +19,11 @@ Public Class affairsTests
     Private Shared Sub Click(ByVal f As Form, ByVal name As String)
         CType(Ctl(f, name), Button).PerformClick()
         Application.DoEvents()
+        If Failure IsNot Nothing Then
+            Dim ex As Exception = Failure
+            Failure = Nothing
+            Throw New Exception("dialog: " & ex.ToString, ex)
+        End If
     End Sub
 
     Private Shared Function Combo(ByVal f As Form, ByVal name As String) As ComboBox
@@ -67,15 +72,21 @@ Public Class affairsTests
     ' Answers each dialog of type T once, with the given steps, while the screen waits on it.
     Private Shared Dialogs As New Dictionary(Of Type, Action(Of Form))
     Private Shared Reports As New List(Of XtraReport)
+    ' An exception of a dialog's steps; the test rethrows it.
+    Private Shared Failure As Exception
     Private Shared Sub Answer(Of T As Form)(ByVal steps As Action(Of T))
         Dialogs(GetType(T)) = Sub(f) steps(CType(f, T))
     End Sub
     Private Shared Sub Watch()
         Reports.Clear()
         Dialogs.Clear()
+        Failure = Nothing
+        ' The screens here ask OK/Cancel (lifting, deleting) or Yes/No checked against No: OK confirms both.
+        Gui.Answer = DialogResult.OK
+        RemoveHandler Application.ThreadException, AddressOf OnThreadException
+        AddHandler Application.ThreadException, AddressOf OnThreadException
         Dim seen As New HashSet(Of Form)
         Gui.OnTick = Sub(f)
-                         If Environment.GetEnvironmentVariable("AFF_DEBUG") <> "" Then IO.File.AppendAllText("/tmp/aff_debug.log", Now.ToString("HH:mm:ss.fff") & " tick " & f.GetType.Name & " " & f.Text & " visible=" & f.Visible & vbLf)
                          If Not f.Visible OrElse seen.Contains(f) Then Return
                          If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx Then
                              seen.Add(f)
@@ -86,24 +97,51 @@ Public Class affairsTests
                              Dim act As Action(Of Form) = Dialogs(f.GetType)
                              Dialogs.Remove(f.GetType)
                              ' Run after this tick, so the timer keeps answering the dialog's own message boxes.
-                             f.BeginInvoke(Sub() act(f))
+                             f.BeginInvoke(Sub()
+                                               Try
+                                                   act(f)
+                                               Catch ex As Exception
+                                                   Failure = ex
+                                                   f.Close()
+                                               End Try
+                                           End Sub)
                          End If
                      End Sub
+    End Sub
+
+    ' An exception that escapes a screen's event handler fails the test.
+    Private Shared Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        Failure = e.Exception
     End Sub
 
     ' Lets the screen run until the condition holds (a preview shown by Show, a closed dialog).
     Private Shared Sub WaitFor(ByVal cond As Func(Of Boolean))
         Dim t As Date = Now.AddSeconds(10)
-        While Not cond() AndAlso Now < t
+        While Not cond() AndAlso Now < t AndAlso Failure Is Nothing
             Application.DoEvents()
+            ' A preview opened with Show (not modal) is taken here too.
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx AndAlso f.Visible AndAlso Not Reports.Contains(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report) Then
+                    Reports.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
+                    f.Close()
+                End If
+            Next
             Threading.Thread.Sleep(20)
         End While
+        If Failure IsNot Nothing Then Throw New Exception("screen: " & Failure.ToString, Failure)
     End Sub
 
     Private Shared Function ReportText(ByVal rpt As XtraReport) As String
         If rpt.Pages Is Nothing Then rpt.CreateDocument()
         Return String.Join(" ", rpt.Pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text))
     End Function
+
+    ' Ticks a date box and sets its date, as the user does.
+    Private Shared Sub SetDate(ByVal f As Form, ByVal name As String, ByVal d As Date)
+        Dim p As DateTimePicker = CType(Ctl(f, name), DateTimePicker)
+        p.Checked = True
+        p.Value = d
+    End Sub
 
     ' Picks a student in frmESS_SearchSinhVien by code.
     Private Shared Sub TimSinhVien(ByVal f As frmESS_SearchSinhVien, ByVal Ma_sv As String)
@@ -188,13 +226,13 @@ Public Class affairsTests
                     Answer(Of frmESS_KyLuatXoaAn)(Sub(f)
                                                       Click(f, "cmdSave")
                                                       CType(Ctl(f, "chkXoa"), CheckBox).Checked = True
-                                                      CType(Ctl(f, "dtmNgay_xoa"), DateTimePicker).Value = New Date(2026, 5, 4)
+                                                      SetDate(f, "dtmNgay_xoa", New Date(2026, 5, 4))
                                                       Ctl(f, "txtLy_do").Text = "Tiến bộ"
                                                       Click(f, "cmdSave")
                                                   End Sub)
                     Click(lst, "cmdDelete_QL")
                     Assert.Contains(Messages, Function(m) m.Contains("dấu đỏ"))
-                    Assert.Equal(1, CInt(Scalar("SELECT Xoa_ky_luat FROM STU_KyLuatSinhVien WHERE ID_ky_luat = @p0 AND ID_sv = 3", id)))
+                    Assert.True(CBool(Scalar("SELECT Xoa_ky_luat FROM STU_KyLuatSinhVien WHERE ID_ky_luat = @p0 AND ID_sv = 3", id)))
                     Assert.Equal(New Date(2026, 5, 4), CDate(Scalar("SELECT Ngay_xoa FROM STU_KyLuatSinhVien WHERE ID_ky_luat = @p0", id)))
 
                     ' Once lifted, the same student is refused; the summary counts the decision.
@@ -229,7 +267,7 @@ Public Class affairsTests
                     ChonDong(grv, "ID_sv", 3)
                     Answer(Of frmESS_NoiTru)(Sub(f)
                                                  Click(f, "cmdSave")
-                                                 CType(Ctl(f, "dtmTu_ngay"), DateTimePicker).Value = New Date(2026, 1, 10)
+                                                 SetDate(f, "dtmTu_ngay", New Date(2026, 1, 10))
                                                  Combo(f, "cmbToa_nha").SelectedIndex = 0
                                                  Combo(f, "cmbTang").SelectedIndex = 0
                                                  Combo(f, "cmbSo_phong").SelectedIndex = 0
@@ -241,7 +279,7 @@ Public Class affairsTests
 
                     ChonDong(grv, "ID_sv", 3)
                     Answer(Of frmESS_NgoaiTru)(Sub(f)
-                                                   CType(Ctl(f, "dtmTu_ngay"), DateTimePicker).Value = New Date(2026, 3, 1)
+                                                   SetDate(f, "dtmTu_ngay", New Date(2026, 3, 1))
                                                    Ctl(f, "txtDia_chi").Text = "12 Lê Lợi"
                                                    Ctl(f, "TxtTen_chu_ho").Text = "Bà Tư"
                                                    Click(f, "cmdSave")
@@ -363,7 +401,7 @@ Public Class affairsTests
                     Combo(lst, "cmbID_Lop").SelectedValue = 2
                     Answer(Of frmESS_HoatDongDoanTheXaHoi)(Sub(f)
                                                                ' No student chosen yet: refused.
-                                                               CType(Ctl(f, "dtmNgay_thang"), DateTimePicker).Value = New Date(2026, 4, 2)
+                                                               SetDate(f, "dtmNgay_thang", New Date(2026, 4, 2))
                                                                Ctl(f, "txtKet_qua").Text = "Tốt"
                                                                Click(f, "cmdSave")
                                                                Answer(Of frmESS_SearchSinhVien)(Sub(s) TimSinhVien(s, "26TC001"))
@@ -406,7 +444,7 @@ Public Class affairsTests
                     Answer(Of frmESS_SearchSinhVien)(Sub(s) TimSinhVien(s, "26TC002"))
                     Click(lst, "cmdTim_sv")
                     Ctl(lst, "txtSo_qd").Text = "TQD1"
-                    CType(Ctl(lst, "dtmNgay_qd"), DateTimePicker).Value = New Date(2026, 5, 20)
+                    SetDate(lst, "dtmNgay_qd", New Date(2026, 5, 20))
                     Combo(lst, "cmbLoai_qd").SelectedValue = 2
                     Ctl(lst, "txtLy_do").Text = "Nghỉ học quá hạn"
                     Click(lst, "cmdSave")
@@ -417,11 +455,13 @@ Public Class affairsTests
                     row.Selected = True
                     Click(lst, "cmdPrint")
                     Assert.Contains("Sơn Thị Sa Rây", ReportText(Reports.Last))
+                    Dim nam As String = Combo(lst, "cmbNam_hoc").Text
                     lst.Close()
 
                     ' The summary screen finds it by time and counts it as "Xóa tên" for its faculty.
                     Dim th As New frmTongHopQuyetDinhThoiHoc
                     th.Show()
+                    Combo(th, "cbxNamHoc").SelectedValue = nam
                     Combo(th, "cbxHinhThuc").SelectedIndex = 3
                     CType(Ctl(th, "dtpTuNgay"), DateTimePicker).Value = New Date(2026, 5, 1)
                     CType(Ctl(th, "dtpDenNgay"), DateTimePicker).Value = New Date(2026, 5, 31)
@@ -453,7 +493,8 @@ Public Class affairsTests
                     dv.Cast(Of DataRowView).First(Function(r) CInt(r("ID_sv")) = 2)("Chon") = True
                     Click(f, "cmdPrint")
                     Dim so As Integer = CInt(Scalar("SELECT So FROM STU_VayVonNganHang WHERE ID_sv = 2"))
-                    Assert.Contains("Số " & so & "/" & Today.Year, ReportText(Reports.Last))
+                    ' The certificate carries its number (the layout keeps the number label hidden).
+                    Assert.Equal(so & "/" & Today.Year, CType(Reports.Last.DataSource, DataView)(0)("Ma_so"))
                     Assert.Contains("Trần Thị Bích Ngọc", ReportText(Reports.Last))
                 End Sub)
     End Sub
@@ -474,6 +515,50 @@ Public Class affairsTests
                     Click(f, "cmdSave")
                     Dim g As DataGridView = CType(Ctl(f, "grdDanhSach"), DataGridView)
                     Assert.Contains(g.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("Danh_hieu").Value.ToString = "TDH Sinh viên 5 tốt" AndAlso r.Cells("Ma_sv").Value.ToString = "26CD002")
+                End Sub)
+    End Sub
+    <Fact>
+    Public Sub DormRoomIsAddedUnderItsBuildingAndFloor()
+        Gui.Run(Sub()
+                    Login("112023")
+                    UDB.ExecuteP("DELETE FROM STU_PhongKyTucXa WHERE So_phong_KTX LIKE 'T9%'")
+                    Watch()
+                    Dim lst As New frmESS_PhongHocList
+                    lst.Show()
+                    Answer(Of frmESS_PhongHoc)(Sub(f)
+                                                   Click(f, "cmdSave")
+                                                   Combo(f, "cmbNha").SelectedValue = 2
+                                                   Combo(f, "cmbTang").SelectedValue = 3
+                                                   Ctl(f, "txtSo_phong").Text = "T901"
+                                                   Ctl(f, "txtSuc_chua").Text = "6"
+                                                   Click(f, "cmdSave")
+                                               End Sub)
+                    Click(lst, "cmdAdd")
+                    Assert.Contains(Messages, Function(m) m.Contains("Bạn phải"))
+                    Assert.Equal(6, CInt(Scalar("SELECT Suc_chua FROM STU_PhongKyTucXa WHERE So_phong_KTX = 'T901' AND ID_nha_KTX = 2 AND ID_tang_KTX = 3")))
+                    Dim dv As DataView = CType(Member(lst, "grvDanhSach"), GridView).DataSource
+                    Assert.Contains(dv.Cast(Of DataRowView), Function(r) r("so_phong_ktx").ToString = "T901")
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MenuOpensTheAffairsScreens()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = MainTests.OpenMain()
+                    Dim screens As New Dictionary(Of String, Type) From {
+                        {"Khen thưởng", GetType(frmESS_KhenThuongList)}, {"Kỷ luật", GetType(frmESS_KyLuatList)},
+                        {"QĐ thôi học", GetType(frmESS_QuyetDinhThoiHocList)}, {"Quyết định thôi học tổng hợp", GetType(frmTongHopQuyetDinhThoiHoc)},
+                        {"Nhập sinh viên nội trú, ngoại trú", GetType(frmESS_NhapSinhVienNoiNgoaiTruList)}, {"Hoạt động đoàn thể xã hội", GetType(frmESS_HoatDongDoanTheXaHoiList)},
+                        {"Quản lý đối tượng chính sách", GetType(frmESS_DoiTuongChinhSach)}, {"Quản lý đối tượng trợ cấp", GetType(frmESS_DoiTuongTroCap)},
+                        {"Danh sách vay vốn ngân hàng", GetType(frmESS_DanhSachVayVonNganHang)}, {"Danh hiệu thi đua cá nhân", GetType(frmESS_DanhHieuThiDuaCaNhan)},
+                        {"Danh hiệu thi đua tập thể", GetType(frmESS_DanhHieuThiDuaTapThe)}, {"Danh hiệu thi đua cá nhân năm học", GetType(frmESS_DanhHieuThiDuaCaNhanNamHoc)},
+                        {"Thống kê sinh viên bị kỷ luật", GetType(frmESS_ThongKeKyLuat)}, {"Thống kê sinh viên khen thưởng", GetType(frmESS_ThongKeKhenThuong)}}
+                    For Each kv In screens
+                        Dim frm As Form = MainTests.OpenScreen(main, kv.Key)
+                        Assert.IsType(kv.Value, frm)
+                        frm.Close()
+                        Application.DoEvents()
+                    Next
                 End Sub)
     End Sub
 End Class

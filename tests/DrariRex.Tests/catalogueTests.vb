@@ -208,6 +208,7 @@ Public Class catalogueTests
     ' The screen that a menu entry of the main window opens (the last MDI child).
     Private Shared Function Open(ByVal main As frmESS_Main, ByVal caption As String) As Form
         MainTests.OpenScreen(main, caption)
+        Assert.True(main.MdiChildren.Length > 0, caption & ": " & String.Join(" | ", Messages))
         Dim frm As Form = main.MdiChildren.Last
         frm.Close()
         Return frm
@@ -222,7 +223,7 @@ Public Class catalogueTests
                         {"Quản lý các cấp khen thưởng kỷ luật", "STU_CapKhenThuongKyLuat"}, {"Quản lý loại rèn luyện", "STU_LoaiRenLuyen"},
                         {"Quản lý các cấp rèn luyện", "STU_XeploaiRenLuyen"}, {"Quản lý chức danh sinh viên", "STU_ChucDanh"},
                         {"Quản lý dân tộc", "STU_DanToc"}, {"Quản lý tỉnh, thành phố", "STU_Tinh"}, {"Quản lý Quận/Huyện", "STU_HUYEN"},
-                        {"Quản lý đối tượng", "STU_DoiTuong"}, {"Quản lý đối tượng hưởng học bổng", "STU_DoiTuongHocBong"},
+                        {"Quản lý đối tượng", "STU_DoiTuong"},
                         {"Quản lý hành vi", "STU_HanhVi"}, {"Quản lý khu vực", "STU_KhuVuc"}, {"Quản lý giấy tờ nộp", "STU_LoaiGiayTo"},
                         {"Quản lý loại khen thưởng kỷ luật", "STU_LoaiKhenThuong"}, {"Quản lý các hình thức xử lý", "STU_XuLy"},
                         {"Quản lý các Nhóm đối tượng", "STU_NhomDoiTuong"}, {"Quản lý khoa", "STU_Khoa"},

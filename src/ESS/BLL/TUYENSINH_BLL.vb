@@ -126,14 +126,18 @@ Namespace Global.ESS.BLL.BLL
                          ", Ma_sv = COALESCE(NULLIF(@p" & (args.Count - 2) & ", ''), Ma_sv) WHERE ID_sv = @p" & (args.Count - 1), args.ToArray)
         End Sub
 
-        ''' <summary>Deletes the applicant and the documents recorded for it.</summary>
+        ''' <summary>
+        ''' Deletes the applicant record (the "temp" record: one not enrolled yet) and the documents
+        ''' recorded for it. An enrolled student stays.
+        ''' </summary>
         Public Sub Delete_HoSoTemp(ByVal ID_sv As Integer)
-            UDB.ExecuteP("DELETE FROM STU_HoSoNop WHERE ID_sv = @p0", ID_sv)
-            UDB.ExecuteP("DELETE FROM STU_HoSoSinhVien WHERE ID_sv = @p0", ID_sv)
+            UDB.ExecuteP("DELETE n FROM STU_HoSoNop n INNER JOIN STU_HoSoSinhVien hs ON hs.ID_sv = n.ID_sv WHERE n.ID_sv = @p0 AND hs.Da_nhap_truong = 0", ID_sv)
+            UDB.ExecuteP("DELETE FROM STU_HoSoSinhVien WHERE ID_sv = @p0 AND Da_nhap_truong = 0", ID_sv)
         End Sub
 
+        ''' <summary>Frees the file code unless a record still carries it.</summary>
         Public Sub Delete_MaHoSo(ByVal Ma_ho_so As String)
-            UDB.ExecuteP("DELETE FROM STU_MAHOSO WHERE Ma_ho_so = @p0", Ma_ho_so)
+            UDB.ExecuteP("DELETE FROM STU_MAHOSO WHERE Ma_ho_so = @p0 AND NOT EXISTS (SELECT 1 FROM STU_HoSoSinhVien hs WHERE hs.Ma_ho_so = @p0)", Ma_ho_so)
         End Sub
 
         ''' <summary>The prefix followed by the next free four-digit number among the file codes.</summary>
