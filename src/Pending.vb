@@ -57,20 +57,3 @@ End Class
 
 Namespace Global.ESS.Catalogue
 End Namespace
-
-' Area F (issue 10): these screens of src/ are out of the build until their issue joins them.
-Public Class frmEDU_XetHocBong
-    Inherits PendingForm
-End Class
-
-Public Class frmESS_QuanLyHocBong
-    Inherits PendingForm
-End Class
-
-Public Class frmESS_DiemRenLuyenKy
-    Inherits PendingForm
-End Class
-
-Public Class frmESS_DiemRenLuyenToanKhoa
-    Inherits PendingForm
-End Class

@@ -374,6 +374,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 End If
             End If
             If TypeOf ds Is DataTable Then ds = CType(ds, DataTable).DefaultView
+            ' A DataView with no table shows no rows.
+            If TypeOf ds Is DataView AndAlso CType(ds, DataView).Table Is Nothing Then ds = Nothing
             If TypeOf ds Is DataView Then
                 _source = CType(ds, DataView)
                 _sourceFilter = _source.RowFilter

@@ -105,6 +105,7 @@ Public Class admissionsTests
                     ' An empty form is refused with the fields marked.
                     frm.cmdSave.PerformClick()
                     Assert.DoesNotContain(Messages, Function(m) m.Contains("Lưu hồ sơ thành công"))
+                    Assert.Equal("Bạn phải nhập họ tên", frm.ErrorProvider1.GetError(frm.txtHo_ten))
                     frm.cbId_he.SelectedValue = 30
                     frm.cmbID_khoa.SelectedValue = 2
                     frm.cmbID_nganh.SelectedValue = 2
