@@ -43,9 +43,6 @@ Public Class frmESS_QuyHocBongList
 End Class
 
 
-Public Class frmESS_ThemSinhVienDangKyTuyenSinh
-    Inherits PendingForm
-End Class
 
 Public Class frmESS_ThongKeHTRenLuyen
     Inherits PendingForm

@@ -60,11 +60,10 @@ Partial Public Class frmEDU_XetHocBong
                 Dim BangDiem As Boolean = False
 
                 If TimDat_TH Then
-                    ' The remaining money must be strictly greater than the award. Example: a
-                    ' budget of 10,000,000 and a band paying 1,000,000 a month costs 5,000,000 per
-                    ' student. The first student leaves 5,000,000, which is not greater than
-                    ' 5,000,000, so the second student ends the run.
-                    If So_tien_con_lai > (GetSoTienThang(ID_xep_loai, dtQuyHB) * So_thang) Then
+                    ' The remaining money must cover the award. Example: a budget of 10,000,000
+                    ' and a band paying 1,000,000 a month costs 5,000,000 per student, so two
+                    ' students are paid and a third ends the run.
+                    If So_tien_con_lai >= (GetSoTienThang(ID_xep_loai, dtQuyHB) * So_thang) Then
                         Da_chi += Tien_tung_thang * So_thang
                         r("So_tien_hb_5thang") = Tien_tung_thang * So_thang
                         r("Dat_hb") = True
@@ -225,6 +224,7 @@ Partial Public Class frmEDU_XetHocBong
             Filled_CmbID_phan_bo = False
             FillCombo(cmbID_quy_hb, dt)
             Filled_CmbID_phan_bo = True
+            cmbID_phan_bo_SelectedIndexChanged(sender, e)
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
@@ -263,12 +263,11 @@ Partial Public Class frmEDU_XetHocBong
                 dgv = dtDaXet.DefaultView
             End If
 
-            ' A sort key without a direction is ascending in a DataView. Only the last two keys
-            ' here sort descending.
+            ' Within a band the best marks come first.
             If radThang4.Checked Then
-                dgv.Sort = "ID_xep_loai_hb ASC,TBCHT_HB,TBCHT10_HB,TBCHT,TBCHT10 DESC,Tong_diem_rl DESC"
+                dgv.Sort = "ID_xep_loai_hb ASC,TBCHT_HB DESC,TBCHT10_HB DESC,TBCHT DESC,TBCHT10 DESC,Tong_diem_rl DESC"
             Else
-                dgv.Sort = "ID_xep_loai_hb ASC,TBCHT10_HB,TBCHT_HB,TBCHT10,TBCHT DESC,Tong_diem_rl DESC"
+                dgv.Sort = "ID_xep_loai_hb ASC,TBCHT10_HB DESC,TBCHT_HB DESC,TBCHT10 DESC,TBCHT DESC,Tong_diem_rl DESC"
             End If
 
 

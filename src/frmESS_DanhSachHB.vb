@@ -146,7 +146,7 @@ Public Class frmESS_DanhSachHB
                 End Try
 
                 ' Single quotes are doubled so the note fits inside the N'' literal.
-                Dim sql As String = "UPDATE  STU_Hoc_Bong SET So_tien = " & so_tien & " , Ghi_chu = N'" & Replace(ghi_chu, "'", "''") & "' , Phan_tram_huong = " & phantram & " WHERE ID_sv = " & sv_id
+                Dim sql As String = "UPDATE  STU_Hoc_Bong SET So_tien = " & so_tien & " , Ghi_chu = N'" & Replace(ghi_chu, "'", "''") & "' , Phan_tram_huong = " & phantram & " WHERE ID_sv = " & sv_id & " AND Hoc_ky = " & CInt(cmbHoc_ky.Text) & " AND Nam_hoc = '" & Replace(cmbNam_hoc.Text, "'", "''") & "'"
 
                 ' Each row is saved on its own. An error skips only that row, and the loop goes
                 ' on.
@@ -235,7 +235,7 @@ Public Class frmESS_DanhSachHB
                     Catch ex As Exception
                     End Try
 
-                    Dim sql As String = "UPDATE  STU_Hoc_Bong SET So_tien = " & so_tien_i_temp & " , Ghi_chu = N'" & Replace(ghi_chu, "'", "''") & "' , Phan_tram_huong = " & phantram & " WHERE ID_sv = " & sv_id
+                    Dim sql As String = "UPDATE  STU_Hoc_Bong SET So_tien = " & so_tien_i_temp & " , Ghi_chu = N'" & Replace(ghi_chu, "'", "''") & "' , Phan_tram_huong = " & phantram & " WHERE ID_sv = " & sv_id & " AND Hoc_ky = " & CInt(cmbHoc_ky.Text) & " AND Nam_hoc = '" & Replace(cmbNam_hoc.Text, "'", "''") & "'"
 
                     UDB.Execute(sql)
                 Catch ex As Exception

@@ -251,6 +251,8 @@ Partial Class frmESS_DiemRenLuyenToanKhoa
         Me.colTong_diem_nam4.Caption = "Năm 4"
         Me.colTong_diem_nam4.FieldName = "Tong_diem_nam4"
         Me.colTong_diem_nam4.Name = "colTong_diem_nam4"
+        Me.colTong_diem_nam4.Visible = True
+        Me.colTong_diem_nam4.VisibleIndex = 7
         '
         'colTong_diem_nam5
         '
@@ -284,6 +286,8 @@ Partial Class frmESS_DiemRenLuyenToanKhoa
         Me.colXep_loai.Caption = "Xếp loại"
         Me.colXep_loai.FieldName = "Xep_loai"
         Me.colXep_loai.Name = "colXep_loai"
+        Me.colXep_loai.Visible = True
+        Me.colXep_loai.VisibleIndex = 10
         Me.colXep_loai.Width = 79
         '
         'colChon

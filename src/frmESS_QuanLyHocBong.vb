@@ -408,7 +408,7 @@ Public Class frmESS_QuanLyHocBong
 
             Dim ID_khoa As Integer = dt.Rows(i)("ID_Khoa")
 
-            dv.RowFilter = "ID_khoa = " & ID_khoa
+            dv.RowFilter = "ID_khoa = " & ID_khoa & " AND ID_he = " & ID_he & " AND Khoa_hoc = " & Khoa_hoc
             ' So_luong counts every student with Trang_thai = 0 in this faculty's non-graduated
             ' classes for the chosen system and course. It does not depend on the semester or year
             ' being reported.

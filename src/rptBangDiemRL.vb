@@ -93,11 +93,11 @@ Public Class rptBangDiemRL
             .Item("Nam_hoc") = nht
             'Hoc ky 1
             diemRL.RowFilter = "Nam_hoc = '" & nht & "' AND Hoc_ky = 1"
-            .Item("Diem_HK1") = IIf(diemRL.Count > 0, diemRL(0).Item("Diem"), 0)
+            .Item("Diem_HK1") = If(diemRL.Count > 0, diemRL(0).Item("Diem"), 0)
             .Item("XL_HK1") = getXepLoai(rowAdd!Diem_HK1)
             'HOC KY 2
             diemRL.RowFilter = "Nam_hoc = '" & nht & "' AND Hoc_ky = 2"
-            .Item("Diem_HK2") = IIf(diemRL.Count > 0, diemRL(0).Item("Diem"), 0)
+            .Item("Diem_HK2") = If(diemRL.Count > 0, diemRL(0).Item("Diem"), 0)
             .Item("XL_HK2") = getXepLoai(rowAdd!Diem_HK2)
 
             ' A missing semester counts as 0, so it halves the year score. For example, 7.5 and

@@ -13,7 +13,8 @@ Public Class rptHocBong_HY
         Me.Tieu_de_chuc_danh_4.Text = gTieu_de_chuc_danh4
 
         Me.Tieu_de_nguoi_ky_1.Text = gTieu_de_nguoi_ki1
-        Me.Tieu_de_chuc_danh_4.Text = gTieu_de_chuc_danh4
+        Me.Tieu_de_nguoi_ky_2.Text = gTieu_de_nguoi_ki4
+        Me.Hoc_ky_nam_hoc.Text = Hoc_ky_nam_hoc
 
         'Chọn các cột muốn hiển thị trên lưới
         Me.Ma_sv.DataBindings.Add("Text", Me.DataSource, "Ma_sv")
