@@ -13,17 +13,8 @@ End Class
 
 
 
-Public Class frmESS_DiemRenLuyen
-    Inherits PendingForm
-End Class
 
-Public Class frmESS_DiemRenLuyenLopTinChi
-    Inherits PendingForm
-End Class
 
-Public Class frmESS_DiemRenLuyenNam
-    Inherits PendingForm
-End Class
 
 Public Class frmESS_DoiTuongHocBong
     Inherits PendingForm
@@ -38,15 +29,9 @@ Public Class frmESS_PhanLoaiHocBongTheoDoiTuong
     Inherits PendingForm
 End Class
 
-Public Class frmESS_QuyHocBongList
-    Inherits PendingForm
-End Class
 
 
 
-Public Class frmESS_ThongKeHTRenLuyen
-    Inherits PendingForm
-End Class
 
 
 

@@ -36,7 +36,6 @@ Partial Class frmESS_DiemRenLuyenNam
         Me.cmdTongHop = New DevExpress.XtraEditors.SimpleButton()
         Me.cmdPrint = New DevExpress.XtraEditors.SimpleButton()
         Me.cmdPrintThu = New DevExpress.XtraEditors.SimpleButton()
-        Me.cmdPrintKetQua = New DevExpress.XtraEditors.SimpleButton()
         Me.cmdClose = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.grdDanhSach, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -165,14 +164,6 @@ Partial Class frmESS_DiemRenLuyenNam
         Me.cmdPrintThu.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.cmdPrintThu.Text = "In thư gia đình"
         '
-        'cmdPrintKetQua
-        '
-        Me.cmdPrintKetQua.Location = New System.Drawing.Point(700, 560)
-        Me.cmdPrintKetQua.Name = "cmdPrintKetQua"
-        Me.cmdPrintKetQua.Size = New System.Drawing.Size(120, 28)
-        Me.cmdPrintKetQua.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.cmdPrintKetQua.Text = "KQ học tập - RL"
-        '
         'cmdClose
         '
         Me.cmdClose.Location = New System.Drawing.Point(890, 560)
@@ -195,7 +186,6 @@ Partial Class frmESS_DiemRenLuyenNam
         Me.Controls.Add(Me.cmdTongHop)
         Me.Controls.Add(Me.cmdPrint)
         Me.Controls.Add(Me.cmdPrintThu)
-        Me.Controls.Add(Me.cmdPrintKetQua)
         Me.Controls.Add(Me.cmdClose)
         Me.Name = "frmESS_DiemRenLuyenNam"
         Me.Text = "TỔNG HỢP ĐIỂM RÈN LUYỆN NĂM HỌC"
@@ -221,6 +211,5 @@ Partial Class frmESS_DiemRenLuyenNam
     Friend WithEvents cmdTongHop As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdPrint As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdPrintThu As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmdPrintKetQua As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdClose As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -20,8 +20,8 @@ Public Class frmESS_KhenThuong
             Add_Hocky(cmbHoc_ky)
             Add_Namhoc(cmbNam_hoc)
             Dim cls As New DanhMuc_BLL
-            FillCombo(cmbID_cap, cls.DanhMuc_Load("STU_CapKhenThuongKyLuat", "ID_cap", "Ten_cap"))
-            FillCombo(cmbID_loai_khen_thuong, cls.DanhMuc_Load("STU_LoaiKhenThuong", "ID_loai_khen_thuong", "Hinh_thuc"))
+            FillCombo(cmbID_loai, cls.DanhMuc_Load("STU_CapKhenThuongKyLuat", "ID_cap", "Ten_cap"))
+            FillCombo(cmbID_hinh_thuc, cls.DanhMuc_Load("STU_LoaiKhenThuong", "ID_loai_khen_thuong", "Hinh_thuc"))
             Dim bll As New KhenThuong_BLL(mID_lops)
             If mEdit Then
                 Dim dt As DataTable = bll.Load_KhenThuong_ByID(mID_khen_thuong)
@@ -31,8 +31,8 @@ Public Class frmESS_KhenThuong
                     cmbNam_hoc.SelectedValue = r("Nam_hoc").ToString
                     txtSo_QD.Text = r("So_QD").ToString
                     If Not IsDBNull(r("Ngay_QD")) Then dtmNgay_QD.Value = CDate(r("Ngay_QD"))
-                    If Not IsDBNull(r("ID_cap")) Then cmbID_cap.SelectedValue = r("ID_cap")
-                    If Not IsDBNull(r("ID_loai_khen_thuong")) Then cmbID_loai_khen_thuong.SelectedValue = r("ID_loai_khen_thuong")
+                    If Not IsDBNull(r("ID_cap")) Then cmbID_loai.SelectedValue = r("ID_cap")
+                    If Not IsDBNull(r("ID_loai_khen_thuong")) Then cmbID_hinh_thuc.SelectedValue = r("ID_loai_khen_thuong")
                     txtNoi_dung.Text = r("Noi_dung").ToString
                 End If
             End If
@@ -44,23 +44,17 @@ Public Class frmESS_KhenThuong
         End Try
     End Sub
 
-    Private Sub frmESS_KhenThuong_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
-        Dim b As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
-    End Sub
-
     Private Function Check_value() As Boolean
         If txtSo_QD.Text.Trim = "" Then
             Thongbao("Bạn phải nhập số quyết định !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             txtSo_QD.Focus()
             Return False
         End If
-        If cmbID_cap.SelectedValue Is Nothing Then
+        If cmbID_loai.SelectedValue Is Nothing Then
             Thongbao("Bạn phải chọn cấp khen thưởng !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             Return False
         End If
-        If cmbID_loai_khen_thuong.SelectedValue Is Nothing Then
+        If cmbID_hinh_thuc.SelectedValue Is Nothing Then
             Thongbao("Bạn phải chọn hình thức khen thưởng !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             Return False
         End If
@@ -73,10 +67,10 @@ Public Class frmESS_KhenThuong
             If Not Check_value() Then Exit Sub
             Dim bll As New KhenThuong_BLL(mID_lops)
             If mEdit Then
-                bll.Update_KhenThuong(mID_khen_thuong, txtSo_QD.Text.Trim, dtmNgay_QD.Value, CInt(cmbID_cap.SelectedValue), CInt(cmbID_loai_khen_thuong.SelectedValue),
+                bll.Update_KhenThuong(mID_khen_thuong, txtSo_QD.Text.Trim, dtmNgay_QD.Value, CInt(cmbID_loai.SelectedValue), CInt(cmbID_hinh_thuc.SelectedValue),
                                       txtNoi_dung.Text.Trim, CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text)
             Else
-                mID_khen_thuong = bll.Insert_KhenThuong(txtSo_QD.Text.Trim, dtmNgay_QD.Value, CInt(cmbID_cap.SelectedValue), CInt(cmbID_loai_khen_thuong.SelectedValue),
+                mID_khen_thuong = bll.Insert_KhenThuong(txtSo_QD.Text.Trim, dtmNgay_QD.Value, CInt(cmbID_loai.SelectedValue), CInt(cmbID_hinh_thuc.SelectedValue),
                                                         txtNoi_dung.Text.Trim, CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text)
                 mEdit = True
             End If
@@ -92,9 +86,5 @@ Public Class frmESS_KhenThuong
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
-    End Sub
-
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        Me.Close()
     End Sub
 End Class

@@ -28,8 +28,8 @@ Public Class frmESS_KyLuat
             Add_Hocky(cmbHoc_ky)
             Add_Namhoc(cmbNam_hoc)
             Dim cls As New DanhMuc_BLL
-            FillCombo(cmbID_hanh_vi, cls.DanhMuc_Load("STU_HanhVi", "ID_hanh_vi", "Hanh_vi"))
-            FillCombo(cmbID_xu_ly, cls.DanhMuc_Load("STU_XuLy", "ID_xu_ly", "Xu_ly"))
+            FillCombo(cmbID_loai, cls.DanhMuc_Load("STU_HanhVi", "ID_hanh_vi", "Hanh_vi"))
+            FillCombo(cmbID_hinh_thuc, cls.DanhMuc_Load("STU_XuLy", "ID_xu_ly", "Xu_ly"))
             Dim bll As New KyLuat_BLL
             If mEdit Then
                 Dim dt As DataTable = bll.Load_KyLuat_ByID(mID_ky_luat)
@@ -39,8 +39,8 @@ Public Class frmESS_KyLuat
                     cmbNam_hoc.SelectedValue = r("Nam_hoc").ToString
                     txtSo_QD.Text = r("So_QD").ToString
                     If Not IsDBNull(r("Ngay_QD")) Then dtmNgay_QD.Value = CDate(r("Ngay_QD"))
-                    If Not IsDBNull(r("ID_hanh_vi")) Then cmbID_hanh_vi.SelectedValue = r("ID_hanh_vi")
-                    If Not IsDBNull(r("ID_xu_ly")) Then cmbID_xu_ly.SelectedValue = r("ID_xu_ly")
+                    If Not IsDBNull(r("ID_hanh_vi")) Then cmbID_loai.SelectedValue = r("ID_hanh_vi")
+                    If Not IsDBNull(r("ID_xu_ly")) Then cmbID_hinh_thuc.SelectedValue = r("ID_xu_ly")
                     txtNoi_dung.Text = r("Noi_dung").ToString
                 End If
                 If mXoa_ky_luat <> 0 Then lblXoa.Text = "Đã xóa án kỷ luật ngày " & mNgay_xoa & IIf(mLydo_xoa <> "", ", lý do: " & mLydo_xoa, "")
@@ -51,12 +51,6 @@ Public Class frmESS_KyLuat
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
-    End Sub
-
-    Private Sub frmESS_KyLuat_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
-        Dim b As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
     End Sub
 
     Private Sub cmdThem_sv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdThem_sv.Click
@@ -90,11 +84,11 @@ Public Class frmESS_KyLuat
             txtSo_QD.Focus()
             Return False
         End If
-        If cmbID_hanh_vi.SelectedValue Is Nothing Then
+        If cmbID_loai.SelectedValue Is Nothing Then
             Thongbao("Bạn phải chọn hành vi vi phạm !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             Return False
         End If
-        If cmbID_xu_ly.SelectedValue Is Nothing Then
+        If cmbID_hinh_thuc.SelectedValue Is Nothing Then
             Thongbao("Bạn phải chọn hình thức xử lý !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
             Return False
         End If
@@ -106,10 +100,10 @@ Public Class frmESS_KyLuat
             If Not Check_value() Then Exit Sub
             Dim bll As New KyLuat_BLL
             If mEdit Then
-                bll.Update_KyLuat(mID_ky_luat, txtSo_QD.Text.Trim, dtmNgay_QD.Value, CInt(cmbID_hanh_vi.SelectedValue), CInt(cmbID_xu_ly.SelectedValue),
+                bll.Update_KyLuat(mID_ky_luat, txtSo_QD.Text.Trim, dtmNgay_QD.Value, CInt(cmbID_loai.SelectedValue), CInt(cmbID_hinh_thuc.SelectedValue),
                                   txtNoi_dung.Text.Trim, CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text)
             Else
-                mID_ky_luat = bll.Insert_KyLuat(txtSo_QD.Text.Trim, dtmNgay_QD.Value, CInt(cmbID_hanh_vi.SelectedValue), CInt(cmbID_xu_ly.SelectedValue),
+                mID_ky_luat = bll.Insert_KyLuat(txtSo_QD.Text.Trim, dtmNgay_QD.Value, CInt(cmbID_loai.SelectedValue), CInt(cmbID_hinh_thuc.SelectedValue),
                                                 txtNoi_dung.Text.Trim, CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text)
                 mEdit = True
             End If
@@ -127,9 +121,5 @@ Public Class frmESS_KyLuat
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
-    End Sub
-
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        Me.Close()
     End Sub
 End Class

@@ -1,4 +1,7 @@
 Imports System.Reflection
+Imports DrariRex
+Imports DevExpress.XtraReports.UI
+Imports ESS.Machine
 Imports System.Threading
 
 ' The program's forms share one display: tests run one at a time.
@@ -67,5 +70,63 @@ Public Module Gui
     ' A control of a form by name, at any depth.
     Public Function Ctl(ByVal f As Control, ByVal name As String) As Control
         Return f.Controls.Find(name, True).First
+    End Function
+
+    ' Fills and sends the login window; returns it (Tag = 1 when the account was accepted).
+    Public Function TryLogin(ByVal user As String, ByVal password As String) As frmESS_Login
+        Dim frm As New frmESS_Login
+        frm.Show()
+        Ctl(frm, "txtUserName").Text = user
+        Ctl(frm, "txtPassword").Text = password
+        frm.cmdLogin.PerformClick()
+        Return frm
+    End Function
+
+    ' Logs in with the seeded account and, when given, works with the rights of that function.
+    Public Sub Login(Optional ByVal functionID As String = Nothing)
+        TryLogin("admin", "admin")
+        If functionID IsNot Nothing Then gFunctionID = functionID
+    End Sub
+
+    ' Clicks a button, or a tool-strip button, of the form.
+    Public Sub Click(ByVal f As Control, ByVal name As String)
+        Dim found() As Control = f.Controls.Find(name, True)
+        If found.Length > 0 Then
+            CType(found(0), Button).PerformClick()
+        Else
+            For Each ts As ToolStrip In ToolStrips(f)
+                If ts.Items.ContainsKey(name) Then ts.Items(name).PerformClick()
+            Next
+        End If
+        Application.DoEvents()
+    End Sub
+
+    Private Iterator Function ToolStrips(ByVal c As Control) As IEnumerable(Of ToolStrip)
+        For Each child As Control In c.Controls
+            If TypeOf child Is ToolStrip Then Yield CType(child, ToolStrip)
+            For Each t As ToolStrip In ToolStrips(child)
+                Yield t
+            Next
+        Next
+    End Function
+
+    Public Function Combo(ByVal f As Control, ByVal name As String) As ComboBox
+        Return CType(Ctl(f, name), ComboBox)
+    End Function
+
+    Public Function Scalar(ByVal sql As String, ByVal ParamArray p() As Object) As Object
+        Return UDB.ExecuteScalarP(sql, p)
+    End Function
+
+    ' From now on the report previews are closed and their reports kept in the list returned.
+    Public Function CatchReports() As List(Of XtraReport)
+        Dim list As New List(Of XtraReport)
+        OnTick = Sub(f)
+                     If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx Then
+                         list.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
+                         f.Close()
+                     End If
+                 End Sub
+        Return list
     End Function
 End Module

@@ -1,15 +1,6 @@
 Imports DrariRex
 
 Public Class LoginTests
-    Private Function TryLogin(ByVal user As String, ByVal password As String) As frmESS_Login
-        Dim frm As New frmESS_Login
-        frm.Show()
-        Ctl(frm, "txtUserName").Text = user
-        Ctl(frm, "txtPassword").Text = password
-        frm.cmdLogin.PerformClick()
-        Return frm
-    End Function
-
     <Fact>
     Public Sub RightPasswordLogsInWithRightsAndClasses()
         Gui.Run(Sub()

@@ -3,24 +3,6 @@ Imports ESS.Machine
 
 ''' <summary>Catalogue and system screens, trades, print log and transfer of old data (issue 5).</summary>
 Public Class catalogueTests
-    Private Shared Sub Login(ByVal functionID As String)
-        Dim frm As New frmESS_Login
-        frm.Show()
-        Ctl(frm, "txtUserName").Text = "admin"
-        Ctl(frm, "txtPassword").Text = "admin"
-        frm.cmdLogin.PerformClick()
-        gFunctionID = functionID
-    End Sub
-
-    Private Shared Sub Click(ByVal f As Control, ByVal name As String)
-        CType(Ctl(f, name), Button).PerformClick()
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String, ByVal ParamArray p() As Object) As Object
-        Return UDB.ExecuteScalarP(sql, p)
-    End Function
-
     ' Focuses the only row that the filter leaves in a catalogue screen's grid.
     Private Shared Sub Focus(ByVal f As ESS.Catalogue.frmESS_DMBase, ByVal filter As String)
         f.grvDanhSach.ActiveFilterString = filter

@@ -4,56 +4,8 @@ Imports DevExpress.XtraReports.UI
 
 ''' <summary>Classes, class assignment, class officers, student lists and head counts (issue 8).</summary>
 Public Class classesTests
-    Private Shared Sub Login(ByVal functionID As String)
-        Dim frm As New frmESS_Login
-        frm.Show()
-        Ctl(frm, "txtUserName").Text = "admin"
-        Ctl(frm, "txtPassword").Text = "admin"
-        frm.cmdLogin.PerformClick()
-        gFunctionID = functionID
-    End Sub
-
-    ' Clicks a button, or a tool-strip button, of the form.
-    Private Shared Sub Click(ByVal f As Form, ByVal name As String)
-        Dim found() As Control = f.Controls.Find(name, True)
-        If found.Length > 0 Then
-            CType(found(0), Button).PerformClick()
-        Else
-            For Each ts As ToolStrip In ToolStrips(f)
-                If ts.Items.ContainsKey(name) Then ts.Items(name).PerformClick()
-            Next
-        End If
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Iterator Function ToolStrips(ByVal c As Control) As IEnumerable(Of ToolStrip)
-        For Each child As Control In c.Controls
-            If TypeOf child Is ToolStrip Then Yield CType(child, ToolStrip)
-            For Each t As ToolStrip In ToolStrips(child)
-                Yield t
-            Next
-        Next
-    End Function
-
-    Private Shared Function Combo(ByVal f As Form, ByVal name As String) As ComboBox
-        Return CType(Ctl(f, name), ComboBox)
-    End Function
-
     ' Reports shown by PrintXtraReport are caught here instead of being previewed.
     Private Shared Reports As New List(Of XtraReport)
-    Private Shared Sub CatchReports()
-        Reports.Clear()
-        Gui.OnTick = Sub(f)
-                         If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx Then
-                             Reports.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
-                             f.Close()
-                         End If
-                     End Sub
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String, ByVal ParamArray p() As Object) As Object
-        Return UDB.ExecuteScalarP(sql, p)
-    End Function
 
     <Fact>
     Public Sub AddEditAndDeleteAClass()
@@ -145,7 +97,7 @@ Public Class classesTests
                     Assert.Equal(Now.Year, CInt(rows(0)("Nam_bat_dau")))
                     Dim lst As New frmESS_CanBoLopList
                     lst.Show()
-                    CatchReports()
+                    Reports = CatchReports()
                     Click(lst, "cmdPrintList")
                     Assert.Single(Reports)
                     Assert.IsType(Of rpt_ThongKeCanBoLop)(Reports(0))
@@ -158,7 +110,7 @@ Public Class classesTests
     Public Sub HeadCountReportsArePrinted()
         Gui.Run(Sub()
                     Login("117319")
-                    CatchReports()
+                    Reports = CatchReports()
                     Dim f As New frmESS_ThongKeSiSo_New
                     f.Show()
                     Combo(f, "cbxKhoa").SelectedIndex = Combo(f, "cbxKhoa").Items.Count - 1
@@ -183,7 +135,7 @@ Public Class classesTests
     Public Sub StudentRecordPrintsCvAndCards()
         Gui.Run(Sub()
                     Login("11232")
-                    CatchReports()
+                    Reports = CatchReports()
                     Dim idLop As Integer = CInt(Scalar("SELECT MIN(ID_lop) FROM STU_DanhSach"))
                     Dim f As New frmESS_HoSoSinhVien
                     f.Show()
@@ -400,7 +352,7 @@ Public Class classesTests
     Public Sub StatisticsScreensListAndPrint()
         Gui.Run(Sub()
                     Login("117316")
-                    CatchReports()
+                    Reports = CatchReports()
                     Dim f As New frmESS_ThongKeHoSoSinhVien
                     f.Show()
                     Assert.True(CType(CType(Ctl(f, "grdThongKe"), DataGridView).DataSource, DataView).Count > 0)

@@ -11,15 +11,6 @@ Imports ESS.Machine
 Public Class enrolmentTests
     Private Shared ReadOnly Nam As Integer = Now.Year - 9
 
-    Private Shared Sub Login()
-        Dim l As New frmESS_Login
-        l.Show()
-        Ctl(l, "txtUserName").Text = "admin"
-        Ctl(l, "txtPassword").Text = "admin"
-        l.cmdLogin.PerformClick()
-        l.Close()
-    End Sub
-
     ''' <summary>Removes what the tests entered in their year.</summary>
     Private Shared Sub XoaDuLieu()
         UDB.ExecuteP("DELETE FROM STU_BienLaiThuChiTiet WHERE ID_bien_lai IN (SELECT b.ID_bien_lai FROM STU_BienLaiThu b INNER JOIN STU_HoSoSinhVien hs ON hs.ID_sv = b.ID_sv WHERE hs.Nam_nhap_hoc = @p0)", Nam)
@@ -34,10 +25,6 @@ Public Class enrolmentTests
     Private Shared Function ThiSinh(ByVal Ho_ten As String, ByVal SBD As String, Optional ByVal Da_nhap_truong As Boolean = False) As Integer
         Return CInt(UDB.ExecuteScalarP("INSERT INTO STU_HoSoSinhVien (Ho_ten, SBD, Ma_ho_so, Ngay_sinh, ID_gioi_tinh, ID_dan_toc, ID_he, Nganh_tuyen_sinh, Doi_tuong_TS, Tong_diem, Nam_nhap_hoc, Trung_tuyen, Da_nhap_truong, Dang_ky_hoc, Ngay_nhap_hoc)" &
             " VALUES (@p0, @p1, @p1, '2000-01-02', 1, 27, 29, 1, 6, 20, @p2, 1, @p3, @p3, IF(@p3, CURDATE(), NULL)); SELECT LAST_INSERT_ID();", Ho_ten, SBD, Nam, Da_nhap_truong))
-    End Function
-
-    Private Shared Function GiaTri(ByVal sql As String, ByVal ParamArray args() As Object) As Object
-        Return UDB.ExecuteScalarP(sql, args)
     End Function
 
     ''' <summary>Runs a private handler of a screen, as its button or menu item would.</summary>
@@ -70,18 +57,6 @@ Public Class enrolmentTests
             If dv(i)(cot).ToString = giaTri.ToString Then Return i
         Next
         Return -1
-    End Function
-
-    ''' <summary>Collects the reports shown in the preview window and closes it.</summary>
-    Private Shared Function BatBaoCao() As List(Of DevExpress.XtraReports.UI.XtraReport)
-        Dim list As New List(Of DevExpress.XtraReports.UI.XtraReport)
-        Gui.OnTick = Sub(f)
-                         If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx Then
-                             list.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
-                             f.Close()
-                         End If
-                     End Sub
-        Return list
     End Function
 
     Private Shared Sub ChoBaoCao(ByVal list As List(Of DevExpress.XtraReports.UI.XtraReport), ByVal n As Integer)
@@ -123,10 +98,10 @@ Public Class enrolmentTests
                     ChonDong(frm.grcDanhSachSinhVien, DongCua(dv, "ID_sv", a))
                     frm.cmdSave.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("đăng ký học thành công"))
-                    Assert.True(CBool(GiaTri("SELECT Da_nhap_truong FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
-                    Assert.Equal(2, CInt(GiaTri("SELECT Nganh_tuyen_sinh FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
-                    Assert.Equal(29, CInt(GiaTri("SELECT ID_he FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
-                    Assert.Equal(gobjUser.FullName, GiaTri("SELECT UserName_tiep_nhan FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a).ToString)
+                    Assert.True(CBool(Scalar("SELECT Da_nhap_truong FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
+                    Assert.Equal(2, CInt(Scalar("SELECT Nganh_tuyen_sinh FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
+                    Assert.Equal(29, CInt(Scalar("SELECT ID_he FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
+                    Assert.Equal(gobjUser.FullName, Scalar("SELECT UserName_tiep_nhan FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a).ToString)
 
                     ' Filters: enrolled / not enrolled.
                     frm.cboHien_thi_theo.SelectedIndex = 1
@@ -144,7 +119,7 @@ Public Class enrolmentTests
                     ChonDong(frm.grcDanhSachSinhVien, DongCua(dv, "ID_sv", a))
                     frm.cmdDelete.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("Hủy đăng kỳ học thành công"))
-                    Assert.False(CBool(GiaTri("SELECT Da_nhap_truong FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
+                    Assert.False(CBool(Scalar("SELECT Da_nhap_truong FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
                     frm.Close()
                     XoaDuLieu()
                 End Sub)
@@ -161,7 +136,7 @@ Public Class enrolmentTests
                     frm.dtpNgay_nhap_hoc.Checked = False
                     frm.cmdSave.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("Hãy nhập lại các thông tin"))
-                    Assert.False(CBool(GiaTri("SELECT Da_nhap_truong FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
+                    Assert.False(CBool(Scalar("SELECT Da_nhap_truong FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
                     ' Printing the slip needs one ticked candidate.
                     frm.cmdPrint1.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("Bạn chưa chọn sinh viên nào"))
@@ -177,7 +152,7 @@ Public Class enrolmentTests
                     Login()
                     Dim a As Integer = ThiSinh("Test In Phiếu", "T04", True)
                     Dim frm As frmGoiNhapHoc_New = MoGoiNhapHoc()
-                    Dim reports = BatBaoCao()
+                    Dim reports = CatchReports()
                     Dim dv As DataView = frm.grvDanhSachSinhVien.DataSource
                     dv(0)("Chon") = True
                     frm.cmdPrint1.PerformClick()
@@ -229,7 +204,7 @@ Public Class enrolmentTests
 
                     Dim frm As frmESS_NhapGiayToNhan = Mo("Nhập giấy tờ nhận")
                     Dim main As frmESS_Main = frm.MdiParent
-                    Dim reports = BatBaoCao()
+                    Dim reports = CatchReports()
                     frm.trvLop.FocusANode(sv.Item2)
                     Application.DoEvents()
                     Dim dvSV As DataView = frm.grvDanhSach.DataSource
@@ -239,14 +214,14 @@ Public Class enrolmentTests
                     thieu(0)("Chon") = True
                     frm.cmdSave.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("nộp thành công"))
-                    Assert.Equal(1, CInt(GiaTri("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1)))
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1)))
                     Assert.Equal(1, CType(frm.grvGiayToThieu.DataSource, DataView).Count)
 
                     ' A note on the handed-in document.
                     Dim nop As DataView = frm.grvGiayToNop.DataSource
                     nop(0)("Ghi_chu_nop") = "bản photo"
                     Goi(frm, "btnLuuGhiChu_Click")
-                    Assert.Equal("bản photo", GiaTri("SELECT Ghi_chu_nop FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1).ToString)
+                    Assert.Equal("bản photo", Scalar("SELECT Ghi_chu_nop FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1).ToString)
 
                     frm.PrintNop.PerformClick()
                     frm.cmdPrintThieu.PerformClick()
@@ -265,7 +240,7 @@ Public Class enrolmentTests
                     dvTra(0)("Da_tra") = True
                     tra.cmdSave.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("lưu trả thành công"))
-                    Assert.True(CBool(GiaTri("SELECT Da_tra FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1)))
+                    Assert.True(CBool(Scalar("SELECT Da_tra FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1)))
                     tra.cmdPrint.PerformClick()
                     ChoBaoCao(reports, 3)
                     Assert.IsType(Of rpt_GiayToTra)(reports(2))
@@ -279,7 +254,7 @@ Public Class enrolmentTests
                     CType(frm.grvGiayToNop.DataSource, DataView)(0)("Chon") = True
                     frm.cmdDelete.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("hủy thành công"))
-                    Assert.Equal(0, CInt(GiaTri("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1)))
+                    Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1)))
                     frm.Close()
                     XoaDuLieu()
                 End Sub)
@@ -292,7 +267,7 @@ Public Class enrolmentTests
                     Login()
                     Dim a As Integer = ThiSinh("Test Thiếu Giấy", "T05", True)
                     UDB.ExecuteP("INSERT INTO STU_LoaiGiayTo (Ma_giay_to, Ten_giay_to, ID_he, Nam_nhap_hoc) VALUES ('TGT3', 'Giấy test 3', 29, @p0)", Nam)
-                    Dim reports = BatBaoCao()
+                    Dim reports = CatchReports()
                     Dim frm As New frmESS_TongHopGiayTo
                     frm.Show()
                     Application.DoEvents()
@@ -318,7 +293,7 @@ Public Class enrolmentTests
                     XoaDuLieu()
                     Login()
                     Dim a As Integer = ThiSinh("Test Nộp Tiền", "T06", True)
-                    Dim reports = BatBaoCao()
+                    Dim reports = CatchReports()
                     ' No menu opens this screen; it is given the rights of the enrolment-call screen.
                     gFunctionID = "1004"
                     Dim frm As New frmESS_GoiNhapHoc_NopTien
@@ -338,13 +313,13 @@ Public Class enrolmentTests
                     Next
                     frm.cmdSave.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("đăng ký thành công"))
-                    Assert.Equal(tong, CDec(GiaTri("SELECT So_tien FROM STU_BienLaiThu WHERE ID_sv = @p0", a)))
-                    Assert.Equal(phi.Count, CInt(GiaTri("SELECT COUNT(*) FROM STU_BienLaiThuChiTiet c INNER JOIN STU_BienLaiThu b ON b.ID_bien_lai = c.ID_bien_lai WHERE b.ID_sv = @p0", a)))
+                    Assert.Equal(tong, CDec(Scalar("SELECT So_tien FROM STU_BienLaiThu WHERE ID_sv = @p0", a)))
+                    Assert.Equal(phi.Count, CInt(Scalar("SELECT COUNT(*) FROM STU_BienLaiThuChiTiet c INNER JOIN STU_BienLaiThu b ON b.ID_bien_lai = c.ID_bien_lai WHERE b.ID_sv = @p0", a)))
 
                     ' Saving again replaces the receipt.
                     ChonDong(frm.grcDanhSach, 0)
                     frm.cmdSave.PerformClick()
-                    Assert.Equal(1, CInt(GiaTri("SELECT COUNT(*) FROM STU_BienLaiThu WHERE ID_sv = @p0", a)))
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM STU_BienLaiThu WHERE ID_sv = @p0", a)))
 
                     ' The notice and the other-fees slip.
                     ChonDong(frm.grcDanhSach, 0)
@@ -367,7 +342,7 @@ Public Class enrolmentTests
                     ' Cancelling the registration removes the payment (the designer hides its button).
                     ChonDong(frm.grcDanhSach, 0)
                     Goi(frm, "cmdDelete_Click")
-                    Assert.Equal(0, CInt(GiaTri("SELECT COUNT(*) FROM STU_BienLaiThu WHERE ID_sv = @p0", a)))
+                    Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM STU_BienLaiThu WHERE ID_sv = @p0", a)))
                     frm.Close()
                     XoaDuLieu()
                 End Sub)
@@ -381,7 +356,7 @@ Public Class enrolmentTests
                     Dim a As Integer = ThiSinh("Test Chưa Phân Lớp", "T07", True)
                     Dim namHoc As String = If(Now.Month >= 9, Now.Year, Now.Year - 1) & "-" & If(Now.Month >= 9, Now.Year + 1, Now.Year)
                     UDB.ExecuteP("INSERT INTO STU_BienLaiThu (ID_sv, Hoc_ky, Nam_hoc, So_tien, Thu_chi) VALUES (@p0, 1, @p1, 1000, 1)", a, namHoc)
-                    Dim reports = BatBaoCao()
+                    Dim reports = CatchReports()
                     Dim frm As New frmDSSVNopTienChuaPhanLopTheoNam
                     frm.Show()
                     Application.DoEvents()
@@ -414,7 +389,7 @@ Public Class enrolmentTests
                     frm.txtTien_to.Text = "ZT"
                     frm.btnLapMa.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("Đã lập mã cho 1 sinh viên"))
-                    Assert.Equal("ZT0008", GiaTri("SELECT Ma_sv FROM STU_HoSoSinhVien WHERE ID_sv = @p0", b).ToString)
+                    Assert.Equal("ZT0008", Scalar("SELECT Ma_sv FROM STU_HoSoSinhVien WHERE ID_sv = @p0", b).ToString)
                     frm.Close()
                     XoaDuLieu()
                 End Sub)
@@ -436,10 +411,10 @@ Public Class enrolmentTests
                     ChonDong(frm.grcDS, 0)
                     frm.CapNhatAnh(file)
                     Assert.NotNull(frm.picAnh.Image)
-                    Assert.False(IsDBNull(GiaTri("SELECT Anh FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
+                    Assert.False(IsDBNull(Scalar("SELECT Anh FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
                     frm.btnXoaAnh.PerformClick()
                     Assert.Null(frm.picAnh.Image)
-                    Assert.True(IsDBNull(GiaTri("SELECT Anh FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
+                    Assert.True(IsDBNull(Scalar("SELECT Anh FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a)))
                     frm.Close()
                     XoaDuLieu()
                 End Sub)

@@ -156,5 +156,32 @@ Namespace Global.ESS.BLL.Bussines
             Return UDB.ExecuteP("INSERT INTO STU_QuyHocBongKetQua (ID_hb, Sotien_ngansach, Xuat_sac, Gioi, Kha, Tong_chi, Ghi_chu) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)",
                 o.ID_hb, o.Sotien_ngansach, o.XuatSac, o.Gioi, o.Kha, o.Tong_chi, o.GhiChu)
         End Function
+
+        ''' <summary>The funds of the term with their type, trade and the names of their classes.</summary>
+        Public Function Load_QuyHocBong() As DataTable
+            Return UDB.SelectTableP("SELECT q.ID_hb, q.ID_quy, COALESCE(lq.Loai_quy, '') AS Loai_quy, q.ID_nganh, COALESCE(n.Ten_nganh, '') AS Ten_nganh, q.Tu_khoa," &
+                " q.Sotien_ngansach, q.So_tien_xuat_sac, q.So_tien_gioi, q.So_tien_kha, COALESCE(q.ID_lops, '') AS ID_lops," &
+                " COALESCE((SELECT GROUP_CONCAT(l.Ten_lop ORDER BY l.Ten_lop SEPARATOR ', ') FROM STU_Lop l WHERE FIND_IN_SET(l.ID_lop, q.ID_lops) > 0), '') AS Ten_lops" &
+                " FROM STU_QuyHocBong q LEFT JOIN ACC_LoaiQuy lq ON lq.ID_quy = q.ID_quy LEFT JOIN STU_Nganh n ON n.ID_nganh = q.ID_nganh" &
+                " WHERE q.Hoc_ky = @p0 AND q.Nam_hoc = @p1 ORDER BY q.ID_hb", mHoc_ky, mNam_hoc)
+        End Function
+
+        ''' <summary>Stores a fund of the term (ID_hb 0 adds it) and its classes; returns its ID_hb.</summary>
+        Public Function Save_QuyHocBong(ByVal ID_hb As Integer, ByVal ID_quy As Integer, ByVal ID_nganh As Integer, ByVal Tu_khoa As Integer, ByVal Sotien_ngansach As Decimal,
+                                        ByVal So_tien_xuat_sac As Decimal, ByVal So_tien_gioi As Decimal, ByVal So_tien_kha As Decimal, ByVal ID_lops As String) As Integer
+            If ID_hb = 0 Then
+                ID_hb = CInt(UDB.ExecuteScalarP("INSERT INTO STU_QuyHocBong (Hoc_ky, Nam_hoc) VALUES (@p0, @p1); SELECT LAST_INSERT_ID();", mHoc_ky, mNam_hoc))
+            End If
+            UDB.ExecuteP("UPDATE STU_QuyHocBong SET ID_quy = @p1, ID_nganh = @p2, Tu_khoa = @p3, Sotien_ngansach = @p4, So_tien_xuat_sac = @p5, So_tien_gioi = @p6," &
+                " So_tien_kha = @p7, ID_lops = @p8 WHERE ID_hb = @p0", ID_hb, ID_quy, ID_nganh, Tu_khoa, Sotien_ngansach, So_tien_xuat_sac, So_tien_gioi, So_tien_kha, ID_lops)
+            UDB.ExecuteP("DELETE FROM STU_QuyHocBongPhanBo WHERE ID_hb = @p0; INSERT INTO STU_QuyHocBongPhanBo (ID_hb, ID_lop) SELECT @p0, l.ID_lop FROM STU_Lop l WHERE FIND_IN_SET(l.ID_lop, @p1) > 0", ID_hb, ID_lops)
+            Return ID_hb
+        End Function
+
+        ''' <summary>Removes a fund with its classes, its run and its result.</summary>
+        Public Sub Delete_QuyHocBong(ByVal ID_hb As Integer)
+            UDB.ExecuteP("DELETE FROM STU_QuyHocBongPhanBo WHERE ID_hb = @p0; DELETE FROM STU_DanhSachHocBong WHERE ID_phan_bo = @p0;" &
+                " DELETE FROM STU_QuyHocBongKetQua WHERE ID_hb = @p0; DELETE FROM STU_QuyHocBong WHERE ID_hb = @p0", ID_hb)
+        End Sub
     End Class
 End Namespace

@@ -117,5 +117,18 @@ Namespace Global.ESS.BLL.BLL
             Next
             Return dt
         End Function
+
+        ''' <summary>Per trade (STU_Nganh of the class): the number of students scored in the term and
+        ''' how many fall in each band (TongSV_XS, _Gioi = Tốt, _Kha, _TBK, _TB, _Yeu, _Kem).</summary>
+        Public Shared Function ThongKe_TheoNganh(ByVal Hoc_ky As Integer, ByVal Nam_hoc As String) As DataTable
+            Return UDB.SelectTableP("SELECT n.Ten_nganh, CAST(COUNT(*) AS SIGNED) AS TongSV_Nganh," &
+                " CAST(SUM(y.XL = 1) AS SIGNED) AS TongSV_XS, CAST(SUM(y.XL = 2) AS SIGNED) AS TongSV_Gioi, CAST(SUM(y.XL = 3) AS SIGNED) AS TongSV_Kha," &
+                " CAST(SUM(y.XL = 4) AS SIGNED) AS TongSV_TBK, CAST(SUM(y.XL = 5) AS SIGNED) AS TongSV_TB, CAST(SUM(y.XL = 6) AS SIGNED) AS TongSV_Yeu," &
+                " CAST(SUM(y.XL = 7) AS SIGNED) AS TongSV_Kem" &
+                " FROM (SELECT d.ID_sv, STU_XepLoaiRL(d.Diem) AS XL," &
+                "   (SELECT l.ID_nganh FROM STU_DanhSach ds JOIN STU_Lop l ON l.ID_lop = ds.ID_lop WHERE ds.ID_sv = d.ID_sv ORDER BY ds.ID_lop DESC LIMIT 1) AS ID_nganh" &
+                "   FROM MARK_DiemRenLuyen d WHERE d.Hoc_ky = @p0 AND d.Nam_hoc = @p1 AND d.Diem IS NOT NULL) y" &
+                " JOIN STU_Nganh n ON n.ID_nganh = y.ID_nganh GROUP BY n.ID_nganh, n.Ten_nganh ORDER BY n.Ten_nganh", Hoc_ky, Nam_hoc)
+        End Function
     End Class
 End Namespace
