@@ -16,18 +16,9 @@ End Class
 
 
 
-Public Class frmESS_DoiTuongHocBong
-    Inherits PendingForm
-End Class
-
-Public Class frmESS_LapDanhSachTroCapHocBong
-    Inherits PendingForm
-End Class
 
 
-Public Class frmESS_PhanLoaiHocBongTheoDoiTuong
-    Inherits PendingForm
-End Class
+
 
 
 

@@ -49,6 +49,7 @@ Public Class frmESS_DanhSachHB
                 dt.Item(i)("So_tien_hb") = so_tien * dt.Item(i)("He_so")
 
             End If
+            dt.Item(i)("So_tien_tren_thang") = dt.Item(i)("So_tien_hb") / 4
 
         Next
         ' This shows all rows again. The new amounts are only in memory until Cập nhật saves them.

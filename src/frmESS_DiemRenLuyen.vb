@@ -54,6 +54,7 @@ Public Class frmESS_DiemRenLuyen
                 Exit Sub
             End If
             grdDanhSach.EndEdit()
+            If grdDanhSach.DataSource IsNot Nothing Then BindingContext(grdDanhSach.DataSource).EndCurrentEdit()
             For Each r As DataRow In dt.Rows
                 If Not IsDBNull(r("Diem")) AndAlso (CDbl(r("Diem")) < 0 OrElse CDbl(r("Diem")) > 100) Then
                     Thongbao("Điểm rèn luyện phải là số từ 0 đến 100", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)

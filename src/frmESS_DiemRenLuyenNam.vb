@@ -60,6 +60,7 @@ Public Class frmESS_DiemRenLuyenNam
         Try
             Dim dt As DataTable = TryCast(grdDanhSach.DataSource, DataTable)
             grdDanhSach.EndEdit()
+            If grdDanhSach.DataSource IsNot Nothing Then BindingContext(grdDanhSach.DataSource).EndCurrentEdit()
             If dt Is Nothing OrElse dt.Select("Chon = True").Length = 0 Then
                 Thongbao("Bạn chưa chọn sinh viên", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                 Exit Sub

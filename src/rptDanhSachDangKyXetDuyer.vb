@@ -1,38 +1,23 @@
+Imports DevExpress.XtraPrinting
+
 Public Class rptDanhSachDangKyXetDuyer
-    Dim i As Integer = 0
+    Inherits rptDanhSachBang
 
     ''' <summary>List of applicants: one row each, in the order of the view.</summary>
     Public Sub New(ByVal dv As DataView, ByVal Tieu_de1 As String, ByVal Tieu_de2 As String)
-        InitializeComponent()
-        Me.Tieu_de_ten_truong.Text = gTieu_de_ten_truong.ToUpper
-        Me.Tieu_de_bao_cao.Text = Tieu_de1
-        Me.Tieu_de_phu.Text = Tieu_de2
-        Me.Tieu_de_noi_ky.Text = gTieu_de_noi_ki & ", ngày " & Date.Now.Day.ToString & " tháng " & Date.Now.Month.ToString & " năm " & Date.Now.Year
-        Me.Tong_so.Text = "Tổng số: " & dv.Count
-        ' Bindings take Me.DataSource as it is now, so it is set first.
+        MyBase.New(True, True, 0.35)
+        lblTieu_de.Text = Tieu_de1
+        lblTieu_de1.Text = Tieu_de2
+        lblTieu_de2.Text = "Tổng số: " & dv.Count
         Me.DataSource = dv
-        Binding()
-    End Sub
-
-    Private Sub Binding()
-        Ma_ho_so.DataBindings.Add("Text", Me.DataSource, "Ma_ho_so")
-        Ho_ten.DataBindings.Add("Text", Me.DataSource, "Ho_ten")
-        Ngay_sinh.DataBindings.Add("Text", Me.DataSource, "Ngay_sinh", "{0:dd/MM/yyyy}")
-        Gioi_tinh.DataBindings.Add("Text", Me.DataSource, "Gioi_tinh")
-        Dia_chi_tt.DataBindings.Add("Text", Me.DataSource, "Dia_chi_tt")
-        Chuyen_nganh.DataBindings.Add("Text", Me.DataSource, "Chuyen_nganh")
-        Tong_diem.DataBindings.Add("Text", Me.DataSource, "Tong_diem")
-        Dienthoai_canhan.DataBindings.Add("Text", Me.DataSource, "Dienthoai_canhan")
-        Nguoi_gioi_thieu.DataBindings.Add("Text", Me.DataSource, "Nguoi_gioi_thieu")
-    End Sub
-
-    Private Sub ReportHeader_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles ReportHeader.BeforePrint
-        i = 0
-    End Sub
-
-    ' Numbers the rows from 1.
-    Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
-        i = i + 1
-        Me.STT.Text = i
+        Cot("Mã hồ sơ", 0.75, TextAlignment.MiddleCenter, "Ma_ho_so")
+        Cot("Họ và tên", 1.5, TextAlignment.MiddleLeft, "Ho_ten")
+        Cot("Ngày sinh", 0.75, TextAlignment.MiddleCenter, "Ngay_sinh", "{0:dd/MM/yyyy}")
+        Cot("Giới tính", 0.45, TextAlignment.MiddleCenter, "Gioi_tinh")
+        Cot("Địa chỉ", 1.9, TextAlignment.MiddleLeft, "Dia_chi_tt")
+        Cot("Nghề đăng ký", 1.3, TextAlignment.MiddleLeft, "Chuyen_nganh")
+        Cot("Tổng điểm", 0.55, TextAlignment.MiddleCenter, "Tong_diem")
+        Cot("Điện thoại", 0.8, TextAlignment.MiddleCenter, "Dienthoai_canhan")
+        Cot("Người giới thiệu", 1.1, TextAlignment.MiddleLeft, "Nguoi_gioi_thieu")
     End Sub
 End Class

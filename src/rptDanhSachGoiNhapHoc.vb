@@ -1,35 +1,20 @@
+Imports DevExpress.XtraPrinting
+
 Public Class rptDanhSachGoiNhapHoc
-    Dim i As Integer = 0
+    Inherits rptDanhSachBang
 
     ''' <summary>List of enrolled students, one row each.</summary>
     Public Sub New(ByVal dv As DataView, ByVal Tieu_de1 As String)
-        InitializeComponent()
-        Me.Tieu_de_ten_truong.Text = gTieu_de_ten_truong.ToUpper
-        Me.Tieu_de_bao_cao.Text = Tieu_de1
-        Me.Tieu_de_noi_ky.Text = gTieu_de_noi_ki & ", ngày " & Date.Now.Day.ToString & " tháng " & Date.Now.Month.ToString & " năm " & Date.Now.Year
-        Me.Tong_so.Text = "Tổng số: " & dv.Count
-        ' Bindings take Me.DataSource as it is now, so it is set first.
+        MyBase.New(True, False, 0.35)
+        lblTieu_de.Text = Tieu_de1
+        lblTieu_de1.Text = "Tổng số: " & dv.Count
         Me.DataSource = dv
-        Binding()
-    End Sub
-
-    Private Sub Binding()
-        Ma_ho_so.DataBindings.Add("Text", Me.DataSource, "Ma_ho_so")
-        Ho_ten.DataBindings.Add("Text", Me.DataSource, "Ho_ten")
-        Ngay_sinh.DataBindings.Add("Text", Me.DataSource, "Ngay_sinh", "{0:dd/MM/yyyy}")
-        Gioi_tinh.DataBindings.Add("Text", Me.DataSource, "Gioi_tinh")
-        Dia_chi_tt.DataBindings.Add("Text", Me.DataSource, "Dia_chi_tt")
-        Chuyen_nganh.DataBindings.Add("Text", Me.DataSource, "Chuyen_nganh")
-        Lop.DataBindings.Add("Text", Me.DataSource, "Lop")
-    End Sub
-
-    Private Sub ReportHeader_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles ReportHeader.BeforePrint
-        i = 0
-    End Sub
-
-    ' Numbers the rows from 1.
-    Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
-        i = i + 1
-        Me.STT.Text = i
+        Cot("Mã hồ sơ", 0.75, TextAlignment.MiddleCenter, "Ma_ho_so")
+        Cot("Họ và tên", 1.5, TextAlignment.MiddleLeft, "Ho_ten")
+        Cot("Ngày sinh", 0.75, TextAlignment.MiddleCenter, "Ngay_sinh", "{0:dd/MM/yyyy}")
+        Cot("Giới tính", 0.45, TextAlignment.MiddleCenter, "Gioi_tinh")
+        Cot("Địa chỉ", 2.0, TextAlignment.MiddleLeft, "Dia_chi_tt")
+        Cot("Nghề", 1.4, TextAlignment.MiddleLeft, "Chuyen_nganh")
+        Cot("Lớp", 0.7, TextAlignment.MiddleCenter, "Lop")
     End Sub
 End Class

@@ -1,34 +1,19 @@
+Imports DevExpress.XtraPrinting
+
 Public Class rpt_ThongKeSVTheo_GV
-    Dim i As Integer = 0
+    Inherits rptDanhSachBang
 
     ''' <summary>Applicants with the teacher who referred them.</summary>
     Public Sub New(ByVal dv As DataView, ByVal Tieu_de2 As String)
-        InitializeComponent()
-        Me.Tieu_de_ten_truong.Text = gTieu_de_ten_truong.ToUpper
-        Me.Tieu_de_bao_cao.Text = "DANH SÁCH HỌC SINH THEO NGƯỜI GIỚI THIỆU"
-        Me.Tieu_de_phu.Text = Tieu_de2
-        Me.Tieu_de_noi_ky.Text = gTieu_de_noi_ki & ", ngày " & Date.Now.Day.ToString & " tháng " & Date.Now.Month.ToString & " năm " & Date.Now.Year
-        Me.Tong_so.Text = "Tổng số: " & dv.Count
-        ' Bindings take Me.DataSource as it is now, so it is set first.
+        MyBase.New(False, True, 0.35)
+        lblTieu_de.Text = "DANH SÁCH HỌC SINH THEO NGƯỜI GIỚI THIỆU"
+        lblTieu_de1.Text = Tieu_de2
+        lblTieu_de2.Text = "Tổng số: " & dv.Count
         Me.DataSource = dv
-        Binding()
-    End Sub
-
-    Private Sub Binding()
-        Ho_ten.DataBindings.Add("Text", Me.DataSource, "Ho_ten")
-        Ngay_sinh.DataBindings.Add("Text", Me.DataSource, "Ngay_sinh", "{0:dd/MM/yyyy}")
-        Gioi_tinh.DataBindings.Add("Text", Me.DataSource, "Gioi_tinh")
-        Dan_toc.DataBindings.Add("Text", Me.DataSource, "Dan_toc")
-        Nguoi_gioi_thieu.DataBindings.Add("Text", Me.DataSource, "Nguoi_gioi_thieu")
-    End Sub
-
-    Private Sub ReportHeader_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles ReportHeader.BeforePrint
-        i = 0
-    End Sub
-
-    ' Numbers the rows from 1.
-    Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
-        i = i + 1
-        Me.STT.Text = i
+        Cot("Họ và tên", 1.6, TextAlignment.MiddleLeft, "Ho_ten")
+        Cot("Ngày sinh", 0.8, TextAlignment.MiddleCenter, "Ngay_sinh", "{0:dd/MM/yyyy}")
+        Cot("Giới tính", 0.5, TextAlignment.MiddleCenter, "Gioi_tinh")
+        Cot("Dân tộc", 0.6, TextAlignment.MiddleCenter, "Dan_toc")
+        Cot("Người giới thiệu", 1.5, TextAlignment.MiddleLeft, "Nguoi_gioi_thieu")
     End Sub
 End Class

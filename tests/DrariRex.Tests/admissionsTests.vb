@@ -1,7 +1,6 @@
 Imports System.Reflection
 Imports DrariRex
 Imports ESS.Machine
-Imports DevExpress.XtraPrinting.Preview
 Imports DevExpress.XtraReports.UI
 
 ''' <summary>
@@ -10,53 +9,13 @@ Imports DevExpress.XtraReports.UI
 ''' </summary>
 Public Class admissionsTests
     ' Reports the screens showed in a preview, in order.
-    Private Shared ReadOnly Printed As New List(Of XtraReport)
+    Private Shared Printed As List(Of XtraReport)
 
-    ' Runs a test body on Gui's UI thread, answering Yes to the program's questions and closing
-    ' the report previews, recording both. Gui's own timer, which answers OK, is held meanwhile
-    ' and its other work (OnTick) done here.
-    Private Shared Sub RunAnsweringYes(ByVal body As Action)
-        Gui.Run(Sub()
-                    Printed.Clear()
-                    Dim held As List(Of Timer) = ThreadTimers()
-                    held.ForEach(Sub(x) x.Stop())
-                    If held.Count = 0 Then Throw New Exception("Gui's timer was not found")
-                    Dim t As New Timer With {.Interval = 20}
-                    AddHandler t.Tick, Sub()
-                                           For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                               If f.GetType.Name.Contains("MessageBox") Then
-                                                   Messages.Add(String.Join(" ", f.GetType.GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))))
-                                                   f.DialogResult = DialogResult.Yes
-                                                   f.Close()
-                                               ElseIf TypeOf f Is PrintPreviewFormEx Then
-                                                   Printed.Add(CType(f, PrintPreviewFormEx).Report)
-                                                   f.Close()
-                                               ElseIf Gui.OnTick IsNot Nothing Then
-                                                   Gui.OnTick(f)
-                                               End If
-                                           Next
-                                       End Sub
-                    t.Start()
-                    Try
-                        body()
-                    Finally
-                        t.Stop()
-                    End Try
-                End Sub)
-    End Sub
-
-    ' The timers running on this thread (Mono's X11 driver keeps them with the thread's queue, or
-    ' aside while the thread has none).
-    Private Shared Function ThreadTimers() As List(Of Timer)
-        Dim x11 As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11")
-        Dim all As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic
-        Dim queues As Hashtable = TryCast(x11?.GetField("MessageQueues", BindingFlags.Static Or all)?.GetValue(Nothing), Hashtable)
-        Dim timers As New List(Of Timer)
-        Dim unattached As ArrayList = TryCast(x11?.GetField("unattached_timer_list", BindingFlags.Static Or all)?.GetValue(Nothing), ArrayList)
-        If unattached IsNot Nothing Then timers.AddRange(unattached.OfType(Of Timer))
-        Dim q As Object = queues?(Threading.Thread.CurrentThread)
-        If q IsNot Nothing Then timers.AddRange(CType(q.GetType.GetField("timer_list", BindingFlags.Instance Or all).GetValue(q), ArrayList).OfType(Of Timer))
-        Return timers
+    ' Opens the main window (logged in), then keeps the reports previewed.
+    Private Shared Function OpenMain() As frmESS_Main
+        Dim main As frmESS_Main = MainTests.OpenMain()
+        Printed = CatchReports()
+        Return main
     End Function
 
     Private Shared ReadOnly Nam As String = CStr(Now.Year)
@@ -87,7 +46,7 @@ Public Class admissionsTests
         frm.cmbGiao_vien.Text = referrer
         frm.cmdSave.PerformClick()
         frm.Close()
-        Return CInt(UDB.ExecuteScalarP("SELECT MAX(ID_sv) FROM STU_HoSoSinhVien WHERE Ho_ten = @p0", name))
+        Return CInt(Scalar("SELECT MAX(ID_sv) FROM STU_HoSoSinhVien WHERE Ho_ten = @p0", name))
     End Function
 
     Private Shared Function Stamp() As String
@@ -96,8 +55,8 @@ Public Class admissionsTests
 
     <Fact>
     Public Sub ApplicantIsEnteredWithAddressAndDocumentsThenEdited()
-        RunAnsweringYes(Sub()
-                    MainTests.OpenMain()
+        Gui.Run(Sub()
+                    OpenMain()
                     Dim name As String = "Nguyễn Thị Tuyển " & Stamp()
                     Dim frm As New frmDangKyTuyenSinh(30, Nam)
                     frm.Show()
@@ -122,7 +81,7 @@ Public Class admissionsTests
                     frm.cmbXa.SelectedValue = 2
                     Assert.Equal("Phường Đa Kao, Quận 1, TP. Hồ Chí Minh", frm.txtDia_chi.Text)
                     frm.pcAnh.Image = New Bitmap(8, 8)
-                    Dim doc As Integer = CInt(UDB.ExecuteScalarP("SELECT MIN(ID_giay_to) FROM STU_LoaiGiayTo WHERE ID_he = 30 AND Nam_nhap_hoc = @p0", Nam))
+                    Dim doc As Integer = CInt(Scalar("SELECT MIN(ID_giay_to) FROM STU_LoaiGiayTo WHERE ID_he = 30 AND Nam_nhap_hoc = @p0", Nam))
                     Dim docs As DataView = CType(frm.grvGiayTo.DataSource, DataView)
                     Dim d As DataRowView = docs.Cast(Of DataRowView).Single(Function(x) CInt(x("ID_giay_to")) = doc)
                     d("Chon1") = True
@@ -138,8 +97,8 @@ Public Class admissionsTests
                     Assert.Equal("2", r("Xa_phuong_tt").ToString)
                     Assert.False(IsDBNull(r("Anh")))
                     Assert.False(CBool(r("Trung_tuyen")))
-                    Assert.Equal(1L, CLng(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_MAHOSO WHERE Ma_ho_so = @p0", code)))
-                    Assert.Equal(1L, CLng(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0 AND Ban_chinh = 1", id)))
+                    Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM STU_MAHOSO WHERE Ma_ho_so = @p0", code)))
+                    Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0 AND Ban_chinh = 1", id)))
 
                     ' Editing loads the record with its address lists and documents, and saves the change.
                     Dim edit As New frmDangKyTuyenSinh
@@ -157,14 +116,14 @@ Public Class admissionsTests
                     r = UDB.SelectTableP("SELECT Ghi_chu, Ma_ho_so FROM STU_HoSoSinhVien WHERE ID_sv = @p0", id).Rows(0)
                     Assert.Equal("Đã sửa", r("Ghi_chu"))
                     Assert.Equal(code, r("Ma_ho_so"))
-                    Assert.Equal(0L, CLng(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", id)))
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", id)))
                 End Sub)
     End Sub
 
     <Fact>
     Public Sub RegistrationListFiltersByReferrerPrintsAndDeletes()
-        RunAnsweringYes(Sub()
-                    Dim main As frmESS_Main = MainTests.OpenMain()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
                     Dim referrer As String = "Giáo viên " & Stamp()
                     Dim name As String = "Trần Văn Danh Sách " & Stamp()
                     Dim id As Integer = NewApplicant(name, referrer)
@@ -182,15 +141,15 @@ Public Class admissionsTests
                     FocusRow(frm.grcDanhSach, 0)
                     frm.cmdDelete.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("Xóa thông tin thành công"))
-                    Assert.Equal(0L, CLng(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_HoSoSinhVien WHERE ID_sv = @p0", id)))
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM STU_HoSoSinhVien WHERE ID_sv = @p0", id)))
                     Assert.Equal(0, frm.grvDanhSach.RowCount)
                 End Sub)
     End Sub
 
     <Fact>
     Public Sub ApprovalGivesDecisionNumberPrintsListsAndCancels()
-        RunAnsweringYes(Sub()
-                    Dim main As frmESS_Main = MainTests.OpenMain()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
                     Dim name As String = "Lê Thị Xét Duyệt " & Stamp()
                     Dim id As Integer = NewApplicant(name)
                     Dim frm As frmDangKyTuyenSinh_XetDuyet = CType(MainTests.OpenScreen(main, "Xét duyệt sinh viên đăng ký"), frmDangKyTuyenSinh_XetDuyet)
@@ -215,14 +174,14 @@ Public Class admissionsTests
                     approved = CType(frm.GridView1.DataSource, DataView)
                     approved.Cast(Of DataRowView).Single(Function(x) CInt(x("ID_sv")) = id)("Chon1") = True
                     frm.cmdDelete.PerformClick()
-                    Assert.False(CBool(UDB.ExecuteScalarP("SELECT Trung_tuyen FROM STU_HoSoSinhVien WHERE ID_sv = @p0", id)))
+                    Assert.False(CBool(Scalar("SELECT Trung_tuyen FROM STU_HoSoSinhVien WHERE ID_sv = @p0", id)))
                 End Sub)
     End Sub
 
     <Fact>
     Public Sub AdmissionNoticeScreenListsAdmittedApplicantsAndPrintsBlankNotices()
-        RunAnsweringYes(Sub()
-                    Dim main As frmESS_Main = MainTests.OpenMain()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
                     Dim name As String = "Phạm Văn Giấy Báo " & Stamp()
                     Dim id As Integer = NewApplicant(name)
                     UDB.ExecuteP("UPDATE STU_HoSoSinhVien SET Trung_tuyen = 1 WHERE ID_sv = @p0", id)
@@ -243,8 +202,8 @@ Public Class admissionsTests
 
     <Fact>
     Public Sub QuotaIsAddedRefusedTwicePrintedAndDeleted()
-        RunAnsweringYes(Sub()
-                    Dim main As frmESS_Main = MainTests.OpenMain()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
                     Dim frm As frm_QL_ChiTieu_TS = CType(MainTests.OpenScreen(main, "Quản lý chỉ tiêu tuyển sinh"), frm_QL_ChiTieu_TS)
                     frm.cmbNam.Text = Nam
                     Dim before As Integer = frm.grvDanhSach.RowCount
@@ -280,8 +239,8 @@ Public Class admissionsTests
 
     <Fact>
     Public Sub AdmissionsSummaryCountsEnrolledStudentsByTradeAndLevel()
-        RunAnsweringYes(Sub()
-                    MainTests.OpenMain()
+        Gui.Run(Sub()
+                    OpenMain()
                     Dim frm As New frmGoiNhapHoc_New
                     frm.Show()
                     Application.DoEvents()
@@ -289,7 +248,7 @@ Public Class admissionsTests
                     ClickItem(frm.BarButtonItem11)
                     Dim rpt As rpt_TongHopTuyenSinh = CType(Printed.Single, rpt_TongHopTuyenSinh)
                     Dim dt As DataTable = CType(rpt.DataSource, DataTable)
-                    Dim expected As Long = CLng(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_HoSoSinhVien WHERE Nam_nhap_hoc = @p0 AND Da_nhap_truong = 1", Nam))
+                    Dim expected As Long = CLng(Scalar("SELECT COUNT(*) FROM STU_HoSoSinhVien WHERE Nam_nhap_hoc = @p0 AND Da_nhap_truong = 1", Nam))
                     Assert.Equal(expected, dt.Rows.Cast(Of DataRow).Sum(Function(x) CLng(x("HSSV_TS"))))
                 End Sub)
     End Sub

@@ -264,4 +264,261 @@ Public Class scoresTests
                     Assert.Contains("Điện công nghiệp", ReportText(Reports.Last))
                 End Sub)
     End Sub
+
+    ' Runs the handler of a bar menu item of the screen, as a click on the item does.
+    Private Shared Sub ItemClick(ByVal f As Form, ByVal item As String)
+        f.GetType.GetMethod(item & "_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, Nothing})
+        Application.DoEvents()
+    End Sub
+
+    ' Marks of the term 2 of 2025-2026 for the students of CN25DCN1 and TC25DUOC1: the grades come
+    ' from the training department's programme, which has no screen here.
+    Private Shared Sub NhapDiemHocTap()
+        UDB.ExecuteP("DELETE FROM MARK_Diem WHERE ID_mon = 9001; DELETE FROM PLAN_ChuongTrinhDaoTaoChiTiet WHERE ID_mon = 9001; DELETE FROM MARK_MonHoc WHERE ID_mon = 9001;" &
+                     " INSERT INTO MARK_MonHoc (ID_mon, Ky_hieu, Ten_mon) VALUES (9001, 'TMH', 'Môn thử');" &
+                     " INSERT INTO PLAN_ChuongTrinhDaoTaoChiTiet (ID_dt, ID_mon, Ky_thu, So_hoc_trinh) VALUES (3, 9001, 2, 3), (4, 9001, 2, 3);" &
+                     " INSERT INTO MARK_Diem (ID_sv, ID_mon, Hoc_ky, Nam_hoc, ID_thanh_phan, Diem) VALUES" &
+                     " (6, 9001, 2, '2025-2026', 0, 9.5), (6, 9001, 2, '2025-2026', 1, 9), (6, 9001, 2, '2025-2026', 2, 9)," &
+                     " (7, 9001, 2, '2025-2026', 0, 7.5), (8, 9001, 2, '2025-2026', 0, 9)")
+    End Sub
+
+    <Fact>
+    Public Sub FundIsEnteredAndTheScholarshipRunPaysWithinItsBudget()
+        Gui.Run(Sub()
+                    Login("531")
+                    NhapDiemHocTap()
+                    For Each id As Object In UDB.SelectTableP("SELECT ID_hb FROM STU_QuyHocBong WHERE ID_hb <> 1").Rows.Cast(Of DataRow).Select(Function(r) r(0))
+                        Call New ESS.BLL.Bussines.QuyHocBong_Bussines().Delete_QuyHocBong(CInt(id))
+                    Next
+                    Watch()
+                    ' The fund: 11,000,000 for the two classes.
+                    Dim q As New frmESS_QuyHocBongList
+                    q.Show()
+                    Combo(q, "cmbHoc_ky").SelectedValue = 2
+                    Combo(q, "cmbNam_hoc").SelectedValue = "2025-2026"
+                    Click(q, "cmdAdd")
+                    Click(q, "cmdSave")
+                    Assert.Contains(Messages, Function(m) m.Contains("dấu đỏ"))
+                    Combo(q, "cmbID_quy").SelectedValue = 1
+                    Combo(q, "cmbID_nganh").SelectedValue = 4
+                    Ctl(q, "txtTu_khoa").Text = "2025"
+                    Ctl(q, "txtSotien_ngansach").Text = "11000000"
+                    Ctl(q, "txtSo_tien_xuat_sac").Text = "1200000"
+                    Ctl(q, "txtSo_tien_gioi").Text = "1000000"
+                    Ctl(q, "txtSo_tien_kha").Text = "800000"
+                    Dim clb As CheckedListBox = CType(Ctl(q, "clbLop"), CheckedListBox)
+                    For i As Integer = 0 To clb.Items.Count - 1
+                        clb.SetItemChecked(i, {"3", "4"}.Contains(CType(clb.Items(i), DataRowView)("ID_lop").ToString))
+                    Next
+                    Click(q, "cmdSave")
+                    Dim ID_hb As Integer = CInt(Scalar("SELECT MAX(ID_hb) FROM STU_QuyHocBong"))
+                    Assert.NotEqual(1, ID_hb)
+                    Assert.Equal({"3", "4"}, Scalar("SELECT ID_lops FROM STU_QuyHocBong WHERE ID_hb = @p0", ID_hb).ToString.Split(","c).OrderBy(Function(x) x).ToArray)
+                    q.Close()
+
+                    gFunctionID = "534"
+                    Dim f As New frmEDU_XetHocBong
+                    f.Show()
+                    Combo(f, "cmbHoc_ky").SelectedValue = 2
+                    Combo(f, "cmbNam_hoc").SelectedValue = "2025-2026"
+                    Combo(f, "cmbID_quy_hb").SelectedValue = ID_hb
+                    Application.DoEvents()
+                    Assert.Equal("11,000,000", Ctl(f, "lbTongTienPB").Text)
+                    ' A credit count that is not a number stops the run.
+                    Ctl(f, "txtSo_tc").Text = ""
+                    Click(f, "cmdProcess")
+                    Assert.Contains(Messages, Function(m) m.Contains("Số tín chỉ không hợp lệ"))
+                    Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM STU_DanhSachHocBong WHERE ID_phan_bo = @p0", ID_hb)))
+                    Ctl(f, "txtSo_tc").Text = "0"
+                    Click(f, "cmdProcess")
+                    ' Giỏi (9.4, conduct Tốt) takes 5,000,000 first; Xuất sắc (9.0, conduct 93) then
+                    ' exactly fits the 6,000,000 left; the disciplined student gets nothing.
+                    Assert.Equal(5000000, CInt(Scalar("SELECT So_tien_hoc_bong FROM STU_DanhSachHocBong WHERE ID_phan_bo = @p0 AND ID_sv = 6 AND Dat_hb = 1", ID_hb)))
+                    Assert.Equal(6000000, CInt(Scalar("SELECT So_tien_hoc_bong FROM STU_DanhSachHocBong WHERE ID_phan_bo = @p0 AND ID_sv = 8 AND Dat_hb = 1", ID_hb)))
+                    Assert.Equal(0, CInt(Scalar("SELECT ID_xep_loai_hb FROM STU_DanhSachHocBong WHERE ID_phan_bo = @p0 AND ID_sv = 7", ID_hb)))
+                    Assert.Equal(11000000, CInt(Scalar("SELECT Tong_chi FROM STU_QuyHocBongKetQua WHERE ID_hb = @p0", ID_hb)))
+                    Dim g As DataGridView = CType(Ctl(f, "grdView"), DataGridView)
+                    Assert.Equal(2, g.Rows.Count)
+                    Assert.Equal("1", Ctl(f, "lbSoXS").Text)
+                    CType(Ctl(f, "optChua_xet"), RadioButton).Checked = True
+                    Assert.Equal("Đặng Quốc Huy", g.Rows(0).Cells("Ho_ten").Value)
+                    CType(Ctl(f, "opt_DuDK"), RadioButton).Checked = True
+                    Assert.Equal(2, g.Rows.Count)
+                    Click(f, "btnPrintAll")
+                    WaitFor(Function() Reports.Count > 0)
+                    Dim txt As String = ReportText(Reports.Last)
+                    Assert.Contains("Huỳnh Ngọc Hân", txt)
+                    Assert.Contains("HỌC KỲ 2 NĂM HỌC 2025-2026", txt)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScholarshipListIsBuiltGivenAmountsAndPrinted()
+        Gui.Run(Sub()
+                    Login("535")
+                    NhapDiemHocTap()
+                    UDB.ExecuteP("DELETE FROM STU_Hoc_bong WHERE ID_sv IN (6, 7); INSERT INTO STU_Hoc_bong (ID_sv, Hoc_ky, Nam_hoc, ID_kkht, So_tien) VALUES (6, 1, '2025-2026', 4, 3000000)")
+                    Watch()
+                    Dim f As New frmESS_QuanLyHocBong
+                    f.Show()
+                    Combo(f, "cmbHoc_ky").SelectedValue = 2
+                    Combo(f, "cmbNam_hoc").SelectedValue = "2025-2026"
+                    ChonLop(f, "TreeViewLop1", 3)
+                    Click(f, "cmdAdd")
+                    Dim view As GridView = CType(Member(f, "grvDanhSach"), GridView)
+                    Dim dv As DataView = view.DataSource
+                    Dim tung As DataRowView = dv.Cast(Of DataRowView).First(Function(r) r("Ma_sv").ToString = "25CN001")
+                    Assert.Equal(9.4, CDbl(tung("TBCHT")))
+                    Assert.Equal(88.0, CDbl(tung("TBC_RL")))
+                    Assert.Equal(9.4, CDbl(tung("M9001")))
+                    Assert.Equal(9.5, CDbl(tung("T9001Thi")))
+                    Assert.Equal("Xuất sắc", tung("Xep_loai"))
+                    ' The ticked student gets the type chosen in the dialog.
+                    tung("Du_dieu_kien") = True
+                    Answer(Of frmESS_ChonLoaiHB)(Sub(d)
+                                                    CType(Ctl(d, "ComboBox1"), ComboBox).SelectedValue = 2
+                                                    Click(d, "btnCapNhatTT")
+                                                End Sub)
+                    Click(f, "btnCapNhatTT")
+                    Assert.Equal(2, CInt(Scalar("SELECT ID_kkht FROM STU_Hoc_bong WHERE ID_sv = 6 AND Hoc_ky = 2 AND Nam_hoc = '2025-2026'")))
+                    dv = view.DataSource
+                    Assert.Equal("Học bổng loại Giỏi", dv.Cast(Of DataRowView).First(Function(r) r("Ma_sv").ToString = "25CN001")("Loai_hoc_bong"))
+
+                    ' A monthly amount for the ticked student is stored as four months, for that term only.
+                    Answer(Of frmESS_DanhSachHB)(Sub(d)
+                                                    Combo(d, "cmbHoc_ky").SelectedValue = 2
+                                                    Combo(d, "cmbNam_hoc").SelectedValue = "2025-2026"
+                                                    Dim lst As DataView = CType(Member(d, "grvDanhSach"), GridView).DataSource
+                                                    lst.Cast(Of DataRowView).First(Function(r) CInt(r("ID_sv")) = 6)("Chon") = True
+                                                    Ctl(d, "TextBox1").Text = "1000000"
+                                                    Click(d, "btnAll")
+                                                    d.Close()
+                                                End Sub)
+                    Click(f, "btnGanSoTien")
+                    Assert.Equal(4000000, CInt(Scalar("SELECT So_tien FROM STU_Hoc_bong WHERE ID_sv = 6 AND Hoc_ky = 2 AND Nam_hoc = '2025-2026'")))
+                    Assert.Equal(3000000, CInt(Scalar("SELECT So_tien FROM STU_Hoc_bong WHERE ID_sv = 6 AND Hoc_ky = 1 AND Nam_hoc = '2025-2026'")))
+
+                    ItemClick(f, "btnTongHopToanTruong")
+                    WaitFor(Function() Reports.Count > 0)
+                    Assert.Contains("Võ Thanh Tùng", ReportText(Reports.Last))
+                    ItemClick(f, "btnTonghop")
+                    WaitFor(Function() Reports.Count > 1)
+                    Dim khoa As DataRowView = CType(Reports.Last.DataSource, DataView).Cast(Of DataRowView).First(Function(r) r("Ten_khoa").ToString = "Khoa Điện - Điện tử")
+                    Assert.Equal(1, CInt(khoa("Gioi")))
+                    ItemClick(f, "btnTongHopKhoa")
+                    WaitFor(Function() Reports.Count > 2)
+                    Assert.Contains("Khoa Dược", ReportText(Reports.Last))
+
+                    ' Removing the ticked student takes his scholarship of the term away.
+                    dv = view.DataSource
+                    dv.Cast(Of DataRowView).First(Function(r) r("Ma_sv").ToString = "25CN001")("Du_dieu_kien") = True
+                    Click(f, "btnRemove")
+                    Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM STU_Hoc_bong WHERE ID_sv = 6 AND Hoc_ky = 2 AND Nam_hoc = '2025-2026'")))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AllowanceListIsMadeForAGroupAndItsAmountsSet()
+        Gui.Run(Sub()
+                    Login("522")
+                    UDB.ExecuteP("DELETE FROM STU_Hoc_bong WHERE ID_sv = 5")
+                    Watch()
+                    ' The student's allowance group, on the scholarship-group screen.
+                    Dim tc As New frmESS_DoiTuongHocBong
+                    tc.Show()
+                    ChonLop(tc, "trvLop", 2)
+                    Combo(tc, "cmbDoi_tuong_hb").SelectedValue = 1
+                    Dim dv As DataView = CType(Member(tc, "grvDanhSach"), GridView).DataSource
+                    dv.Table.Select("ID_sv = 5")(0)("Chon") = True
+                    Click(tc, "cmdSave")
+                    Assert.Equal(1, CInt(Scalar("SELECT ID_doi_tuong_TC FROM STU_HoSoSinhVien WHERE ID_sv = 5")))
+                    tc.Close()
+
+                    gFunctionID = "533"
+                    Dim f As New frmESS_LapDanhSachTroCapHocBong
+                    f.Show()
+                    Combo(f, "cmbHoc_ky").SelectedValue = 1
+                    Combo(f, "cmbNam_hoc").SelectedValue = "2026-2027"
+                    ChonLop(f, "trvLop", 2)
+                    Click(f, "cmdSave")
+                    Assert.Contains(Messages, Function(m) m.Contains("chưa chọn sinh viên"))
+                    Dim dt As DataTable = CType(Ctl(f, "grdDanhSach"), DataGridView).DataSource
+                    dt.Select("ID_sv = 5")(0)("Chon") = True
+                    Click(f, "cmdSave")
+                    Assert.Equal(7, CInt(Scalar("SELECT ID_kkht FROM STU_Hoc_bong WHERE ID_sv = 5 AND Hoc_ky = 1 AND Nam_hoc = '2026-2027'")))
+                    dt = CType(Ctl(f, "grdDanhSach"), DataGridView).DataSource
+                    Assert.True(CBool(dt.Select("ID_sv = 5")(0)("Da_lap")))
+
+                    ' The amount screen computes the group's fixed allowance and stores it.
+                    Answer(Of frmESS_DanhSachHB)(Sub(d)
+                                                    Combo(d, "cmbHoc_ky").SelectedValue = 1
+                                                    Combo(d, "cmbNam_hoc").SelectedValue = "2026-2027"
+                                                    Dim lst As DataView = CType(Member(d, "grvDanhSach"), GridView).DataSource
+                                                    lst.Cast(Of DataRowView).First(Function(r) CInt(r("ID_sv")) = 5)("Chon") = True
+                                                    Click(d, "btnAuto")
+                                                    Click(d, "btnCapNhat")
+                                                    d.Close()
+                                                End Sub)
+                    Click(f, "cmdGanSoTien")
+                    Assert.Equal(140000, CInt(Scalar("SELECT So_tien FROM STU_Hoc_bong WHERE ID_sv = 5 AND Hoc_ky = 1 AND Nam_hoc = '2026-2027'")))
+                    Assert.Equal("Trợ cấp xã hội - mồ côi", Scalar("SELECT Ghi_chu FROM STU_Hoc_bong WHERE ID_sv = 5 AND Hoc_ky = 1 AND Nam_hoc = '2026-2027'"))
+
+                    dt = CType(Ctl(f, "grdDanhSach"), DataGridView).DataSource
+                    dt.Select("ID_sv = 5")(0)("Chon") = True
+                    Click(f, "cmdDelete")
+                    Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM STU_Hoc_bong WHERE ID_sv = 5")))
+                    f.Close()
+
+                    ' The benefit of each group is kept in the group catalogue.
+                    gFunctionID = "523"
+                    Dim pl As New frmESS_PhanLoaiHocBongTheoDoiTuong
+                    pl.Show()
+                    Assert.Equal("frmESS_PhanLoaiHocBongTheoDoiTuong", pl.Name)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CreditClassConductIsEntered()
+        Gui.Run(Sub()
+                    Login("112316")
+                    UDB.ExecuteP("DELETE FROM STU_LopTinChi_SinhVien WHERE ID_lop_tc IN (SELECT ID_lop_tc FROM STU_LopTinChi WHERE Ten_lop_tc = 'TLTC1'); DELETE FROM STU_LopTinChi WHERE Ten_lop_tc = 'TLTC1'; DELETE FROM MARK_DiemRenLuyen WHERE ID_sv = 4 AND Nam_hoc = '2026-2027';" &
+                                 " INSERT INTO STU_LopTinChi (Ten_lop_tc, Ten_mon_hoc, Hoc_ky, Nam_hoc) VALUES ('TLTC1', 'Môn thử', 2, '2026-2027');" &
+                                 " INSERT INTO STU_LopTinChi_SinhVien (ID_lop_tc, ID_sv) SELECT ID_lop_tc, 4 FROM STU_LopTinChi WHERE Ten_lop_tc = 'TLTC1'")
+                    Watch()
+                    Dim f As New frmESS_DiemRenLuyenLopTinChi
+                    f.Show()
+                    Combo(f, "cmbHoc_ky").SelectedValue = 2
+                    Combo(f, "cmbNam_hoc").SelectedValue = "2026-2027"
+                    Combo(f, "cmbLop_tc").SelectedValue = CInt(Scalar("SELECT ID_lop_tc FROM STU_LopTinChi WHERE Ten_lop_tc = 'TLTC1'"))
+                    NhapDiem(f, "26TC001", "-5")
+                    Click(f, "cmdSave")
+                    Assert.Contains(Messages, Function(m) m.Contains("từ 0 đến 100"))
+                    NhapDiem(f, "26TC001", "77")
+                    Click(f, "cmdSave")
+                    Assert.Equal(77.0, CDbl(Scalar("SELECT Diem FROM MARK_DiemRenLuyen WHERE ID_sv = 4 AND Hoc_ky = 2 AND Nam_hoc = '2026-2027'")))
+                    Dim dt As DataTable = CType(Ctl(f, "grdDanhSach"), DataGridView).DataSource
+                    Assert.Equal("Khá", dt.Rows(0)("Xep_loai"))
+                    UDB.ExecuteP("DELETE FROM STU_LopTinChi_SinhVien WHERE ID_lop_tc IN (SELECT ID_lop_tc FROM STU_LopTinChi WHERE Ten_lop_tc = 'TLTC1'); DELETE FROM STU_LopTinChi WHERE Ten_lop_tc = 'TLTC1'")
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AreaScreensOpenFromTheMainMenu()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = MainTests.OpenMain()
+                    Assert.IsType(Of frmESS_DiemRenLuyen)(MainTests.OpenScreen(main, "Điểm rèn luyện sinh viên"))
+                    Assert.IsType(Of frmESS_DiemRenLuyenLopTinChi)(MainTests.OpenScreen(main, "Nhập điểm rèn luyện lớp tín chỉ"))
+                    Assert.IsType(Of frmESS_DiemRenLuyenKy)(MainTests.OpenScreen(main, "Điểm rèn luyện kỳ"))
+                    Assert.IsType(Of frmESS_DiemRenLuyenNam)(MainTests.OpenScreen(main, "Điểm rèn luyện năm"))
+                    Assert.IsType(Of frmESS_DiemRenLuyenToanKhoa)(MainTests.OpenScreen(main, "Điểm rèn luyện toàn khóa"))
+                    Assert.IsType(Of frmESS_DoiTuongHocBong)(MainTests.OpenScreen(main, "Quản lý đối tượng hưởng học bổng"))
+                    Assert.IsType(Of frmESS_PhanLoaiHocBongTheoDoiTuong)(MainTests.OpenScreen(main, "Phân loại hưởng học bổng"))
+                    Assert.IsType(Of frmESS_QuyHocBongList)(MainTests.OpenScreen(main, "Quỹ học bổng"))
+                    Assert.IsType(Of frmESS_LapDanhSachTroCapHocBong)(MainTests.OpenScreen(main, "Lập danh sách trợ cấp học bổng"))
+                    Assert.IsType(Of frmEDU_XetHocBong)(MainTests.OpenScreen(main, "Xét học bổng"))
+                    Assert.IsType(Of frmESS_QuanLyHocBong)(MainTests.OpenScreen(main, "Quản lý học bổng"))
+                    Assert.IsType(Of frmESS_ThongKeHTRenLuyen)(MainTests.OpenScreen(main, "Thống kê hạnh kiểm rèn luyện"))
+                    Assert.Empty(Messages)
+                End Sub)
+    End Sub
 End Class

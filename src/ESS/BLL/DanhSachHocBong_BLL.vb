@@ -115,6 +115,48 @@ Namespace Global.ESS.BLL.BLL
             Return If(o Is Nothing OrElse IsDBNull(o), "", o.ToString)
         End Function
     End Class
+    ''' <summary>The allowance list of a term (menu 533): the students of some classes who belong to an
+    ''' allowance group (STU_HoSoSinhVien.ID_doi_tuong_TC) get the allowance (STU_KKHT 7) in STU_Hoc_bong,
+    ''' whose amounts are then set on the amount screen (frmESS_DanhSachHB).</summary>
+    Public Class TroCapHocBong_BLL
+        Public Const ID_kkht_TroCap As Integer = 7
+        Private mID_lops As String = "0"
+        Private mHoc_ky As Integer
+        Private mNam_hoc As String = ""
+
+        Public Sub New(ByVal dsID_lop As String, ByVal Hoc_ky As Integer, ByVal Nam_hoc As String)
+            If dsID_lop IsNot Nothing AndAlso dsID_lop.Trim <> "" Then mID_lops = dsID_lop
+            mHoc_ky = Hoc_ky
+            mNam_hoc = Nam_hoc
+        End Sub
+
+        ''' <summary>The students of the classes with an allowance group; Da_lap tells whether they are
+        ''' already on the term's list, Chon (False) is for ticking.</summary>
+        Public Function DanhSach() As DataTable
+            Dim dt As DataTable = UDB.SelectTableP("SELECT hs.ID_sv, hs.Ma_sv, hs.Ho_ten, hs.Ngay_sinh, l.Ten_lop, d.Ten_dt_hb," &
+                " EXISTS (SELECT 1 FROM STU_Hoc_bong hb WHERE hb.ID_sv = hs.ID_sv AND hb.Hoc_ky = @p1 AND hb.Nam_hoc = @p2 AND hb.ID_kkht = @p3) AS Da_lap" &
+                " FROM STU_DanhSach ds JOIN STU_HoSoSinhVien hs ON hs.ID_sv = ds.ID_sv JOIN STU_Lop l ON l.ID_lop = ds.ID_lop" &
+                " JOIN STU_DoiTuongHocBong d ON d.ID_dt_hb = hs.ID_doi_tuong_TC" &
+                " WHERE FIND_IN_SET(ds.ID_lop, REPLACE(@p0, ' ', '')) > 0" &
+                " ORDER BY l.Ten_lop, SUBSTRING_INDEX(TRIM(hs.Ho_ten), ' ', -1), hs.Ho_ten", mID_lops, mHoc_ky, mNam_hoc, ID_kkht_TroCap)
+            KyLuat_BLL.ToBoolean(dt, "Da_lap")
+            dt.Columns.Add("Chon", GetType(Boolean))
+            For Each r As DataRow In dt.Rows
+                r("Chon") = False
+            Next
+            Return dt
+        End Function
+
+        ''' <summary>Puts the student on the term's allowance list (a scholarship of another kind of the
+        ''' term is left as it is).</summary>
+        Public Sub Them(ByVal ID_sv As Integer)
+            UDB.ExecuteP("INSERT IGNORE INTO STU_Hoc_bong (ID_sv, Hoc_ky, Nam_hoc, ID_kkht, Phan_tram_huong) VALUES (@p0, @p1, @p2, @p3, 100)", ID_sv, mHoc_ky, mNam_hoc, ID_kkht_TroCap)
+        End Sub
+
+        Public Sub Xoa(ByVal ID_sv As Integer)
+            UDB.ExecuteP("DELETE FROM STU_Hoc_bong WHERE ID_sv = @p0 AND Hoc_ky = @p1 AND Nam_hoc = @p2 AND ID_kkht = @p3", ID_sv, mHoc_ky, mNam_hoc, ID_kkht_TroCap)
+        End Sub
+    End Class
 End Namespace
 
 Namespace Global.ESS.BLL.Bussines
