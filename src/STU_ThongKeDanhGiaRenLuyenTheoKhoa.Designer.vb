@@ -766,56 +766,56 @@ Partial Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         'STongTT
         '
         Me.STongTT.Name = "STongTT"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STongTT.Summary = XrSummary3
         Me.STongTT.Weight = 0.5270695840938796R
         '
         'SXSTT
         '
         Me.SXSTT.Name = "SXSTT"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SXSTT.Summary = XrSummary5
         Me.SXSTT.Weight = 0.47185604680590776R
         '
         'STotTT
         '
         Me.STotTT.Name = "STotTT"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STotTT.Summary = XrSummary7
         Me.STotTT.Weight = 0.33465312123310664R
         '
         'SKhaTT
         '
         Me.SKhaTT.Name = "SKhaTT"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SKhaTT.Summary = XrSummary9
         Me.SKhaTT.Weight = 0.366408069354422R
         '
         'STBKTT
         '
         Me.STBKTT.Name = "STBKTT"
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STBKTT.Summary = XrSummary11
         Me.STBKTT.Weight = 0.4426201459938861R
         '
         'STBTT
         '
         Me.STBTT.Name = "STBTT"
-        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STBTT.Summary = XrSummary13
         Me.STBTT.Weight = 0.41967549375868046R
         '
         'SYeuTT
         '
         Me.SYeuTT.Name = "SYeuTT"
-        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SYeuTT.Summary = XrSummary15
         Me.SYeuTT.Weight = 0.41246700889783083R
         '
         'SKemTT
         '
         Me.SKemTT.Name = "SKemTT"
-        XrSummary17.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary17.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SKemTT.Summary = XrSummary17
         Me.SKemTT.Weight = 0.3908961151928487R
         '
@@ -835,7 +835,7 @@ Partial Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PXSTT.Name = "PXSTT"
         XrSummary19.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary19.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary19.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PXSTT.Summary = XrSummary19
         Me.PXSTT.Weight = 0.47185587918231775R
         '
@@ -843,7 +843,7 @@ Partial Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PTotTT.Name = "PTotTT"
         XrSummary21.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary21.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary21.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PTotTT.Summary = XrSummary21
         Me.PTotTT.Weight = 0.33465312123310664R
         '
@@ -851,7 +851,7 @@ Partial Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PKhaTT.Name = "PKhaTT"
         XrSummary23.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary23.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary23.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PKhaTT.Summary = XrSummary23
         Me.PKhaTT.Weight = 0.366408069354422R
         '
@@ -859,7 +859,7 @@ Partial Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PTBKTT.Name = "PTBKTT"
         XrSummary25.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary25.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary25.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PTBKTT.Summary = XrSummary25
         Me.PTBKTT.Weight = 0.4426201459938861R
         '
@@ -867,7 +867,7 @@ Partial Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PTBTT.Name = "PTBTT"
         XrSummary27.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary27.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary27.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PTBTT.Summary = XrSummary27
         Me.PTBTT.Weight = 0.4196758290058603R
         '
@@ -875,7 +875,7 @@ Partial Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PYeuTT.Name = "PYeuTT"
         XrSummary29.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary29.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary29.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PYeuTT.Summary = XrSummary29
         Me.PYeuTT.Weight = 0.412466673650651R
         '
@@ -883,7 +883,7 @@ Partial Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PKemTT.Name = "PKemTT"
         XrSummary31.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary31.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary31.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PKemTT.Summary = XrSummary31
         Me.PKemTT.Weight = 0.3908961990046437R
         '

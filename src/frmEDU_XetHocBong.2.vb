@@ -333,9 +333,6 @@ Partial Public Class frmEDU_XetHocBong
 
             If Not Loader Then Exit Sub
             If cmbID_quy_hb.SelectedValue Is Nothing Then Exit Sub
-            ' Prefixing "0" lets an empty box read as 0. Example: "10" and "" give 10. This uses
-            ' txtSo_sv from before it is updated below.
-            txtSoxuat_con.Text = CInt("0" + txtTong_soxuat.Text) - CInt("0" + txtSo_sv.Text)
 
             If Not dtDaXet Is Nothing Then
                 txtSo_sv.Text = dtDaXet.Rows.Count
@@ -356,6 +353,8 @@ Partial Public Class frmEDU_XetHocBong
                 lblNum_sv.Text = 0
                 grdView.DataSource = Nothing
             End If
+            ' Prefixing "0" lets an empty box read as 0. Example: "10" and "" give 10.
+            txtSoxuat_con.Text = CInt("0" + txtTong_soxuat.Text) - CInt("0" + txtSo_sv.Text)
 
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -368,7 +367,6 @@ Partial Public Class frmEDU_XetHocBong
 
             If Not Loader Then Exit Sub
             If cmbID_quy_hb.SelectedValue Is Nothing Then Exit Sub
-            txtSoxuat_con.Text = CInt("0" + txtTong_soxuat.Text) - CInt("0" + txtSo_sv.Text)
 
             If Not dtDuDK Is Nothing Then
                 txtSo_sv.Text = dtDuDK.Rows.Count
@@ -387,6 +385,7 @@ Partial Public Class frmEDU_XetHocBong
                 lblNum_sv.Text = 0
                 grdView.DataSource = Nothing
             End If
+            txtSoxuat_con.Text = CInt("0" + txtTong_soxuat.Text) - CInt("0" + txtSo_sv.Text)
 
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)

@@ -64,6 +64,7 @@ Partial Public Class frmEDU_XetHocBong
         'Xu ly Quyen truy cap
         SetQuyenTruyCap(cmdProcess, Nothing, Nothing, cmdXoa)
         Loader = True
+        cmbID_he_SelectedIndexChanged(sender, e)
         cmdExport.Visible = True
     End Sub
     Private Sub frmESS_XetHocBong_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint

@@ -6,15 +6,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>Conduct scores and scholarships (issue 10).</summary>
 Public Class scoresTests
-    Private Shared Sub Login(ByVal functionID As String)
-        Dim frm As New frmESS_Login
-        frm.Show()
-        Ctl(frm, "txtUserName").Text = "admin"
-        Ctl(frm, "txtPassword").Text = "admin"
-        frm.cmdLogin.PerformClick()
-        gFunctionID = functionID
-    End Sub
-
     Private Shared Sub Click(ByVal f As Form, ByVal name As String)
         CType(Ctl(f, name), Button).PerformClick()
         Application.DoEvents()
@@ -24,14 +15,6 @@ Public Class scoresTests
             Throw New Exception("dialog: " & ex.ToString, ex)
         End If
     End Sub
-
-    Private Shared Function Combo(ByVal f As Form, ByVal name As String) As ComboBox
-        Return CType(Ctl(f, name), ComboBox)
-    End Function
-
-    Private Shared Function Scalar(ByVal sql As String, ByVal ParamArray p() As Object) As Object
-        Return UDB.ExecuteScalarP(sql, p)
-    End Function
 
     ' A Friend member of a screen (its grid views are not controls).
     Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
