@@ -1,20 +1,21 @@
+Imports DevExpress.XtraPrinting
+
 Public Class STU_DiemRenLuyenKy
+    Inherits rptDanhSachBang
 
     Public Sub New(ByVal dv As DataView, ByVal Hoc_ky As String, ByVal Nam_hoc As String)
-        InitializeComponent()
+        MyBase.New(False, False, 0.4)
+        lblTieu_de.Text = "BẢNG TỔNG HỢP ĐIỂM RÈN LUYỆN THEO KỲ"
+        lblTieu_de1.Text = "Học kỳ " & Hoc_ky & " - Năm học " & Nam_hoc
+        Tieu_de_chuc_danh.Text = gTieu_de_chuc_danh1
+        Tieu_de_nguoi_ky.Text = gTieu_de_nguoi_ki1
         Me.DataSource = dv
-        Tieu_de_phu.Text = "Học kỳ " & Hoc_ky & " - Năm học " & Nam_hoc
-        Tieu_de_ten_bo.Text = gTieu_de_ten_bo
-        Tieu_de_ten_truong.Text = gTieu_de_ten_truong
-        Tieu_de_noi_ky.Text = gTieu_de_noi_ki & ", ngày " & Date.Now.ToString("dd") & " tháng " & Date.Now.ToString("MM") & " năm " & Date.Now.Year
-        Tieu_de_chuc_danh1.Text = gTieu_de_chuc_danh1
-        Tieu_de_nguoi_ki1.Text = gTieu_de_nguoi_ki1
-        Ma_sv.DataBindings.Add("Text", Me.DataSource, "Ma_sv")
-        Ho_ten.DataBindings.Add("Text", Me.DataSource, "Ho_ten")
-        Ngay_sinh.DataBindings.Add("Text", Me.DataSource, "Ngay_sinh", "{0:dd/MM/yyyy}")
-        Ten_lop.DataBindings.Add("Text", Me.DataSource, "Ten_lop")
-        Tong_diem.DataBindings.Add("Text", Me.DataSource, "Tong_diem")
-        Diem_quy_doi.DataBindings.Add("Text", Me.DataSource, "Diem_quy_doi")
-        Xep_loai.DataBindings.Add("Text", Me.DataSource, "Xep_loai")
+        Cot("Mã SV", 1.0, TextAlignment.MiddleCenter, "Ma_sv")
+        Cot("Họ tên", 2.2, TextAlignment.MiddleLeft, "Ho_ten")
+        Cot("Ngày sinh", 1.0, TextAlignment.MiddleCenter, "Ngay_sinh", "{0:dd/MM/yyyy}")
+        Cot("Lớp", 1.0, TextAlignment.MiddleCenter, "Ten_lop")
+        Cot("Tổng điểm", 0.8, TextAlignment.MiddleCenter, "Tong_diem")
+        Cot("Điểm quy đổi", 0.8, TextAlignment.MiddleCenter, "Diem_quy_doi")
+        Cot("Xếp loại", 1.2, TextAlignment.MiddleCenter, "Xep_loai")
     End Sub
 End Class

@@ -16,11 +16,6 @@ Public Class frmESS_DiemRenLuyen
         Loader = True
     End Sub
 
-    Private Sub frmESS_DiemRenLuyen_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim brush As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
-    End Sub
-
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
         If trvLop.ID_lop_list IsNot Nothing Then ID_lops = trvLop.ID_lop_list
         LoadData()
@@ -47,31 +42,6 @@ Public Class frmESS_DiemRenLuyen
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
-        Try
-            Dim dt As DataTable = TryCast(grdDanhSach.DataSource, DataTable)
-            If dt Is Nothing OrElse dt.Rows.Count = 0 Then
-                Thongbao("Bạn chưa chọn lớp", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-                Exit Sub
-            End If
-            grdDanhSach.EndEdit()
-            If grdDanhSach.DataSource IsNot Nothing Then BindingContext(grdDanhSach.DataSource).EndCurrentEdit()
-            For Each r As DataRow In dt.Rows
-                If Not IsDBNull(r("Diem")) AndAlso (CDbl(r("Diem")) < 0 OrElse CDbl(r("Diem")) > 100) Then
-                    Thongbao("Điểm rèn luyện phải là số từ 0 đến 100", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-                    Exit Sub
-                End If
-            Next
-            For Each r As DataRow In dt.Rows
-                If r.RowState = DataRowState.Modified Then DiemRenLuyen_BLL.Save_DiemRenLuyen(CInt(r("ID_sv")), CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text, r("Diem"))
-            Next
-            Thongbao("Đã lưu điểm rèn luyện", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-            LoadData()
-        Catch ex As Exception
-            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-        End Try
-    End Sub
-
-    Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Me.Close()
+        If LuuDiemRenLuyen("Bạn chưa chọn lớp") Then LoadData()
     End Sub
 End Class

@@ -15,11 +15,6 @@ Public Class frmESS_DiemRenLuyenLopTinChi
         LoadLop()
     End Sub
 
-    Private Sub frmESS_DiemRenLuyenLopTinChi_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim brush As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
-    End Sub
-
     ' The credit classes of the term.
     Private Sub LoadLop()
         Loader = False
@@ -58,31 +53,6 @@ Public Class frmESS_DiemRenLuyenLopTinChi
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
-        Try
-            Dim dt As DataTable = TryCast(grdDanhSach.DataSource, DataTable)
-            If dt Is Nothing OrElse dt.Rows.Count = 0 Then
-                Thongbao("Bạn chưa chọn lớp tín chỉ", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-                Exit Sub
-            End If
-            grdDanhSach.EndEdit()
-            If grdDanhSach.DataSource IsNot Nothing Then BindingContext(grdDanhSach.DataSource).EndCurrentEdit()
-            For Each r As DataRow In dt.Rows
-                If Not IsDBNull(r("Diem")) AndAlso (CDbl(r("Diem")) < 0 OrElse CDbl(r("Diem")) > 100) Then
-                    Thongbao("Điểm rèn luyện phải là số từ 0 đến 100", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-                    Exit Sub
-                End If
-            Next
-            For Each r As DataRow In dt.Rows
-                If r.RowState = DataRowState.Modified Then DiemRenLuyen_BLL.Save_DiemRenLuyen(CInt(r("ID_sv")), CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text, r("Diem"))
-            Next
-            Thongbao("Đã lưu điểm rèn luyện", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-            LoadData()
-        Catch ex As Exception
-            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-        End Try
-    End Sub
-
-    Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Me.Close()
+        If LuuDiemRenLuyen("Bạn chưa chọn lớp tín chỉ") Then LoadData()
     End Sub
 End Class

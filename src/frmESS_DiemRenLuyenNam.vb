@@ -12,11 +12,6 @@ Public Class frmESS_DiemRenLuyenNam
         trvLop.Load_TreeView()
     End Sub
 
-    Private Sub frmESS_DiemRenLuyenNam_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim brush As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
-    End Sub
-
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
         If trvLop.ID_lop_list IsNot Nothing Then ID_lops = trvLop.ID_lop_list
     End Sub
@@ -71,9 +66,5 @@ Public Class frmESS_DiemRenLuyenNam
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
-    End Sub
-
-    Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Me.Close()
     End Sub
 End Class

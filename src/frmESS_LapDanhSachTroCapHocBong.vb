@@ -16,11 +16,6 @@ Public Class frmESS_LapDanhSachTroCapHocBong
         Loader = True
     End Sub
 
-    Private Sub frmESS_LapDanhSachTroCapHocBong_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim brush As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
-    End Sub
-
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
         If trvLop.ID_lop_list IsNot Nothing Then ID_lops = trvLop.ID_lop_list
         LoadData()
@@ -88,9 +83,5 @@ Public Class frmESS_LapDanhSachTroCapHocBong
     Private Sub cmdGanSoTien_Click(sender As Object, e As EventArgs) Handles cmdGanSoTien.Click
         Dim f As New frmESS_DanhSachHB()
         f.ShowDialog()
-    End Sub
-
-    Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Me.Close()
     End Sub
 End Class

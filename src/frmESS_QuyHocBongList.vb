@@ -25,11 +25,6 @@ Public Class frmESS_QuyHocBongList
         LoadData()
     End Sub
 
-    Private Sub frmESS_QuyHocBongList_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim brush As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
-    End Sub
-
     Private Sub cmbHoc_ky_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbHoc_ky.SelectedIndexChanged, cmbNam_hoc.SelectedIndexChanged
         If Loader Then LoadData()
     End Sub
@@ -125,9 +120,5 @@ Public Class frmESS_QuyHocBongList
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
-    End Sub
-
-    Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Me.Close()
     End Sub
 End Class

@@ -8,11 +8,6 @@ Public Class frmESS_ThongKeHTRenLuyen
         Add_Namhoc(cmbNam_hoc)
     End Sub
 
-    Private Sub frmESS_ThongKeHTRenLuyen_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim brush As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
-    End Sub
-
     Private Sub cmdTongHop_Click(sender As Object, e As EventArgs) Handles cmdTongHop.Click
         Try
             grdDanhSach.DataSource = DiemRenLuyen_BLL.ThongKe_TheoNganh(CInt(cmbHoc_ky.SelectedValue), cmbNam_hoc.Text)
@@ -33,9 +28,5 @@ Public Class frmESS_ThongKeHTRenLuyen
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
-    End Sub
-
-    Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Me.Close()
     End Sub
 End Class

@@ -6,14 +6,10 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>Conduct scores and scholarships (issue 10).</summary>
 Public Class scoresTests
+    ' Gui.Click, then the error of a dialog or screen that failed meanwhile.
     Private Shared Sub Click(ByVal f As Form, ByVal name As String)
-        CType(Ctl(f, name), Button).PerformClick()
-        Application.DoEvents()
-        If Failure IsNot Nothing Then
-            Dim ex As Exception = Failure
-            Failure = Nothing
-            Throw New Exception("dialog: " & ex.ToString, ex)
-        End If
+        Gui.Click(f, name)
+        If Failure IsNot Nothing Then Throw New Exception("screen: " & Failure.ToString, Failure)
     End Sub
 
     ' A Friend member of a screen (its grid views are not controls).
@@ -42,33 +38,27 @@ Public Class scoresTests
     Private Shared Sub Answer(Of T As Form)(ByVal steps As Action(Of T))
         Dialogs(GetType(T)) = Sub(f) steps(CType(f, T))
     End Sub
+    ' Previews are caught (Gui.CatchReports) and each dialog of a type given to Answer answered once.
     Private Shared Sub Watch()
-        Reports.Clear()
         Dialogs.Clear()
         Failure = Nothing
-        Gui.Answer = DialogResult.Yes
         RemoveHandler Application.ThreadException, AddressOf OnThreadException
         AddHandler Application.ThreadException, AddressOf OnThreadException
-        Dim seen As New HashSet(Of Form)
+        Reports = CatchReports()
+        Dim previews As Action(Of Form) = Gui.OnTick
         Gui.OnTick = Sub(f)
-                         If Not f.Visible OrElse seen.Contains(f) Then Return
-                         If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx Then
-                             seen.Add(f)
-                             Reports.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
-                             f.Close()
-                         ElseIf Dialogs.ContainsKey(f.GetType) Then
-                             seen.Add(f)
-                             Dim act As Action(Of Form) = Dialogs(f.GetType)
-                             Dialogs.Remove(f.GetType)
-                             f.BeginInvoke(Sub()
-                                               Try
-                                                   act(f)
-                                               Catch ex As Exception
-                                                   Failure = ex
-                                                   f.Close()
-                                               End Try
-                                           End Sub)
-                         End If
+                         previews(f)
+                         If Not f.Visible OrElse Not Dialogs.ContainsKey(f.GetType) Then Return
+                         Dim act As Action(Of Form) = Dialogs(f.GetType)
+                         Dialogs.Remove(f.GetType)
+                         f.BeginInvoke(Sub()
+                                           Try
+                                               act(f)
+                                           Catch ex As Exception
+                                               Failure = ex
+                                               f.Close()
+                                           End Try
+                                       End Sub)
                      End Sub
     End Sub
 
@@ -81,12 +71,6 @@ Public Class scoresTests
         Dim t As Date = Now.AddSeconds(10)
         While Not cond() AndAlso Now < t AndAlso Failure Is Nothing
             Application.DoEvents()
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx AndAlso f.Visible AndAlso Not Reports.Contains(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report) Then
-                    Reports.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
-                    f.Close()
-                End If
-            Next
             Threading.Thread.Sleep(20)
         End While
         If Failure IsNot Nothing Then Throw New Exception("screen: " & Failure.ToString, Failure)
