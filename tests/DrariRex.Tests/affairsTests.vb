@@ -7,35 +7,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' <summary>Student affairs: rewards, discipline, dorms, beneficiaries, military service,
 ''' activities, study stops, loans (issue 9).</summary>
 Public Class affairsTests
-    Private Shared Sub Click(ByVal f As Form, ByVal name As String)
-        CType(Ctl(f, name), Button).PerformClick()
-        Application.DoEvents()
-        If Failure IsNot Nothing Then
-            Dim ex As Exception = Failure
-            Failure = Nothing
-            Throw New Exception("dialog: " & ex.ToString, ex)
-        End If
-    End Sub
-
-    ' A Friend member of a screen (its grid views are not controls).
-    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
-        Return o.GetType.GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
-    End Function
-
-    ' Selects the class in the screen's class tree, as a click on its node does.
-    Private Shared Sub ChonLop(ByVal f As Form, ByVal ID_lop As Integer)
-        Dim tv As TreeView = f.Controls.Find("trvLop", True).OfType(Of TreeView).First
-        Dim all As New List(Of TreeNode)
-        Dim walk As Action(Of TreeNodeCollection) = Sub(ns)
-                                                        For Each n As TreeNode In ns
-                                                            all.Add(n)
-                                                            walk(n.Nodes)
-                                                        Next
-                                                    End Sub
-        walk(tv.Nodes)
-        tv.SelectedNode = all.First(Function(n) n.Tag IsNot Nothing AndAlso n.Tag.ToString.Split("#"c).Length = 5 AndAlso n.Tag.ToString.Split("#"c)(3) = ID_lop.ToString)
-        Application.DoEvents()
-    End Sub
+    ' The screens here ask OK/Cancel (lifting, deleting) or Yes/No checked against No: the tests
+    ' Watch with DialogResult.OK, which confirms both.
 
     ' Focuses and selects the grid row whose column has the value.
     Private Shared Sub ChonDong(ByVal view As GridView, ByVal column As String, ByVal value As Object)
@@ -51,73 +24,6 @@ Public Class affairsTests
         Next
         Throw New Exception(value.ToString & " is not in the grid")
     End Sub
-
-    ' Answers each dialog of type T once, with the given steps, while the screen waits on it.
-    Private Shared Dialogs As New Dictionary(Of Type, Action(Of Form))
-    Private Shared Reports As New List(Of XtraReport)
-    ' An exception of a dialog's steps; the test rethrows it.
-    Private Shared Failure As Exception
-    Private Shared Sub Answer(Of T As Form)(ByVal steps As Action(Of T))
-        Dialogs(GetType(T)) = Sub(f) steps(CType(f, T))
-    End Sub
-    Private Shared Sub Watch()
-        Reports.Clear()
-        Dialogs.Clear()
-        Failure = Nothing
-        ' The screens here ask OK/Cancel (lifting, deleting) or Yes/No checked against No: OK confirms both.
-        Gui.Answer = DialogResult.OK
-        RemoveHandler Application.ThreadException, AddressOf OnThreadException
-        AddHandler Application.ThreadException, AddressOf OnThreadException
-        Dim seen As New HashSet(Of Form)
-        Gui.OnTick = Sub(f)
-                         If Not f.Visible OrElse seen.Contains(f) Then Return
-                         If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx Then
-                             seen.Add(f)
-                             Reports.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
-                             f.Close()
-                         ElseIf Dialogs.ContainsKey(f.GetType) Then
-                             seen.Add(f)
-                             Dim act As Action(Of Form) = Dialogs(f.GetType)
-                             Dialogs.Remove(f.GetType)
-                             ' Run after this tick, so the timer keeps answering the dialog's own message boxes.
-                             f.BeginInvoke(Sub()
-                                               Try
-                                                   act(f)
-                                               Catch ex As Exception
-                                                   Failure = ex
-                                                   f.Close()
-                                               End Try
-                                           End Sub)
-                         End If
-                     End Sub
-    End Sub
-
-    ' An exception that escapes a screen's event handler fails the test.
-    Private Shared Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
-        Failure = e.Exception
-    End Sub
-
-    ' Lets the screen run until the condition holds (a preview shown by Show, a closed dialog).
-    Private Shared Sub WaitFor(ByVal cond As Func(Of Boolean))
-        Dim t As Date = Now.AddSeconds(10)
-        While Not cond() AndAlso Now < t AndAlso Failure Is Nothing
-            Application.DoEvents()
-            ' A preview opened with Show (not modal) is taken here too.
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf f Is DevExpress.XtraPrinting.Preview.PrintPreviewFormEx AndAlso f.Visible AndAlso Not Reports.Contains(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report) Then
-                    Reports.Add(CType(f, DevExpress.XtraPrinting.Preview.PrintPreviewFormEx).Report)
-                    f.Close()
-                End If
-            Next
-            Threading.Thread.Sleep(20)
-        End While
-        If Failure IsNot Nothing Then Throw New Exception("screen: " & Failure.ToString, Failure)
-    End Sub
-
-    Private Shared Function ReportText(ByVal rpt As XtraReport) As String
-        If rpt.Pages Is Nothing Then rpt.CreateDocument()
-        Return String.Join(" ", rpt.Pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text))
-    End Function
 
     ' Ticks a date box and sets its date, as the user does.
     Private Shared Sub SetDate(ByVal f As Form, ByVal name As String, ByVal d As Date)
@@ -140,7 +46,7 @@ Public Class affairsTests
         Gui.Run(Sub()
                     Login("11238")
                     UDB.ExecuteP("DELETE FROM STU_KhenThuong WHERE So_QD LIKE 'TKT%'")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim lst As New frmESS_KhenThuongList
                     lst.Show()
                     ChonLop(lst, 1)
@@ -186,7 +92,7 @@ Public Class affairsTests
                     Login("11239")
                     UDB.ExecuteP("DELETE ks FROM STU_KyLuatSinhVien ks INNER JOIN STU_KyLuat k ON k.ID_ky_luat = ks.ID_ky_luat WHERE k.So_QD LIKE 'TKL%'")
                     UDB.ExecuteP("DELETE FROM STU_KyLuat WHERE So_QD LIKE 'TKL%'")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim lst As New frmESS_KyLuatList
                     lst.Show()
                     ChonLop(lst, 1)
@@ -242,7 +148,7 @@ Public Class affairsTests
         Gui.Run(Sub()
                     Login("112310")
                     UDB.ExecuteP("DELETE FROM STU_NoiNgoaiTru WHERE ID_sv = 3")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim lst As New frmESS_NhapSinhVienNoiNgoaiTruList
                     lst.Show()
                     ChonLop(lst, 1)
@@ -304,7 +210,7 @@ Public Class affairsTests
         Gui.Run(Sub()
                     Login("11236")
                     UDB.ExecuteP("UPDATE STU_HoSoSinhVien SET ID_doi_tuong_TS = NULL, ID_doi_tuong_TC = NULL WHERE ID_sv IN (1, 2, 3)")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim cs As New frmESS_DoiTuongChinhSach
                     cs.Show()
                     ChonLop(cs, 1)
@@ -355,7 +261,7 @@ Public Class affairsTests
     Public Sub MilitaryServiceListMarksWhoHandedInTheDocument()
         Gui.Run(Sub()
                     Login("0")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim f As New frmESS_NVQS
                     f.Show()
                     Combo(f, "cmbNam_hoc").SelectedValue = 2026
@@ -375,7 +281,7 @@ Public Class affairsTests
         Gui.Run(Sub()
                     Login("112312")
                     UDB.ExecuteP("DELETE FROM STU_HoatDongXaHoi WHERE ID_sv = 4")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim lst As New frmESS_HoatDongDoanTheXaHoiList
                     lst.Show()
                     Combo(lst, "cmbID_he").SelectedValue = 30
@@ -418,7 +324,7 @@ Public Class affairsTests
         Gui.Run(Sub()
                     Login("112391")
                     UDB.ExecuteP("DELETE FROM MARK_QuyetDinhThoiHoc WHERE So_qd LIKE 'TQD%'")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim lst As New frmESS_QuyetDinhThoiHocList
                     lst.Show()
                     Click(lst, "cmdAdd")
@@ -466,7 +372,7 @@ Public Class affairsTests
         Gui.Run(Sub()
                     Login("112317")
                     UDB.ExecuteP("DELETE FROM STU_VayVonNganHang WHERE ID_sv = 2")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim f As New frmESS_DanhSachVayVonNganHang
                     f.Show()
                     ChonLop(f, 1)
@@ -487,7 +393,7 @@ Public Class affairsTests
         Gui.Run(Sub()
                     Login("11254")
                     UDB.ExecuteP("DELETE FROM STU_DanhHieuThiDua WHERE Danh_hieu LIKE 'TDH%'")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim f As New frmESS_DanhHieuThiDuaCaNhan
                     f.Show()
                     Click(f, "cmdSave")
@@ -505,7 +411,7 @@ Public Class affairsTests
         Gui.Run(Sub()
                     Login("112023")
                     UDB.ExecuteP("DELETE FROM STU_PhongKyTucXa WHERE So_phong_KTX LIKE 'T9%'")
-                    Watch()
+                    Watch(DialogResult.OK)
                     Dim lst As New frmESS_PhongHocList
                     lst.Show()
                     Answer(Of frmESS_PhongHoc)(Sub(f)
