@@ -444,9 +444,9 @@ Public Class frmESS_Main
 
             'Khởi tạo design cho form
             If Not frmESS_ Is Nothing Then
-                ' Design runs before the duplicate check in FormSelected. When a window with the
-                ' same Name is already open, this new instance is never shown, and the existing
-                ' window is brought forward instead.
+                ' When a window with the same Name is already open, this new instance is never
+                ' shown: the existing window is brought forward and keeps its grid handlers.
+                If CheckFormExist(frmESS_) Then Exit Sub
                 designFormSelected(frmESS_, FunctionID, Caption)
                 FormSelected(frmESS_)
             End If

@@ -79,6 +79,10 @@ Public Class MainTests
                     frm = OpenScreen(main, "Quản lý lớp")
                     Assert.Same(main._gridView1, CType(Ctl(frm, "grcDanhSach"), DevExpress.XtraGrid.GridControl).MainView)
                     Assert.Equal(40, main._gridView1.IndicatorWidth)
+                    Dim view As Object = main._gridView1
+                    OpenScreen(main, "Quản lý lớp")
+                    Assert.Same(view, main._gridView1)
+                    Assert.Equal(2, main.MdiChildren.Length)
                     Dim before As Integer = UDB.ExecuteScalarP("SELECT COUNT(*) FROM SYS_NhatKy WHERE Noi_dung LIKE '%đăng xuất%'")
                     main.Close()
                     Assert.Equal(before + 1, CInt(UDB.ExecuteScalarP("SELECT COUNT(*) FROM SYS_NhatKy WHERE Noi_dung LIKE '%đăng xuất%'")))
