@@ -39,15 +39,7 @@ Partial Class cmbFieldGroup
         Me.ErrPro = New System.Windows.Forms.ErrorProvider(Me.components)
         CType(Me.grdKetQua, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'Label1
-        '
-        Me.Label1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(5, 10)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(55, 20)
-        Me.Label1.Text = "Trường"
+        NhanTren(Me.Label1, "Label1", New Point(5, 10), New Size(55, 20), "Trường")
         '
         'cmbField
         '
@@ -56,15 +48,7 @@ Partial Class cmbFieldGroup
         Me.cmbField.Name = "cmbField"
         Me.cmbField.Size = New System.Drawing.Size(170, 24)
         Me.cmbField.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        '
-        'Label3
-        '
-        Me.Label3.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.Location = New System.Drawing.Point(240, 10)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(60, 20)
-        Me.Label3.Text = "Toán tử"
+        NhanTren(Me.Label3, "Label3", New Point(240, 10), New Size(60, 20), "Toán tử")
         '
         'cmbOpera
         '
@@ -73,15 +57,7 @@ Partial Class cmbFieldGroup
         Me.cmbOpera.Name = "cmbOpera"
         Me.cmbOpera.Size = New System.Drawing.Size(70, 24)
         Me.cmbOpera.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        '
-        'Label4
-        '
-        Me.Label4.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label4.BackColor = System.Drawing.Color.Transparent
-        Me.Label4.Location = New System.Drawing.Point(380, 10)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(55, 20)
-        Me.Label4.Text = "Giá trị"
+        NhanTren(Me.Label4, "Label4", New Point(380, 10), New Size(55, 20), "Giá trị")
         '
         'txtValue
         '
@@ -97,15 +73,7 @@ Partial Class cmbFieldGroup
         Me.cmdSearch.Name = "cmdSearch"
         Me.cmdSearch.Size = New System.Drawing.Size(100, 30)
         Me.cmdSearch.Text = "Tìm kiếm"
-        '
-        'chkOld
-        '
-        Me.chkOld.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.chkOld.BackColor = System.Drawing.Color.Transparent
-        Me.chkOld.Location = New System.Drawing.Point(755, 8)
-        Me.chkOld.Name = "chkOld"
-        Me.chkOld.Size = New System.Drawing.Size(190, 22)
-        Me.chkOld.Text = "Tìm trong kết quả trước"
+        NhanTren(Me.chkOld, "chkOld", New Point(755, 8), New Size(190, 22), "Tìm trong kết quả trước")
         '
         'Label2
         '
@@ -124,94 +92,18 @@ Partial Class cmbFieldGroup
         Me.lblSo_sv.Name = "lblSo_sv"
         Me.lblSo_sv.Size = New System.Drawing.Size(80, 20)
         Me.lblSo_sv.Text = "0"
-        '
-        'grdKetQua
-        '
-        Me.grdKetQua.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.grdKetQua.Location = New System.Drawing.Point(5, 40)
-        Me.grdKetQua.Name = "grdKetQua"
-        Me.grdKetQua.Size = New System.Drawing.Size(990, 510)
-        Me.grdKetQua.AllowUserToAddRows = False
-        Me.grdKetQua.AllowUserToDeleteRows = False
-        Me.grdKetQua.AutoGenerateColumns = False
-        Me.grdKetQua.BackgroundColor = System.Drawing.Color.White
-        Me.grdKetQua.RowHeadersVisible = False
-        Me.grdKetQua.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        LuoiSV(Me.grdKetQua, "grdKetQua", New Point(5, 40), New Size(990, 510))
         Me.grdKetQua.ReadOnly = True
         Me.grdKetQua.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colGioi_tinh, Me.colTen_lop, Me.colTen_he, Me.colChuyen_nganh, Me.colTong_diem, Me.colSBD})
-        '
-        'colMa_sv
-        '
-        Me.colMa_sv.DataPropertyName = "Ma_sv"
-        Me.colMa_sv.HeaderText = "Mã SV"
-        Me.colMa_sv.Name = "colMa_sv"
-        Me.colMa_sv.Width = 100
-        Me.colMa_sv.ReadOnly = True
-        '
-        'colHo_ten
-        '
-        Me.colHo_ten.DataPropertyName = "Ho_ten"
-        Me.colHo_ten.HeaderText = "Họ và tên"
-        Me.colHo_ten.Name = "colHo_ten"
-        Me.colHo_ten.Width = 200
-        Me.colHo_ten.ReadOnly = True
-        '
-        'colNgay_sinh
-        '
-        Me.colNgay_sinh.DataPropertyName = "Ngay_sinh"
-        Me.colNgay_sinh.HeaderText = "Ngày sinh"
-        Me.colNgay_sinh.Name = "colNgay_sinh"
-        Me.colNgay_sinh.Width = 100
-        Me.colNgay_sinh.ReadOnly = True
-        Me.colNgay_sinh.DefaultCellStyle.Format = "dd/MM/yyyy"
-        '
-        'colGioi_tinh
-        '
-        Me.colGioi_tinh.DataPropertyName = "Gioi_tinh"
-        Me.colGioi_tinh.HeaderText = "Giới tính"
-        Me.colGioi_tinh.Name = "colGioi_tinh"
-        Me.colGioi_tinh.Width = 70
-        Me.colGioi_tinh.ReadOnly = True
-        '
-        'colTen_lop
-        '
-        Me.colTen_lop.DataPropertyName = "Ten_lop"
-        Me.colTen_lop.HeaderText = "Lớp"
-        Me.colTen_lop.Name = "colTen_lop"
-        Me.colTen_lop.Width = 110
-        Me.colTen_lop.ReadOnly = True
-        '
-        'colTen_he
-        '
-        Me.colTen_he.DataPropertyName = "Ten_he"
-        Me.colTen_he.HeaderText = "Hệ"
-        Me.colTen_he.Name = "colTen_he"
-        Me.colTen_he.Width = 150
-        Me.colTen_he.ReadOnly = True
-        '
-        'colChuyen_nganh
-        '
-        Me.colChuyen_nganh.DataPropertyName = "Chuyen_nganh"
-        Me.colChuyen_nganh.HeaderText = "Nghề"
-        Me.colChuyen_nganh.Name = "colChuyen_nganh"
-        Me.colChuyen_nganh.Width = 160
-        Me.colChuyen_nganh.ReadOnly = True
-        '
-        'colTong_diem
-        '
-        Me.colTong_diem.DataPropertyName = "Tong_diem"
-        Me.colTong_diem.HeaderText = "Tổng điểm"
-        Me.colTong_diem.Name = "colTong_diem"
-        Me.colTong_diem.Width = 80
-        Me.colTong_diem.ReadOnly = True
-        '
-        'colSBD
-        '
-        Me.colSBD.DataPropertyName = "SBD"
-        Me.colSBD.HeaderText = "SBD"
-        Me.colSBD.Name = "colSBD"
-        Me.colSBD.Width = 80
-        Me.colSBD.ReadOnly = True
+        CotSV(Me.colMa_sv, "Ma_sv", "Mã SV", 100)
+        CotSV(Me.colHo_ten, "Ho_ten", "Họ và tên", 200)
+        CotSV(Me.colNgay_sinh, "Ngay_sinh", "Ngày sinh", 100, "dd/MM/yyyy")
+        CotSV(Me.colGioi_tinh, "Gioi_tinh", "Giới tính", 70)
+        CotSV(Me.colTen_lop, "Ten_lop", "Lớp", 110)
+        CotSV(Me.colTen_he, "Ten_he", "Hệ", 150)
+        CotSV(Me.colChuyen_nganh, "Chuyen_nganh", "Nghề", 160)
+        CotSV(Me.colTong_diem, "Tong_diem", "Tổng điểm", 80)
+        CotSV(Me.colSBD, "SBD", "SBD", 80)
         '
         'cmdClose
         '

@@ -54,21 +54,8 @@ Partial Class frmESS_CapNhatAnh
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(900, 47)
         Me.Panel1.TabIndex = 0
-        '
-        'Label1
-        '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(20, 15)
-        Me.Label1.Text = "Năm nhập học:"
-        Me.Label1.Name = "Label1"
-        '
-        'cmbNam_nhap_hoc
-        '
-        Me.cmbNam_nhap_hoc.FormattingEnabled = True
-        Me.cmbNam_nhap_hoc.Location = New System.Drawing.Point(120, 12)
-        Me.cmbNam_nhap_hoc.Size = New System.Drawing.Size(100, 22)
-        Me.cmbNam_nhap_hoc.TabIndex = 0
-        Me.cmbNam_nhap_hoc.Name = "cmbNam_nhap_hoc"
+        NhanTu(Me.Label1, "Label1", New Point(20, 15), "Năm nhập học:")
+        HopNhap(Me.cmbNam_nhap_hoc, "cmbNam_nhap_hoc", New Point(120, 12), New Size(100, 22), 0)
         '
         'Panel2
         '
@@ -78,26 +65,8 @@ Partial Class frmESS_CapNhatAnh
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(900, 35)
         Me.Panel2.TabIndex = 2
-        '
-        'btnThoat
-        '
-        Me.btnThoat.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnThoat.Location = New System.Drawing.Point(805, 2)
-        Me.btnThoat.Name = "btnThoat"
-        Me.btnThoat.Size = New System.Drawing.Size(83, 30)
-        Me.btnThoat.TabIndex = 1
-        Me.btnThoat.Text = "Thoát"
-        Me.btnThoat.UseVisualStyleBackColor = True
-        '
-        'btnHienThi
-        '
-        Me.btnHienThi.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnHienThi.Location = New System.Drawing.Point(716, 2)
-        Me.btnHienThi.Name = "btnHienThi"
-        Me.btnHienThi.Size = New System.Drawing.Size(83, 30)
-        Me.btnHienThi.TabIndex = 0
-        Me.btnHienThi.Text = "Hiển thị"
-        Me.btnHienThi.UseVisualStyleBackColor = True
+        NutPhai(Me.btnThoat, "btnThoat", New Point(805, 2), New Size(83, 30), 1, "Thoát")
+        NutPhai(Me.btnHienThi, "btnHienThi", New Point(716, 2), New Size(83, 30), 0, "Hiển thị")
         '
         'Panel3
         '
@@ -135,59 +104,11 @@ Partial Class frmESS_CapNhatAnh
         Me.btnXoaAnh.TabIndex = 1
         Me.btnXoaAnh.Text = "Xóa ảnh"
         Me.btnXoaAnh.UseVisualStyleBackColor = True
-        '
-        'grcDS
-        '
-        Me.grcDS.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.grcDS.MainView = Me.grvDS
-        Me.grcDS.Name = "grcDS"
-        Me.grcDS.TabIndex = 1
-        Me.grcDS.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvDS})
-        '
-        'grvDS
-        '
-        Me.grvDS.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colTen_lop})
-        Me.grvDS.GridControl = Me.grcDS
-        Me.grvDS.Name = "grvDS"
-        Me.grvDS.OptionsView.ShowGroupPanel = False
-        Me.grvDS.OptionsView.ShowViewCaption = True
-        Me.grvDS.ViewCaption = "DANH SÁCH SINH VIÊN NHẬP HỌC"
-        '
-        'colMa_sv
-        '
-        Me.colMa_sv.Caption = "Mã sinh viên"
-        Me.colMa_sv.FieldName = "Ma_sv"
-        Me.colMa_sv.Name = "colMa_sv"
-        Me.colMa_sv.Visible = True
-        Me.colMa_sv.VisibleIndex = 0
-        Me.colMa_sv.Width = 100
-        '
-        'colHo_ten
-        '
-        Me.colHo_ten.Caption = "Họ tên"
-        Me.colHo_ten.FieldName = "Ho_ten"
-        Me.colHo_ten.Name = "colHo_ten"
-        Me.colHo_ten.Visible = True
-        Me.colHo_ten.VisibleIndex = 1
-        Me.colHo_ten.Width = 180
-        '
-        'colNgay_sinh
-        '
-        Me.colNgay_sinh.Caption = "Ngày sinh"
-        Me.colNgay_sinh.FieldName = "Ngay_sinh"
-        Me.colNgay_sinh.Name = "colNgay_sinh"
-        Me.colNgay_sinh.Visible = True
-        Me.colNgay_sinh.VisibleIndex = 2
-        Me.colNgay_sinh.Width = 90
-        '
-        'colTen_lop
-        '
-        Me.colTen_lop.Caption = "Lớp"
-        Me.colTen_lop.FieldName = "Ten_lop"
-        Me.colTen_lop.Name = "colTen_lop"
-        Me.colTen_lop.Visible = True
-        Me.colTen_lop.VisibleIndex = 3
-        Me.colTen_lop.Width = 90
+        LuoiDX(Me.grcDS, Me.grvDS, "DANH SÁCH SINH VIÊN NHẬP HỌC", Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colTen_lop)
+        CotLuoi(Me.colMa_sv, "Ma_sv", "Mã sinh viên", 0, 100)
+        CotLuoi(Me.colHo_ten, "Ho_ten", "Họ tên", 1, 180)
+        CotLuoi(Me.colNgay_sinh, "Ngay_sinh", "Ngày sinh", 2, 90)
+        CotLuoi(Me.colTen_lop, "Ten_lop", "Lớp", 3, 90)
         '
         'frmESS_CapNhatAnh
         '

@@ -36,36 +36,10 @@ Partial Class frmESS_DanhHieuThiDuaCaNhan
         Me.cmdClose = New System.Windows.Forms.Button()
         CType(Me.grdDanhSach, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'lblHoc_ky
-        '
-        Me.lblHoc_ky.Name = "lblHoc_ky"
-        Me.lblHoc_ky.BackColor = System.Drawing.Color.Transparent
-        Me.lblHoc_ky.Location = New System.Drawing.Point(12, 15)
-        Me.lblHoc_ky.Size = New System.Drawing.Size(60, 20)
-        Me.lblHoc_ky.Text = "Học kỳ:"
-        '
-        'cmbHoc_ky
-        '
-        Me.cmbHoc_ky.Name = "cmbHoc_ky"
-        Me.cmbHoc_ky.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbHoc_ky.Location = New System.Drawing.Point(78, 12)
-        Me.cmbHoc_ky.Size = New System.Drawing.Size(70, 21)
-        '
-        'Label2
-        '
-        Me.Label2.Name = "Label2"
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Location = New System.Drawing.Point(170, 15)
-        Me.Label2.Size = New System.Drawing.Size(60, 20)
-        Me.Label2.Text = "Năm học:"
-        '
-        'cmbNam_hoc
-        '
-        Me.cmbNam_hoc.Name = "cmbNam_hoc"
-        Me.cmbNam_hoc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbNam_hoc.Location = New System.Drawing.Point(236, 12)
-        Me.cmbNam_hoc.Size = New System.Drawing.Size(110, 21)
+        NhanTrong(Me.lblHoc_ky, "lblHoc_ky", New Point(12, 15), New Size(60, 20), "Học kỳ:")
+        HopChon(Me.cmbHoc_ky, "cmbHoc_ky", New Point(78, 12), New Size(70, 21))
+        NhanTrong(Me.Label2, "Label2", New Point(170, 15), New Size(60, 20), "Năm học:")
+        HopChon(Me.cmbNam_hoc, "cmbNam_hoc", New Point(236, 12), New Size(110, 21))
         '
         'grdDanhSach
         '
@@ -78,44 +52,11 @@ Partial Class frmESS_DanhHieuThiDuaCaNhan
         Me.grdDanhSach.ReadOnly = True
         Me.grdDanhSach.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.grdDanhSach.Size = New System.Drawing.Size(760, 300)
-        '
-        'lblDoi_tuong
-        '
-        Me.lblDoi_tuong.Name = "lblDoi_tuong"
-        Me.lblDoi_tuong.BackColor = System.Drawing.Color.Transparent
-        Me.lblDoi_tuong.Location = New System.Drawing.Point(12, 355)
-        Me.lblDoi_tuong.Size = New System.Drawing.Size(80, 20)
-        Me.lblDoi_tuong.Text = "Sinh viên:"
-        '
-        'lblSinh_vien
-        '
-        Me.lblSinh_vien.Name = "lblSinh_vien"
-        Me.lblSinh_vien.BackColor = System.Drawing.Color.Transparent
-        Me.lblSinh_vien.Location = New System.Drawing.Point(98, 355)
-        Me.lblSinh_vien.Size = New System.Drawing.Size(330, 20)
-        Me.lblSinh_vien.Text = ""
-        '
-        'cmdTim_sv
-        '
-        Me.cmdTim_sv.Name = "cmdTim_sv"
-        Me.cmdTim_sv.Location = New System.Drawing.Point(440, 350)
-        Me.cmdTim_sv.Size = New System.Drawing.Size(110, 26)
-        Me.cmdTim_sv.Text = "Chọn sinh viên"
-        '
-        'cmbID_lop
-        '
-        Me.cmbID_lop.Name = "cmbID_lop"
-        Me.cmbID_lop.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbID_lop.Location = New System.Drawing.Point(98, 352)
-        Me.cmbID_lop.Size = New System.Drawing.Size(200, 21)
-        '
-        'Label4
-        '
-        Me.Label4.Name = "Label4"
-        Me.Label4.BackColor = System.Drawing.Color.Transparent
-        Me.Label4.Location = New System.Drawing.Point(12, 385)
-        Me.Label4.Size = New System.Drawing.Size(80, 20)
-        Me.Label4.Text = "Danh hiệu:"
+        NhanTrong(Me.lblDoi_tuong, "lblDoi_tuong", New Point(12, 355), New Size(80, 20), "Sinh viên:")
+        NhanTrong(Me.lblSinh_vien, "lblSinh_vien", New Point(98, 355), New Size(330, 20), "")
+        DatNut(Me.cmdTim_sv, "cmdTim_sv", New Point(440, 350), New Size(110, 26), "Chọn sinh viên")
+        HopChon(Me.cmbID_lop, "cmbID_lop", New Point(98, 352), New Size(200, 21))
+        NhanTrong(Me.Label4, "Label4", New Point(12, 385), New Size(80, 20), "Danh hiệu:")
         '
         'txtDanh_hieu
         '
@@ -123,14 +64,7 @@ Partial Class frmESS_DanhHieuThiDuaCaNhan
         Me.txtDanh_hieu.Location = New System.Drawing.Point(98, 382)
         Me.txtDanh_hieu.MaxLength = 200
         Me.txtDanh_hieu.Size = New System.Drawing.Size(300, 20)
-        '
-        'Label5
-        '
-        Me.Label5.Name = "Label5"
-        Me.Label5.BackColor = System.Drawing.Color.Transparent
-        Me.Label5.Location = New System.Drawing.Point(12, 413)
-        Me.Label5.Size = New System.Drawing.Size(80, 20)
-        Me.Label5.Text = "Số quyết định:"
+        NhanTrong(Me.Label5, "Label5", New Point(12, 413), New Size(80, 20), "Số quyết định:")
         '
         'txtSo_QD
         '
@@ -138,14 +72,7 @@ Partial Class frmESS_DanhHieuThiDuaCaNhan
         Me.txtSo_QD.Location = New System.Drawing.Point(98, 410)
         Me.txtSo_QD.MaxLength = 50
         Me.txtSo_QD.Size = New System.Drawing.Size(150, 20)
-        '
-        'Label6
-        '
-        Me.Label6.Name = "Label6"
-        Me.Label6.BackColor = System.Drawing.Color.Transparent
-        Me.Label6.Location = New System.Drawing.Point(270, 413)
-        Me.Label6.Size = New System.Drawing.Size(90, 20)
-        Me.Label6.Text = "Ngày quyết định:"
+        NhanTrong(Me.Label6, "Label6", New Point(270, 413), New Size(90, 20), "Ngày quyết định:")
         '
         'dtmNgay_QD
         '
@@ -154,41 +81,11 @@ Partial Class frmESS_DanhHieuThiDuaCaNhan
         Me.dtmNgay_QD.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtmNgay_QD.Location = New System.Drawing.Point(366, 410)
         Me.dtmNgay_QD.Size = New System.Drawing.Size(110, 20)
-        '
-        'cmdAdd
-        '
-        Me.cmdAdd.Name = "cmdAdd"
-        Me.cmdAdd.Location = New System.Drawing.Point(98, 444)
-        Me.cmdAdd.Size = New System.Drawing.Size(85, 26)
-        Me.cmdAdd.Text = "Thêm"
-        '
-        'cmdSave
-        '
-        Me.cmdSave.Name = "cmdSave"
-        Me.cmdSave.Location = New System.Drawing.Point(191, 444)
-        Me.cmdSave.Size = New System.Drawing.Size(85, 26)
-        Me.cmdSave.Text = "Lưu"
-        '
-        'cmdDelete
-        '
-        Me.cmdDelete.Name = "cmdDelete"
-        Me.cmdDelete.Location = New System.Drawing.Point(284, 444)
-        Me.cmdDelete.Size = New System.Drawing.Size(85, 26)
-        Me.cmdDelete.Text = "Xóa"
-        '
-        'cmdExport
-        '
-        Me.cmdExport.Name = "cmdExport"
-        Me.cmdExport.Location = New System.Drawing.Point(377, 444)
-        Me.cmdExport.Size = New System.Drawing.Size(85, 26)
-        Me.cmdExport.Text = "Xuất Excel"
-        '
-        'cmdClose
-        '
-        Me.cmdClose.Name = "cmdClose"
-        Me.cmdClose.Location = New System.Drawing.Point(687, 444)
-        Me.cmdClose.Size = New System.Drawing.Size(85, 26)
-        Me.cmdClose.Text = "Thoát"
+        DatNut(Me.cmdAdd, "cmdAdd", New Point(98, 444), New Size(85, 26), "Thêm")
+        DatNut(Me.cmdSave, "cmdSave", New Point(191, 444), New Size(85, 26), "Lưu")
+        DatNut(Me.cmdDelete, "cmdDelete", New Point(284, 444), New Size(85, 26), "Xóa")
+        DatNut(Me.cmdExport, "cmdExport", New Point(377, 444), New Size(85, 26), "Xuất Excel")
+        DatNut(Me.cmdClose, "cmdClose", New Point(687, 444), New Size(85, 26), "Thoát")
         '
         'frmESS_DanhHieuThiDuaCaNhan
         '

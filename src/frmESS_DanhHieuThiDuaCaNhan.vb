@@ -90,12 +90,7 @@ Public Class frmESS_DanhHieuThiDuaCaNhan
     End Sub
 
     Private Sub cmdTim_sv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTim_sv.Click
-        Dim frm As New frmESS_SearchSinhVien
-        frm.ShowDialog()
-        If frm.Tag = 1 Then
-            mID_sv = frm.objHoatDongXH.ID_sv
-            lblSinh_vien.Text = frm.objHoatDongXH.Ma_sv & " - " & frm.objHoatDongXH.Ho_ten & " - " & frm.objHoatDongXH.Ten_lop
-        End If
+        ChonSinhVien(mID_sv, lblSinh_vien)
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click

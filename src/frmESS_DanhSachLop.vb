@@ -13,14 +13,7 @@ Public Class frmESS_DanhSachLop
     End Sub
 
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
-        Try
-            If trvLop.ID_lop_list Is Nothing OrElse trvLop.ID_lop_list = "" Then Exit Sub
-            Dim dv As DataView = New DanhSachSinhVien_BLL(trvLop.ID_lop_list, False).Danh_sach_sinh_vien().DefaultView
-            grdDanhSach.DataSource = dv
-            lblSo_sv.Text = dv.Count
-        Catch ex As Exception
-            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
-        End Try
+        DanhSach_TheoCay(trvLop, grdDanhSach, lblSo_sv)
     End Sub
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click

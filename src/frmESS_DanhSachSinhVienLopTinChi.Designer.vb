@@ -47,15 +47,7 @@ Partial Class frmESS_DanhSachSinhVienLopTinChi
         CType(Me.grdLopTinChi, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grdSinhVien, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'Label1
-        '
-        Me.Label1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(5, 10)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(55, 20)
-        Me.Label1.Text = "Học kỳ"
+        NhanTren(Me.Label1, "Label1", New Point(5, 10), New Size(55, 20), "Học kỳ")
         '
         'cmbHoc_ky
         '
@@ -64,15 +56,7 @@ Partial Class frmESS_DanhSachSinhVienLopTinChi
         Me.cmbHoc_ky.Name = "cmbHoc_ky"
         Me.cmbHoc_ky.Size = New System.Drawing.Size(60, 24)
         Me.cmbHoc_ky.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        '
-        'Label2
-        '
-        Me.Label2.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Location = New System.Drawing.Point(130, 10)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(65, 20)
-        Me.Label2.Text = "Năm học"
+        NhanTren(Me.Label2, "Label2", New Point(130, 10), New Size(65, 20), "Năm học")
         '
         'cmbNam_hoc
         '
@@ -81,15 +65,7 @@ Partial Class frmESS_DanhSachSinhVienLopTinChi
         Me.cmbNam_hoc.Name = "cmbNam_hoc"
         Me.cmbNam_hoc.Size = New System.Drawing.Size(110, 24)
         Me.cmbNam_hoc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        '
-        'Label3
-        '
-        Me.Label3.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.Location = New System.Drawing.Point(5, 45)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(90, 20)
-        Me.Label3.Text = "Lớp tín chỉ"
+        NhanTren(Me.Label3, "Label3", New Point(5, 45), New Size(90, 20), "Lớp tín chỉ")
         '
         'txtTen_lop_tc
         '
@@ -97,15 +73,7 @@ Partial Class frmESS_DanhSachSinhVienLopTinChi
         Me.txtTen_lop_tc.Location = New System.Drawing.Point(95, 41)
         Me.txtTen_lop_tc.Name = "txtTen_lop_tc"
         Me.txtTen_lop_tc.Size = New System.Drawing.Size(120, 23)
-        '
-        'Label4
-        '
-        Me.Label4.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label4.BackColor = System.Drawing.Color.Transparent
-        Me.Label4.Location = New System.Drawing.Point(225, 45)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(60, 20)
-        Me.Label4.Text = "Môn học"
+        NhanTren(Me.Label4, "Label4", New Point(225, 45), New Size(60, 20), "Môn học")
         '
         'txtTen_mon_hoc
         '
@@ -144,39 +112,10 @@ Partial Class frmESS_DanhSachSinhVienLopTinChi
         Me.grdLopTinChi.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.grdLopTinChi.ReadOnly = True
         Me.grdLopTinChi.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colTen_lop_tc, Me.colTen_mon_hoc, Me.colSo_sv})
-        '
-        'colTen_lop_tc
-        '
-        Me.colTen_lop_tc.DataPropertyName = "Ten_lop_tc"
-        Me.colTen_lop_tc.HeaderText = "Lớp tín chỉ"
-        Me.colTen_lop_tc.Name = "colTen_lop_tc"
-        Me.colTen_lop_tc.Width = 120
-        Me.colTen_lop_tc.ReadOnly = True
-        '
-        'colTen_mon_hoc
-        '
-        Me.colTen_mon_hoc.DataPropertyName = "Ten_mon_hoc"
-        Me.colTen_mon_hoc.HeaderText = "Môn học"
-        Me.colTen_mon_hoc.Name = "colTen_mon_hoc"
-        Me.colTen_mon_hoc.Width = 190
-        Me.colTen_mon_hoc.ReadOnly = True
-        '
-        'colSo_sv
-        '
-        Me.colSo_sv.DataPropertyName = "So_sv"
-        Me.colSo_sv.HeaderText = "Số SV"
-        Me.colSo_sv.Name = "colSo_sv"
-        Me.colSo_sv.Width = 60
-        Me.colSo_sv.ReadOnly = True
-        '
-        'Label5
-        '
-        Me.Label5.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label5.BackColor = System.Drawing.Color.Transparent
-        Me.Label5.Location = New System.Drawing.Point(405, 45)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(100, 20)
-        Me.Label5.Text = "Mã sinh viên"
+        CotSV(Me.colTen_lop_tc, "Ten_lop_tc", "Lớp tín chỉ", 120)
+        CotSV(Me.colTen_mon_hoc, "Ten_mon_hoc", "Môn học", 190)
+        CotSV(Me.colSo_sv, "So_sv", "Số SV", 60)
+        NhanTren(Me.Label5, "Label5", New Point(405, 45), New Size(100, 20), "Mã sinh viên")
         '
         'txtMa_sv
         '
@@ -200,80 +139,16 @@ Partial Class frmESS_DanhSachSinhVienLopTinChi
         Me.cmdDeleteSV.Name = "cmdDeleteSV"
         Me.cmdDeleteSV.Size = New System.Drawing.Size(100, 30)
         Me.cmdDeleteSV.Text = "Xóa SV"
-        '
-        'Label6
-        '
-        Me.Label6.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label6.BackColor = System.Drawing.Color.Transparent
-        Me.Label6.Location = New System.Drawing.Point(405, 80)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(100, 20)
-        Me.Label6.Text = "Số sinh viên:"
-        '
-        'lblSo_sv
-        '
-        Me.lblSo_sv.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.lblSo_sv.BackColor = System.Drawing.Color.Transparent
-        Me.lblSo_sv.Location = New System.Drawing.Point(505, 80)
-        Me.lblSo_sv.Name = "lblSo_sv"
-        Me.lblSo_sv.Size = New System.Drawing.Size(80, 20)
-        Me.lblSo_sv.Text = "0"
-        '
-        'grdSinhVien
-        '
-        Me.grdSinhVien.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.grdSinhVien.Location = New System.Drawing.Point(405, 108)
-        Me.grdSinhVien.Name = "grdSinhVien"
-        Me.grdSinhVien.Size = New System.Drawing.Size(590, 440)
-        Me.grdSinhVien.AllowUserToAddRows = False
-        Me.grdSinhVien.AllowUserToDeleteRows = False
-        Me.grdSinhVien.AutoGenerateColumns = False
-        Me.grdSinhVien.BackgroundColor = System.Drawing.Color.White
-        Me.grdSinhVien.RowHeadersVisible = False
-        Me.grdSinhVien.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        NhanTren(Me.Label6, "Label6", New Point(405, 80), New Size(100, 20), "Số sinh viên:")
+        NhanTren(Me.lblSo_sv, "lblSo_sv", New Point(505, 80), New Size(80, 20), "0")
+        LuoiSV(Me.grdSinhVien, "grdSinhVien", New Point(405, 108), New Size(590, 440))
         Me.grdSinhVien.ReadOnly = True
         Me.grdSinhVien.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colGioi_tinh, Me.colTen_lop})
-        '
-        'colMa_sv
-        '
-        Me.colMa_sv.DataPropertyName = "Ma_sv"
-        Me.colMa_sv.HeaderText = "Mã SV"
-        Me.colMa_sv.Name = "colMa_sv"
-        Me.colMa_sv.Width = 100
-        Me.colMa_sv.ReadOnly = True
-        '
-        'colHo_ten
-        '
-        Me.colHo_ten.DataPropertyName = "Ho_ten"
-        Me.colHo_ten.HeaderText = "Họ và tên"
-        Me.colHo_ten.Name = "colHo_ten"
-        Me.colHo_ten.Width = 200
-        Me.colHo_ten.ReadOnly = True
-        '
-        'colNgay_sinh
-        '
-        Me.colNgay_sinh.DataPropertyName = "Ngay_sinh"
-        Me.colNgay_sinh.HeaderText = "Ngày sinh"
-        Me.colNgay_sinh.Name = "colNgay_sinh"
-        Me.colNgay_sinh.Width = 95
-        Me.colNgay_sinh.ReadOnly = True
-        Me.colNgay_sinh.DefaultCellStyle.Format = "dd/MM/yyyy"
-        '
-        'colGioi_tinh
-        '
-        Me.colGioi_tinh.DataPropertyName = "Gioi_tinh"
-        Me.colGioi_tinh.HeaderText = "Giới tính"
-        Me.colGioi_tinh.Name = "colGioi_tinh"
-        Me.colGioi_tinh.Width = 70
-        Me.colGioi_tinh.ReadOnly = True
-        '
-        'colTen_lop
-        '
-        Me.colTen_lop.DataPropertyName = "Ten_lop"
-        Me.colTen_lop.HeaderText = "Lớp"
-        Me.colTen_lop.Name = "colTen_lop"
-        Me.colTen_lop.Width = 100
-        Me.colTen_lop.ReadOnly = True
+        CotSV(Me.colMa_sv, "Ma_sv", "Mã SV", 100)
+        CotSV(Me.colHo_ten, "Ho_ten", "Họ và tên", 200)
+        CotSV(Me.colNgay_sinh, "Ngay_sinh", "Ngày sinh", 95, "dd/MM/yyyy")
+        CotSV(Me.colGioi_tinh, "Gioi_tinh", "Giới tính", 70)
+        CotSV(Me.colTen_lop, "Ten_lop", "Lớp", 100)
         '
         'cmdPrint
         '

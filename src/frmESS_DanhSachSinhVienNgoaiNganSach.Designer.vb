@@ -30,53 +30,11 @@ Partial Class frmESS_DanhSachSinhVienNgoaiNganSach
         Me.cmdClose = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.grdDanhSach, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'trvLop
-        '
-        Me.trvLop.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.trvLop.Location = New System.Drawing.Point(0, 2)
-        Me.trvLop.Name = "trvLop"
-        Me.trvLop.Size = New System.Drawing.Size(265, 590)
-        '
-        'Label1
-        '
-        Me.Label1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(275, 8)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(110, 20)
-        Me.Label1.Text = "Số sinh viên:"
-        '
-        'lblSo_sv
-        '
-        Me.lblSo_sv.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.lblSo_sv.BackColor = System.Drawing.Color.Transparent
-        Me.lblSo_sv.Location = New System.Drawing.Point(390, 8)
-        Me.lblSo_sv.Name = "lblSo_sv"
-        Me.lblSo_sv.Size = New System.Drawing.Size(80, 20)
-        Me.lblSo_sv.Text = "0"
-        '
-        'chkNgoaiNganSach
-        '
-        Me.chkNgoaiNganSach.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.chkNgoaiNganSach.BackColor = System.Drawing.Color.Transparent
-        Me.chkNgoaiNganSach.Location = New System.Drawing.Point(500, 6)
-        Me.chkNgoaiNganSach.Name = "chkNgoaiNganSach"
-        Me.chkNgoaiNganSach.Size = New System.Drawing.Size(300, 22)
-        Me.chkNgoaiNganSach.Text = "Chỉ hiện sinh viên ngoài ngân sách"
-        '
-        'grdDanhSach
-        '
-        Me.grdDanhSach.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.grdDanhSach.Location = New System.Drawing.Point(275, 32)
-        Me.grdDanhSach.Name = "grdDanhSach"
-        Me.grdDanhSach.Size = New System.Drawing.Size(715, 520)
-        Me.grdDanhSach.AllowUserToAddRows = False
-        Me.grdDanhSach.AllowUserToDeleteRows = False
-        Me.grdDanhSach.AutoGenerateColumns = False
-        Me.grdDanhSach.BackgroundColor = System.Drawing.Color.White
-        Me.grdDanhSach.RowHeadersVisible = False
-        Me.grdDanhSach.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        CayTrai(Me.trvLop, "trvLop", New Point(0, 2), New Size(265, 590))
+        NhanTren(Me.Label1, "Label1", New Point(275, 8), New Size(110, 20), "Số sinh viên:")
+        NhanTren(Me.lblSo_sv, "lblSo_sv", New Point(390, 8), New Size(80, 20), "0")
+        NhanTren(Me.chkNgoaiNganSach, "chkNgoaiNganSach", New Point(500, 6), New Size(300, 22), "Chỉ hiện sinh viên ngoài ngân sách")
+        LuoiSV(Me.grdDanhSach, "grdDanhSach", New Point(275, 32), New Size(715, 520))
         Me.grdDanhSach.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colNgoai_ngan_sach, Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colTen_lop})
         '
         'colNgoai_ngan_sach
@@ -85,39 +43,10 @@ Partial Class frmESS_DanhSachSinhVienNgoaiNganSach
         Me.colNgoai_ngan_sach.HeaderText = "Ngoài ngân sách"
         Me.colNgoai_ngan_sach.Name = "colNgoai_ngan_sach"
         Me.colNgoai_ngan_sach.Width = 110
-        '
-        'colMa_sv
-        '
-        Me.colMa_sv.DataPropertyName = "Ma_sv"
-        Me.colMa_sv.HeaderText = "Mã SV"
-        Me.colMa_sv.Name = "colMa_sv"
-        Me.colMa_sv.Width = 100
-        Me.colMa_sv.ReadOnly = True
-        '
-        'colHo_ten
-        '
-        Me.colHo_ten.DataPropertyName = "Ho_ten"
-        Me.colHo_ten.HeaderText = "Họ và tên"
-        Me.colHo_ten.Name = "colHo_ten"
-        Me.colHo_ten.Width = 220
-        Me.colHo_ten.ReadOnly = True
-        '
-        'colNgay_sinh
-        '
-        Me.colNgay_sinh.DataPropertyName = "Ngay_sinh"
-        Me.colNgay_sinh.HeaderText = "Ngày sinh"
-        Me.colNgay_sinh.Name = "colNgay_sinh"
-        Me.colNgay_sinh.Width = 100
-        Me.colNgay_sinh.ReadOnly = True
-        Me.colNgay_sinh.DefaultCellStyle.Format = "dd/MM/yyyy"
-        '
-        'colTen_lop
-        '
-        Me.colTen_lop.DataPropertyName = "Ten_lop"
-        Me.colTen_lop.HeaderText = "Lớp"
-        Me.colTen_lop.Name = "colTen_lop"
-        Me.colTen_lop.Width = 120
-        Me.colTen_lop.ReadOnly = True
+        CotSV(Me.colMa_sv, "Ma_sv", "Mã SV", 100)
+        CotSV(Me.colHo_ten, "Ho_ten", "Họ và tên", 220)
+        CotSV(Me.colNgay_sinh, "Ngay_sinh", "Ngày sinh", 100, "dd/MM/yyyy")
+        CotSV(Me.colTen_lop, "Ten_lop", "Lớp", 120)
         '
         'cmdSave
         '

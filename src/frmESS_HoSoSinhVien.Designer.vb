@@ -33,53 +33,11 @@ Partial Class frmESS_HoSoSinhVien
         Me.cmdClose = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.grdDanhSach, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'trvLop
-        '
-        Me.trvLop.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.trvLop.Location = New System.Drawing.Point(0, 2)
-        Me.trvLop.Name = "trvLop"
-        Me.trvLop.Size = New System.Drawing.Size(265, 590)
-        '
-        'Label1
-        '
-        Me.Label1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(275, 8)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(150, 20)
-        Me.Label1.Text = "Tổng số sinh viên:"
-        '
-        'lblSo_sv
-        '
-        Me.lblSo_sv.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.lblSo_sv.BackColor = System.Drawing.Color.Transparent
-        Me.lblSo_sv.Location = New System.Drawing.Point(430, 8)
-        Me.lblSo_sv.Name = "lblSo_sv"
-        Me.lblSo_sv.Size = New System.Drawing.Size(80, 20)
-        Me.lblSo_sv.Text = "0"
-        '
-        'chkAll
-        '
-        Me.chkAll.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.chkAll.BackColor = System.Drawing.Color.Transparent
-        Me.chkAll.Location = New System.Drawing.Point(560, 6)
-        Me.chkAll.Name = "chkAll"
-        Me.chkAll.Size = New System.Drawing.Size(120, 22)
-        Me.chkAll.Text = "Chọn tất cả"
-        '
-        'grdDanhSach
-        '
-        Me.grdDanhSach.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.grdDanhSach.Location = New System.Drawing.Point(275, 32)
-        Me.grdDanhSach.Name = "grdDanhSach"
-        Me.grdDanhSach.Size = New System.Drawing.Size(715, 520)
-        Me.grdDanhSach.AllowUserToAddRows = False
-        Me.grdDanhSach.AllowUserToDeleteRows = False
-        Me.grdDanhSach.AutoGenerateColumns = False
-        Me.grdDanhSach.BackgroundColor = System.Drawing.Color.White
-        Me.grdDanhSach.RowHeadersVisible = False
-        Me.grdDanhSach.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        CayTrai(Me.trvLop, "trvLop", New Point(0, 2), New Size(265, 590))
+        NhanTren(Me.Label1, "Label1", New Point(275, 8), New Size(150, 20), "Tổng số sinh viên:")
+        NhanTren(Me.lblSo_sv, "lblSo_sv", New Point(430, 8), New Size(80, 20), "0")
+        NhanTren(Me.chkAll, "chkAll", New Point(560, 6), New Size(120, 22), "Chọn tất cả")
+        LuoiSV(Me.grdDanhSach, "grdDanhSach", New Point(275, 32), New Size(715, 520))
         Me.grdDanhSach.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colChon, Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colGioi_tinh, Me.colTen_lop, Me.colDia_chi_tt})
         '
         'colChon
@@ -88,55 +46,12 @@ Partial Class frmESS_HoSoSinhVien
         Me.colChon.HeaderText = "Chọn"
         Me.colChon.Name = "colChon"
         Me.colChon.Width = 50
-        '
-        'colMa_sv
-        '
-        Me.colMa_sv.DataPropertyName = "Ma_sv"
-        Me.colMa_sv.HeaderText = "Mã SV"
-        Me.colMa_sv.Name = "colMa_sv"
-        Me.colMa_sv.Width = 100
-        Me.colMa_sv.ReadOnly = True
-        '
-        'colHo_ten
-        '
-        Me.colHo_ten.DataPropertyName = "Ho_ten"
-        Me.colHo_ten.HeaderText = "Họ và tên"
-        Me.colHo_ten.Name = "colHo_ten"
-        Me.colHo_ten.Width = 220
-        Me.colHo_ten.ReadOnly = True
-        '
-        'colNgay_sinh
-        '
-        Me.colNgay_sinh.DataPropertyName = "Ngay_sinh"
-        Me.colNgay_sinh.HeaderText = "Ngày sinh"
-        Me.colNgay_sinh.Name = "colNgay_sinh"
-        Me.colNgay_sinh.Width = 100
-        Me.colNgay_sinh.ReadOnly = True
-        Me.colNgay_sinh.DefaultCellStyle.Format = "dd/MM/yyyy"
-        '
-        'colGioi_tinh
-        '
-        Me.colGioi_tinh.DataPropertyName = "Gioi_tinh"
-        Me.colGioi_tinh.HeaderText = "Giới tính"
-        Me.colGioi_tinh.Name = "colGioi_tinh"
-        Me.colGioi_tinh.Width = 80
-        Me.colGioi_tinh.ReadOnly = True
-        '
-        'colTen_lop
-        '
-        Me.colTen_lop.DataPropertyName = "Ten_lop"
-        Me.colTen_lop.HeaderText = "Lớp"
-        Me.colTen_lop.Name = "colTen_lop"
-        Me.colTen_lop.Width = 120
-        Me.colTen_lop.ReadOnly = True
-        '
-        'colDia_chi_tt
-        '
-        Me.colDia_chi_tt.DataPropertyName = "Dia_chi_tt"
-        Me.colDia_chi_tt.HeaderText = "Địa chỉ thường trú"
-        Me.colDia_chi_tt.Name = "colDia_chi_tt"
-        Me.colDia_chi_tt.Width = 220
-        Me.colDia_chi_tt.ReadOnly = True
+        CotSV(Me.colMa_sv, "Ma_sv", "Mã SV", 100)
+        CotSV(Me.colHo_ten, "Ho_ten", "Họ và tên", 220)
+        CotSV(Me.colNgay_sinh, "Ngay_sinh", "Ngày sinh", 100, "dd/MM/yyyy")
+        CotSV(Me.colGioi_tinh, "Gioi_tinh", "Giới tính", 80)
+        CotSV(Me.colTen_lop, "Ten_lop", "Lớp", 120)
+        CotSV(Me.colDia_chi_tt, "Dia_chi_tt", "Địa chỉ thường trú", 220)
         '
         'cmdLyLich
         '

@@ -60,43 +60,11 @@ Partial Class frmESS_LapMaSinhVien
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(900, 47)
         Me.Panel1.TabIndex = 0
-        '
-        'Label1
-        '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(20, 15)
-        Me.Label1.Text = "Năm nhập học:"
-        Me.Label1.Name = "Label1"
-        '
-        'cmbNam_nhap_hoc
-        '
-        Me.cmbNam_nhap_hoc.FormattingEnabled = True
-        Me.cmbNam_nhap_hoc.Location = New System.Drawing.Point(120, 12)
-        Me.cmbNam_nhap_hoc.Size = New System.Drawing.Size(100, 22)
-        Me.cmbNam_nhap_hoc.TabIndex = 0
-        Me.cmbNam_nhap_hoc.Name = "cmbNam_nhap_hoc"
-        '
-        'Label2
-        '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(245, 15)
-        Me.Label2.Text = "Hệ:"
-        Me.Label2.Name = "Label2"
-        '
-        'cmbHe
-        '
-        Me.cmbHe.FormattingEnabled = True
-        Me.cmbHe.Location = New System.Drawing.Point(275, 12)
-        Me.cmbHe.Size = New System.Drawing.Size(180, 22)
-        Me.cmbHe.TabIndex = 1
-        Me.cmbHe.Name = "cmbHe"
-        '
-        'Label3
-        '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(480, 15)
-        Me.Label3.Text = "Mã đầu:"
-        Me.Label3.Name = "Label3"
+        NhanTu(Me.Label1, "Label1", New Point(20, 15), "Năm nhập học:")
+        HopNhap(Me.cmbNam_nhap_hoc, "cmbNam_nhap_hoc", New Point(120, 12), New Size(100, 22), 0)
+        NhanTu(Me.Label2, "Label2", New Point(245, 15), "Hệ:")
+        HopNhap(Me.cmbHe, "cmbHe", New Point(275, 12), New Size(180, 22), 1)
+        NhanTu(Me.Label3, "Label3", New Point(480, 15), "Mã đầu:")
         '
         'txtTien_to
         '
@@ -114,116 +82,17 @@ Partial Class frmESS_LapMaSinhVien
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(900, 35)
         Me.Panel2.TabIndex = 2
-        '
-        'btnThoat
-        '
-        Me.btnThoat.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnThoat.Location = New System.Drawing.Point(805, 2)
-        Me.btnThoat.Name = "btnThoat"
-        Me.btnThoat.Size = New System.Drawing.Size(83, 30)
-        Me.btnThoat.TabIndex = 2
-        Me.btnThoat.Text = "Thoát"
-        Me.btnThoat.UseVisualStyleBackColor = True
-        '
-        'btnLapMa
-        '
-        Me.btnLapMa.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnLapMa.Location = New System.Drawing.Point(716, 2)
-        Me.btnLapMa.Name = "btnLapMa"
-        Me.btnLapMa.Size = New System.Drawing.Size(83, 30)
-        Me.btnLapMa.TabIndex = 1
-        Me.btnLapMa.Text = "Lập mã"
-        Me.btnLapMa.UseVisualStyleBackColor = True
-        '
-        'btnHienThi
-        '
-        Me.btnHienThi.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnHienThi.Location = New System.Drawing.Point(627, 2)
-        Me.btnHienThi.Name = "btnHienThi"
-        Me.btnHienThi.Size = New System.Drawing.Size(83, 30)
-        Me.btnHienThi.TabIndex = 0
-        Me.btnHienThi.Text = "Hiển thị"
-        Me.btnHienThi.UseVisualStyleBackColor = True
-        '
-        'grcDS
-        '
-        Me.grcDS.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.grcDS.MainView = Me.grvDS
-        Me.grcDS.Name = "grcDS"
-        Me.grcDS.TabIndex = 1
-        Me.grcDS.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvDS})
-        '
-        'grvDS
-        '
-        Me.grvDS.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colMa_ho_so, Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colTen_he, Me.colChuyen_nganh, Me.colTen_lop})
-        Me.grvDS.GridControl = Me.grcDS
-        Me.grvDS.Name = "grvDS"
-        Me.grvDS.OptionsView.ShowGroupPanel = False
-        Me.grvDS.OptionsView.ShowViewCaption = True
-        Me.grvDS.ViewCaption = "DANH SÁCH SINH VIÊN NHẬP HỌC"
-        '
-        'colMa_ho_so
-        '
-        Me.colMa_ho_so.Caption = "Mã hồ sơ"
-        Me.colMa_ho_so.FieldName = "Ma_ho_so"
-        Me.colMa_ho_so.Name = "colMa_ho_so"
-        Me.colMa_ho_so.Visible = True
-        Me.colMa_ho_so.VisibleIndex = 0
-        Me.colMa_ho_so.Width = 100
-        '
-        'colMa_sv
-        '
-        Me.colMa_sv.Caption = "Mã sinh viên"
-        Me.colMa_sv.FieldName = "Ma_sv"
-        Me.colMa_sv.Name = "colMa_sv"
-        Me.colMa_sv.Visible = True
-        Me.colMa_sv.VisibleIndex = 1
-        Me.colMa_sv.Width = 100
-        '
-        'colHo_ten
-        '
-        Me.colHo_ten.Caption = "Họ tên"
-        Me.colHo_ten.FieldName = "Ho_ten"
-        Me.colHo_ten.Name = "colHo_ten"
-        Me.colHo_ten.Visible = True
-        Me.colHo_ten.VisibleIndex = 2
-        Me.colHo_ten.Width = 180
-        '
-        'colNgay_sinh
-        '
-        Me.colNgay_sinh.Caption = "Ngày sinh"
-        Me.colNgay_sinh.FieldName = "Ngay_sinh"
-        Me.colNgay_sinh.Name = "colNgay_sinh"
-        Me.colNgay_sinh.Visible = True
-        Me.colNgay_sinh.VisibleIndex = 3
-        Me.colNgay_sinh.Width = 90
-        '
-        'colTen_he
-        '
-        Me.colTen_he.Caption = "Hệ"
-        Me.colTen_he.FieldName = "Ten_he"
-        Me.colTen_he.Name = "colTen_he"
-        Me.colTen_he.Visible = True
-        Me.colTen_he.VisibleIndex = 4
-        Me.colTen_he.Width = 120
-        '
-        'colChuyen_nganh
-        '
-        Me.colChuyen_nganh.Caption = "Nghề"
-        Me.colChuyen_nganh.FieldName = "Chuyen_nganh"
-        Me.colChuyen_nganh.Name = "colChuyen_nganh"
-        Me.colChuyen_nganh.Visible = True
-        Me.colChuyen_nganh.VisibleIndex = 5
-        Me.colChuyen_nganh.Width = 160
-        '
-        'colTen_lop
-        '
-        Me.colTen_lop.Caption = "Lớp"
-        Me.colTen_lop.FieldName = "Ten_lop"
-        Me.colTen_lop.Name = "colTen_lop"
-        Me.colTen_lop.Visible = True
-        Me.colTen_lop.VisibleIndex = 6
-        Me.colTen_lop.Width = 90
+        NutPhai(Me.btnThoat, "btnThoat", New Point(805, 2), New Size(83, 30), 2, "Thoát")
+        NutPhai(Me.btnLapMa, "btnLapMa", New Point(716, 2), New Size(83, 30), 1, "Lập mã")
+        NutPhai(Me.btnHienThi, "btnHienThi", New Point(627, 2), New Size(83, 30), 0, "Hiển thị")
+        LuoiDX(Me.grcDS, Me.grvDS, "DANH SÁCH SINH VIÊN NHẬP HỌC", Me.colMa_ho_so, Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colTen_he, Me.colChuyen_nganh, Me.colTen_lop)
+        CotLuoi(Me.colMa_ho_so, "Ma_ho_so", "Mã hồ sơ", 0, 100)
+        CotLuoi(Me.colMa_sv, "Ma_sv", "Mã sinh viên", 1, 100)
+        CotLuoi(Me.colHo_ten, "Ho_ten", "Họ tên", 2, 180)
+        CotLuoi(Me.colNgay_sinh, "Ngay_sinh", "Ngày sinh", 3, 90)
+        CotLuoi(Me.colTen_he, "Ten_he", "Hệ", 4, 120)
+        CotLuoi(Me.colChuyen_nganh, "Chuyen_nganh", "Nghề", 5, 160)
+        CotLuoi(Me.colTen_lop, "Ten_lop", "Lớp", 6, 90)
         '
         'frmESS_LapMaSinhVien
         '

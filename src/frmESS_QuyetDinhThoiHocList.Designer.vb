@@ -38,43 +38,11 @@ Partial Class frmESS_QuyetDinhThoiHocList
         Me.cmdClose = New System.Windows.Forms.Button()
         CType(Me.grdDanhSach, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'Label1
-        '
-        Me.Label1.Name = "Label1"
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(12, 15)
-        Me.Label1.Size = New System.Drawing.Size(60, 20)
-        Me.Label1.Text = "Học kỳ:"
-        '
-        'cmbHoc_ky
-        '
-        Me.cmbHoc_ky.Name = "cmbHoc_ky"
-        Me.cmbHoc_ky.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbHoc_ky.Location = New System.Drawing.Point(78, 12)
-        Me.cmbHoc_ky.Size = New System.Drawing.Size(70, 21)
-        '
-        'Label2
-        '
-        Me.Label2.Name = "Label2"
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Location = New System.Drawing.Point(170, 15)
-        Me.Label2.Size = New System.Drawing.Size(60, 20)
-        Me.Label2.Text = "Năm học:"
-        '
-        'cmbNam_hoc
-        '
-        Me.cmbNam_hoc.Name = "cmbNam_hoc"
-        Me.cmbNam_hoc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbNam_hoc.Location = New System.Drawing.Point(236, 12)
-        Me.cmbNam_hoc.Size = New System.Drawing.Size(110, 21)
-        '
-        'cmdLoad
-        '
-        Me.cmdLoad.Name = "cmdLoad"
-        Me.cmdLoad.Location = New System.Drawing.Point(360, 9)
-        Me.cmdLoad.Size = New System.Drawing.Size(90, 26)
-        Me.cmdLoad.Text = "Xem"
+        NhanTrong(Me.Label1, "Label1", New Point(12, 15), New Size(60, 20), "Học kỳ:")
+        HopChon(Me.cmbHoc_ky, "cmbHoc_ky", New Point(78, 12), New Size(70, 21))
+        NhanTrong(Me.Label2, "Label2", New Point(170, 15), New Size(60, 20), "Năm học:")
+        HopChon(Me.cmbNam_hoc, "cmbNam_hoc", New Point(236, 12), New Size(110, 21))
+        DatNut(Me.cmdLoad, "cmdLoad", New Point(360, 9), New Size(90, 26), "Xem")
         '
         'grdDanhSach
         '
@@ -86,37 +54,10 @@ Partial Class frmESS_QuyetDinhThoiHocList
         Me.grdDanhSach.ReadOnly = True
         Me.grdDanhSach.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.grdDanhSach.Size = New System.Drawing.Size(860, 300)
-        '
-        'Label3
-        '
-        Me.Label3.Name = "Label3"
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.Location = New System.Drawing.Point(12, 355)
-        Me.Label3.Size = New System.Drawing.Size(80, 20)
-        Me.Label3.Text = "Sinh viên:"
-        '
-        'lblSinh_vien
-        '
-        Me.lblSinh_vien.Name = "lblSinh_vien"
-        Me.lblSinh_vien.BackColor = System.Drawing.Color.Transparent
-        Me.lblSinh_vien.Location = New System.Drawing.Point(98, 355)
-        Me.lblSinh_vien.Size = New System.Drawing.Size(330, 20)
-        Me.lblSinh_vien.Text = ""
-        '
-        'cmdTim_sv
-        '
-        Me.cmdTim_sv.Name = "cmdTim_sv"
-        Me.cmdTim_sv.Location = New System.Drawing.Point(440, 350)
-        Me.cmdTim_sv.Size = New System.Drawing.Size(110, 26)
-        Me.cmdTim_sv.Text = "Chọn sinh viên"
-        '
-        'Label4
-        '
-        Me.Label4.Name = "Label4"
-        Me.Label4.BackColor = System.Drawing.Color.Transparent
-        Me.Label4.Location = New System.Drawing.Point(12, 385)
-        Me.Label4.Size = New System.Drawing.Size(80, 20)
-        Me.Label4.Text = "Số quyết định:"
+        NhanTrong(Me.Label3, "Label3", New Point(12, 355), New Size(80, 20), "Sinh viên:")
+        NhanTrong(Me.lblSinh_vien, "lblSinh_vien", New Point(98, 355), New Size(330, 20), "")
+        DatNut(Me.cmdTim_sv, "cmdTim_sv", New Point(440, 350), New Size(110, 26), "Chọn sinh viên")
+        NhanTrong(Me.Label4, "Label4", New Point(12, 385), New Size(80, 20), "Số quyết định:")
         '
         'txtSo_qd
         '
@@ -124,14 +65,7 @@ Partial Class frmESS_QuyetDinhThoiHocList
         Me.txtSo_qd.Location = New System.Drawing.Point(98, 382)
         Me.txtSo_qd.MaxLength = 50
         Me.txtSo_qd.Size = New System.Drawing.Size(150, 20)
-        '
-        'Label5
-        '
-        Me.Label5.Name = "Label5"
-        Me.Label5.BackColor = System.Drawing.Color.Transparent
-        Me.Label5.Location = New System.Drawing.Point(270, 385)
-        Me.Label5.Size = New System.Drawing.Size(90, 20)
-        Me.Label5.Text = "Ngày quyết định:"
+        NhanTrong(Me.Label5, "Label5", New Point(270, 385), New Size(90, 20), "Ngày quyết định:")
         '
         'dtmNgay_qd
         '
@@ -140,29 +74,9 @@ Partial Class frmESS_QuyetDinhThoiHocList
         Me.dtmNgay_qd.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtmNgay_qd.Location = New System.Drawing.Point(366, 382)
         Me.dtmNgay_qd.Size = New System.Drawing.Size(110, 20)
-        '
-        'Label6
-        '
-        Me.Label6.Name = "Label6"
-        Me.Label6.BackColor = System.Drawing.Color.Transparent
-        Me.Label6.Location = New System.Drawing.Point(500, 385)
-        Me.Label6.Size = New System.Drawing.Size(90, 20)
-        Me.Label6.Text = "Loại quyết định:"
-        '
-        'cmbLoai_qd
-        '
-        Me.cmbLoai_qd.Name = "cmbLoai_qd"
-        Me.cmbLoai_qd.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbLoai_qd.Location = New System.Drawing.Point(596, 382)
-        Me.cmbLoai_qd.Size = New System.Drawing.Size(150, 21)
-        '
-        'Label7
-        '
-        Me.Label7.Name = "Label7"
-        Me.Label7.BackColor = System.Drawing.Color.Transparent
-        Me.Label7.Location = New System.Drawing.Point(12, 413)
-        Me.Label7.Size = New System.Drawing.Size(80, 20)
-        Me.Label7.Text = "Lý do:"
+        NhanTrong(Me.Label6, "Label6", New Point(500, 385), New Size(90, 20), "Loại quyết định:")
+        HopChon(Me.cmbLoai_qd, "cmbLoai_qd", New Point(596, 382), New Size(150, 21))
+        NhanTrong(Me.Label7, "Label7", New Point(12, 413), New Size(80, 20), "Lý do:")
         '
         'txtLy_do
         '
@@ -170,41 +84,11 @@ Partial Class frmESS_QuyetDinhThoiHocList
         Me.txtLy_do.Location = New System.Drawing.Point(98, 410)
         Me.txtLy_do.MaxLength = 200
         Me.txtLy_do.Size = New System.Drawing.Size(648, 20)
-        '
-        'cmdAdd
-        '
-        Me.cmdAdd.Name = "cmdAdd"
-        Me.cmdAdd.Location = New System.Drawing.Point(98, 444)
-        Me.cmdAdd.Size = New System.Drawing.Size(85, 26)
-        Me.cmdAdd.Text = "Thêm"
-        '
-        'cmdSave
-        '
-        Me.cmdSave.Name = "cmdSave"
-        Me.cmdSave.Location = New System.Drawing.Point(191, 444)
-        Me.cmdSave.Size = New System.Drawing.Size(85, 26)
-        Me.cmdSave.Text = "Lưu"
-        '
-        'cmdDelete
-        '
-        Me.cmdDelete.Name = "cmdDelete"
-        Me.cmdDelete.Location = New System.Drawing.Point(284, 444)
-        Me.cmdDelete.Size = New System.Drawing.Size(85, 26)
-        Me.cmdDelete.Text = "Xóa"
-        '
-        'cmdPrint
-        '
-        Me.cmdPrint.Name = "cmdPrint"
-        Me.cmdPrint.Location = New System.Drawing.Point(377, 444)
-        Me.cmdPrint.Size = New System.Drawing.Size(130, 26)
-        Me.cmdPrint.Text = "In thư xóa tên"
-        '
-        'cmdClose
-        '
-        Me.cmdClose.Name = "cmdClose"
-        Me.cmdClose.Location = New System.Drawing.Point(787, 444)
-        Me.cmdClose.Size = New System.Drawing.Size(85, 26)
-        Me.cmdClose.Text = "Thoát"
+        DatNut(Me.cmdAdd, "cmdAdd", New Point(98, 444), New Size(85, 26), "Thêm")
+        DatNut(Me.cmdSave, "cmdSave", New Point(191, 444), New Size(85, 26), "Lưu")
+        DatNut(Me.cmdDelete, "cmdDelete", New Point(284, 444), New Size(85, 26), "Xóa")
+        DatNut(Me.cmdPrint, "cmdPrint", New Point(377, 444), New Size(130, 26), "In thư xóa tên")
+        DatNut(Me.cmdClose, "cmdClose", New Point(787, 444), New Size(85, 26), "Thoát")
         '
         'frmESS_QuyetDinhThoiHocList
         '

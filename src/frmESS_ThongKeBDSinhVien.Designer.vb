@@ -30,104 +30,19 @@ Partial Class frmESS_ThongKeBDSinhVien
         Me.cmdClose = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.grdThongKe, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'Label1
-        '
-        Me.Label1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(5, 8)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(120, 20)
-        Me.Label1.Text = "Số cán bộ lớp:"
-        '
-        'lblSo_sv
-        '
-        Me.lblSo_sv.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.lblSo_sv.BackColor = System.Drawing.Color.Transparent
-        Me.lblSo_sv.Location = New System.Drawing.Point(130, 8)
-        Me.lblSo_sv.Name = "lblSo_sv"
-        Me.lblSo_sv.Size = New System.Drawing.Size(80, 20)
-        Me.lblSo_sv.Text = "0"
-        '
-        'grdThongKe
-        '
-        Me.grdThongKe.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.grdThongKe.Location = New System.Drawing.Point(5, 32)
-        Me.grdThongKe.Name = "grdThongKe"
-        Me.grdThongKe.Size = New System.Drawing.Size(990, 518)
-        Me.grdThongKe.AllowUserToAddRows = False
-        Me.grdThongKe.AllowUserToDeleteRows = False
-        Me.grdThongKe.AutoGenerateColumns = False
-        Me.grdThongKe.BackgroundColor = System.Drawing.Color.White
-        Me.grdThongKe.RowHeadersVisible = False
-        Me.grdThongKe.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        NhanTren(Me.Label1, "Label1", New Point(5, 8), New Size(120, 20), "Số cán bộ lớp:")
+        NhanTren(Me.lblSo_sv, "lblSo_sv", New Point(130, 8), New Size(80, 20), "0")
+        LuoiSV(Me.grdThongKe, "grdThongKe", New Point(5, 32), New Size(990, 518))
         Me.grdThongKe.ReadOnly = True
         Me.grdThongKe.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colTen_lop, Me.colTen_khoa, Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colChuc_danh, Me.colChuc_danh_kiem, Me.colNam_bat_dau})
-        '
-        'colTen_lop
-        '
-        Me.colTen_lop.DataPropertyName = "Ten_lop"
-        Me.colTen_lop.HeaderText = "Lớp"
-        Me.colTen_lop.Name = "colTen_lop"
-        Me.colTen_lop.Width = 120
-        Me.colTen_lop.ReadOnly = True
-        '
-        'colTen_khoa
-        '
-        Me.colTen_khoa.DataPropertyName = "Ten_khoa"
-        Me.colTen_khoa.HeaderText = "Khoa"
-        Me.colTen_khoa.Name = "colTen_khoa"
-        Me.colTen_khoa.Width = 180
-        Me.colTen_khoa.ReadOnly = True
-        '
-        'colMa_sv
-        '
-        Me.colMa_sv.DataPropertyName = "Ma_sv"
-        Me.colMa_sv.HeaderText = "Mã SV"
-        Me.colMa_sv.Name = "colMa_sv"
-        Me.colMa_sv.Width = 100
-        Me.colMa_sv.ReadOnly = True
-        '
-        'colHo_ten
-        '
-        Me.colHo_ten.DataPropertyName = "Ho_ten"
-        Me.colHo_ten.HeaderText = "Họ và tên"
-        Me.colHo_ten.Name = "colHo_ten"
-        Me.colHo_ten.Width = 200
-        Me.colHo_ten.ReadOnly = True
-        '
-        'colNgay_sinh
-        '
-        Me.colNgay_sinh.DataPropertyName = "Ngay_sinh"
-        Me.colNgay_sinh.HeaderText = "Ngày sinh"
-        Me.colNgay_sinh.Name = "colNgay_sinh"
-        Me.colNgay_sinh.Width = 100
-        Me.colNgay_sinh.ReadOnly = True
-        Me.colNgay_sinh.DefaultCellStyle.Format = "dd/MM/yyyy"
-        '
-        'colChuc_danh
-        '
-        Me.colChuc_danh.DataPropertyName = "Chuc_danh"
-        Me.colChuc_danh.HeaderText = "Chức danh"
-        Me.colChuc_danh.Name = "colChuc_danh"
-        Me.colChuc_danh.Width = 140
-        Me.colChuc_danh.ReadOnly = True
-        '
-        'colChuc_danh_kiem
-        '
-        Me.colChuc_danh_kiem.DataPropertyName = "Chuc_danh_kiem"
-        Me.colChuc_danh_kiem.HeaderText = "Kiêm nhiệm"
-        Me.colChuc_danh_kiem.Name = "colChuc_danh_kiem"
-        Me.colChuc_danh_kiem.Width = 140
-        Me.colChuc_danh_kiem.ReadOnly = True
-        '
-        'colNam_bat_dau
-        '
-        Me.colNam_bat_dau.DataPropertyName = "Nam_bat_dau"
-        Me.colNam_bat_dau.HeaderText = "Từ năm"
-        Me.colNam_bat_dau.Name = "colNam_bat_dau"
-        Me.colNam_bat_dau.Width = 70
-        Me.colNam_bat_dau.ReadOnly = True
+        CotSV(Me.colTen_lop, "Ten_lop", "Lớp", 120)
+        CotSV(Me.colTen_khoa, "Ten_khoa", "Khoa", 180)
+        CotSV(Me.colMa_sv, "Ma_sv", "Mã SV", 100)
+        CotSV(Me.colHo_ten, "Ho_ten", "Họ và tên", 200)
+        CotSV(Me.colNgay_sinh, "Ngay_sinh", "Ngày sinh", 100, "dd/MM/yyyy")
+        CotSV(Me.colChuc_danh, "Chuc_danh", "Chức danh", 140)
+        CotSV(Me.colChuc_danh_kiem, "Chuc_danh_kiem", "Kiêm nhiệm", 140)
+        CotSV(Me.colNam_bat_dau, "Nam_bat_dau", "Từ năm", 70)
         '
         'cmdPrint
         '

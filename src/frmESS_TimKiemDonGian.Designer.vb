@@ -33,15 +33,7 @@ Partial Class frmESS_TimKiemDonGian
         Me.ErrPro = New System.Windows.Forms.ErrorProvider(Me.components)
         CType(Me.grdKetQua, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'Label1
-        '
-        Me.Label1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(5, 10)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(170, 20)
-        Me.Label1.Text = "Mã hoặc tên sinh viên:"
+        NhanTren(Me.Label1, "Label1", New Point(5, 10), New Size(170, 20), "Mã hoặc tên sinh viên:")
         '
         'txtTu_khoa
         '
@@ -57,104 +49,19 @@ Partial Class frmESS_TimKiemDonGian
         Me.cmdSearch.Name = "cmdSearch"
         Me.cmdSearch.Size = New System.Drawing.Size(100, 30)
         Me.cmdSearch.Text = "Tìm kiếm"
-        '
-        'Label2
-        '
-        Me.Label2.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Location = New System.Drawing.Point(610, 10)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(100, 20)
-        Me.Label2.Text = "Số sinh viên:"
-        '
-        'lblSo_sv
-        '
-        Me.lblSo_sv.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Me.lblSo_sv.BackColor = System.Drawing.Color.Transparent
-        Me.lblSo_sv.Location = New System.Drawing.Point(715, 10)
-        Me.lblSo_sv.Name = "lblSo_sv"
-        Me.lblSo_sv.Size = New System.Drawing.Size(80, 20)
-        Me.lblSo_sv.Text = "0"
-        '
-        'grdKetQua
-        '
-        Me.grdKetQua.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.grdKetQua.Location = New System.Drawing.Point(5, 40)
-        Me.grdKetQua.Name = "grdKetQua"
-        Me.grdKetQua.Size = New System.Drawing.Size(990, 510)
-        Me.grdKetQua.AllowUserToAddRows = False
-        Me.grdKetQua.AllowUserToDeleteRows = False
-        Me.grdKetQua.AutoGenerateColumns = False
-        Me.grdKetQua.BackgroundColor = System.Drawing.Color.White
-        Me.grdKetQua.RowHeadersVisible = False
-        Me.grdKetQua.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        NhanTren(Me.Label2, "Label2", New Point(610, 10), New Size(100, 20), "Số sinh viên:")
+        NhanTren(Me.lblSo_sv, "lblSo_sv", New Point(715, 10), New Size(80, 20), "0")
+        LuoiSV(Me.grdKetQua, "grdKetQua", New Point(5, 40), New Size(990, 510))
         Me.grdKetQua.ReadOnly = True
         Me.grdKetQua.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colMa_sv, Me.colHo_ten, Me.colNgay_sinh, Me.colGioi_tinh, Me.colTen_lop, Me.colTen_he, Me.colChuyen_nganh, Me.colDia_chi_tt})
-        '
-        'colMa_sv
-        '
-        Me.colMa_sv.DataPropertyName = "Ma_sv"
-        Me.colMa_sv.HeaderText = "Mã SV"
-        Me.colMa_sv.Name = "colMa_sv"
-        Me.colMa_sv.Width = 100
-        Me.colMa_sv.ReadOnly = True
-        '
-        'colHo_ten
-        '
-        Me.colHo_ten.DataPropertyName = "Ho_ten"
-        Me.colHo_ten.HeaderText = "Họ và tên"
-        Me.colHo_ten.Name = "colHo_ten"
-        Me.colHo_ten.Width = 200
-        Me.colHo_ten.ReadOnly = True
-        '
-        'colNgay_sinh
-        '
-        Me.colNgay_sinh.DataPropertyName = "Ngay_sinh"
-        Me.colNgay_sinh.HeaderText = "Ngày sinh"
-        Me.colNgay_sinh.Name = "colNgay_sinh"
-        Me.colNgay_sinh.Width = 100
-        Me.colNgay_sinh.ReadOnly = True
-        Me.colNgay_sinh.DefaultCellStyle.Format = "dd/MM/yyyy"
-        '
-        'colGioi_tinh
-        '
-        Me.colGioi_tinh.DataPropertyName = "Gioi_tinh"
-        Me.colGioi_tinh.HeaderText = "Giới tính"
-        Me.colGioi_tinh.Name = "colGioi_tinh"
-        Me.colGioi_tinh.Width = 70
-        Me.colGioi_tinh.ReadOnly = True
-        '
-        'colTen_lop
-        '
-        Me.colTen_lop.DataPropertyName = "Ten_lop"
-        Me.colTen_lop.HeaderText = "Lớp"
-        Me.colTen_lop.Name = "colTen_lop"
-        Me.colTen_lop.Width = 110
-        Me.colTen_lop.ReadOnly = True
-        '
-        'colTen_he
-        '
-        Me.colTen_he.DataPropertyName = "Ten_he"
-        Me.colTen_he.HeaderText = "Hệ"
-        Me.colTen_he.Name = "colTen_he"
-        Me.colTen_he.Width = 150
-        Me.colTen_he.ReadOnly = True
-        '
-        'colChuyen_nganh
-        '
-        Me.colChuyen_nganh.DataPropertyName = "Chuyen_nganh"
-        Me.colChuyen_nganh.HeaderText = "Nghề"
-        Me.colChuyen_nganh.Name = "colChuyen_nganh"
-        Me.colChuyen_nganh.Width = 160
-        Me.colChuyen_nganh.ReadOnly = True
-        '
-        'colDia_chi_tt
-        '
-        Me.colDia_chi_tt.DataPropertyName = "Dia_chi_tt"
-        Me.colDia_chi_tt.HeaderText = "Địa chỉ"
-        Me.colDia_chi_tt.Name = "colDia_chi_tt"
-        Me.colDia_chi_tt.Width = 220
-        Me.colDia_chi_tt.ReadOnly = True
+        CotSV(Me.colMa_sv, "Ma_sv", "Mã SV", 100)
+        CotSV(Me.colHo_ten, "Ho_ten", "Họ và tên", 200)
+        CotSV(Me.colNgay_sinh, "Ngay_sinh", "Ngày sinh", 100, "dd/MM/yyyy")
+        CotSV(Me.colGioi_tinh, "Gioi_tinh", "Giới tính", 70)
+        CotSV(Me.colTen_lop, "Ten_lop", "Lớp", 110)
+        CotSV(Me.colTen_he, "Ten_he", "Hệ", 150)
+        CotSV(Me.colChuyen_nganh, "Chuyen_nganh", "Nghề", 160)
+        CotSV(Me.colDia_chi_tt, "Dia_chi_tt", "Địa chỉ", 220)
         '
         'cmdClose
         '

@@ -49,28 +49,9 @@ Partial Class frmESS_TongHopCacKhoanNop_NhapHoc
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(900, 47)
         Me.Panel1.TabIndex = 0
-        '
-        'Label1
-        '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(20, 15)
-        Me.Label1.Text = "Năm nhập học:"
-        Me.Label1.Name = "Label1"
-        '
-        'cmbNam_nhap_hoc
-        '
-        Me.cmbNam_nhap_hoc.FormattingEnabled = True
-        Me.cmbNam_nhap_hoc.Location = New System.Drawing.Point(120, 12)
-        Me.cmbNam_nhap_hoc.Size = New System.Drawing.Size(120, 22)
-        Me.cmbNam_nhap_hoc.TabIndex = 0
-        Me.cmbNam_nhap_hoc.Name = "cmbNam_nhap_hoc"
-        '
-        'lblTong
-        '
-        Me.lblTong.AutoSize = True
-        Me.lblTong.Location = New System.Drawing.Point(300, 15)
-        Me.lblTong.Text = ""
-        Me.lblTong.Name = "lblTong"
+        NhanTu(Me.Label1, "Label1", New Point(20, 15), "Năm nhập học:")
+        HopNhap(Me.cmbNam_nhap_hoc, "cmbNam_nhap_hoc", New Point(120, 12), New Size(120, 22), 0)
+        NhanTu(Me.lblTong, "lblTong", New Point(300, 15), "")
         '
         'Panel2
         '
@@ -80,70 +61,12 @@ Partial Class frmESS_TongHopCacKhoanNop_NhapHoc
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(900, 35)
         Me.Panel2.TabIndex = 2
-        '
-        'btnThoat
-        '
-        Me.btnThoat.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnThoat.Location = New System.Drawing.Point(805, 2)
-        Me.btnThoat.Name = "btnThoat"
-        Me.btnThoat.Size = New System.Drawing.Size(83, 30)
-        Me.btnThoat.TabIndex = 1
-        Me.btnThoat.Text = "Thoát"
-        Me.btnThoat.UseVisualStyleBackColor = True
-        '
-        'btnTongHop
-        '
-        Me.btnTongHop.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnTongHop.Location = New System.Drawing.Point(709, 2)
-        Me.btnTongHop.Name = "btnTongHop"
-        Me.btnTongHop.Size = New System.Drawing.Size(90, 30)
-        Me.btnTongHop.TabIndex = 0
-        Me.btnTongHop.Text = "Tổng hợp"
-        Me.btnTongHop.UseVisualStyleBackColor = True
-        '
-        'grcDS
-        '
-        Me.grcDS.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.grcDS.MainView = Me.grvDS
-        Me.grcDS.Name = "grcDS"
-        Me.grcDS.TabIndex = 1
-        Me.grcDS.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvDS})
-        '
-        'grvDS
-        '
-        Me.grvDS.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colTen_thu_chi, Me.colSo_sv, Me.colTong_tien})
-        Me.grvDS.GridControl = Me.grcDS
-        Me.grvDS.Name = "grvDS"
-        Me.grvDS.OptionsView.ShowGroupPanel = False
-        Me.grvDS.OptionsView.ShowViewCaption = True
-        Me.grvDS.ViewCaption = "TỔNG HỢP CÁC KHOẢN NỘP KHI NHẬP HỌC"
-        '
-        'colTen_thu_chi
-        '
-        Me.colTen_thu_chi.Caption = "Khoản thu"
-        Me.colTen_thu_chi.FieldName = "Ten_thu_chi"
-        Me.colTen_thu_chi.Name = "colTen_thu_chi"
-        Me.colTen_thu_chi.Visible = True
-        Me.colTen_thu_chi.VisibleIndex = 0
-        Me.colTen_thu_chi.Width = 300
-        '
-        'colSo_sv
-        '
-        Me.colSo_sv.Caption = "Số sinh viên nộp"
-        Me.colSo_sv.FieldName = "So_sv"
-        Me.colSo_sv.Name = "colSo_sv"
-        Me.colSo_sv.Visible = True
-        Me.colSo_sv.VisibleIndex = 1
-        Me.colSo_sv.Width = 120
-        '
-        'colTong_tien
-        '
-        Me.colTong_tien.Caption = "Tổng số tiền"
-        Me.colTong_tien.FieldName = "Tong_tien"
-        Me.colTong_tien.Name = "colTong_tien"
-        Me.colTong_tien.Visible = True
-        Me.colTong_tien.VisibleIndex = 2
-        Me.colTong_tien.Width = 160
+        NutPhai(Me.btnThoat, "btnThoat", New Point(805, 2), New Size(83, 30), 1, "Thoát")
+        NutPhai(Me.btnTongHop, "btnTongHop", New Point(709, 2), New Size(90, 30), 0, "Tổng hợp")
+        LuoiDX(Me.grcDS, Me.grvDS, "TỔNG HỢP CÁC KHOẢN NỘP KHI NHẬP HỌC", Me.colTen_thu_chi, Me.colSo_sv, Me.colTong_tien)
+        CotLuoi(Me.colTen_thu_chi, "Ten_thu_chi", "Khoản thu", 0, 300)
+        CotLuoi(Me.colSo_sv, "So_sv", "Số sinh viên nộp", 1, 120)
+        CotLuoi(Me.colTong_tien, "Tong_tien", "Tổng số tiền", 2, 160)
         '
         'frmESS_TongHopCacKhoanNop_NhapHoc
         '
