@@ -69,12 +69,11 @@ Namespace Global.ESS.BLL.BLL
 
         ''' <summary>Whether the student already handed in that document.</summary>
         Public Function CheckExist_svHoSoNop(ByVal ID_sv As Integer, ByVal ID_giay_to As Integer) As Boolean
-            Return CInt(UDB.ExecuteScalarP("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0 AND ID_giay_to = @p1", ID_sv, ID_giay_to)) > 0
+            Return New HoSoNop_BLL().CheckExist_svHoSoNop(ID_sv, ID_giay_to)
         End Function
 
         Public Sub Insert_HoSoNop(ByVal obj As HoSoNop)
-            UDB.ExecuteP("INSERT INTO STU_HoSoNop (ID_sv, ID_giay_to, Ban_chinh, Ban_sao, Ghi_chu_nop) VALUES (@p0, @p1, @p2, @p3, @p4)",
-                obj.ID_sv, obj.ID_giay_to, obj.Ban_chinh, obj.Ban_sao, obj.Ghi_chu_nop)
+            Call New HoSoNop_BLL().Insert_HoSoNop(obj)
         End Sub
 
         Public Sub Update_HoSoNop(ByVal obj As HoSoNop)
@@ -83,12 +82,12 @@ Namespace Global.ESS.BLL.BLL
         End Sub
 
         Public Sub Delete_HoSoNop(ByVal ID_sv As Integer, ByVal ID_giay_to As Integer)
-            UDB.ExecuteP("DELETE FROM STU_HoSoNop WHERE ID_sv = @p0 AND ID_giay_to = @p1", ID_sv, ID_giay_to)
+            Call New HoSoNop_BLL().Delete_HoSoNop(ID_sv, ID_giay_to)
         End Sub
 
         ''' <summary>Removes every document the student handed in.</summary>
         Public Sub Delete_HoSoNop(ByVal ID_sv As Integer)
-            UDB.ExecuteP("DELETE FROM STU_HoSoNop WHERE ID_sv = @p0", ID_sv)
+            Call New HoSoNop_BLL().Delete_HoSoNop(ID_sv)
         End Sub
 
         ''' <summary>
