@@ -159,6 +159,7 @@ Partial Public Class frmDangKyTuyenSinh
             cmbID_Noi_sinh.SelectedValue = 10
             txtMa_ho_so.Enabled = True
             Add_Nam(cmbNam)
+            If mNam_nhap_hoc = "" Then mNam_nhap_hoc = cmbNam.Text
             cmdNguon_du_lieu.SelectedIndex = 2
             optNam.Checked = True
             dtpNgay_dang_ky.Value = Date.Now.Date

@@ -121,7 +121,7 @@ Partial Public Class frmDangKyTuyenSinh
 
     Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click, SimpleButton3.Click
         cmbID_doi_tuong_TS.SelectedIndex = -1
-        cmbID_doi_tuong_TS.SelectedIndex = -1
+        cmbID_khu_vuc.SelectedIndex = -1
 
     End Sub
 

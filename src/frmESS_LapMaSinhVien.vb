@@ -62,7 +62,7 @@ Public Class frmESS_LapMaSinhVien
             Dim Tien_to As String = txtTien_to.Text.Trim
             Dim obj As New HoSo_BLL
             Dim Ma_cuoi As String = obj.Max_Ma_sv(Tien_to)
-            Dim So As Integer = IIf(Ma_cuoi = "", 0, Val(Ma_cuoi.Substring(Tien_to.Length)))
+            Dim So As Integer = If(Ma_cuoi = "", 0, Val(Ma_cuoi.Substring(Tien_to.Length)))
             Dim Dem As Integer = 0
             For i As Integer = 0 To dv.Count - 1
                 If dv(i)("Ma_sv").ToString.Trim = "" Then

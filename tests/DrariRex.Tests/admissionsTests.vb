@@ -252,4 +252,29 @@ Public Class admissionsTests
                     Assert.Equal(expected, dt.Rows.Cast(Of DataRow).Sum(Function(x) CLng(x("HSSV_TS"))))
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub NewApplicantFromTheRibbonSavesTheYearsDocumentsAndClearsTheArea()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
+                    Dim frm As frmDangKyTuyenSinh = CType(MainTests.OpenScreen(main, "Đăng ký tuyển sinh mới"), frmDangKyTuyenSinh)
+                    ' The clear button beside Khu vực empties the area box.
+                    frm.cmbID_khu_vuc.SelectedIndex = 0
+                    frm.SimpleButton3.PerformClick()
+                    Assert.Equal(-1, frm.cmbID_khu_vuc.SelectedIndex)
+                    Dim docs As DataView = CType(frm.grvGiayTo.DataSource, DataView)
+                    Assert.Equal(CLng(Scalar("SELECT COUNT(*) FROM STU_LoaiGiayTo WHERE Nam_nhap_hoc = @p0", Nam)), CLng(docs.Count))
+                    Dim name As String = "Võ Thị Giấy Tờ " & Stamp()
+                    frm.cbId_he.SelectedValue = 30
+                    frm.cmbID_khoa.SelectedValue = 2
+                    frm.cmbID_nganh.SelectedValue = 2
+                    frm.txtHo_ten.Text = name
+                    frm.txtDoi_tuong_TS.SelectedValue = 3
+                    docs(0)("Chon1") = True
+                    frm.cmdSave.PerformClick()
+                    Assert.Contains(Messages, Function(m) m.Contains("Lưu hồ sơ thành công"))
+                    Dim id As Integer = CInt(Scalar("SELECT MAX(ID_sv) FROM STU_HoSoSinhVien WHERE Ho_ten = @p0", name))
+                    Assert.Equal(CInt(docs(0)("ID_giay_to")), CInt(Scalar("SELECT ID_giay_to FROM STU_HoSoNop WHERE ID_sv = @p0", id)))
+                End Sub)
+    End Sub
 End Class

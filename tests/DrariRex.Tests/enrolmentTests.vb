@@ -419,4 +419,42 @@ Public Class enrolmentTests
                     XoaDuLieu()
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub LapMaSinhVien_StartsANewPrefixAtOne()
+        Gui.Run(Sub()
+                    XoaDuLieu()
+                    Login()
+                    Dim a As Integer = ThiSinh("Test Mã Mới A", "T11", True)
+                    Dim b As Integer = ThiSinh("Test Mã Mới B", "T12", True)
+                    Dim frm As frmESS_LapMaSinhVien = Mo("Lập mã sinh viên")
+                    frm.cmbNam_nhap_hoc.SelectedValue = Nam
+                    frm.cmbHe.SelectedValue = 29
+                    frm.txtTien_to.Text = "ZN"
+                    frm.btnLapMa.PerformClick()
+                    Assert.Contains(Messages, Function(m) m.Contains("Đã lập mã cho 2 sinh viên"))
+                    Assert.Equal("ZN0001", Scalar("SELECT Ma_sv FROM STU_HoSoSinhVien WHERE ID_sv = @p0", a).ToString)
+                    Assert.Equal("ZN0002", Scalar("SELECT Ma_sv FROM STU_HoSoSinhVien WHERE ID_sv = @p0", b).ToString)
+                    frm.Close()
+                    XoaDuLieu()
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GoiNhapHoc_ListPrintShowsTradeAndClass()
+        Gui.Run(Sub()
+                    XoaDuLieu()
+                    Login()
+                    Dim sv = SinhVienTrongLop("Test In Danh Sách")
+                    Dim frm As frmGoiNhapHoc_New = MoGoiNhapHoc()
+                    Dim reports = CatchReports()
+                    Goi(frm, "BarButtonItem8_ItemClick")
+                    ChoBaoCao(reports, 1)
+                    Dim text As String = ReportText(reports(0))
+                    Assert.Contains(Scalar("SELECT Chuyen_nganh FROM STU_ChuyenNganh WHERE ID_chuyen_nganh = 1").ToString, text)
+                    Assert.Contains(sv.Item2, text)
+                    frm.Close()
+                    XoaDuLieu()
+                End Sub)
+    End Sub
 End Class

@@ -8,7 +8,8 @@ Namespace Global.ESS.BLL.BLL
         ''' <summary>
         ''' Admitted candidates of the intake year (or already enrolled), sorted by SBD, with their
         ''' class (STU_DanhSach), level, trade and the flags the list filters on.
-        ''' Nganh_tuyen_sinh is the trade's name; its ID is in ID_chuyen_nganh.
+        ''' Nganh_tuyen_sinh is the trade's name; its ID is in ID_chuyen_nganh. Chuyen_nganh and Lop
+        ''' repeat the trade and the class under the names the list report (rptDanhSachGoiNhapHoc) binds.
         ''' </summary>
         Public Function Load_DanhSach_NhapHoc(ByVal Nam_nhap_hoc As Integer) As DataTable
             Dim dt As DataTable = UDB.SelectTableP("SELECT hs.ID_sv, hs.SBD, hs.Ma_ho_so, hs.Ma_sv, hs.Ho_ten," &
@@ -16,7 +17,7 @@ Namespace Global.ESS.BLL.BLL
                 " hs.Ngay_nhap_hoc, hs.UserName_tiep_nhan," &
                 " EXISTS (SELECT 1 FROM STU_BienLaiThu b WHERE b.ID_sv = hs.ID_sv) AS Da_nop_tien," &
                 " l.ID_lop IS NOT NULL AS Da_phan_lop, hs.Da_nhap_truong, IFNULL(hs.ID_gioi_tinh, 0) AS ID_gioi_tinh, l.ID_lop," &
-                " hs.Nam_nhap_hoc, h.Ten_he, cn.Chuyen_nganh AS Nganh_tuyen_sinh, hs.Nganh_tuyen_sinh AS ID_chuyen_nganh," &
+                " hs.Nam_nhap_hoc, h.Ten_he, cn.Chuyen_nganh AS Nganh_tuyen_sinh, hs.Nganh_tuyen_sinh AS ID_chuyen_nganh, cn.Chuyen_nganh, l.Ten_lop AS Lop," &
                 " hs.SV_ngoai_tinh, hs.ID_he, cn2.Chuyen_nganh AS Ten_nganh_NV2," &
                 " IFNULL(hs.Nganh_tuyen_sinh_NV2 = hs.Nganh_tuyen_sinh, 0) AS NV2, hs.Diem1, hs.Diem2, hs.Diem3," &
                 " IFNULL(hs.Dang_ky_hoc, 0) AS Dang_ky_hoc, IFNULL(hs.Khoi_thi, '') AS Khoi_thi" &
