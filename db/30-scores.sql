@@ -54,6 +54,15 @@ GROUP BY d.ID_sv, d.ID_mon, d.Hoc_ky, d.Nam_hoc;
 INSERT INTO MARK_ThanhPhanDiem (ID_thanh_phan, Ky_hieu, Ten_thanh_phan) VALUES
 (1, 'KT1', N'Kiểm tra 1'), (2, 'KT2', N'Kiểm tra 2');
 
+-- Exam marks of the seeded fund's term (term 2 of 2025-2026, the second of the course) for the
+-- students of its classes: means 9.4 (25CN001), 6.5 (25CN002), 9.0 (25TP001).
+INSERT INTO MARK_MonHoc (ID_mon, Ky_hieu, Ten_mon) VALUES (1, 'CT', N'Chính trị'), (2, 'TA1', N'Tiếng Anh 1');
+INSERT INTO PLAN_ChuongTrinhDaoTaoChiTiet (ID_dt, ID_mon, Ky_thu, So_hoc_trinh) VALUES
+(3, 1, 2, 2), (3, 2, 2, 2), (4, 1, 2, 2), (4, 2, 2, 2);
+INSERT INTO MARK_Diem (ID_sv, ID_mon, Hoc_ky, Nam_hoc, Diem) VALUES
+(6, 1, 2, '2025-2026', 9.5), (6, 2, 2, '2025-2026', 9.3), (7, 1, 2, '2025-2026', 7), (7, 2, 2, '2025-2026', 6),
+(8, 1, 2, '2025-2026', 9), (8, 2, 2, '2025-2026', 9);
+
 DELIMITER $$
 
 -- Rank of a conduct score in STU_XeploaiRenLuyen: the band (Tu_diem, Den_diem]; 0 falls in the

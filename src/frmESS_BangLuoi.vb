@@ -47,11 +47,14 @@ Public Class frmESS_BangLuoi
         mY = y
     End Sub
 
-    ''' <summary>A caption and its box, next on the current line (a combo box is a drop-down list).</summary>
+    ''' <summary>A caption and its box, next on the current line (a combo box is a drop-down list); a
+    ''' line under the grid keeps to the bottom, as the grid grows with the window.</summary>
     Protected Function Them(Of T As {Control, New})(ByVal nhan As String, ByVal rongNhan As Integer, ByVal name As String, ByVal rong As Integer) As T
-        Controls.Add(New Label With {.Text = nhan, .Location = New Point(mX, mY), .Size = New Size(rongNhan, 21), .TextAlign = ContentAlignment.MiddleLeft, .BackColor = Color.Transparent})
+        Dim neo As AnchorStyles = If(mY > 40, AnchorStyles.Bottom, AnchorStyles.Top) Or AnchorStyles.Left
+        Controls.Add(New Label With {.Text = nhan, .Location = New Point(mX, mY), .Size = New Size(rongNhan, 21), .TextAlign = ContentAlignment.MiddleLeft, .BackColor = Color.Transparent, .Anchor = neo})
         Dim c As New T
         c.Name = name
+        c.Anchor = neo
         c.Location = New Point(mX + rongNhan + 3, mY)
         c.Size = New Size(rong, 21)
         If TypeOf c Is ComboBox Then CObj(c).DropDownStyle = ComboBoxStyle.DropDownList
@@ -70,11 +73,21 @@ Public Class frmESS_BangLuoi
 
     ''' <summary>A column of the grid bound to the field, read-only unless sua.</summary>
     Protected Function Cot(ByVal field As String, ByVal header As String, ByVal rong As Integer, Optional ByVal format As String = "", Optional ByVal sua As Boolean = False) As DataGridViewColumn
-        Dim c As New DataGridViewTextBoxColumn With {.Name = "col" & field, .DataPropertyName = field, .HeaderText = header, .Width = rong, .ReadOnly = Not sua}
+        Dim c As New DataGridViewTextBoxColumn With {.Name = "col" & field, .DataPropertyName = field, .HeaderText = header, .Width = rong, .ReadOnly = Not sua, .CellTemplate = New OTrong}
         If format <> "" Then c.DefaultCellStyle.Format = format
         grdDanhSach.Columns.Add(c)
         Return c
     End Function
+
+    ''' <summary>A text cell whose emptied text is its style's DataSourceNullValue (DBNull), as on .NET;
+    ''' Mono's grid would parse it as a value of the column's type.</summary>
+    Private Class OTrong
+        Inherits DataGridViewTextBoxCell
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal valueTypeConverter As ComponentModel.TypeConverter) As Object
+            If Equals(formattedValue, cellStyle.NullValue) Then Return cellStyle.DataSourceNullValue
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+    End Class
 
     ''' <summary>A tick column of the grid bound to the field.</summary>
     Protected Function CotChon(ByVal field As String, ByVal header As String, ByVal rong As Integer, ByVal sua As Boolean) As DataGridViewColumn

@@ -413,4 +413,63 @@ Public Class scoresTests
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub FundIsEditedInItsTabAndTheSeededFundAwardsSomeStudents()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = MainTests.OpenMain()
+                    main.Size = New Size(1280, 1000)
+                    UDB.ExecuteP("DELETE FROM STU_QuyHocBong WHERE Hoc_ky = 1 AND Nam_hoc = '2026-2027'")
+                    Watch()
+                    ' In the maximised tab the boxes under the list are neither covered nor cut off.
+                    Dim q As Form = MainTests.OpenScreen(main, "Quỹ học bổng")
+                    Assert.True(Ctl(q, "grdDanhSach").Bottom <= Ctl(q, "cmbID_quy").Top)
+                    Assert.True(Ctl(q, "clbLop").Bottom <= q.ClientSize.Height)
+                    Combo(q, "cmbHoc_ky").SelectedValue = 1
+                    Combo(q, "cmbNam_hoc").SelectedValue = "2026-2027"
+                    Click(q, "cmdAdd")
+                    Combo(q, "cmbID_quy").SelectedValue = 1
+                    For Each t As String In {"txtSotien_ngansach", "txtSo_tien_xuat_sac", "txtSo_tien_gioi", "txtSo_tien_kha"}
+                        Ctl(q, t).Text = "800000"
+                    Next
+                    CType(Ctl(q, "clbLop"), CheckedListBox).SetItemChecked(0, True)
+                    Click(q, "cmdSave")
+                    Dim ID_hb As Integer = CInt(Scalar("SELECT MAX(ID_hb) FROM STU_QuyHocBong"))
+                    Ctl(q, "txtSotien_ngansach").Text = "9000000"
+                    Click(q, "cmdSave")
+                    Assert.Equal(9000000, CInt(Scalar("SELECT Sotien_ngansach FROM STU_QuyHocBong WHERE ID_hb = @p0", ID_hb)))
+                    Assert.Equal(ID_hb, CInt(Scalar("SELECT MAX(ID_hb) FROM STU_QuyHocBong")))
+
+                    ' The run on the seeded marks alone (another test adds a subject): 25CN001 (9.4,
+                    ' conduct Tốt) and 25TP001 (9.0, Xuất sắc) are awarded, 25CN002 (6.5, disciplined) not.
+                    UDB.ExecuteP("DELETE FROM MARK_Diem WHERE ID_mon = 9001; DELETE FROM PLAN_ChuongTrinhDaoTaoChiTiet WHERE ID_mon = 9001")
+                    Dim f As Form = MainTests.OpenScreen(main, "Xét học bổng")
+                    Combo(f, "cmbHoc_ky").SelectedValue = 2
+                    Combo(f, "cmbNam_hoc").SelectedValue = "2025-2026"
+                    Combo(f, "cmbID_quy_hb").SelectedValue = 1
+                    Click(f, "cmdProcess")
+                    Assert.Equal("6,8", Scalar("SELECT GROUP_CONCAT(ID_sv ORDER BY ID_sv) FROM STU_DanhSachHocBong WHERE ID_phan_bo = 1 AND Dat_hb = 1").ToString)
+                    Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM STU_DanhSachHocBong WHERE ID_phan_bo = 1")))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmptiedConductScoreIsRemoved()
+        Gui.Run(Sub()
+                    Login("112311")
+                    Watch()
+                    Dim f As New frmESS_DiemRenLuyen
+                    f.Show()
+                    Combo(f, "cmbHoc_ky").SelectedValue = 2
+                    Combo(f, "cmbNam_hoc").SelectedValue = "2026-2027"
+                    ChonLop(f, "trvLop", 1)
+                    NhapDiem(f, "26CD001", "80")
+                    Click(f, "cmdSave")
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM MARK_DiemRenLuyen WHERE ID_sv = 1 AND Hoc_ky = 2 AND Nam_hoc = '2026-2027'")))
+                    NhapDiem(f, "26CD001", "")
+                    Click(f, "cmdSave")
+                    Assert.DoesNotContain(Messages, Function(m) m.Contains("từ 0 đến 100"))
+                    Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM MARK_DiemRenLuyen WHERE ID_sv = 1 AND Hoc_ky = 2 AND Nam_hoc = '2026-2027'")))
+                End Sub)
+    End Sub
 End Class
