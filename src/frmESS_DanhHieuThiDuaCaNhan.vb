@@ -68,7 +68,7 @@ Public Class frmESS_DanhHieuThiDuaCaNhan
     End Sub
 
     Private Sub grdDanhSach_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdDanhSach.SelectionChanged
-        If grdDanhSach.CurrentRow Is Nothing Then Exit Sub
+        If grdDanhSach.CurrentRow Is Nothing OrElse Not grdDanhSach.CurrentRow.Selected Then Exit Sub
         Dim r As DataRowView = CType(grdDanhSach.CurrentRow.DataBoundItem, DataRowView)
         mID_danh_hieu = CInt(r("ID_danh_hieu"))
         mID_sv = CInt(r("ID_sv"))

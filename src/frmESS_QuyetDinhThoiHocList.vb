@@ -59,7 +59,7 @@ Public Class frmESS_QuyetDinhThoiHocList
 
     ' The focused decision fills the boxes below the grid.
     Private Sub grdDanhSach_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdDanhSach.SelectionChanged
-        If grdDanhSach.CurrentRow Is Nothing Then Exit Sub
+        If grdDanhSach.CurrentRow Is Nothing OrElse Not grdDanhSach.CurrentRow.Selected Then Exit Sub
         Dim r As DataRowView = CType(grdDanhSach.CurrentRow.DataBoundItem, DataRowView)
         mID_qd = CInt(r("ID_qd"))
         mID_sv = CInt(r("ID_sv"))

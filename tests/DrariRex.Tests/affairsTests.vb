@@ -450,4 +450,47 @@ Public Class affairsTests
                     Next
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AddOnADecisionOrTitleScreenWithARowShownAddsANewOne()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = MainTests.OpenMain()
+                    ' The rows added here would change what other tests find on these screens.
+                    Dim clear As Action = Sub()
+                                              UDB.ExecuteP("DELETE FROM MARK_QuyetDinhThoiHoc WHERE So_qd LIKE 'TTM%'")
+                                              UDB.ExecuteP("DELETE FROM STU_DanhHieuThiDua WHERE Danh_hieu LIKE 'TTM%'")
+                                          End Sub
+                    clear()
+                    Watch(DialogResult.OK)
+                    ' Each screen: Thêm, a student (or class), Lưu, twice; the second Thêm has a row shown.
+                    For Each caption As String In {"QĐ thôi học", "Danh hiệu thi đua cá nhân", "Danh hiệu thi đua tập thể", "Danh hiệu thi đua cá nhân năm học"}
+                        Dim f As Form = MainTests.OpenScreen(main, caption)
+                        For Each i As Integer In {2, 3}
+                            Click(f, "cmdAdd")
+                            If caption.Contains("tập thể") Then
+                                Combo(f, "cmbID_lop").SelectedValue = i
+                            Else
+                                Answer(Of frmESS_SearchSinhVien)(Sub(s) TimSinhVien(s, "26CD00" & i))
+                                Click(f, "cmdTim_sv")
+                            End If
+                            Ctl(f, If(caption = "QĐ thôi học", "txtSo_qd", "txtDanh_hieu")).Text = "TTM" & i
+                            Click(f, "cmdSave")
+                        Next
+                        f.Close()
+                        Application.DoEvents()
+                    Next
+                    Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM MARK_QuyetDinhThoiHoc WHERE So_qd LIKE 'TTM%'")))
+                    Assert.Equal(6L, CLng(Scalar("SELECT COUNT(*) FROM STU_DanhHieuThiDua WHERE Danh_hieu LIKE 'TTM%'")))
+
+                    ' A chosen row is still edited.
+                    Dim q As Form = MainTests.OpenScreen(main, "QĐ thôi học")
+                    Dim g As DataGridView = CType(Ctl(q, "grdDanhSach"), DataGridView)
+                    g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("So_qd").Value.ToString = "TTM2").Cells("So_qd")
+                    Ctl(q, "txtSo_qd").Text = "TTM4"
+                    Click(q, "cmdSave")
+                    Assert.Equal(2, CInt(Scalar("SELECT ID_sv FROM MARK_QuyetDinhThoiHoc WHERE So_qd = 'TTM4'")))
+                    Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM MARK_QuyetDinhThoiHoc WHERE So_qd LIKE 'TTM%'")))
+                    clear()
+                End Sub)
+    End Sub
 End Class
