@@ -93,7 +93,7 @@ Partial Class frmESS_TongHopKyLuat
         Me.Controls.Add(Me.cmdPrint)
         Me.Controls.Add(Me.cmdExport)
         Me.Controls.Add(Me.cmdClose)
-        Me.Name = "frmESS_TongHopKyLuat"
+        Me.Name = Me.GetType.Name
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "TỔNG HỢP KỶ LUẬT"
         CType(Me.grdDanhSach, System.ComponentModel.ISupportInitialize).EndInit()

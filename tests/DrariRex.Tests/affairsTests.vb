@@ -493,4 +493,15 @@ Public Class affairsTests
                     clear()
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DisciplineAndRewardStatisticsOpenTheirOwnTabs()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = MainTests.OpenMain()
+                    Dim kl As Form = MainTests.OpenScreen(main, "Thống kê sinh viên bị kỷ luật")
+                    Assert.IsType(Of frmESS_ThongKeKhenThuong)(MainTests.OpenScreen(main, "Thống kê sinh viên khen thưởng"))
+                    Assert.Same(kl, MainTests.OpenScreen(main, "Thống kê sinh viên bị kỷ luật"))
+                    Assert.Equal(2, main.MdiChildren.Length)
+                End Sub)
+    End Sub
 End Class
