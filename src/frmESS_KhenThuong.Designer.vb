@@ -19,6 +19,8 @@ Partial Class frmESS_KhenThuong
         '
         'frmESS_KhenThuong
         '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Name = "frmESS_KhenThuong"
         Me.Text = "QUYẾT ĐỊNH KHEN THƯỞNG"
         Me.ResumeLayout(False)

@@ -47,6 +47,8 @@ Partial Class frmESS_KyLuat
         '
         'frmESS_KyLuat
         '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(628, 466)
         Me.Controls.Add(Me.cmdThem_sv)
         Me.Controls.Add(Me.cmdBo_sv)

@@ -198,8 +198,6 @@ Partial Class frmESS_QuyetDinh
         '
         'frmESS_QuyetDinh
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(628, 454)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cmbHoc_ky)

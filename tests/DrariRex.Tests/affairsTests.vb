@@ -504,4 +504,22 @@ Public Class affairsTests
                     Assert.Equal(2, main.MdiChildren.Length)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DisciplineDialogShowsAllItsButtons()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = MainTests.OpenMain()
+                    Dim lst As Form = MainTests.OpenScreen(main, "Kỷ luật")
+                    Watch(DialogResult.OK)
+                    ' The buttons lying outside the dialog or under another control.
+                    Dim hidden As List(Of String) = Nothing
+                    Answer(Of frmESS_KyLuat)(Sub(f)
+                                                 hidden = f.Controls.OfType(Of Button).Where(Function(b) Not f.ClientRectangle.Contains(b.Bounds) OrElse
+                                                     f.Controls.Cast(Of Control).Any(Function(c) c IsNot b AndAlso c.Bounds.IntersectsWith(b.Bounds))).Select(Function(b) b.Text).ToList
+                                                 f.Close()
+                                             End Sub)
+                    Click(lst, "cmdAdd")
+                    Assert.Empty(hidden)
+                End Sub)
+    End Sub
 End Class
