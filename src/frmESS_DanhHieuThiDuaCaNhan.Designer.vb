@@ -112,7 +112,7 @@ Partial Class frmESS_DanhHieuThiDuaCaNhan
         Me.Controls.Add(Me.cmdDelete)
         Me.Controls.Add(Me.cmdExport)
         Me.Controls.Add(Me.cmdClose)
-        Me.Name = "frmESS_DanhHieuThiDuaCaNhan"
+        Me.Name = Me.GetType.Name
         Me.Text = "DANH HIỆU THI ĐUA CÁ NHÂN"
         CType(Me.grdDanhSach, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -495,13 +495,16 @@ Public Class affairsTests
     End Sub
 
     <Fact>
-    Public Sub DisciplineAndRewardStatisticsOpenTheirOwnTabs()
+    Public Sub StatisticsAndTitleScreensOpenTheirOwnTabs()
         Gui.Run(Sub()
                     Dim main As frmESS_Main = MainTests.OpenMain()
                     Dim kl As Form = MainTests.OpenScreen(main, "Thống kê sinh viên bị kỷ luật")
                     Assert.IsType(Of frmESS_ThongKeKhenThuong)(MainTests.OpenScreen(main, "Thống kê sinh viên khen thưởng"))
                     Assert.Same(kl, MainTests.OpenScreen(main, "Thống kê sinh viên bị kỷ luật"))
                     Assert.Equal(2, main.MdiChildren.Length)
+                    ' So do the title screens built on one class.
+                    MainTests.OpenScreen(main, "Danh hiệu thi đua cá nhân")
+                    Assert.IsType(Of frmESS_DanhHieuThiDuaTapThe)(MainTests.OpenScreen(main, "Danh hiệu thi đua tập thể"))
                 End Sub)
     End Sub
 
