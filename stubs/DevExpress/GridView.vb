@@ -513,6 +513,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 RemoveHandler old.Grid.SelectionChanged, AddressOf GridSelectionChanged
                 RemoveHandler old.Grid.CurrentCellChanged, AddressOf GridCurrentCellChanged
                 RemoveHandler old.Grid.CurrentCellDirtyStateChanged, AddressOf GridDirtyStateChanged
+                RemoveHandler old.Grid.CellContentClick, AddressOf GridDirtyStateChanged
                 RemoveHandler old.Grid.CellValueChanged, AddressOf GridCellValueChanged
                 RemoveHandler old.Grid.ColumnWidthChanged, AddressOf GridColumnWidthChanged
                 RemoveHandler old.Grid.Scroll, AddressOf GridLayoutChanged
@@ -524,6 +525,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 AddHandler Grid.SelectionChanged, AddressOf GridSelectionChanged
                 AddHandler Grid.CurrentCellChanged, AddressOf GridCurrentCellChanged
                 AddHandler Grid.CurrentCellDirtyStateChanged, AddressOf GridDirtyStateChanged
+                AddHandler Grid.CellContentClick, AddressOf GridDirtyStateChanged
                 AddHandler Grid.CellValueChanged, AddressOf GridCellValueChanged
                 AddHandler Grid.ColumnWidthChanged, AddressOf GridColumnWidthChanged
                 AddHandler Grid.Scroll, AddressOf GridLayoutChanged
@@ -683,9 +685,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If i >= 0 Then ctx(ds).Position = i
         End Sub
 
-        ''' <summary>A check box writes its value as soon as it is clicked.</summary>
+        ''' <summary>A check box writes its value as soon as it is clicked (Mono's grid raises no
+        ''' CurrentCellDirtyStateChanged, only the content click that toggled the box).</summary>
         Private Sub GridDirtyStateChanged(sender As Object, e As EventArgs)
-            If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell AndAlso Grid.IsCurrentCellDirty Then
+            If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell AndAlso (Grid.IsCurrentCellDirty OrElse Grid.CurrentCell.IsInEditMode) Then
                 Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
             End If
         End Sub

@@ -419,4 +419,30 @@ Public Class enrolmentTests
                     XoaDuLieu()
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub GiayTo_LastTickIsSavedWithoutLeavingTheCell()
+        Gui.Run(Sub()
+                    XoaDuLieu()
+                    Login()
+                    Dim sv = SinhVienTrongLop("Test Hai Dấu")
+                    UDB.ExecuteP("INSERT INTO STU_LoaiGiayTo (Ma_giay_to, Ten_giay_to, ID_he, Nam_nhap_hoc) VALUES ('TGT1', 'Giấy test 1', 29, @p0), ('TGT2', 'Giấy test 2', 29, @p0)", Nam)
+                    Dim frm As frmESS_NhapGiayToNhan = Mo("Nhập giấy tờ nhận")
+                    frm.trvLop.FocusANode(sv.Item2)
+                    Application.DoEvents()
+                    ChonDong(frm.grcDanhSach, DongCua(frm.grvDanhSach.DataSource, "ID_sv", sv.Item1))
+                    ' Both boxes are ticked as a click on each does, then saved at once.
+                    Dim dgv As DataGridView = TimDgv(frm.grcGiayToThieu)
+                    Dim col As Integer = dgv.Columns.OfType(Of DataGridViewCheckBoxColumn).First.Index
+                    For i As Integer = 0 To 1
+                        dgv.CurrentCell = dgv.Rows(i).Cells(col)
+                        dgv.GetType.GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, New Object() {New DataGridViewCellEventArgs(col, i)})
+                        Application.DoEvents()
+                    Next
+                    frm.cmdSave.PerformClick()
+                    Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1)))
+                    frm.Close()
+                    XoaDuLieu()
+                End Sub)
+    End Sub
 End Class
