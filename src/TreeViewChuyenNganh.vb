@@ -48,6 +48,9 @@ Public Class TreeViewChuyenNganh
             dtLop = dblop.Danh_sach_lop_dang_hoc()
         End If
         mID_lop_list = Nothing
+        ' Mono's Nodes.Clear moves the selection to the next node as it removes the selected one,
+        ' raising AfterSelect; WinForms raises none, so the selection is dropped first.
+        trvLop.SelectedNode = Nothing
         trvLop.Nodes.Clear()
         Dim nodeHe As TreeNode = Nothing, nodeKhoaHoc As TreeNode = Nothing, nodeNghe As TreeNode = Nothing
         For Each dr As DataRow In dtLop.Rows

@@ -390,4 +390,31 @@ Public Class classesTests
                     Assert.Empty(Messages)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub NewClassIsListedAfterItIsSaved()
+        Gui.Run(Sub()
+                    Login("11223")
+                    UDB.ExecuteP("DELETE FROM STU_Lop WHERE Ten_lop LIKE 'TLOP%'")
+                    Watch()
+                    Dim lst As New frmESS_LopList
+                    lst.Show()
+                    Dim tv As TreeView = Ctl(lst, "trvLop")
+                    tv.SelectedNode = tv.Nodes.Cast(Of TreeNode).First(Function(n) n.Tag = "29")
+                    Application.DoEvents()
+                    Answer(Of frmESS_Lop)(Sub(f)
+                                               Combo(f, "cmbID_he").SelectedValue = 29
+                                               Combo(f, "cmbID_khoa").SelectedValue = 1
+                                               Combo(f, "cmbID_chuyen_nganh").SelectedValue = 1
+                                               Ctl(f, "txtKhoa_hoc").Text = "2027"
+                                               Ctl(f, "txtTen_lop").Text = "TLOP3"
+                                               Click(f, "cmdSave")
+                                               f.Close()
+                                           End Sub)
+                    Click(lst, "cmdAdd")
+                    Dim dv As DataView = lst.grvDanhSach.DataSource
+                    Assert.Contains("TLOP3", dv.Cast(Of DataRowView).Select(Function(r) r("Ten_lop").ToString))
+                    UDB.ExecuteP("DELETE FROM STU_Lop WHERE Ten_lop LIKE 'TLOP%'")
+                End Sub)
+    End Sub
 End Class
