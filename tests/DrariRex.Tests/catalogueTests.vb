@@ -221,4 +221,24 @@ Public Class catalogueTests
                     Assert.IsType(Of ESS.Catalogue.frmESS_DMPhongKTX)(Open(main, "Quản lý phòng ký túc xá"))
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub EmptyOptionalLookupStaysEmptyWhenEdited()
+        Gui.Run(Sub()
+                    Login("112011")
+                    UDB.ExecuteP("UPDATE STU_DoiTuong SET ID_nhom_dt = IF(ID_dt = 2, 2, NULL) WHERE ID_dt IN (1, 2)")
+                    Dim f As New ESS.Catalogue.frmESS_DMDoiTuong
+                    f.Show()
+                    ' A row with a group is looked at first, then one without.
+                    Focus(f, "ID_dt = 2")
+                    Click(f, "cmdEdit")
+                    Click(f, "btnHuy")
+                    Focus(f, "ID_dt = 1")
+                    Click(f, "cmdEdit")
+                    Assert.Equal(-1, Combo(f, "cboID_nhom_dt").SelectedIndex)
+                    Click(f, "btnLuu")
+                    Assert.True(IsDBNull(Scalar("SELECT ID_nhom_dt FROM STU_DoiTuong WHERE ID_dt = 1")))
+                    UDB.ExecuteP("UPDATE STU_DoiTuong SET ID_nhom_dt = NULL WHERE ID_dt = 2")
+                End Sub)
+    End Sub
 End Class

@@ -257,7 +257,9 @@ Namespace Global.ESS.Catalogue
                 Case Kieu.Lookup
                     Dim cbo As ComboBox = CType(f.Editor, ComboBox)
                     If IsDBNull(v) Then
-                        cbo.SelectedIndex = If(cbo.Items.Count > 0, 0, -1)
+                        ' Cleared from another row, a bound list first falls back to its first row.
+                        cbo.SelectedIndex = -1
+                        cbo.SelectedIndex = -1
                     Else
                         cbo.SelectedValue = v
                     End If
