@@ -72,8 +72,8 @@ Public Class frmESS_Main
             Loader = True
         Else
             ' FormClosed still runs after a failed login. Its Try swallows any error from writing
-            ' the log.
-            Me.Close()
+            ' the log. Closed once shown: Mono's Show touches the form again after Load.
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
         End If
 
     End Sub

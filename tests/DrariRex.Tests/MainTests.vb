@@ -114,4 +114,16 @@ Public Class MainTests
                     UDB.ExecuteP("DELETE FROM SYS_TieuDeBaoCao WHERE UserID = @p0", gobjUser.UserID)
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ThoatOnTheLoginEndsTheProgramQuietly()
+        Gui.Run(Sub()
+                    Gui.OnTick = Sub(f)
+                                     If TypeOf f Is frmESS_Login AndAlso f.Visible Then CType(f, frmESS_Login).cmdExit.PerformClick()
+                                 End Sub
+                    Dim main As New frmESS_Main
+                    Application.Run(main)
+                    Assert.True(main.IsDisposed)
+                End Sub)
+    End Sub
 End Class
