@@ -221,4 +221,16 @@ Public Class catalogueTests
                     Assert.IsType(Of ESS.Catalogue.frmESS_DMPhongKTX)(Open(main, "Quản lý phòng ký túc xá"))
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ThoatOnACatalogueClosesOnlyItsTab()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = MainTests.OpenMain()
+                    Dim frm As Form = MainTests.OpenScreen(main, "Quản lý dân tộc")
+                    Click(frm, "cmdClose")
+                    Assert.True(frm.IsDisposed)
+                    Assert.Empty(main.MdiChildren)
+                    Assert.True(main.Visible)
+                End Sub)
+    End Sub
 End Class

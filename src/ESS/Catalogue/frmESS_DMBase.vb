@@ -225,7 +225,7 @@ Namespace Global.ESS.Catalogue
         End Sub
 
         Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-            If Me.TopLevel OrElse Me.ParentForm Is Nothing Then Me.Close() Else Me.ParentForm.Close()
+            If Me.TopLevel OrElse Me.IsMdiChild OrElse Me.ParentForm Is Nothing Then Me.Close() Else Me.ParentForm.Close()
         End Sub
 #End Region
 
