@@ -471,7 +471,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     c.SortMode = If(_view IsNot Nothing, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
                     If Not col.AppearanceCell.BackColor.IsEmpty Then c.DefaultCellStyle.BackColor = col.AppearanceCell.BackColor
                     Grid.Columns.Add(c)
-                    If col.Fixed = FixedStyle.Left Then c.Frozen = True
+                    ' A fixed column keeps its width while the others fill the grid (ColumnAutoWidth).
+                    If col.Fixed = FixedStyle.Left Then c.Frozen = True : c.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
                 Next
                 ApplyOptions()
                 Grid.DataSource = _list

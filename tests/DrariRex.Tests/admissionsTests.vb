@@ -252,4 +252,24 @@ Public Class admissionsTests
                     Assert.Equal(expected, dt.Rows.Cast(Of DataRow).Sum(Function(x) CLng(x("HSSV_TS"))))
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub RegistrationListShowsRowsAgainAfterAnEmptyList()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
+                    ' A wide screen, where the empty list's columns fit and are stretched.
+                    main.Width = 2000
+                    Dim referrer As String = "Giáo viên " & Stamp()
+                    NewApplicant("Lê Văn Trở Lại " & Stamp(), referrer)
+                    Dim frm As frmDangKyTuyenSinh_List = CType(MainTests.OpenScreen(main, "Quản lý gói đăng ký tuyển sinh"), frmDangKyTuyenSinh_List)
+                    frm.cboNam_nhap_hoc.Text = Nam
+                    frm.cmbID_he.SelectedValue = 30
+                    frm.txtNguoi_tiep_nhan.Text = referrer & " khác"
+                    frm.cmdLietKe.PerformClick()
+                    Assert.Equal(0, frm.grvDanhSach.RowCount)
+                    frm.txtNguoi_tiep_nhan.Text = referrer
+                    frm.cmdLietKe.PerformClick()
+                    Assert.Equal(1, frm.grvDanhSach.RowCount)
+                End Sub)
+    End Sub
 End Class
