@@ -241,4 +241,16 @@ Public Class catalogueTests
                     UDB.ExecuteP("UPDATE STU_DoiTuong SET ID_nhom_dt = NULL WHERE ID_dt = 2")
                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ThoatOnACatalogueClosesOnlyItsTab()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = MainTests.OpenMain()
+                    Dim frm As Form = MainTests.OpenScreen(main, "Quản lý dân tộc")
+                    Click(frm, "cmdClose")
+                    Assert.True(frm.IsDisposed)
+                    Assert.Empty(main.MdiChildren)
+                    Assert.True(main.Visible)
+                End Sub)
+    End Sub
 End Class
