@@ -40,8 +40,12 @@ Public Module Gui
         t.SetApartmentState(ApartmentState.STA)
         Messages.Clear()
         Failure = Nothing
+        Dim release As ManualResetEvent = HoldFinalizers()
         t.Start()
-        If Not t.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the screen did not finish")
+        Dim ended As Boolean = t.Join(TimeSpan.FromMinutes(2))
+        release.Set()
+        GC.WaitForPendingFinalizers()
+        If Not ended Then Throw New TimeoutException("the screen did not finish")
         OnTick = Nothing
         MessageBoxAnswer = DialogResult.Yes
         Seen.Clear()
@@ -49,6 +53,27 @@ Public Module Gui
         Failure = Nothing
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
+
+    ' Mono runs finalizers on a thread of their own. libgdiplus deleting a Font there while a screen
+    ' draws text corrupts the native heap ("double free or corruption"); the finalizer thread then
+    ' dies in Mono's crash handler and the host waits for it for ever (the test AppDomain's unload
+    ' waits for finalizers). So finalizers run between tests: a test holds them while its screens run.
+    Private Class FinalizerHold
+        Public Holding, Release As ManualResetEvent
+        Protected Overrides Sub Finalize()
+            Holding.Set()
+            Release.WaitOne()
+        End Sub
+    End Class
+
+    Private Function HoldFinalizers() As ManualResetEvent
+        Dim holding As New ManualResetEvent(False), release As New ManualResetEvent(False)
+        Do
+            Dim hold As New FinalizerHold With {.Holding = holding, .Release = release}
+            GC.Collect(0)
+        Loop Until holding.WaitOne(50)
+        Return release
+    End Function
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
