@@ -268,7 +268,7 @@ Partial Public Class frmDangKyTuyenSinh
         End Try
         Doi_tuong = 0
         ' Applicant groups 1 to 5 earn 2.0 points and 6 to 10 earn 1.0. Any other positive ID
-        ' earns nothing but is still stored, and no selection stores 0.
+        ' earns nothing but is still stored, and no selection sets 0 (saved as NULL).
         If cmbID_doi_tuong_TS.SelectedValue > 0 Then
             Select Case cmbID_doi_tuong_TS.SelectedValue
 

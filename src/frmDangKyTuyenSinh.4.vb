@@ -213,6 +213,7 @@ L1:
                 End If
 
                 Luu_GiayTo(result)
+                grcGiayTo.DataSource = LoadGiayTo()
 
                 ResetTextBox()
                 sinh_ma()

@@ -120,8 +120,10 @@ Partial Public Class frmDangKyTuyenSinh
     End Sub
 
     Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click, SimpleButton3.Click
-        cmbID_doi_tuong_TS.SelectedIndex = -1
-        cmbID_khu_vuc.SelectedIndex = -1
+        ' A bound box set to -1 from a later item falls back to its first item; the second -1 empties it.
+        Dim cmb As ComboBox = If(sender Is SimpleButton3, cmbID_khu_vuc, cmbID_doi_tuong_TS)
+        cmb.SelectedIndex = -1
+        cmb.SelectedIndex = -1
 
     End Sub
 

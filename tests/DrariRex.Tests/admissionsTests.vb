@@ -254,14 +254,18 @@ Public Class admissionsTests
     End Sub
 
     <Fact>
-    Public Sub NewApplicantFromTheRibbonSavesTheYearsDocumentsAndClearsTheArea()
+    Public Sub NewApplicantFromTheRibbonSavesTheYearsDocumentsAndClearsGroupAndArea()
         Gui.Run(Sub()
                     Dim main As frmESS_Main = OpenMain()
                     Dim frm As frmDangKyTuyenSinh = CType(MainTests.OpenScreen(main, "Đăng ký tuyển sinh mới"), frmDangKyTuyenSinh)
-                    ' The clear button beside Khu vực empties the area box.
-                    frm.cmbID_khu_vuc.SelectedIndex = 0
+                    ' Each clear button empties its own box with one press: Khu vực, then ĐTƯT.
+                    frm.cmbID_doi_tuong_TS.SelectedIndex = 2
+                    frm.cmbID_khu_vuc.SelectedIndex = 1
                     frm.SimpleButton3.PerformClick()
                     Assert.Equal(-1, frm.cmbID_khu_vuc.SelectedIndex)
+                    Assert.Equal(2, frm.cmbID_doi_tuong_TS.SelectedIndex)
+                    frm.SimpleButton2.PerformClick()
+                    Assert.Equal(-1, frm.cmbID_doi_tuong_TS.SelectedIndex)
                     Dim docs As DataView = CType(frm.grvGiayTo.DataSource, DataView)
                     Assert.Equal(CLng(Scalar("SELECT COUNT(*) FROM STU_LoaiGiayTo WHERE Nam_nhap_hoc = @p0", Nam)), CLng(docs.Count))
                     Dim name As String = "Võ Thị Giấy Tờ " & Stamp()
@@ -275,6 +279,28 @@ Public Class admissionsTests
                     Assert.Contains(Messages, Function(m) m.Contains("Lưu hồ sơ thành công"))
                     Dim id As Integer = CInt(Scalar("SELECT MAX(ID_sv) FROM STU_HoSoSinhVien WHERE Ho_ten = @p0", name))
                     Assert.Equal(CInt(docs(0)("ID_giay_to")), CInt(Scalar("SELECT ID_giay_to FROM STU_HoSoNop WHERE ID_sv = @p0", id)))
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM STU_HoSoSinhVien WHERE ID_sv = @p0 AND (ID_doi_tuong_TS IS NOT NULL OR ID_khu_vuc_TS IS NOT NULL)", id)))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NextApplicantIsSavedWithoutThePreviousOnesDocuments()
+        Gui.Run(Sub()
+                    Dim main As frmESS_Main = OpenMain()
+                    Dim frm As frmDangKyTuyenSinh = CType(MainTests.OpenScreen(main, "Đăng ký tuyển sinh mới"), frmDangKyTuyenSinh)
+                    Dim names() As String = {"Lê Văn Trước " & Stamp(), "Lê Văn Sau " & Stamp()}
+                    For Each name As String In names
+                        If name Is names(0) Then CType(frm.grvGiayTo.DataSource, DataView)(0)("Chon1") = True
+                        frm.cbId_he.SelectedValue = 30
+                        frm.cmbID_khoa.SelectedValue = 2
+                        frm.cmbID_nganh.SelectedValue = 2
+                        frm.txtHo_ten.Text = name
+                        frm.txtDoi_tuong_TS.SelectedValue = 3
+                        frm.cmdSave.PerformClick()
+                    Next
+                    Dim sql As String = "SELECT COUNT(*) FROM STU_HoSoNop n JOIN STU_HoSoSinhVien hs ON hs.ID_sv = n.ID_sv WHERE hs.Ho_ten = @p0"
+                    Assert.Equal(1L, CLng(Scalar(sql, names(0))))
+                    Assert.Equal(0L, CLng(Scalar(sql, names(1))))
                 End Sub)
     End Sub
 

@@ -162,7 +162,7 @@ Namespace Global.ESS.BLL.BLL
             End Get
         End Property
 
-        ' Values in the order of COLUMNS. An unset date, an empty year and a missing photo go in as NULL.
+        ' Values in the order of COLUMNS. An unset date, an empty year, a missing photo and no group or area (0) go in as NULL.
         Private Shared Function Values(ByVal hs As HoSo) As Object()
             Return New Object() {hs.Ho_ten, hs.Ma_ho_so, YearOrNull(hs.Nam_nhap_hoc), hs.CMND, hs.Noi_cap, DateOrNull(hs.Ngay_cap), DateOrNull(hs.Ngay_sinh),
                 hs.ID_tinh_ns, hs.ID_huyen_ns, hs.Xa_phuong_ns, hs.Dia_chi_ns,
@@ -170,13 +170,18 @@ Namespace Global.ESS.BLL.BLL
                 hs.ID_he, hs.Nganh_tuyen_sinh, hs.Nganh_tuyen_sinh_NV2, hs.ID_Chuyen_nganh, hs.Ten_truong_THPT, hs.Dia_chi_THPT, hs.Nguon_du_lieu,
                 hs.Ho_ten_cha, hs.Nghe_nghiep_cha, hs.Ho_ten_me, hs.Nghe_nghiep_me, hs.Doi_tuong_TS, DateOrNull(hs.Ngay_vao_doan), DateOrNull(hs.Ngay_vao_dang), hs.Nguoi_gioi_thieu,
                 If(hs.Anh Is Nothing, CObj(DBNull.Value), hs.Anh),
-                hs.ID_doi_tuong_TS, hs.ID_khu_vuc_TS, hs.Diem1, hs.Diem2, hs.Diem3, hs.Diem4, hs.Tong_diem, hs.Diem_quy_doi_TN, hs.Tong_diem_TN, hs.ID_gioi_tinh, hs.ID_dan_toc,
+                IdOrNull(hs.ID_doi_tuong_TS), IdOrNull(hs.ID_khu_vuc_TS), hs.Diem1, hs.Diem2, hs.Diem3, hs.Diem4, hs.Tong_diem, hs.Diem_quy_doi_TN, hs.Tong_diem_TN, hs.ID_gioi_tinh, hs.ID_dan_toc,
                 hs.UserName_tiep_nhan, DateOrNull(hs.Ngay_dang_ky), hs.Ghi_chu, hs.Da_nhap_truong, hs.Dang_ky_hoc, hs.Giay_chung_nhan, hs.Dang_ki_hoc_toi, hs.Co_so, hs.Ton_giao, YearOrNull(hs.Nam_tot_nghiep)}
         End Function
 
         Private Shared Function DateOrNull(ByVal d As Date) As Object
             If d = Date.MinValue Then Return DBNull.Value
             Return d.Date
+        End Function
+
+        Private Shared Function IdOrNull(ByVal id As Integer) As Object
+            If id <= 0 Then Return DBNull.Value
+            Return id
         End Function
 
         Private Shared Function YearOrNull(ByVal s As String) As Object
