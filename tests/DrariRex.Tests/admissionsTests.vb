@@ -37,17 +37,23 @@ Public Class admissionsTests
         Dim frm As New frmDangKyTuyenSinh(30, Nam)
         frm.Show()
         Application.DoEvents()
-        frm.cbId_he.SelectedValue = 30
-        frm.cmbID_khoa.SelectedValue = 2
-        frm.cmbID_nganh.SelectedValue = 2
-        frm.txtHo_ten.Text = name
+        Fill(frm, name)
         frm.txtNguoi_tiep_nhan.Text = "Quản trị hệ thống"
-        frm.txtDoi_tuong_TS.SelectedValue = 3
         frm.cmbGiao_vien.Text = referrer
         frm.cmdSave.PerformClick()
         frm.Close()
         Return CInt(Scalar("SELECT MAX(ID_sv) FROM STU_HoSoSinhVien WHERE Ho_ten = @p0", name))
     End Function
+
+    ' Fills the required boxes of the entry form: level 30, faculty 2, trade Kế toán, the name and
+    ' the schooling level.
+    Private Shared Sub Fill(ByVal frm As frmDangKyTuyenSinh, ByVal name As String)
+        frm.cbId_he.SelectedValue = 30
+        frm.cmbID_khoa.SelectedValue = 2
+        frm.cmbID_nganh.SelectedValue = 2
+        frm.txtHo_ten.Text = name
+        frm.txtDoi_tuong_TS.SelectedValue = 3
+    End Sub
 
     Private Shared Function Stamp() As String
         Return (DateTime.Now.Ticks Mod 1000000).ToString
@@ -65,14 +71,10 @@ Public Class admissionsTests
                     frm.cmdSave.PerformClick()
                     Assert.DoesNotContain(Messages, Function(m) m.Contains("Lưu hồ sơ thành công"))
                     Assert.Equal("Bạn phải nhập họ tên", frm.ErrorProvider1.GetError(frm.txtHo_ten))
-                    frm.cbId_he.SelectedValue = 30
-                    frm.cmbID_khoa.SelectedValue = 2
-                    frm.cmbID_nganh.SelectedValue = 2
+                    Fill(frm, name)
                     Dim code As String = frm.txtMa_ho_so.Text
                     Assert.StartsWith("TCKTO" & Nam.Substring(2, 2) & ".", code)
-                    frm.txtHo_ten.Text = name
                     frm.txtNguoi_tiep_nhan.Text = "Quản trị hệ thống"
-                    frm.txtDoi_tuong_TS.SelectedValue = 3
                     ' Province, then district, then ward; the address is built from them.
                     frm.cmbID_tinh.SelectedValue = 10
                     Assert.True(frm.cmbID_huyen.Items.Count >= 3)
@@ -269,11 +271,7 @@ Public Class admissionsTests
                     Dim docs As DataView = CType(frm.grvGiayTo.DataSource, DataView)
                     Assert.Equal(CLng(Scalar("SELECT COUNT(*) FROM STU_LoaiGiayTo WHERE Nam_nhap_hoc = @p0", Nam)), CLng(docs.Count))
                     Dim name As String = "Võ Thị Giấy Tờ " & Stamp()
-                    frm.cbId_he.SelectedValue = 30
-                    frm.cmbID_khoa.SelectedValue = 2
-                    frm.cmbID_nganh.SelectedValue = 2
-                    frm.txtHo_ten.Text = name
-                    frm.txtDoi_tuong_TS.SelectedValue = 3
+                    Fill(frm, name)
                     docs(0)("Chon1") = True
                     frm.cmdSave.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("Lưu hồ sơ thành công"))
@@ -291,11 +289,7 @@ Public Class admissionsTests
                     Dim names() As String = {"Lê Văn Trước " & Stamp(), "Lê Văn Sau " & Stamp()}
                     For Each name As String In names
                         If name Is names(0) Then CType(frm.grvGiayTo.DataSource, DataView)(0)("Chon1") = True
-                        frm.cbId_he.SelectedValue = 30
-                        frm.cmbID_khoa.SelectedValue = 2
-                        frm.cmbID_nganh.SelectedValue = 2
-                        frm.txtHo_ten.Text = name
-                        frm.txtDoi_tuong_TS.SelectedValue = 3
+                        Fill(frm, name)
                         frm.cmdSave.PerformClick()
                     Next
                     Dim sql As String = "SELECT COUNT(*) FROM STU_HoSoNop n JOIN STU_HoSoSinhVien hs ON hs.ID_sv = n.ID_sv WHERE hs.Ho_ten = @p0"
