@@ -24,6 +24,10 @@ Public Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         InitializeComponent()
 
         ' Thêm bất kỳ khởi tạo nào sau lời gọi InitializeComponent().
+        ' Rows are grouped on the Ten_khoa column, so the data view must carry it next to the
+        ' bound columns.
+        Dim grField As New DevExpress.XtraReports.UI.GroupField("Ten_khoa")
+        GroupHeader1.GroupFields.Add(grField)
         Me.DataSource = dv
 
         Tieu_de_ten_bo.Text = gTieu_de_ten_bo.ToUpper
@@ -93,15 +97,6 @@ Public Class STU_ThongKeDanhGiaRenLuyenTheoKhoa
         PKhaTT.DataBindings.Add("Text", Me.DataSource, "Kha")
         PKemTT.DataBindings.Add("Text", Me.DataSource, "Kem")
         PYeuTT.DataBindings.Add("Text", Me.DataSource, "Yeu")
-    End Sub
-
-    ''' <summary>
-    ''' Rows are grouped on the Ten_khoa column, so the data view must carry it next to the bound
-    ''' columns.
-    ''' </summary>
-    Private Sub GroupHeader1_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
-        Dim grField As New DevExpress.XtraReports.UI.GroupField("Ten_khoa")
-        GroupHeader1.GroupFields.Add(grField)
     End Sub
 
     Private Sub PXS_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs) Handles PXS.SummaryGetResult
