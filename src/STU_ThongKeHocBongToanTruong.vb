@@ -54,7 +54,11 @@ Public Class STU_ThongKeHocBongToanTruong
     Private Sub STy_le_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles STy_le.BeforePrint
         ' Share of awarded students over all students, from the totals the summary handlers built.
         ' For example, pHB 45 and PTong 300 give 0.15, shown as 15. With no summed rows PTong
-        ' stays 0 and the result is not a number.
-        STy_le.Text = Math.Round(pHB / PTong, 4, MidpointRounding.AwayFromZero) * 100
+        ' stays 0 and the cell is left blank.
+        If PTong = 0 Then
+            STy_le.Text = ""
+        Else
+            STy_le.Text = Math.Round(pHB / PTong, 4, MidpointRounding.AwayFromZero) * 100
+        End If
     End Sub
 End Class
