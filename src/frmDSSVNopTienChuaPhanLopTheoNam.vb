@@ -11,6 +11,7 @@ Public Class frmDSSVNopTienChuaPhanLopTheoNam
             dtmp = ESS.Machine.UDB.SelectTableSP("STU_LoadSinhVienChuaPhanLop_TheoNam", iParam)
             grcDS.DataSource = dtmp.DefaultView
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -35,6 +36,7 @@ Public Class frmDSSVNopTienChuaPhanLopTheoNam
             Call PrintXtraReport_v2(rpt)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
