@@ -32,8 +32,8 @@ Public Class frmDangKyTuyenSinh_TuyChonIn
     Private Sub LoadData_SDT()
         Try
             obj = New GoiNhapHoc_New_BLL
-            ' The year is read from the combo text at this moment, and only a change of option
-            ' starts a load.
+            ' The year is read from the combo text at this moment, and a change of option or of
+            ' year starts a load.
             Dim dt As DataTable = obj.Load_DanhSach_TuyChonIn_SDT(cboNam_nhap_hoc.Text)
             dv = dt.DefaultView
             ' All three loaders sort by SBD, so each query must return that column. Otherwise the
@@ -105,7 +105,7 @@ Public Class frmDangKyTuyenSinh_TuyChonIn
     End Sub
 
 
-    Private Sub cmbTuy_chon_in_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTuy_chon_in.SelectedIndexChanged
+    Private Sub cmbTuy_chon_in_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTuy_chon_in.SelectedIndexChanged, cboNam_nhap_hoc.SelectedIndexChanged
         ' These indexes follow the order of cmbTuy_chon_in.Items in the designer: 0 is
         ' name/address/phone, 1 is email, 2 is Facebook. Reordering the items changes which list
         ' loads, and -1 (nothing chosen) loads nothing.
