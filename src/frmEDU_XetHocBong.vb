@@ -73,6 +73,7 @@ Partial Public Class frmEDU_XetHocBong
         ' An angle of 90 draws the gradient top to bottom, from gBgColor1 to gBgColor2.
         brBody = New System.Drawing.Drawing2D.LinearGradientBrush(r, gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(brBody, 0, 0, CInt(Me.Width), CInt(Me.Height))
+        brBody.Dispose()
     End Sub
     Private Sub frmESS_XetHocBong_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Delete Then
