@@ -14,6 +14,7 @@ Public Class frmESS_CanBoLopList
         Dim _rect As New Rectangle(0, 0, Me.Width, Me.Height)
         Dim _lineargrbrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(_rect, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(_lineargrbrush, 0, 0, Me.Width, Me.Height)
+        _lineargrbrush.Dispose()
     End Sub
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
         Dim dt As DataView
@@ -38,7 +39,7 @@ Public Class frmESS_CanBoLopList
         Dim ID_svs As String, ID_sv As ArrayList, dt As DataView, frm As frmESS_CanBoLop
         ' Expects the DataView that trvLop_Select bound, so a class must have been picked first.
         dt = grvDanhSach.DataSource
-        If dt.Count <= 0 Then Exit Sub
+        If dt Is Nothing OrElse dt.Count <= 0 Then Exit Sub
 
         ID_sv = New ArrayList()
         ' Starting the list with "0" keeps it from ever being empty. Ticking students 12 and 15
@@ -53,13 +54,14 @@ Public Class frmESS_CanBoLopList
         Next
         frm = New frmESS_CanBoLop(ID_svs, ID_lops, False, ID_sv)
         frm.ShowDialog()
+        frm.Dispose()
         ' Reloads after the dialog closes so the officer grid shows what it saved.
         grcDanhSachChon.DataSource = DanhSachCanBoLop()
     End Sub
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         Dim ID_svs As String, ID_sv As ArrayList, dt As DataView, frm As frmESS_CanBoLop
         dt = grvDanhSach.DataSource
-        If dt.Count <= 0 Then Exit Sub
+        If dt Is Nothing OrElse dt.Count <= 0 Then Exit Sub
 
         ID_sv = New ArrayList()
         ID_svs = "0"
@@ -73,6 +75,7 @@ Public Class frmESS_CanBoLopList
         ' Same call as in cmdAdd_Click except the True flag, which opens the dialog for editing.
         frm = New frmESS_CanBoLop(ID_svs, ID_lops, True, ID_sv)
         frm.ShowDialog()
+        frm.Dispose()
         grcDanhSachChon.DataSource = DanhSachCanBoLop()
     End Sub
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
@@ -82,7 +85,7 @@ Public Class frmESS_CanBoLopList
             If mdlMsg.Thongbao("Bạn có muốn chức danh sinh viên không ?", MsgBoxStyle.YesNo, "Thông báo", ContentAlignment.MiddleCenter) = MsgBoxResult.No Then Exit Sub
 
             dt = grvDanhSachChon.DataSource
-            If dt.Count <= 0 Then Exit Sub
+            If dt Is Nothing OrElse dt.Count <= 0 Then Exit Sub
 
             objBll = New CanBoLop_BLL()
             For i = 0 To dt.Count - 1
