@@ -26,6 +26,7 @@ Public Class frmESS_ChuyenDuLieuErr
         ' Angle 90 runs the gradient top to bottom, gBgColor1 at the top.
         Dim br As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rc, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(br, 0, 0, Me.Width, Me.Height)
+        br.Dispose()
 
     End Sub
 End Class
