@@ -10,6 +10,7 @@ Public Class frmESS_ChuyenDuLieuView
         ' An angle of 90 runs the gradient from gBgColor1 at the top to gBgColor2 at the bottom.
         Dim br As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, mdlCommon.gBgColor1, mdlCommon.gBgColor2, 90.0F)
         e.Graphics.FillRectangle(br, 0, 0, Width, Height)
+        br.Dispose()
     End Sub
 #End Region
 
