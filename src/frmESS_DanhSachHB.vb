@@ -32,7 +32,7 @@ Public Class frmESS_DanhSachHB
             If id_kkht > 0 And id_kkht <> 39 Then
                 Dim count As Integer = 0
                 count = UDB.SelectTable("SELECT So_tien FROM STU_kkht WHERE ID_kkht = 7").Rows(0).Item(0)
-                dt.Item(i)("So_tien_hb") = Int32.Parse(count * dt.Item(i)("He_so"))
+                dt.Item(i)("So_tien_hb") = CInt(count * dt.Item(i)("He_so"))
                 dt.Item(i)("Ghi_chu") = dt.Item(i)("Ten_dt_hb")
             Else
                 ' Otherwise the amount is the student's fee So_tien times He_so. An empty fee
@@ -115,11 +115,15 @@ Public Class frmESS_DanhSachHB
     Private Sub btnCapNhat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCapNhat.Click
         Dim dt As DataView = grcDanhSach.DataSource
 
+        Dim loi As Boolean = False
         For i As Integer = 0 To dt.Count - 1
             Dim so_tien As Integer = 0
             Dim so_tien_ctro As Integer = 0
             Try
-                so_tien_ctro = dt.Item(i)("So_tien_tren_thang")
+                Try
+                    so_tien_ctro = dt.Item(i)("So_tien_tren_thang")
+                Catch ex As Exception
+                End Try
                 ' A positive monthly figure wins and is saved as four months, for example
                 ' 1,500,000 gives 6,000,000. Otherwise So_tien_hb is saved as it is.
                 If so_tien_ctro > 0 Then
@@ -153,11 +157,15 @@ Public Class frmESS_DanhSachHB
                 ' on.
                 UDB.Execute(sql)
             Catch ex As Exception
-
+                loi = True
             End Try
 
         Next
-        MessageBox.Show("Cập nhật thành công", "Thông báo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If loi Then
+            MessageBox.Show("Có dòng chưa cập nhật được", "Thông báo", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Else
+            MessageBox.Show("Cập nhật thành công", "Thông báo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
         ' Reloading drops the ticks and recomputes the monthly figure from the saved amounts.
         LoadData()
     End Sub
