@@ -30,6 +30,7 @@ Public Class frmESS_DiemRenLuyenKy
         ' An angle of 90 runs the gradient from top to bottom over the whole form.
         brBackgroud = New Drawing2D.LinearGradientBrush(gradientRectangle, gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(brBackgroud, 0, 0, Me.Width, Me.Height)
+        brBackgroud.Dispose()
     End Sub
 
     ' Lay ID_lop 
@@ -63,6 +64,8 @@ Public Class frmESS_DiemRenLuyenKy
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -86,6 +89,8 @@ Public Class frmESS_DiemRenLuyenKy
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -263,7 +268,7 @@ Public Class frmESS_DiemRenLuyenKy
             Dim r As New STU_ThongKeDanhGiaRenLuyenTheoKhoa(dt1.DefaultView, SchoolYear)
             r.ShowPreview()
         Catch ex As Exception
-
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 
