@@ -33,8 +33,9 @@ Public Class frmESS_DiemRenLuyenToanKhoa
 
     Private Sub frmESS_DiemRenLuyenToanKhoa_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         Dim rect As System.Drawing.Rectangle = New Rectangle(0, 0, Width, Height)
-        Dim brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, mdlCommon.gBgColor1, mdlCommon.gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
+        Using brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, mdlCommon.gBgColor1, mdlCommon.gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
+        End Using
     End Sub
 
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
@@ -123,6 +124,7 @@ Public Class frmESS_DiemRenLuyenToanKhoa
             rpt.Name = "rptBangDiemRL"
             mdlCommon.PrintXtraReport_v2(rpt)
         Catch ex As Exception
+            mdlMsg.Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
 End Class
