@@ -52,7 +52,7 @@ Public Class frmESS_DoiTuongChinhSach
         _entHS.ID_doi_tuong_TS = CInt(cmbID_doi_tuong.SelectedValue)
         ' The grid source is the DataView returned by LoadDanhSach_SinhVien.
         dv = grvDanhSach.DataSource
-        If dv.Count <= 0 Then Exit Sub
+        If dv Is Nothing OrElse dv.Count <= 0 Then Exit Sub
 
         For i = 0 To dv.Count - 1
             If CBool(dv(i)("Chon")) Then
@@ -70,7 +70,7 @@ Public Class frmESS_DoiTuongChinhSach
         If Thongbao("Bạn có muốn xóa đối tượng không ?", MsgBoxStyle.YesNo, "Thông báo", ContentAlignment.MiddleCenter) = MsgBoxResult.No Then Exit Sub
 
         dv = grvDanhSach.DataSource
-        If dv.Count <= 0 Then Exit Sub
+        If dv Is Nothing OrElse dv.Count <= 0 Then Exit Sub
         Dim _bllHS As New HoSo_BLL()
         strSV = ""
         For i = 0 To dv.Count - 1
@@ -106,7 +106,7 @@ Public Class frmESS_DoiTuongChinhSach
             '---------
             For i = 0 To dtSource.Rows.Count - 1
                 ' Only students with a group name are printed.
-                If Not IsDBNull(dtSource.Rows(i)("Ten_dt")) And dtSource.Rows(i)("Ten_dt") <> "" Then
+                If Not IsDBNull(dtSource.Rows(i)("Ten_dt")) AndAlso dtSource.Rows(i)("Ten_dt") <> "" Then
                     dt.ImportRow(dtSource.Rows(i))
                 End If
             Next
