@@ -12,6 +12,7 @@ Public Class frmESS_DoiTuongTroCap
         '------ Tạo Brush phù hợp với kích thước hiện tại của form.
         myBrush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+        myBrush.Dispose()
     End Sub
     Private Sub frmESS_DoiTuongTroCap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim objDM As New BLL.BLL.DanhMuc_BLL
