@@ -47,8 +47,9 @@ Public Class frmESS_HoatDongDoanTheXaHoi
 
     Private Sub frmESS_HoatDongDoanTheXaHoi_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim lRect As New Rectangle(0, 0, Width, Height)
-        Dim lBrush As Brush = New Drawing2D.LinearGradientBrush(lRect, gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(lBrush, 0, 0, Width, Height)
+        Using lBrush As Brush = New Drawing2D.LinearGradientBrush(lRect, gBgColor1, gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(lBrush, 0, 0, Width, Height)
+        End Using
     End Sub
     '--------------------
     ' Chọn sinh viên
