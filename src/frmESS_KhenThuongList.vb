@@ -18,8 +18,9 @@ Public Class frmESS_KhenThuongList
     Private Sub frmESS_KhenThuongList_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim rect As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
         ' An angle of 90 runs the gradient from gBgColor1 at the top to gBgColor2 at the bottom.
-        Dim b As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90)
-        e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
+        Using b As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90)
+            e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
@@ -50,6 +51,9 @@ Public Class frmESS_KhenThuongList
             ' The semester comes from SelectedValue, but the school year comes from the shown
             ' text.
             mdt = objKhenThuong.Load_KhenThuong(cmbHoc_ky.SelectedValue, cmbNam_hoc.Text).DefaultView
+            mdt.AllowDelete = False
+            mdt.AllowEdit = False
+            mdt.AllowNew = False
             Return mdt
         Catch ex As Exception
             Throw ex
