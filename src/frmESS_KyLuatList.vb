@@ -38,6 +38,7 @@ Public Class frmESS_KyLuatList
         ' gBgColor2.
         Dim brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
+        brush.Dispose()
     End Sub
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
         Dim dtLop As DataView
@@ -80,7 +81,7 @@ Public Class frmESS_KyLuatList
             Dim id As Integer = dtr_lop.Item("ID_ky_luat").ToString()
             ' The lift status goes in as an Integer, so CInt gives -1 for True and 0 for False;
             ' the lift date and reason come from the same focused row.
-            Dim frm As New frmESS_KyLuat(id, True, CInt(dtr_lop.Item("Xoa_ky_luat")), CStr(dtr_lop.Item("Ngay_xoa")), CStr(dtr_lop.Item("Lydo_xoa")))
+            Dim frm As New frmESS_KyLuat(id, True, CInt(dtr_lop.Item("Xoa_ky_luat")), dtr_lop.Item("Ngay_xoa").ToString(), dtr_lop.Item("Lydo_xoa").ToString())
             frm.ShowDialog()
             grcDanhSach.DataSource = Load_ky_luat.DefaultView
         Catch ex As Exception
@@ -227,6 +228,10 @@ Public Class frmESS_KyLuatList
                 Dim dt_qd As DataView = grvDanhSach.DataSource
                 ' The lift form gets the student focused in the lower grid together with the
                 ' decision focused in the upper grid.
+                If grvDanhSachSV.GetFocusedDataRow() Is Nothing Then
+                    Thongbao("Không có dữ liệu để xóa án kỷ luật !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                    Exit Sub
+                End If
                 Dim frm_qd As New frmESS_KyLuatXoaAn(CInt(grvDanhSachSV.GetFocusedDataRow()("ID_sv")), IDKhen_thuong)
                 frm_qd.ShowDialog()
                 grcDanhSach.DataSource = Load_ky_luat.DefaultView
@@ -239,7 +244,7 @@ Public Class frmESS_KyLuatList
         Try
             Dim dsTemp As New DataTable
             If grvDanhSachSV.DataSource Is Nothing Or grvDanhSach.DataSource Is Nothing Then Exit Sub
-            dsTemp = grvDanhSach.DataSource.table
+            dsTemp = grvDanhSachSV.DataSource.table
             Dim udbDSCaNhan As DataTable = grvDanhSach.DataSource.table
             Me.Cursor = Cursors.WaitCursor
 
@@ -247,11 +252,11 @@ Public Class frmESS_KyLuatList
             dsTemp.Columns.Add("Ngay_QD", GetType(Date))
             dsTemp.Columns.Add("Noi_dung")
             dsTemp.Columns.Add("Xu_ly")
-            dsTemp.Rows(0).Item("So_QD") = udbDSCaNhan.Rows(CInt(grvDanhSach.GetFocusedDataRow()("So_QD"))).ToString
-            dsTemp.Rows(0).Item("Ngay_QD") = udbDSCaNhan.Rows(CInt(grvDanhSach.GetFocusedDataRow()("Ngay_QD"))).ToString
+            dsTemp.Rows(0).Item("So_QD") = grvDanhSach.GetFocusedDataRow()("So_QD")
+            dsTemp.Rows(0).Item("Ngay_QD") = grvDanhSach.GetFocusedDataRow()("Ngay_QD")
 
-            dsTemp.Rows(0).Item("Noi_dung") = udbDSCaNhan.Rows(CInt(grvDanhSach.GetFocusedDataRow()("Noi_dung"))).ToString
-            dsTemp.Rows(0).Item("Xu_ly") = udbDSCaNhan.Rows(CInt(grvDanhSach.GetFocusedDataRow()("Xu_ly"))).ToString
+            dsTemp.Rows(0).Item("Noi_dung") = grvDanhSach.GetFocusedDataRow()("Noi_dung")
+            dsTemp.Rows(0).Item("Xu_ly") = grvDanhSach.GetFocusedDataRow()("Xu_ly")
 
             Dim frm As New frmESS_ReportView()
             frm.ShowDialog("RpQDKyLuat", dsTemp, "", "", "", "")
