@@ -23,6 +23,7 @@ Public Class frmESS_KyLuatXoaAn
                 panelRect, gBgColor1, _
                     gBgColor2, 90.0F)
         e.Graphics.FillRectangle(bgBrush, 0, 0, Me.Width, Me.Height)
+        bgBrush.Dispose()
     End Sub
     ''Nhập thông tin
     Private Function CheckInputData() As Boolean
