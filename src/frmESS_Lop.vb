@@ -30,8 +30,9 @@ Public Class frmESS_Lop
 
     Private Sub frmESS_Lop_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         Dim rect As New Rectangle(0, 0, Width, Height)
-        Dim m_brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
-        e.Graphics.FillRectangle(m_brush, 0, 0, Width, Height)
+        Using m_brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
+            e.Graphics.FillRectangle(m_brush, 0, 0, Width, Height)
+        End Using
     End Sub
 
     Private Sub txtKhoa_hoc_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKhoa_hoc.KeyPress, txtSo_SV.KeyPress
