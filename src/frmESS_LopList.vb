@@ -36,6 +36,7 @@ Public Class frmESS_LopList
         ' An angle of 90 runs the gradient from gBgColor1 at the top to gBgColor2 at the bottom.
         Dim brush As Brush = New LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
+        brush.Dispose()
     End Sub
 
 #End Region
