@@ -20,7 +20,7 @@ Public Class frmESS_NVQS
         dv = obj.DanhMuc_Load("STU_He", "ID_he", "Ten_he").DefaultView
         FillCombo_ZALNEREL(Me.cmbHe, dv)
 
-        ' This full list is replaced once the programme selection changes.
+        ' This full list is replaced once the programme or year selection changes.
         dv = obj.DanhMuc_Load("STU_LoaiGiayTo", "ID_giay_to", "Ten_giay_to").DefaultView
         FillCombo_ZALNEREL(Me.cmbLoaiGiay, dv)
     End Sub
@@ -121,10 +121,10 @@ Public Class frmESS_NVQS
 
     End Sub
 
-    Private Sub cmbHe_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbHe.SelectedValueChanged
+    Private Sub cmbHe_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbHe.SelectedValueChanged, cmbNam_hoc.SelectedValueChanged
         Try
             ' The document type list depends on both the programme and the selected year, so
-            ' changing the year alone does not reload it.
+            ' changing either one reloads it.
             HienTGhigiayTo(Me.cmbHe.SelectedValue, Me.cmbNam_hoc.SelectedValue)
         Catch ex As Exception
             Throw (ex)
