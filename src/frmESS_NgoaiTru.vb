@@ -36,6 +36,7 @@ Public Class frmESS_NgoaiTru
         Dim background As Rectangle = New Rectangle(0, 0, Width, Height)
         Dim linearBrush As System.Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(background, gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(linearBrush, 0, 0, Width, Height)
+        linearBrush.Dispose()
     End Sub
 #End Region
 #Region "Luu trang thai noi ngoai tru"
