@@ -14,6 +14,7 @@ Partial Public Class frmESS_PhanLop
         ' At 90 degrees the gradient runs top to bottom, from gBgColor1 to gBgColor2.
         mBrush = New Drawing2D.LinearGradientBrush(r, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(mBrush, 0, 0, Me.Width, Me.Height)
+        mBrush.Dispose()
     End Sub
 
     Private Sub frmESS_PhanLop_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -72,18 +73,16 @@ Partial Public Class frmESS_PhanLop
             ' unquoted when picked from a drop-down list and quoted when typed.
             If cmbOpera.Text = "like" Then
                 If Value = "" Then
-                    Value = "1=1"
-                End If
-                If cmbValue.DropDownStyle = ComboBoxStyle.DropDownList Then
+                    strFill += " And 1=1"
+                ElseIf cmbValue.DropDownStyle = ComboBoxStyle.DropDownList Then
                     strFill += " And " & FieldSearch & " " & cmbOpera.Text & " '%" & Value & "%'"
                 Else
                     strFill += " And " & FieldSearch & " " & cmbOpera.Text & " '%" & Value & "%'"
                 End If
             ElseIf cmbOpera.Text <> "" Then
                 If Value = "" Then
-                    Value = "1=1"
-                End If
-                If cmbValue.DropDownStyle = ComboBoxStyle.DropDownList Then
+                    strFill += " And 1=1"
+                ElseIf cmbValue.DropDownStyle = ComboBoxStyle.DropDownList Then
                     strFill += " And " & FieldSearch & cmbOpera.Text & Value
                 Else
                     strFill += " And " & FieldSearch & cmbOpera.Text & " '" & Value & "'"
@@ -139,7 +138,7 @@ Partial Public Class frmESS_PhanLop
             ' The sort and class assignment below run on a copy of the chosen list's table. The
             ' grid is bound to the sorted result afterwards.
             dt = grdViewDanhSachChon.DataSource.Table.copy
-            If dt.Rows.Count < 0 Then
+            If dt.Rows.Count = 0 Then
                 Exit Sub
             End If
             Dim objSPPLBll As New BLL.BLL.PhanLop_BLL
