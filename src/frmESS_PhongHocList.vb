@@ -10,7 +10,7 @@ Public Class frmESS_PhongHocList
     Dim mNode As TreeNode = Nothing
     Dim objPhongKTX_bll As New ESS.BLL.BLL.PhongKyTucXa_BLL
     Private Sub trvPhongHoc_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvPhongHoc.AfterSelect
-        If e.Node IsNot Nothing AndAlso e.Node.Tag <> "" AndAlso Loader Then
+        If e.Node IsNot Nothing AndAlso CStr(e.Node.Tag) <> "" AndAlso Loader Then
             mNode = trvPhongHoc.SelectedNode()
             LoadPhongHoc(e.Node)
         End If
@@ -91,44 +91,46 @@ Public Class frmESS_PhongHocList
         Dim aRectangle As New Rectangle(0, 0, Width, Height)
         Dim aBrush As Drawing.Brush = New Drawing2D.LinearGradientBrush(aRectangle, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(aBrush, 0, 0, Width, Height)
+        aBrush.Dispose()
     End Sub
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         Try
             Dim objPhong As New ESS.Entity.Entity.PhongKyTucXa
-            Dim frmPhong As New frmESS_PhongHoc
+            Using frmPhong As New frmESS_PhongHoc
 
-            ' A duplicate room number reopens the same dialog. When a node is selected, the last
-            ' entered values go back in through setValueToUI.
-            While True
-                If mNode IsNot Nothing Then
+                ' A duplicate room number reopens the same dialog. When a node is selected, the last
+                ' entered values go back in through setValueToUI.
+                While True
+                    If mNode IsNot Nothing Then
 
-                    If mNode.Tag <> "" AndAlso Loader Then
-                        Dim tmpID() As String = CType(mNode.Tag, String).Split("#")
-                        objPhong.ID_co_so = CInt(tmpID(0))
-                        If tmpID.Length >= 2 Then objPhong.ID_nha_ktx = CInt(tmpID(1))
-                        If tmpID.Length >= 3 Then objPhong.ID_tang = CInt(tmpID(2))
-                        frmPhong.setValueToUI(objPhong)
+                        If CStr(mNode.Tag) <> "" AndAlso Loader Then
+                            Dim tmpID() As String = CType(mNode.Tag, String).Split("#")
+                            objPhong.ID_co_so = CInt(tmpID(0))
+                            If tmpID.Length >= 2 Then objPhong.ID_nha_ktx = CInt(tmpID(1))
+                            If tmpID.Length >= 3 Then objPhong.ID_tang = CInt(tmpID(2))
+                            frmPhong.setValueToUI(objPhong)
+                        End If
                     End If
-                End If
-                frmPhong.ShowDialog()
+                    frmPhong.ShowDialog()
 
-                If frmPhong.Thoat = False Then
-                    objPhong = frmPhong.getValueFromUI
-                    ' Rooms count as duplicates by campus, building, floor and room number
-                    ' together.
-                    If objPhongKTX_bll.CheckExist_TenPhongKyTucXa(objPhong.ID_co_so, objPhong.ID_nha_ktx, objPhong.ID_tang, objPhong.So_phong_ktx) = False Then
-                        objPhongKTX_bll.Insert_PhongKyTucXa(objPhong)
-                        Call Thongbao("Đã cập nhật thành công !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                        Call Reload()
-                        Exit While
+                    If frmPhong.Thoat = False Then
+                        objPhong = frmPhong.getValueFromUI
+                        ' Rooms count as duplicates by campus, building, floor and room number
+                        ' together.
+                        If objPhongKTX_bll.CheckExist_TenPhongKyTucXa(objPhong.ID_co_so, objPhong.ID_nha_ktx, objPhong.ID_tang, objPhong.So_phong_ktx) = False Then
+                            objPhongKTX_bll.Insert_PhongKyTucXa(objPhong)
+                            Call Thongbao("Đã cập nhật thành công !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                            Call Reload()
+                            Exit While
+                        Else
+                            Call Thongbao("Số phòng này đã tồn tại !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                            Continue While
+                        End If
                     Else
-                        Call Thongbao("Số phòng này đã tồn tại !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                        Continue While
+                        Exit While
                     End If
-                Else
-                    Exit While
-                End If
-            End While
+                End While
+            End Using
         Catch ex As Exception
             Call Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
@@ -136,47 +138,48 @@ Public Class frmESS_PhongHocList
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         Try
             Dim objPhong As New ESS.Entity.Entity.PhongKyTucXa
-            Dim frmPhong As New frmESS_PhongHoc
-            Dim row As DataRow, SoPhong As String = ""
-            ' MultiSelect is on, but only the first selected row is edited.
-            row = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows().GetValue(0))
+            Using frmPhong As New frmESS_PhongHoc
+                Dim row As DataRow, SoPhong As String = ""
+                ' MultiSelect is on, but only the first selected row is edited.
+                row = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows().GetValue(0))
 
-            If (Not row Is Nothing) Then
-                mID_phong = row("ID_phong_ktx")
-                SoPhong = row("So_phong_ktx")
-                objPhong = objPhongKTX_bll.GetPhongKyTucXa(mID_phong)
-            Else
-                Call Thongbao("Bạn hãy chọn 1 phòng để sửa !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                Exit Sub
-            End If
-
-            While True
-                frmPhong.setValueToUI(objPhong)
-                frmPhong.ShowDialog()
-
-                If frmPhong.Thoat = False Then
-                    objPhong = frmPhong.getValueFromUI()
-                    ' The ID comes from the selected grid row, so the update hits that room
-                    ' whatever the dialog returns.
-                    objPhong.ID_phong_ktx = mID_phong
-                    If objPhong.ID_phong_ktx > 0 Then
-                        objPhongKTX_bll.Update_PhongHocKyTucXa(objPhong, mID_phong)
-                        Call Thongbao("Đã cập nhật thành công !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                        Call Reload()
-                        Exit While
-                    ElseIf objPhongKTX_bll.CheckExist_TenPhongKyTucXa(objPhong.ID_co_so, objPhong.ID_nha_ktx, objPhong.ID_tang, objPhong.So_phong_ktx) = False Then
-                        objPhongKTX_bll.Update_PhongHocKyTucXa(objPhong, mID_phong)
-                        Call Thongbao("Đã cập nhật thành công !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                        Call Reload()
-                        Exit While
-                    Else
-                        Call Thongbao("Mã Bộ môn này đã tồn tại !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
-                        Continue While
-                    End If
+                If (Not row Is Nothing) Then
+                    mID_phong = row("ID_phong_ktx")
+                    SoPhong = row("So_phong_ktx")
+                    objPhong = objPhongKTX_bll.GetPhongKyTucXa(mID_phong)
                 Else
-                    Exit While
+                    Call Thongbao("Bạn hãy chọn 1 phòng để sửa !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                    Exit Sub
                 End If
-            End While
+
+                While True
+                    frmPhong.setValueToUI(objPhong)
+                    frmPhong.ShowDialog()
+
+                    If frmPhong.Thoat = False Then
+                        objPhong = frmPhong.getValueFromUI()
+                        ' The ID comes from the selected grid row, so the update hits that room
+                        ' whatever the dialog returns.
+                        objPhong.ID_phong_ktx = mID_phong
+                        If objPhong.So_phong_ktx = SoPhong Then
+                            objPhongKTX_bll.Update_PhongHocKyTucXa(objPhong, mID_phong)
+                            Call Thongbao("Đã cập nhật thành công !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                            Call Reload()
+                            Exit While
+                        ElseIf objPhongKTX_bll.CheckExist_TenPhongKyTucXa(objPhong.ID_co_so, objPhong.ID_nha_ktx, objPhong.ID_tang, objPhong.So_phong_ktx) = False Then
+                            objPhongKTX_bll.Update_PhongHocKyTucXa(objPhong, mID_phong)
+                            Call Thongbao("Đã cập nhật thành công !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                            Call Reload()
+                            Exit While
+                        Else
+                            Call Thongbao("Mã Bộ môn này đã tồn tại !", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
+                            Continue While
+                        End If
+                    Else
+                        Exit While
+                    End If
+                End While
+            End Using
         Catch ex As Exception
             Call Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
@@ -199,7 +202,7 @@ Public Class frmESS_PhongHocList
                 Call Reload()
             End If
         Catch ex As Exception
-
+            Call Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
