@@ -75,8 +75,8 @@ Partial Class frmGiayGoiNhapHoc_Sub
         'XrTableCell2
         '
         Me.XrTableCell2.Name = "XrTableCell2"
-        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell2.Summary = XrSummary1
         Me.XrTableCell2.Weight = 0.19138988041959712R
         '
