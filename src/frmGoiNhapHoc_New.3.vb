@@ -23,15 +23,15 @@ Partial Public Class frmGoiNhapHoc_New
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Sets Chon on every row of the bound DataView. That view's own RowFilter limits the rows, but
-    ''' the grid's column filter does not.
+    ''' Sets Chon on every row the grid shows. Both the view's own RowFilter and the grid's column
+    ''' filter limit the rows.
     ''' </summary>
     Private Sub cbChon_tat_ca_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbChon_tat_ca.CheckedChanged
         Dim vData As DataView
         vData = grvDanhSachSinhVien.DataSource
         If vData Is Nothing Then Exit Sub
-        For i As Integer = 0 To vData.Count - 1
-            vData(i)("Chon") = cbChon_tat_ca.Checked
+        For i As Integer = 0 To grvDanhSachSinhVien.DataRowCount - 1
+            grvDanhSachSinhVien.GetDataRow(i)("Chon") = cbChon_tat_ca.Checked
         Next
     End Sub
 
