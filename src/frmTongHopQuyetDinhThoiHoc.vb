@@ -201,7 +201,7 @@ Public Class frmTongHopQuyetDinhThoiHoc
             rpt.Name = "rpt_DanhSachNgungHocTheoKhoa"
             mdlCommon.PrintXtraReport_v2(rpt)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
