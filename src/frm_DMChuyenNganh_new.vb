@@ -20,6 +20,8 @@ Public Class frm_DMChuyenNganh_new
             Dim dtbData As DataTable = ESS.Machine.UDB.SelectTable("Select ID_chuyen_nganh,ID_nganh,Ma_chuyen_nganh,Chuyen_nganh,Chuyen_nganh_En,Ma_hs from STU_ChuyenNganh")
             grcDanhSach.DataSource = dtbData.DefaultView
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         txtMa_nganh.DataBindings.Clear()
         txtTen_nganh.DataBindings.Clear()
@@ -67,6 +69,7 @@ Public Class frm_DMChuyenNganh_new
     End Sub
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         Dim strID_chuyen_nganh As String
+        If grvDanhSach.GetRowCellValue(grvDanhSach.FocusedRowHandle, "ID_nganh") Is Nothing Then Exit Sub
         Dim strID_Nganh As String = grvDanhSach.GetRowCellValue(grvDanhSach.FocusedRowHandle, "ID_nganh").ToString
         strID_chuyen_nganh = grvDanhSach.GetRowCellValue(grvDanhSach.FocusedRowHandle, "ID_chuyen_nganh").ToString
         Dim strSQL As String = "Delete from STU_Nganh where ID_nganh = " & strID_Nganh & "Delete from STU_ChuyenNganh where ID_chuyen_nganh = " & strID_chuyen_nganh
