@@ -28,11 +28,13 @@ Public Class frm_QL_ChiTieu_TS
     Private Sub LoadData()
         Try
             Dim dt As DataTable
-            ' CInt throws on an empty or non-numeric year. The empty Catch then leaves the grid
-            ' showing its previous data.
+            ' CInt throws on an empty or non-numeric year. The Catch then empties the grid and
+            ' shows the error.
             dt = UDB.SelectTable("SELECT ID_ct,Ho_ten_gv,So_ct_gv,Nam_ct FROM STU_ChiTieu_TS Where Nam_ct =" & CInt(cmbNam.Text))
             grcDanhSach.DataSource = dt.DefaultView
         Catch ex As Exception
+            If TypeOf grcDanhSach.DataSource Is DataView Then CType(grcDanhSach.DataSource, DataView).Table.Clear()
+            Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
         ' Clearing first is required: adding a second binding for the same property of a control
         ' throws.
@@ -86,7 +88,9 @@ Public Class frm_QL_ChiTieu_TS
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         ' The row to delete is always the one focused in the grid.
-        Dim ID = grvDanhSach.GetRowCellValue(grvDanhSach.FocusedRowHandle, "ID_ct").ToString
+        Dim cellID = grvDanhSach.GetRowCellValue(grvDanhSach.FocusedRowHandle, "ID_ct")
+        If cellID Is Nothing Then Exit Sub
+        Dim ID = cellID.ToString
         Dim strSQL As String = "Delete from STU_ChiTieu_TS where ID_ct = " & ID
         UDB.Execute(strSQL)
         txtChi_tieu.Text = ""
@@ -124,6 +128,10 @@ Public Class frm_QL_ChiTieu_TS
             Exit Sub
         End If
 
+        If Not IsNumeric(txtChi_tieu.Text) Then
+            ErrorProvider1.SetError(Me.txtChi_tieu, "Chỉ tiêu phải là số!")
+            Exit Sub
+        End If
         Dim SQL = "INSERT INTO STU_ChiTieu_TS(Ho_ten_gv,So_ct_gv,Nam_ct) VALUES( N'" & Replace(cmbGiao_vien.Text, "'", "''") & "'," & CInt(txtChi_tieu.Text) & "," & CInt(cmbNam1.Text) & ")"
         UDB.Execute(SQL)
         Call Load_Form(sender, e)
@@ -153,6 +161,10 @@ Public Class frm_QL_ChiTieu_TS
         ' Saving a row under its own name and year passes.
         If dt.Rows.Count > 0 And id <> grvDanhSach.GetRowCellValue(grvDanhSach.FocusedRowHandle, "ID_ct").ToString Then
             ErrorProvider1.SetError(Me.cmbGiao_vien, "Giáo viên đã tồn tại!")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtChi_tieu.Text) Then
+            ErrorProvider1.SetError(Me.txtChi_tieu, "Chỉ tiêu phải là số!")
             Exit Sub
         End If
         Dim ID_ct = grvDanhSach.GetRowCellValue(grvDanhSach.FocusedRowHandle, "ID_ct").ToString
