@@ -23,9 +23,13 @@ Public Class rptGoiNhapHoc_GiayTo
 #End Region
 #Region " Report Event handlers "
     Private Sub Detail_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
-        ' Numbers each printed detail row 1), 2) and so on; this class never resets the count.
+        ' Numbers each printed detail row 1), 2) and so on; the count restarts with each rendering.
         i = i + 1
         Id_loai_giay_to.Text = i.ToString & ") "
+    End Sub
+
+    Private Sub rptGoiNhapHoc_GiayTo_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        i = 0
     End Sub
 
 
