@@ -25,6 +25,9 @@ Public Class rpt_STU_NVQS
 
         Call binding()
 
+        Dim gf As GroupField = New GroupField("Ten_lop")
+        GroupHeader1.GroupFields.Add(gf)
+
     End Sub
     Sub binding()
 
@@ -40,14 +43,13 @@ Public Class rpt_STU_NVQS
     End Sub
 
     Private Sub Detail_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
-        ' count is reset only by building a new report, so row numbers run on across class groups
-        ' instead of restarting per class.
+        ' count is reset only when the report starts printing, so row numbers run on across class
+        ' groups instead of restarting per class.
         count = count + 1
         STT.Text = count
     End Sub
 
-    Private Sub GroupHeader1_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
-        Dim gf As GroupField = New GroupField("Ten_lop")
-        GroupHeader1.GroupFields.Add(gf)
+    Private Sub rpt_STU_NVQS_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        count = 0
     End Sub
 End Class
