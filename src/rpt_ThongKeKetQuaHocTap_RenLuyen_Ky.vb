@@ -9,6 +9,7 @@ Public Class rpt_ThongKeKetQuaHocTap_RenLuyen_Ky
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        Me.GroupHeader1.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("Ten_khoa"))
         Tieu_de_noi_ky.Text = gTieu_de_noi_ki & ", ngày " & Date.Now.Day.ToString & " tháng " & Date.Now.Month.ToString & " năm " & Date.Now.Year
 
         Tieu_de_ten_bo.Text = gTieu_de_ten_bo
@@ -201,14 +202,5 @@ Public Class rpt_ThongKeKetQuaHocTap_RenLuyen_Ky
 
 #End Region
 
-#Region "Sort and group"
-
-    'Sort and group object : GroupHeader
-    Private Sub GroupHeader1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
-        Dim group As New DevExpress.XtraReports.UI.GroupField("Ten_khoa")
-        Me.GroupHeader1.GroupFields.Add(group)
-    End Sub
-
-#End Region
 
 End Class
