@@ -250,6 +250,8 @@ Namespace DevExpress.XtraReports.UI
             Dim outer As ReportRun = _report.CurrentRun
             _report.CurrentRun = Me
             Try
+                ' The report's own BeforePrint comes first, once per run (also for a subreport).
+                _report.OnBeforePrint(New PrintEventArgs())
                 Dim bands As New List(Of Band)
                 For Each b As Band In _report.Bands
                     bands.Add(b)
