@@ -137,6 +137,7 @@ Public Class frmESS_BangLuoi
     Private Sub frmESS_BangLuoi_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         Dim brush As New Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Width, Height), gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(brush, 0, 0, Width, Height)
+        brush.Dispose()
     End Sub
 
     Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click

@@ -34,6 +34,7 @@ Public Class frmESS_ChuyenDuLieuList
         Dim rect As New Rectangle(0, 0, Width, Height)
         Dim br As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(br, 0, 0, Width, Height)
+        br.Dispose()
     End Sub
 
 #Region "Buttons clicks"

@@ -16,6 +16,7 @@ Public Class frmESS_GiayToTra
         Rect = New Rectangle(0, 0, Me.Width, Me.Height)
         Dim Brush As Brush = New LinearGradientBrush(Rect, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(Brush, 0, 0, Me.Width, Me.Height)
+        Brush.Dispose()
     End Sub
 
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_

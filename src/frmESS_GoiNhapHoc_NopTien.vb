@@ -51,6 +51,7 @@ Public Class frmESS_GoiNhapHoc_NopTien
         Dim mBrush As Brush
         mBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90.0!)
         e.Graphics.FillRectangle(mBrush, 0, 0, Me.Width, Me.Height)
+        mBrush.Dispose()
     End Sub
 
     Private Sub frmESS_GoiNhapHoc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -37,6 +37,7 @@ Public Class frmESS_HoatDongDoanTheXaHoiList
         ' Gradient from gBgColor1 to gBgColor2 across the whole form, redrawn on every paint.
         Dim b As System.Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(r, gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
+        b.Dispose()
         b = Nothing
     End Sub
     Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click

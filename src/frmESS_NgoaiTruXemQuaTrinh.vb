@@ -18,6 +18,7 @@ Public Class frmESS_NgoaiTruXemQuaTrinh
         Dim objPath As New System.Drawing.Rectangle(0, 0, Me.Width, Me.Height)
         Dim objLgBrush As System.Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(objPath, gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(objLgBrush, 0, 0, Me.Width, Me.Height)
+        objLgBrush.Dispose()
     End Sub
     Private Sub cmdEdit_Click(sender As Object, e As EventArgs) Handles cmdEdit.Click
         Dim objNoiNgoaiTru As New NoiNgoaiTru

@@ -34,6 +34,7 @@ Public Class frmESS_NhapGiayToNhan
         ' An angle of 90 makes the gradient run top to bottom, from gBgColor1 to gBgColor2.
         gBrush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(gBrush, 0, 0, Me.Width, Me.Height)
+        gBrush.Dispose()
     End Sub
     Private Sub trvLop_Select() Handles trvLop.TreeNodeSelected_
         ' Nothing here means no class was picked, and the current student list stays.

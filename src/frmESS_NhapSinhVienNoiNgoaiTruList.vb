@@ -20,6 +20,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
         ' The 90 degree angle makes the background fade from top to bottom.
         Dim oLinGrBrush As Brush = New LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), gBgColor1, gBgColor2, 90)
         e.Graphics.FillRectangle(oLinGrBrush, 0, 0, Me.Width, Me.Height)
+        oLinGrBrush.Dispose()
     End Sub
 
     ''' <summary>

@@ -23,6 +23,7 @@ Public Class frmESS_PhongHoc
         Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
         Dim b As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
         e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
+        b.Dispose()
     End Sub
 
     Private Sub frmESS_PhongHoc_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

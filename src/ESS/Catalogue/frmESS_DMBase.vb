@@ -74,6 +74,7 @@ Namespace Global.ESS.Catalogue
             Dim rect As New Rectangle(0, 0, Width, Height)
             Dim br As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, gBgColor1, gBgColor2, 90.0F)
             e.Graphics.FillRectangle(br, 0, 0, Width, Height)
+            br.Dispose()
         End Sub
 
         ' One label and editor per field, two fields a line; one grid column per field.
