@@ -10,7 +10,7 @@ Public Class frmESS_PhongHocList
     Dim mNode As TreeNode = Nothing
     Dim objPhongKTX_bll As New ESS.BLL.BLL.PhongKyTucXa_BLL
     Private Sub trvPhongHoc_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvPhongHoc.AfterSelect
-        If e.Node IsNot Nothing AndAlso CStr(e.Node.Tag) <> "" AndAlso Loader Then
+        If e.Node IsNot Nothing AndAlso e.Node.Tag <> "" AndAlso Loader Then
             mNode = trvPhongHoc.SelectedNode()
             LoadPhongHoc(e.Node)
         End If
@@ -103,7 +103,7 @@ Public Class frmESS_PhongHocList
                 While True
                     If mNode IsNot Nothing Then
 
-                        If CStr(mNode.Tag) <> "" AndAlso Loader Then
+                        If mNode.Tag <> "" AndAlso Loader Then
                             Dim tmpID() As String = CType(mNode.Tag, String).Split("#")
                             objPhong.ID_co_so = CInt(tmpID(0))
                             If tmpID.Length >= 2 Then objPhong.ID_nha_ktx = CInt(tmpID(1))
