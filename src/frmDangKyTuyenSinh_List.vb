@@ -19,6 +19,7 @@ Public Class frmDangKyTuyenSinh_List
   Private Sub cmdBoSung_HoSo_Click(sender As Object, e As EventArgs) Handles cmdBoSung_HoSo.Click
     Dim MainFrm As New frmDangKyTuyenSinh(cmbID_he.SelectedValue, cboNam_nhap_hoc.Text)
     MainFrm.ShowDialog()
+    MainFrm.Dispose()
     ' Refreshed so a referrer entered in the dialog shows up in the suggestions.
     FillSuggest()
   End Sub

@@ -399,6 +399,7 @@ Public Class frmDangKyTuyenSinh_XetDuyet
             If ID_SV > 0 Then
                 Dim frm As New frmDangKyTuyenSinh
                 frm.ShowDialog(ID_SV, False, True, cmbNam.Text)
+                frm.Dispose()
             End If
 
         Catch ex As Exception

@@ -49,6 +49,7 @@ Public Class frmESS_ChuyenDuLieuList
             Dim frm As New frmESS_ChuyenDuLieuView
             frm.grcDuLieuErrr.DataSource = DocFile(txtFile.Text).DefaultView
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
@@ -62,6 +63,7 @@ Public Class frmESS_ChuyenDuLieuList
             If loi.Rows.Count > 0 Then
                 Dim frm As New frmESS_ChuyenDuLieuErr(loi)
                 frm.ShowDialog()
+                frm.Dispose()
             End If
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)

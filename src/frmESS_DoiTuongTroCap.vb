@@ -147,6 +147,7 @@ Public Class frmESS_DoiTuongTroCap
 
             Dim _frm As New frmESS_ReportView()
             _frm.ShowDialog("RpDoiTuongTroCap", _Table, "", _Title, "", "")
+            _frm.Dispose()
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception

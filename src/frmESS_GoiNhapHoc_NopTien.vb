@@ -405,6 +405,7 @@ Public Class frmESS_GoiNhapHoc_NopTien
             Next
             Dim f As New frmESS_ReportView
             f.ShowDialog("RpDanhSachNhapHoc", db, "", "", "", "")
+            f.Dispose()
 
             Me.Cursor = Cursors.Default
         Catch ex As Exception
@@ -473,6 +474,7 @@ Public Class frmESS_GoiNhapHoc_NopTien
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim frm As New frmESS_LoaiThuChi
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub cmbNam_nhap_hoc_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbNam_nhap_hoc.SelectedIndexChanged
@@ -487,5 +489,6 @@ Public Class frmESS_GoiNhapHoc_NopTien
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
         Dim frm As New frmESS_TongHopCacKhoanNop_NhapHoc
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 End Class

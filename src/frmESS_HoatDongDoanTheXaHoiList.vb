@@ -59,6 +59,7 @@ Public Class frmESS_HoatDongDoanTheXaHoiList
             mHoatDongXH.Nam_hoc = cmbNam_hoc.Text
             Dim dlg As New frmESS_HoatDongDoanTheXaHoi(mHoatDongXH)
             dlg.ShowDialog()
+            dlg.Dispose()
             Load_data()
         Catch ex As Exception
             Thongbao(ex.ToString, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -91,6 +92,7 @@ Public Class frmESS_HoatDongDoanTheXaHoiList
 
             Dim dlg As New frmESS_HoatDongDoanTheXaHoi(mHoatDongXH, True)
             dlg.ShowDialog()
+            dlg.Dispose()
             ' Reloads once the dialog closes, so the grid shows whatever the dialog saved.
             Load_data()
         Catch ex As Exception
@@ -221,6 +223,7 @@ Public Class frmESS_HoatDongDoanTheXaHoiList
             If cmbNam_hoc.SelectedValue IsNot Nothing Then chuoi += " Năm học :" + cmbNam_hoc.Text
             Dim rpt As New frmESS_ReportView
             rpt.ShowDialog("RpDanhSachHDXH_A4ngang", tbl, "", chuoi, "", "")
+            rpt.Dispose()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             ' Restores the cursor here too, since a failure skips the reset above.

@@ -80,6 +80,7 @@ Public Class frmESS_InGiayBaoTrungTuyen
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         Dim frm As New frmDangKyTuyenSinh
         frm.ShowDialog()
+        frm.Dispose()
         ' Reloads after the dialog closes so a new registration shows in the list.
         LoadData()
     End Sub
@@ -426,6 +427,7 @@ Public Class frmESS_InGiayBaoTrungTuyen
     Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click
         Dim frmHocPhiTheoKV As New ESS.Catalogue.frmESS_DM_HocPhiNhapHoc_KhuVuc
         frmHocPhiTheoKV.ShowDialog()
+        frmHocPhiTheoKV.Dispose()
         ' Re-read after the dialog so GetTienNhapHoc uses the edited rates.
         mdtHocPhi_KhuVuc = UDB.SelectTable("Select * FROM STU_HocPhiNhapHoc_KhuVuc")
     End Sub
@@ -433,18 +435,21 @@ Public Class frmESS_InGiayBaoTrungTuyen
     Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
         Dim frmHocPhiTheoDT As New ESS.Catalogue.frmESS_DM_HocPhiNhapHoc_DoiTuong
         frmHocPhiTheoDT.ShowDialog()
+        frmHocPhiTheoDT.Dispose()
         mdtHocPhi_DoiTuong = UDB.SelectTable("Select * FROM STU_HocPhiNhapHoc_DoiTuong")
     End Sub
 
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
         Dim frmHocPhiTheoCN As New ESS.Catalogue.frmESS_DM_HocPhiNhapHoc_ChuyenNganh
         frmHocPhiTheoCN.ShowDialog()
+        frmHocPhiTheoCN.Dispose()
         mdtHocPhi_ChuyenNganh = UDB.SelectTable("Select * FROM STU_HocPhiNhapHoc_ChuyenNganh")
     End Sub
 
     Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton5.Click
         Dim frmHocPhiTheoTrDo As New ESS.Catalogue.frmESS_DM_HocPhiNhapHoc_TrinhDoTN
         frmHocPhiTheoTrDo.ShowDialog()
+        frmHocPhiTheoTrDo.Dispose()
         mdtHocPhi_TrinhDo = UDB.SelectTable("Select * FROM STU_HocPhiNhapHoc_TrinhDoTN")
     End Sub
 

@@ -92,6 +92,7 @@ Public Class frmESS_KhenThuongList
             ' Passes ID 0 and False here, against the selected ID and True in cmdEdit_Click.
             Dim frm As New frmESS_KhenThuong(mID_lops, 0, False)
             frm.ShowDialog()
+            frm.Dispose()
             grcDanhSach.DataSource = Load_khen_thuong()
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -108,6 +109,7 @@ Public Class frmESS_KhenThuongList
             Dim id_khen_thuong As Integer = mdt(grvDanhSach.GetDataSourceRowIndex(grvDanhSach.GetSelectedRows.GetValue(0)))("ID_khen_thuong")
             Dim frm As New frmESS_KhenThuong(mID_lops, id_khen_thuong, True)
             frm.ShowDialog()
+            frm.Dispose()
             grcDanhSach.DataSource = Load_khen_thuong()
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
@@ -150,6 +152,7 @@ Public Class frmESS_KhenThuongList
             dtSV.Rows(0)("Hinh_thuc") = grvDanhSach.GetDataRow(grvDanhSach.GetSelectedRows.GetValue(0))("Hinh_thuc").ToString
             Dim frm As New frmESS_ReportView
             frm.ShowDialog("RpQDKhenThuong", dtSV, "", "", "", "")
+            frm.Dispose()
             dtSV.Columns.Remove("So_QD")
             dtSV.Columns.Remove("Ngay_QD")
             dtSV.Columns.Remove("Ten_cap")
@@ -166,6 +169,7 @@ Public Class frmESS_KhenThuongList
             If grvDanhSach.DataSource Is Nothing Then Exit Sub
             Dim frm As New frmESS_ReportView
             frm.ShowDialog("RpDanhSachQDKT", grvDanhSach.DataSource.Table, "", trvLop.Tieu_de, "", "")
+            frm.Dispose()
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try

@@ -61,6 +61,7 @@ Public Class frmESS_KyLuatList
         Try
             Dim frm As New frmESS_KyLuat()
             frm.ShowDialog()
+            frm.Dispose()
             ' The decision list is reloaded after the dialog closes, whether or not anything was
             ' saved.
             grcDanhSach.DataSource = Load_ky_luat.DefaultView
@@ -83,6 +84,7 @@ Public Class frmESS_KyLuatList
             ' the lift date and reason come from the same focused row.
             Dim frm As New frmESS_KyLuat(id, True, CInt(dtr_lop.Item("Xoa_ky_luat")), dtr_lop.Item("Ngay_xoa").ToString(), dtr_lop.Item("Lydo_xoa").ToString())
             frm.ShowDialog()
+            frm.Dispose()
             grcDanhSach.DataSource = Load_ky_luat.DefaultView
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
@@ -234,6 +236,7 @@ Public Class frmESS_KyLuatList
                 End If
                 Dim frm_qd As New frmESS_KyLuatXoaAn(CInt(grvDanhSachSV.GetFocusedDataRow()("ID_sv")), IDKhen_thuong)
                 frm_qd.ShowDialog()
+                frm_qd.Dispose()
                 grcDanhSach.DataSource = Load_ky_luat.DefaultView
             End If
         Catch ex As Exception
@@ -260,6 +263,7 @@ Public Class frmESS_KyLuatList
 
             Dim frm As New frmESS_ReportView()
             frm.ShowDialog("RpQDKyLuat", dsTemp, "", "", "", "")
+            frm.Dispose()
 
             dsTemp.Columns.Remove("So_QD")
             dsTemp.Columns.Remove("Ngay_QD")
@@ -275,6 +279,7 @@ Public Class frmESS_KyLuatList
         ' The summary is opened for the school year text alone; semester and class are not passed.
         Dim frm As New frmESS_TongHopKyLuat(cmbNam_hoc.Text)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         Try
@@ -288,6 +293,7 @@ Public Class frmESS_KyLuatList
             txtTitle = trvLop.Tieu_de
             Dim frm As New frmESS_ReportView()
             frm.ShowDialog("RpDanhSachQDKL", udbDSCaNhan, "", txtTitle, "", "")
+            frm.Dispose()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default

@@ -83,5 +83,6 @@ Public Class frmESS_LapDanhSachTroCapHocBong
     Private Sub cmdGanSoTien_Click(sender As Object, e As EventArgs) Handles cmdGanSoTien.Click
         Dim f As New frmESS_DanhSachHB()
         f.ShowDialog()
+        f.Dispose()
     End Sub
 End Class

@@ -111,6 +111,7 @@ Public Class frmESS_LopList
 
             Dim f As New frmESS_Lop(_Lop)
             f.ShowDialog()
+            f.Dispose()
 
             Load_data()
 

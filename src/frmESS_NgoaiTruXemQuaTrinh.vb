@@ -41,6 +41,7 @@ Public Class frmESS_NgoaiTruXemQuaTrinh
             objNoiNgoaiTru.ID_phong_ktx = "0" & dv(index).Item("ID_phong_ktx")
             Dim objSua As New frmESS_NoiTru
             objSua.ShowDialog(dv(index).Item("ID_sv"), lblTen.Text, objNoiNgoaiTru)
+            objSua.Dispose()
             loadDanhSachCacLanngoaiTru()
             Thongbao("Đã cập nhật thành công!", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
             Exit Sub
@@ -53,6 +54,7 @@ Public Class frmESS_NgoaiTruXemQuaTrinh
         objNoiNgoaiTru.ID_phuong = dv(index).Item("ID_phuong")
         Dim objCTSua As New frmESS_NgoaiTruSua
         objCTSua.ShowDialog(dv(index).Item("ID_sv"), lblTen.Text, objNoiNgoaiTru)
+        objCTSua.Dispose()
         loadDanhSachCacLanngoaiTru()
         Thongbao("Đã cập nhật thành công!", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
     End Sub

@@ -529,6 +529,7 @@ Public Class frmESS_NhapGiayToNhan
     Private Sub btnTongHop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTongHop.Click
         Dim frm As New frmESS_TongHopGiayTo
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     ''' <summary>

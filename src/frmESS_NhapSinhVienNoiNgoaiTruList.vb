@@ -95,6 +95,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
             objNNT.Ngay_sinh = DV(i)("Ngay_sinh")
             Dim frmNoiTru As New DrariRex.frmESS_NoiTru(objNNT)
             frmNoiTru.ShowDialog()
+            frmNoiTru.Dispose()
             ' đoạn load lại ds
             grcDanhSach.DataSource = Load_noi_ngoai_tru()
             ' Demm noi tru ngoai tru
@@ -135,6 +136,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
             objNNT.Ngay_sinh = DV(i)("Ngay_sinh")
             Dim frmNoiTru As New DrariRex.frmESS_NgoaiTru(objNNT)
             frmNoiTru.ShowDialog()
+            frmNoiTru.Dispose()
             ' đoạn load lại ds
 
             grcDanhSach.DataSource = Load_noi_ngoai_tru()
@@ -173,6 +175,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
             Thongbao("Bạn chưa chọn sinh viên!", MsgBoxStyle.OkOnly, "Thông báo", ContentAlignment.MiddleCenter)
         Else
             frmView.ShowDialog(DV(i)("ID_sv"), DV(i)("Ho_ten"))
+            frmView.Dispose()
             ' Reload after the history dialog so the grid reflects it.
             grcDanhSach.DataSource = Load_noi_ngoai_tru()
         End If

@@ -350,11 +350,13 @@ Partial Public Class frmESS_PhanLop
     Private Sub cmdAdd_lop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd_lop.Click
         Dim frm As New frmESS_Lop
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 
     Private Sub btnTongHop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTongHop.Click
         Dim frm As New frmDSSVNopTienChuaPhanLopTheoNam
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 End Class

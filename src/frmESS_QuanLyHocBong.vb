@@ -320,6 +320,7 @@ Public Class frmESS_QuanLyHocBong
             Next
             Dim form As New frmESS_ChonLoaiHB(Integer.Parse(cmbHoc_ky.Text), cmbNam_hoc.Text, listHocBong)
             form.ShowDialog()
+            form.Dispose()
             cmdAdd_Click(sender, e)
         Catch ex As Exception
 
@@ -330,6 +331,7 @@ Public Class frmESS_QuanLyHocBong
     Private Sub btnGanSoTien_Click(sender As Object, e As EventArgs) Handles btnGanSoTien.Click
         Dim FormDanhSachHB As New frmESS_DanhSachHB()
         FormDanhSachHB.ShowDialog()
+        FormDanhSachHB.Dispose()
     End Sub
 
     ''' <summary>

@@ -70,6 +70,7 @@ Public Class frmESS_TongHopKyLuat
             End If
             Dim frm As New frmESS_ReportView()
             frm.ShowDialog(Me.Name, dt, "", Tieu_de & " NĂM HỌC " & cmbNam_hoc.Text, "", "")
+            frm.Dispose()
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         End Try
