@@ -427,6 +427,25 @@ Public Class affairsTests
                     Assert.Equal(6, CInt(Scalar("SELECT Suc_chua FROM STU_PhongKyTucXa WHERE So_phong_KTX = 'T901' AND ID_nha_KTX = 2 AND ID_tang_KTX = 3")))
                     Dim dv As DataView = CType(Member(lst, "grvDanhSach"), GridView).DataSource
                     Assert.Contains(dv.Cast(Of DataRowView), Function(r) r("so_phong_ktx").ToString = "T901")
+
+                    ' Another room of the floor is not renamed to T901.
+                    Answer(Of frmESS_PhongHoc)(Sub(f)
+                                                   Combo(f, "cmbNha").SelectedValue = 2
+                                                   Combo(f, "cmbTang").SelectedValue = 3
+                                                   Ctl(f, "txtSo_phong").Text = "T902"
+                                                   Ctl(f, "txtSuc_chua").Text = "4"
+                                                   Click(f, "cmdSave")
+                                               End Sub)
+                    Click(lst, "cmdAdd")
+                    ChonDong(CType(Member(lst, "grvDanhSach"), GridView), "so_phong_ktx", "T902")
+                    Answer(Of frmESS_PhongHoc)(Sub(f)
+                                                   Answer(Of frmESS_PhongHoc)(Sub(again) Click(again, "cmdClose"))
+                                                   Ctl(f, "txtSo_phong").Text = "T901"
+                                                   Click(f, "cmdSave")
+                                               End Sub)
+                    Click(lst, "cmdEdit")
+                    Assert.Contains(Messages, Function(m) m.Contains("đã tồn tại"))
+                    Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM STU_PhongKyTucXa WHERE So_phong_KTX = 'T901'")))
                 End Sub)
     End Sub
 
