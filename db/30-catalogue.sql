@@ -1,4 +1,4 @@
--- Catalogue and system screens (issue 5): the catalogues that only their screens name, and the
+-- Catalogue and system screens: the catalogues that only their screens name, and the
 -- procedure of the trade screen.
 
 SET NAMES utf8mb4;

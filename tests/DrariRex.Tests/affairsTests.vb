@@ -5,7 +5,7 @@ Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>Student affairs: rewards, discipline, dorms, beneficiaries, military service,
-''' activities, study stops, loans (issue 9).</summary>
+''' activities, study stops, loans.</summary>
 Public Class affairsTests
     ' The screens here ask OK/Cancel (lifting, deleting) or Yes/No checked against No: the tests
     ' Watch with DialogResult.OK, which confirms both.

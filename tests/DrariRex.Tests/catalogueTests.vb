@@ -1,7 +1,7 @@
 Imports DrariRex
 Imports ESS.Machine
 
-''' <summary>Catalogue and system screens, trades, print log and transfer of old data (issue 5).</summary>
+''' <summary>Catalogue and system screens, trades, print log and transfer of old data.</summary>
 Public Class catalogueTests
     ' Focuses the only row that the filter leaves in a catalogue screen's grid.
     Private Shared Sub Focus(ByVal f As ESS.Catalogue.frmESS_DMBase, ByVal filter As String)

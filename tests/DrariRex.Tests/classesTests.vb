@@ -2,7 +2,7 @@ Imports DrariRex
 Imports ESS.Machine
 Imports DevExpress.XtraReports.UI
 
-''' <summary>Classes, class assignment, class officers, student lists and head counts (issue 8).</summary>
+''' <summary>Classes, class assignment, class officers, student lists and head counts.</summary>
 Public Class classesTests
     ' Reports shown by PrintXtraReport are caught here instead of being previewed.
     Private Shared Reports As New List(Of XtraReport)

@@ -4,7 +4,7 @@ Imports ESS.Machine
 Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraGrid.Views.Grid
 
-''' <summary>Conduct scores and scholarships (issue 10).</summary>
+''' <summary>Conduct scores and scholarships.</summary>
 Public Class scoresTests
     ' Types a conduct score into the entry grid for the student.
     Private Shared Sub NhapDiem(ByVal f As Form, ByVal Ma_sv As String, ByVal diem As String)
