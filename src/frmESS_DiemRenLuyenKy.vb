@@ -61,7 +61,6 @@ Public Class frmESS_DiemRenLuyenKy
             mdlCommon.GetReportHeader()
             Dim rTKHP As New STU_DiemRenLuyenKy(dv, cmbHoc_ky.Text, cmbNam_hoc.Text)
             rTKHP.ShowPreview()
-            Me.Cursor = Cursors.Default
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         Finally
@@ -86,7 +85,6 @@ Public Class frmESS_DiemRenLuyenKy
 
             Dim rTKHP As New STU_ThongKeDanhGiaRenLuyenTheoKhoa(dv, "")
             PrintXtraReport_v2(rTKHP)
-            Me.Cursor = Cursors.Default
         Catch ex As Exception
             Thongbao(ex.Message, MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
         Finally

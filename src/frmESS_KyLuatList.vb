@@ -248,7 +248,6 @@ Public Class frmESS_KyLuatList
             Dim dsTemp As New DataTable
             If grvDanhSachSV.DataSource Is Nothing Or grvDanhSach.DataSource Is Nothing Then Exit Sub
             dsTemp = grvDanhSachSV.DataSource.table
-            Dim udbDSCaNhan As DataTable = grvDanhSach.DataSource.table
             Me.Cursor = Cursors.WaitCursor
 
             dsTemp.Columns.Add("So_QD")
