@@ -29,11 +29,6 @@ Public Class frmESS_KhenThuongList
         If trvLop.ID_lop_list IsNot Nothing Then
             mID_lops = trvLop.ID_lop_list
             mdt = Load_khen_thuong()
-            ' The grid must not change rows in memory. Adding, editing and deleting go through the
-            ' buttons and the dialog.
-            mdt.AllowDelete = False
-            mdt.AllowEdit = False
-            mdt.AllowNew = False
             grcDanhSach.DataSource = mdt
             'Load danh sách sinh viên được khen thưởng
             If mdt.Count > 0 Then
@@ -51,6 +46,8 @@ Public Class frmESS_KhenThuongList
             ' The semester comes from SelectedValue, but the school year comes from the shown
             ' text.
             mdt = objKhenThuong.Load_KhenThuong(cmbHoc_ky.SelectedValue, cmbNam_hoc.Text).DefaultView
+            ' The grid must not change rows in memory. Adding, editing and deleting go through the
+            ' buttons and the dialog.
             mdt.AllowDelete = False
             mdt.AllowEdit = False
             mdt.AllowNew = False
