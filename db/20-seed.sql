@@ -100,7 +100,8 @@ INSERT INTO SYS_Quyen (ID_quyen, Ten_quyen, ID_nhom_quyen, Sap_xep) VALUES
 (117320, N'Quản lý cán bộ lớp', 3, 78),
 (112026, N'Quản lý phường xã trung tâm', 2, 79),
 (110601, N'Quỹ học bổng', 6, 80),
-(110602, N'Xét học bổng', 6, 81);
+(110602, N'Xét học bổng', 6, 81),
+(112027, N'Tổng hợp các khoản nộp bước nhập học', 8, 82);
 
 -- admin holds every right on every permission
 INSERT INTO SYS_NguoiDung_Quyen (UserID, ID_quyen, Luu, Them, Sua, Xoa)

@@ -18,7 +18,7 @@ Partial Public Class frmDangKyTuyenSinh
         txtNguoi_tiep_nhan.Text = dt_hoso.Rows(0)("UserName_tiep_nhan").ToString
         txtMa_ho_so.Text = dt_hoso.Rows(0)("Ma_ho_so").ToString
         txtHo_ten.Text = dt_hoso.Rows(0)("Ho_ten").ToString
-        cmbID_Noi_sinh.SelectedValue = dt_hoso.Rows(0)("ID_tinh_tt")
+        cmbID_Noi_sinh.SelectedValue = dt_hoso.Rows(0)("ID_tinh_ns")
         txtCMND.Text = dt_hoso.Rows(0)("CMND").ToString
         cmbNoiCap.Text = dt_hoso.Rows(0)("Noi_Cap").ToString
         cbId_he.SelectedValue = dt_hoso.Rows(0)("Id_he").ToString

@@ -336,9 +336,9 @@ Partial Public Class frmDangKyTuyenSinh
 
         End If
 
-        ' The total adds only the first score to the priority points, e.g. Diem1 7.5, area 4 (0.5)
-        ' and group 7 (1.0) give 9.0.
-        HS.Tong_diem = HS.Diem1 + Khu_vuc + Doi_tuong
+        ' The total adds the three scores to the priority points, e.g. 7.5, 6 and 8 with area 4
+        ' (0.5) and group 7 (1.0) give 23.0.
+        HS.Tong_diem = HS.Diem1 + HS.Diem2 + HS.Diem3 + Khu_vuc + Doi_tuong
         ' Male saves 0 and female saves 1. If neither is checked, the field is left as it was.
         If optNam.Checked Then
             HS.ID_gioi_tinh = 0

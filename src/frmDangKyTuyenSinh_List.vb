@@ -254,6 +254,7 @@ Public Class frmDangKyTuyenSinh_List
 
   Private Sub cmbID_he_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbID_he.SelectedIndexChanged
     If Not loader Then Exit Sub
+    cmbChuyenNganh.DataSource = Nothing
     Load_Data()
     Dim dt As DataTable
 

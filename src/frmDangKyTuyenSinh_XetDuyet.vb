@@ -201,7 +201,7 @@ Public Class frmDangKyTuyenSinh_XetDuyet
                 srcNhom.Columns.Add("Ten_nganh", GetType(String))
                 For Each rownhom As DataRow In srcNhom.Rows
                     Dim dvclone As New DataView
-                    dvclone = dv.Table.Copy.DefaultView
+                    dvclone = dv.ToTable.DefaultView
                     dvclone.RowFilter = "Nganh_tuyen_sinh_NV2='" & rownhom("Nganh_tuyen_sinh_NV2").ToString & "'"
                     rownhom("Tong_so_sv") = dvclone.Count
                     rownhom("Ten_nganh") = ExecuteScalar("select Ten_nganh from stu_nganh where Ma_nganh='" & rownhom("Nganh_tuyen_sinh_NV2").ToString.Replace("'", "''") & "'")
@@ -378,7 +378,7 @@ Public Class frmDangKyTuyenSinh_XetDuyet
         srcNhom.Columns.Add("Ten_nganh", GetType(String))
         For Each rownhom As DataRow In srcNhom.Rows
             Dim dvclone As New DataView
-            dvclone = dv.Table.Copy.DefaultView
+            dvclone = dv.ToTable.DefaultView
             dvclone.RowFilter = "Nganh_tuyen_sinh='" & rownhom("Nganh_tuyen_sinh").ToString & "'"
             rownhom("Tong_so_sv") = dvclone.Count
             rownhom("Ten_nganh") = ExecuteScalar("select Ten_nganh from stu_nganh where Ma_nganh='" & rownhom("Nganh_tuyen_sinh").ToString.Replace("'", "''") & "'")

@@ -253,7 +253,7 @@ Public Class frmESS_Main
                     frmESS_ = New frmESS_InGiayBaoTrungTuyen
 
                     '+++++++++++++ Tổng hợp các khoản nộp bước nhập học *Đã nộp, Nộ theo DS SV xét tuyển  ++++++++++++++
-                Case 112025
+                Case 112027
                     frmESS_ = New frmESS_TongHopCacKhoanNop_NhapHoc
 
                     '+++++++++++++ Quản lý lớp  ++++++++++++++

@@ -329,6 +329,7 @@ Public Class frmESS_NhapGiayToNhan
             Dim dtTable As New DataTable
             Dim dmBll As New ESS.BLL.BLL.DanhMuc_BLL
             dtTable = dmBll.DanhMuc_Load(StrSQL)
+            If dtTable.Rows.Count = 0 Then Continue For
             dtSinhVienThieu.Rows(i)("Ten_he") = dtTable.Rows(0)("Ten_he")
             dtSinhVienThieu.Rows(i)("Chuyen_nganh") = dtTable.Rows(0)("Chuyen_nganh")
             dtSinhVienThieu.Rows(i)("Khoa_hoc") = dtTable.Rows(0)("Khoa_hoc")

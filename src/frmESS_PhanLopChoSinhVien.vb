@@ -290,7 +290,6 @@ Public Class frmESS_PhanLopChoSinhVien
                 ' below covers the listed classes only.
                 objDT = objDV.ToTable
             End If
-            objDV.RowFilter = "Chon='True'"
             ' b is a Byte, so more than 255 checked classes overflows, and the Catch shows the
             ' error.
             Dim b As Byte = 0
@@ -301,6 +300,7 @@ Public Class frmESS_PhanLopChoSinhVien
                 mdlMsg.Thongbao("Bạn phải chọn ít nhất một lớp trên danh sách để phân !", MsgBoxStyle.Information, "Thông báo", ContentAlignment.MiddleCenter)
                 Exit Sub
             End If
+            objDV.RowFilter = "Chon='True'"
 
             'Tìm lớp để phân
             Dim strSort As String = ""

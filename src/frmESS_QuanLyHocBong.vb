@@ -597,16 +597,16 @@ Public Class frmESS_QuanLyHocBong
                     drResult(col.ColumnName.ToString()) = dv.Count
                 End If
             Next
-            ' A student is counted only on a row whose ID_sv equals the row just before it in
-            ' dt.Rows. A student with a single scholarship row in the year adds nothing to SL_Kha,
-            ' SL_Gioi or SL_XS. A student with two adjacent rows is counted once per extra row.
+            ' The rows are walked in ID_sv order, and a student is counted only on a row whose ID_sv
+            ' equals the row just before it. A student with a single scholarship row in the year adds
+            ' nothing to SL_Kha, SL_Gioi or SL_XS. A student with two rows is counted once per extra row.
             dv.Sort = "ID_sv , Hoc_ky"
             Dim ID_sv As Integer = 0
             Dim ID_kkht As Integer = 0
             Dim sl_Kha As Integer = 0
             Dim sl_Gioi As Integer = 0
             Dim sl_xs As Integer = 0
-            For Each dr As DataRow In dt.Rows
+            For Each dr As DataRow In dt.Select("", dv.Sort)
                 If dr("ID_sv") <> ID_sv Then
                     ID_sv = dr("ID_sv")
                 Else

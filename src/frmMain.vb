@@ -77,7 +77,7 @@ Public Class frmMain
                     frmESS_ = New frmESS_PhongHocList()
                 Case "112024"
                     frmESS_ = New ESS.Catalogue.frmESS_DMToaNha_KTX()
-                Case "112025"
+                Case "112027"
                     frmESS_ = New frmESS_TongHopCacKhoanNop_NhapHoc()
                 Case "117314"
                     frmESS_ = New frmESS_ThongKeKyLuat()

@@ -13,10 +13,10 @@ Public Class rpt_GiayToDaNop
         ' Date is fixed when the report is built, without zero padding.
         ngay_thang_.Text = gTieu_de_noi_ki & ", ngày " & Date.Now.Day.ToString & " tháng " & Date.Now.Month.ToString & " năm " & Date.Now.Year
         ' Group header comes from row 0 only; an empty table throws here.
-        id_he.Text = dt.Rows(0).Item("Ten_he")
-        khoa_hoc.Text = dt.Rows(0).Item("Khoa_hoc")
-        Nghe_.Text = dt.Rows(0).Item("Chuyen_nganh")
-        Lop_.Text = dt.Rows(0).Item("Ten_lop")
+        id_he.Text = dt.Rows(0).Item("Ten_he").ToString
+        khoa_hoc.Text = dt.Rows(0).Item("Khoa_hoc").ToString
+        Nghe_.Text = dt.Rows(0).Item("Chuyen_nganh").ToString
+        Lop_.Text = dt.Rows(0).Item("Ten_lop").ToString
 
     End Sub
 

@@ -53,6 +53,7 @@ Public Class MainTests
                     Assert.IsType(Of frmESS_LopList)(frm)
                     Assert.Equal("QUẢN LÝ LỚP", frm.Text)
                     Assert.Equal(11223, frm.Tag)
+                    Assert.IsType(Of frmESS_TongHopCacKhoanNop_NhapHoc)(OpenScreen(main, "Tổng hợp các khoản nộp bước nhập học"))
                 End Sub)
     End Sub
 

@@ -88,6 +88,10 @@ Public Class admissionsTests
                     Dim d As DataRowView = docs.Cast(Of DataRowView).Single(Function(x) CInt(x("ID_giay_to")) = doc)
                     d("Chon1") = True
                     d("Ban_chinh") = True
+                    ' The total adds the three scores to the priority points (kept in Diem4).
+                    frm.txtToan.Text = "7.5"
+                    frm.txtLy.Text = "6"
+                    frm.txtHoa.Text = "8"
                     frm.cmdSave.PerformClick()
                     Assert.Contains(Messages, Function(m) m.Contains("Lưu hồ sơ thành công"))
                     frm.Close()
@@ -96,6 +100,8 @@ Public Class admissionsTests
                     Dim id As Integer = CInt(r("ID_sv"))
                     Assert.Equal(code, r("Ma_ho_so"))
                     Assert.Equal(2, CInt(r("Nganh_tuyen_sinh")))
+                    Assert.Equal(21.5 + CDbl(r("Diem4")), CDbl(r("Tong_diem")))
+                    Assert.Equal(21.5 + CDbl(r("Diem4")), CDbl(r("Tong_diem")))
                     Assert.Equal("2", r("Xa_phuong_tt").ToString)
                     Assert.False(IsDBNull(r("Anh")))
                     Assert.False(CBool(r("Trung_tuyen")))
@@ -172,6 +178,16 @@ Public Class admissionsTests
                     Assert.Equal(2, Printed.Count)
                     Assert.IsType(Of rptThongKeSVTuyenSinh)(Printed(0))
                     Assert.IsType(Of rptDanhSachTrungTuyen_NLDB_new)(Printed(1))
+
+                    ' NV2 print for one trade: the second-choice groups count only that trade.
+                    Dim other As Integer = NewApplicant("Lê Văn Nguyện Vọng " & Stamp())
+                    UDB.ExecuteP("UPDATE STU_HoSoSinhVien SET Trung_tuyen = 1, Nganh_tuyen_sinh_NV2 = 4, Nganh_tuyen_sinh = IF(ID_sv = @p1, 3, 2) WHERE ID_sv IN (@p0, @p1)", id, other)
+                    frm.ckTrung_NV2.Checked = True
+                    frm.cmbNgheTS.SelectedValue = 2
+                    frm.cmdIn.PerformClick()
+                    Assert.Equal(1, CInt(CType(Printed(2).DataSource, DataTable).Rows(0)("Tong_so_sv")))
+                    frm.ckTrung_NV2.Checked = False
+                    UDB.ExecuteP("DELETE FROM STU_HoSoSinhVien WHERE ID_sv = @p0", other)
 
                     approved = CType(frm.GridView1.DataSource, DataView)
                     approved.Cast(Of DataRowView).Single(Function(x) CInt(x("ID_sv")) = id)("Chon1") = True
@@ -306,6 +322,8 @@ Public Class admissionsTests
                     main.Width = 2000
                     Dim referrer As String = "Giáo viên " & Stamp()
                     NewApplicant("Lê Văn Trở Lại " & Stamp(), referrer)
+                    Dim it As Integer = NewApplicant("Đỗ Văn Nghề " & Stamp())
+                    UDB.ExecuteP("UPDATE STU_HoSoSinhVien SET ID_he = 29, Nganh_tuyen_sinh = 1 WHERE ID_sv = @p0", it)
                     Dim frm As frmDangKyTuyenSinh_List = CType(MainTests.OpenScreen(main, "Quản lý gói đăng ký tuyển sinh"), frmDangKyTuyenSinh_List)
                     frm.cboNam_nhap_hoc.Text = Nam
                     frm.cmbID_he.SelectedValue = 30
@@ -315,6 +333,11 @@ Public Class admissionsTests
                     frm.txtNguoi_tiep_nhan.Text = referrer
                     frm.cmdLietKe.PerformClick()
                     Assert.Equal(1, frm.grvDanhSach.RowCount)
+                    ' A trade chosen at one level does not narrow the next level's list.
+                    frm.cmbChuyenNganh.Text = "Kế toán"
+                    Assert.Equal("Kế toán", frm.cmbChuyenNganh.Text)
+                    frm.cmbID_he.SelectedValue = 29
+                    Assert.Equal("Công nghệ thông tin", frm.cmbChuyenNganh.Text)
                 End Sub)
     End Sub
 End Class

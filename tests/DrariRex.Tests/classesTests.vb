@@ -71,6 +71,10 @@ Public Class classesTests
                     Click(f, "cmdAdd1")
                     Dim grcLop As Object = Ctl(f, "grcLop")
                     Dim dtLop As DataTable = grcLop.DataSource
+                    ' With no class ticked the classes stay listed, so one can be ticked.
+                    Click(f, "btnPhanLop")
+                    Assert.Contains(Messages, Function(m) m.Contains("ít nhất một lớp"))
+                    Assert.Equal(dtLop.Rows.Count, dtLop.DefaultView.Count)
                     dtLop.Rows(0)("Chon") = True
                     Dim idLop As Integer = dtLop.Rows(0)("ID_lop")
                     Click(f, "btnPhanLop")

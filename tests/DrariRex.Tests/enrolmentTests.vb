@@ -224,7 +224,15 @@ Public Class enrolmentTests
                     Assert.Equal("bản photo", Scalar("SELECT Ghi_chu_nop FROM STU_HoSoNop WHERE ID_sv = @p0", sv.Item1).ToString)
 
                     frm.PrintNop.PerformClick()
-                    frm.cmdPrintThieu.PerformClick()
+                    ' A class without a trade still prints its missing documents.
+                    Dim idLop As Object = Scalar("SELECT ID_lop FROM STU_DanhSach WHERE ID_sv = @p0", sv.Item1)
+                    Dim nghe As Object = Scalar("SELECT ID_chuyen_nganh FROM STU_Lop WHERE ID_lop = @p0", idLop)
+                    UDB.ExecuteP("UPDATE STU_Lop SET ID_chuyen_nganh = NULL WHERE ID_lop = @p0", idLop)
+                    Try
+                        frm.cmdPrintThieu.PerformClick()
+                    Finally
+                        UDB.ExecuteP("UPDATE STU_Lop SET ID_chuyen_nganh = @p1 WHERE ID_lop = @p0", idLop, nghe)
+                    End Try
                     ChoBaoCao(reports, 2)
                     Assert.IsType(Of rpt_GiayToDaNop)(reports(0))
                     Assert.IsType(Of rpt_GiayToThieu)(reports(1))
