@@ -101,7 +101,6 @@ Public Class admissionsTests
                     Assert.Equal(code, r("Ma_ho_so"))
                     Assert.Equal(2, CInt(r("Nganh_tuyen_sinh")))
                     Assert.Equal(21.5 + CDbl(r("Diem4")), CDbl(r("Tong_diem")))
-                    Assert.Equal(21.5 + CDbl(r("Diem4")), CDbl(r("Tong_diem")))
                     Assert.Equal("2", r("Xa_phuong_tt").ToString)
                     Assert.False(IsDBNull(r("Anh")))
                     Assert.False(CBool(r("Trung_tuyen")))
