@@ -172,7 +172,7 @@ Public Class frmDangKyTuyenSinh_XetDuyet
         Dim strWhere As String = "1=1"
 
         If Convert.ToDouble(txtTongDiem.Text.Trim) > 0 Then
-            strWhere = "Tong_diem >= " & txtTongDiem.Text.Trim
+            strWhere = "Tong_diem >= " & Convert.ToDouble(txtTongDiem.Text.Trim).ToString(Globalization.CultureInfo.InvariantCulture)
         End If
         If cmbNganh.Text <> "" Then
             If Not ckNV2.Checked Then

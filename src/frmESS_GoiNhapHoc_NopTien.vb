@@ -446,8 +446,8 @@ Public Class frmESS_GoiNhapHoc_NopTien
     End Sub
 
     ''' <summary>
-    ''' Focus changes reload the fee grid. Any error here is ignored, including one rethrown from
-    ''' LoadKhoanNop.
+    ''' Focus changes reload the fee grid. An error here, including one rethrown from LoadKhoanNop,
+    ''' is shown and empties the fee grid, so no fees of the previous student stay to be saved.
     ''' </summary>
     Private Sub grvDanhSach_SelectionChanged(ByVal sender As Object, ByVal e As DevExpress.Data.SelectionChangedEventArgs) Handles grvDanhSach.SelectionChanged
         Try
@@ -463,6 +463,8 @@ Public Class frmESS_GoiNhapHoc_NopTien
             End If
 
         Catch ex As Exception
+            grcKhoanNop.DataSource = Nothing
+            ThongBao(ex.Message, vbInformation + vbOKOnly, "Thông báo", System.Drawing.ContentAlignment.MiddleCenter)
         End Try
     End Sub
 

@@ -164,7 +164,7 @@ Public Class frmESS_HoatDongDoanTheXaHoiList
         Try
             Dim dao_tao As New DataView()
             dao_tao = grdDanhSachSinhVien.DataSource
-            If dao_tao.Count > 0 Then
+            If dao_tao IsNot Nothing AndAlso dao_tao.Count > 0 Then
                 cmdEdit.Enabled = True
                 cmdDelete.Enabled = True
             Else

@@ -83,7 +83,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
         Try
             Dim DV As New DataView
             DV = grvDanhSach.DataSource
-            If DV.Count <= 0 Then
+            If DV Is Nothing OrElse DV.Count <= 0 Then
                 Exit Sub
             End If
             Dim objNNT As New Entity.NoiNgoaiTru
@@ -125,7 +125,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
         Try
             Dim DV As New DataView
             DV = grvDanhSach.DataSource
-            If DV.Count <= 0 Then
+            If DV Is Nothing OrElse DV.Count <= 0 Then
                 Exit Sub
             End If
             Dim objNNT As New Entity.NoiNgoaiTru
@@ -165,7 +165,7 @@ Public Class frmESS_NhapSinhVienNoiNgoaiTruList
         Dim frmView As New frmESS_NgoaiTruXemQuaTrinh
         Dim DV As New DataView
         DV = grvDanhSach.DataSource
-        If DV.Count <= 0 Then
+        If DV Is Nothing OrElse DV.Count <= 0 Then
             Exit Sub
         End If
         Dim objNNT As New Entity.NoiNgoaiTru

@@ -343,6 +343,7 @@ Public Class frmESS_QuanLyHocBong
             Return
         End If
         Dim dataView As DataView = grvDanhSach.DataSource
+        If dataView Is Nothing Then Return
         For i As Integer = 0 To dataView.Count - 1
 
 

@@ -192,6 +192,21 @@ Public Class admissionsTests
                     approved.Cast(Of DataRowView).Single(Function(x) CInt(x("ID_sv")) = id)("Chon1") = True
                     frm.cmdDelete.PerformClick()
                     Assert.False(CBool(Scalar("SELECT Trung_tuyen FROM STU_HoSoSinhVien WHERE ID_sv = @p0", id)))
+
+                    ' A score typed with the decimal comma of the user's culture filters the waiting list.
+                    UDB.ExecuteP("UPDATE STU_HoSoSinhVien SET Tong_diem = 15.5 WHERE ID_sv = @p0", id)
+                    frm.cmbNganh.SelectedValue = Scalar("SELECT n.Ma_nganh FROM STU_HoSoSinhVien hs INNER JOIN STU_ChuyenNganh cn ON cn.ID_chuyen_nganh = hs.Nganh_tuyen_sinh INNER JOIN STU_Nganh n ON n.ID_nganh = cn.ID_nganh WHERE hs.ID_sv = @p0", id)
+                    Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                    Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("vi-VN")
+                    Try
+                        frm.txtTongDiem.Text = "15,5"
+                        frm.btLoc.PerformClick()
+                    Finally
+                        Threading.Thread.CurrentThread.CurrentCulture = culture
+                    End Try
+                    waiting = CType(frm.grvDanhSach.DataSource, DataView)
+                    Assert.Contains(waiting.Cast(Of DataRowView), Function(x) CInt(x("ID_sv")) = id)
+                    Assert.DoesNotContain(waiting.Cast(Of DataRowView), Function(x) CDbl(x("Tong_diem")) < 15.5)
                 End Sub)
     End Sub
 

@@ -253,6 +253,8 @@ Public Class scoresTests
                     Watch()
                     Dim f As New frmESS_QuanLyHocBong
                     f.Show()
+                    ' Nothing listed yet: removing does nothing.
+                    Click(f, "btnRemove")
                     Combo(f, "cmbHoc_ky").SelectedValue = 2
                     Combo(f, "cmbNam_hoc").SelectedValue = "2025-2026"
                     ChonLop(f, "TreeViewLop1", 3)
