@@ -96,7 +96,8 @@ Partial Public Class frmGoiNhapHoc_New
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        ' This handler has no Try block, so a blank or non-numeric year throws out of it.
+        ' This handler has no Try block, so a non-numeric year throws out of it; a blank one does nothing.
+        If cmbNam_nhap_hoc.Text.Trim = "" Then Exit Sub
         Dim Nam_nhap_hoc As Integer = Integer.Parse(Me.cmbNam_nhap_hoc.Text)
 
         Dim pas(1) As SqlParameter

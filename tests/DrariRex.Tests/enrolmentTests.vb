@@ -173,6 +173,11 @@ Public Class enrolmentTests
                     Goi(frm, "BarButtonItem5_ItemClick")
                     Goi(frm, "BarButtonItem9_ItemClick")
                     ' The check-list of documents handed in (its button is hidden in the designer).
+                    ' With the year box emptied it prints nothing (a bound box set to -1 once falls back to its first item).
+                    frm.cmbNam_nhap_hoc.SelectedIndex = -1
+                    frm.cmbNam_nhap_hoc.SelectedIndex = -1
+                    Goi(frm, "cmdClose_Click")
+                    frm.cmbNam_nhap_hoc.SelectedValue = Nam
                     frm.cboTen_he.SelectedValue = 29
                     Goi(frm, "cmdClose_Click")
                     ChoBaoCao(reports, 9)
