@@ -184,7 +184,9 @@ Public Class admissionsTests
                     frm.ckTrung_NV2.Checked = True
                     frm.cmbNgheTS.SelectedValue = 2
                     frm.cmdIn.PerformClick()
-                    Assert.Equal(1, CInt(CType(Printed(2).DataSource, DataTable).Rows(0)("Tong_so_sv")))
+                    ' The group of trade 4 (code 6520227), looked up by its code: other applicants may add groups.
+                    Dim nhom As DataRow = CType(Printed(2).DataSource, DataTable).Select("Nganh_tuyen_sinh_NV2 = '6520227'")(0)
+                    Assert.Equal(1, CInt(nhom("Tong_so_sv")))
                     frm.ckTrung_NV2.Checked = False
                     UDB.ExecuteP("DELETE FROM STU_HoSoSinhVien WHERE ID_sv = @p0", other)
 
